@@ -1,0 +1,13 @@
+Imports System.Data.SqlClient
+Imports System.Web
+
+Namespace UI
+
+#Region "Section 2: Do not modify this section."
+Partial Class AddRecruitingCurrentOpeningsPage
+
+End Class
+
+#End Region
+
+End Namespace

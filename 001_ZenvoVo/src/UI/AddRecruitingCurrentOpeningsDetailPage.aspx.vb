@@ -1,0 +1,105 @@
+Namespace UI
+Partial Class AddRecruitingCurrentOpeningsDetailPage
+        Inherits BaseApplicationPage
+
+    ''' <summary>
+    ''' ASP.NET fills each Protected field from the markup control whose ID equals the field name
+    ''' and whose type fits. Renaming a field, or changing its type, without changing the markup
+    ''' leaves the field Nothing or stops the page from compiling.
+    ''' </summary>
+    Protected Head1 As System.Web.UI.HtmlControls.HtmlHead
+    Protected ScrollCoordinates As BaseClasses.Web.UI.WebControls.ScrollCoordinates
+    Protected PageSettings As BaseClasses.Web.UI.WebControls.BasePageSettings
+    Protected SkipNavigationLinks As BaseClasses.Web.UI.WebControls.HyperLink
+    Protected PageHeader As Header
+    Protected Menu As Menu
+    Protected RecruitingCurrentOpeningsDetailDialogIcon As BaseClasses.Web.UI.WebControls.Image
+    Protected RecruitingCurrentOpeningsDetailDialogTitle As BaseClasses.Web.UI.WebControls.Literal
+    Protected IDLabel As BaseClasses.Web.UI.WebControls.Literal
+    ''' <summary>
+    ''' A field named ID would shadow the inherited Control.ID property, so this field is named ID1
+    ''' while its label stays IDLabel.
+    ''' </summary>
+    Protected ID1 As BaseClasses.Web.UI.WebControls.FieldValueTextBox
+    ''' <summary>
+    ''' Each editable field declares the same five validators: required, max length, field value,
+    ''' record control custom and custom. Remove one only together with its tag in the markup.
+    ''' </summary>
+    Protected ID1RequiredFieldValidator As BaseClasses.Web.UI.WebControls.RequiredFieldValidator
+    Protected ID1TextBoxMaxLengthValidator As BaseClasses.Web.UI.WebControls.TextBoxMaxLengthValidator
+    Protected ID1FieldValueValidator As BaseClasses.Web.UI.WebControls.FieldValueValidator
+    Protected ID1RecordControlCustomValidator As BaseClasses.Web.UI.WebControls.RecordControlCustomValidator
+    Protected ID1CustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
+    Protected JobCodeLabel As BaseClasses.Web.UI.WebControls.Literal
+    Protected JobCode As BaseClasses.Web.UI.WebControls.FieldValueTextBox
+    Protected JobCodeRequiredFieldValidator As BaseClasses.Web.UI.WebControls.RequiredFieldValidator
+    Protected JobCodeTextBoxMaxLengthValidator As BaseClasses.Web.UI.WebControls.TextBoxMaxLengthValidator
+    Protected JobCodeFieldValueValidator As BaseClasses.Web.UI.WebControls.FieldValueValidator
+    Protected JobCodeRecordControlCustomValidator As BaseClasses.Web.UI.WebControls.RecordControlCustomValidator
+    Protected JobCodeCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
+    Protected ReferenceLabel As BaseClasses.Web.UI.WebControls.Literal
+    Protected Reference As BaseClasses.Web.UI.WebControls.FieldValueTextBox
+    Protected ReferenceRequiredFieldValidator As BaseClasses.Web.UI.WebControls.RequiredFieldValidator
+    Protected ReferenceTextBoxMaxLengthValidator As BaseClasses.Web.UI.WebControls.TextBoxMaxLengthValidator
+    Protected ReferenceFieldValueValidator As BaseClasses.Web.UI.WebControls.FieldValueValidator
+    Protected ReferenceRecordControlCustomValidator As BaseClasses.Web.UI.WebControls.RecordControlCustomValidator
+    Protected ReferenceCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
+    Protected RecruiterCodeLabel As BaseClasses.Web.UI.WebControls.Literal
+    Protected RecruiterCode As BaseClasses.Web.UI.WebControls.FieldValueTextBox
+    Protected RecruiterCodeRequiredFieldValidator As BaseClasses.Web.UI.WebControls.RequiredFieldValidator
+    Protected RecruiterCodeTextBoxMaxLengthValidator As BaseClasses.Web.UI.WebControls.TextBoxMaxLengthValidator
+    Protected RecruiterCodeFieldValueValidator As BaseClasses.Web.UI.WebControls.FieldValueValidator
+    Protected RecruiterCodeRecordControlCustomValidator As BaseClasses.Web.UI.WebControls.RecordControlCustomValidator
+    Protected RecruiterCodeCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
+    Protected DepartmentCodeLabel As BaseClasses.Web.UI.WebControls.Literal
+    Protected DepartmentCode As BaseClasses.Web.UI.WebControls.FieldValueTextBox
+    Protected DepartmentCodeRequiredFieldValidator As BaseClasses.Web.UI.WebControls.RequiredFieldValidator
+    Protected DepartmentCodeTextBoxMaxLengthValidator As BaseClasses.Web.UI.WebControls.TextBoxMaxLengthValidator
+    Protected DepartmentCodeFieldValueValidator As BaseClasses.Web.UI.WebControls.FieldValueValidator
+    Protected DepartmentCodeRecordControlCustomValidator As BaseClasses.Web.UI.WebControls.RecordControlCustomValidator
+    Protected DepartmentCodeCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
+    Protected JobDescriptionLabel As BaseClasses.Web.UI.WebControls.Literal
+    Protected JobDescription As BaseClasses.Web.UI.WebControls.FieldValueTextBox
+    Protected JobDescriptionRequiredFieldValidator As BaseClasses.Web.UI.WebControls.RequiredFieldValidator
+    Protected JobDescriptionTextBoxMaxLengthValidator As BaseClasses.Web.UI.WebControls.TextBoxMaxLengthValidator
+    Protected JobDescriptionFieldValueValidator As BaseClasses.Web.UI.WebControls.FieldValueValidator
+    Protected JobDescriptionRecordControlCustomValidator As BaseClasses.Web.UI.WebControls.RecordControlCustomValidator
+    Protected JobDescriptionCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
+    ''' <summary>
+    ''' This type sits in a namespace named after this page. The Edit page's control with the same
+    ''' class name is a different type, so the two cannot be swapped.
+    ''' </summary>
+    Protected RecruitingCurrentOpeningsDetailRecordControl As Global.ZenvoVo.UI.Controls.AddRecruitingCurrentOpeningsDetailPage.RecruitingCurrentOpeningsDetailRecordControl
+    Protected SaveButton As ThemeButton
+    Protected CancelButton As ThemeButton
+    Protected PageFooter As Footer
+    Protected ValidationSummary1 As BaseClasses.Web.UI.WebControls.ValidationSummary
+    Protected Form1 As System.Web.UI.HtmlControls.HtmlForm
+    Protected Body1 As System.Web.UI.HtmlControls.HtmlGenericControl
+
+#Region "Control Methods"
+
+    ''' <summary>
+    ''' The base constructor runs first. The control tree is built later in the request, so the
+    ''' declared control fields are still Nothing when this runs.
+    ''' </summary>
+    Sub New()
+    
+        MyBase.New()
+        Me.AddSpecialEventHookUps()
+    
+    End Sub
+    
+    ''' <summary>
+    ''' This is called only from the constructor, before any page event. Code added here must not
+    ''' read the control fields, because they have not been assigned yet.
+    ''' </summary>
+    Public Sub AddSpecialEventHookUps()
+        ' WARNING: DO NOT MODIFY the contents of this method with the code editor.
+        
+    End Sub
+    
+#End Region
+
+End Class
+End Namespace

@@ -1,0 +1,20 @@
+#If Not DESIGN Then
+Option Strict On
+Option Explicit On
+
+Imports BaseClasses
+Imports BaseClasses.Web.UI
+Imports BaseClasses.Web.UI.WebControls
+Imports BaseClasses.Data
+Imports ZenvoVo.UI
+Imports ZenvoVo.UI.Controls
+
+Namespace UI
+
+Public Interface IFooter
+	ReadOnly Property Copyright() As BaseClasses.Web.UI.WebControls.Literal
+
+End Interface
+
+End Namespace
+#End If

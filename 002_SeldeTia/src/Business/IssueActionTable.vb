@@ -1,0 +1,41 @@
+Imports Microsoft.VisualBasic
+Imports BaseClasses
+Imports BaseClasses.Data
+Imports System
+
+
+Namespace Business
+
+<Serializable()> _
+Public Class IssueActionTable
+	Inherits BaseIssueActionTable
+	Implements System.Runtime.Serialization.ISerializable, BaseClasses.ISingleton
+
+	''' <summary>
+	''' Only the helper type is written, so no table state is serialized; reading it back returns
+	''' the shared Instance.
+	''' </summary>
+	Private Sub GetObjectData(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext) Implements System.Runtime.Serialization.ISerializable.GetObjectData
+		info.SetType(GetType(IssueActionTable_SerializationHelper))
+	End Sub
+
+	<Serializable()> _
+	Private Class IssueActionTable_SerializationHelper
+		Implements System.Runtime.Serialization.IObjectReference
+
+		Public Function GetRealObject(ByVal context As System.Runtime.Serialization.StreamingContext) As Object Implements System.Runtime.Serialization.IObjectReference.GetRealObject
+			Return IssueActionTable.Instance
+		End Function
+	End Class
+
+	''' <summary>
+	''' Private so no outside code can create a second table object.
+	''' </summary>
+	Private Sub New()
+	End Sub
+
+	Public Shared ReadOnly Instance As IssueActionTable = New IssueActionTable()
+
+End Class 'IssueActionTable
+
+End Namespace

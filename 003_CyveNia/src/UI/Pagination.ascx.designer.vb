@@ -1,0 +1,4 @@
+Namespace UI
+Partial Public Class Pagination
+End Class
+End Namespace

@@ -1,0 +1,1751 @@
+Option Strict Off
+Imports System
+Imports GalveTor.Business
+Imports BaseClasses
+Imports BaseClasses.Data
+Imports System.Data.SqlTypes
+
+Namespace Business
+
+''' <summary>
+''' The generated base class for records of the <see cref="QualityInspectionsView"></see> view.
+''' </summary>
+''' <remarks>
+''' This class is not intended to be instantiated directly.  To obtain an instance of this class, 
+''' use methods of the <see cref="QualityInspectionsView"></see> class.
+''' </remarks>
+''' <seealso cref="QualityInspectionsView"></seealso>
+
+Public Class BaseQualityInspectionsRecord
+	Inherits KeylessRecord
+
+#Region "Constructors"
+
+		Protected Sub New()
+			MyBase.New(TableUtils)
+		End Sub
+
+		Protected Sub New(ByVal record As KeylessRecord)
+			MyBase.New(record, TableUtils)
+		End Sub
+
+#End Region
+
+#Region "Convenience methods to get/set values of fields"
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="TypeColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetTypeValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.TypeColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="TypeColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetTypeFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.TypeColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="TypeColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetTypeValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetTypeFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.TypeColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="TypeColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetTypeValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetTypeFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.TypeColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="OrderNoColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetOrderNoValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.OrderNoColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="OrderNoColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetOrderNoFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.OrderNoColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="OrderNoColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetOrderNoValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetOrderNoFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.OrderNoColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="OrderNoColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetOrderNoValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetOrderNoFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.OrderNoColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="ArrivingDateColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetArrivingDateValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.ArrivingDateColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="ArrivingDateColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetArrivingDateFieldValue() As DateTime
+			Return CType(Me.GetValue(TableUtils.ArrivingDateColumn).ToDateTime(), DateTime)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="ArrivingDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetArrivingDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetArrivingDateFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.ArrivingDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="ArrivingDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetArrivingDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetArrivingDateFieldValue(ByVal val As String)
+			Me.SetString(val, TableUtils.ArrivingDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="ArrivingDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetArrivingDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetArrivingDateFieldValue(ByVal val As DateTime)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.ArrivingDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="PartNoColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetPartNoValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.PartNoColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="PartNoColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetPartNoFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.PartNoColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="PartNoColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetPartNoValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetPartNoFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.PartNoColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="PartNoColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetPartNoValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetPartNoFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.PartNoColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="DocumentDateColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetDocumentDateValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.DocumentDateColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="DocumentDateColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetDocumentDateFieldValue() As DateTime
+			Return CType(Me.GetValue(TableUtils.DocumentDateColumn).ToDateTime(), DateTime)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="DocumentDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetDocumentDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetDocumentDateFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.DocumentDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="DocumentDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetDocumentDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetDocumentDateFieldValue(ByVal val As String)
+			Me.SetString(val, TableUtils.DocumentDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="DocumentDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetDocumentDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetDocumentDateFieldValue(ByVal val As DateTime)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.DocumentDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="CustomerSupplierCodeColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetCustomerSupplierCodeValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.CustomerSupplierCodeColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="CustomerSupplierCodeColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetCustomerSupplierCodeFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.CustomerSupplierCodeColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="CustomerSupplierCodeColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetCustomerSupplierCodeValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetCustomerSupplierCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.CustomerSupplierCodeColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="CustomerSupplierCodeColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetCustomerSupplierCodeValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetCustomerSupplierCodeFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.CustomerSupplierCodeColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="LotNumberColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetLotNumberValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.LotNumberColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="LotNumberColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetLotNumberFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.LotNumberColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="LotNumberColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetLotNumberValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetLotNumberFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.LotNumberColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="LotNumberColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetLotNumberValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetLotNumberFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.LotNumberColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="InspectionAreaColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetInspectionAreaValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.InspectionAreaColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="InspectionAreaColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetInspectionAreaFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.InspectionAreaColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="InspectionAreaColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetInspectionAreaValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetInspectionAreaFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.InspectionAreaColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="InspectionAreaColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetInspectionAreaValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetInspectionAreaFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.InspectionAreaColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="AmountColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetAmountValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.AmountColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="AmountColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetAmountFieldValue() As Double
+			Return CType(Me.GetValue(TableUtils.AmountColumn).ToDouble(), Double)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="AmountColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetAmountValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetAmountFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.AmountColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="AmountColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetAmountValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetAmountFieldValue(ByVal val As String)
+			Me.SetString(val, TableUtils.AmountColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="AmountColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetAmountValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetAmountFieldValue(ByVal val As Double)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.AmountColumn)
+		End Sub
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="AmountColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetAmountValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetAmountFieldValue(ByVal val As Decimal)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.AmountColumn)
+		End Sub
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="AmountColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetAmountValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetAmountFieldValue(ByVal val As Long)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.AmountColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="DepartmentNoColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetDepartmentNoValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.DepartmentNoColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="DepartmentNoColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetDepartmentNoFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.DepartmentNoColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="DepartmentNoColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetDepartmentNoValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetDepartmentNoFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.DepartmentNoColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="DepartmentNoColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetDepartmentNoValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetDepartmentNoFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.DepartmentNoColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="RecordedByColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetRecordedByValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.RecordedByColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="RecordedByColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetRecordedByFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.RecordedByColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="RecordedByColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetRecordedByValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetRecordedByFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.RecordedByColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="RecordedByColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetRecordedByValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetRecordedByFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.RecordedByColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="InspectionPlanColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetInspectionPlanValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.InspectionPlanColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="InspectionPlanColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetInspectionPlanFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.InspectionPlanColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="InspectionPlanColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetInspectionPlanValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetInspectionPlanFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.InspectionPlanColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="InspectionPlanColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetInspectionPlanValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetInspectionPlanFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.InspectionPlanColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="K1Column"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetK1Value() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.K1Column)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="K1Column"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetK1FieldValue() As Short
+			Return CType(Me.GetValue(TableUtils.K1Column).ToInt16(), Short)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K1Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK1Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK1FieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.K1Column)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K1Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK1Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK1FieldValue(ByVal val As String)
+			Me.SetString(val, TableUtils.K1Column)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K1Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK1Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK1FieldValue(ByVal val As Double)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.K1Column)
+		End Sub
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K1Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK1Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK1FieldValue(ByVal val As Decimal)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.K1Column)
+		End Sub
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K1Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK1Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK1FieldValue(ByVal val As Long)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.K1Column)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="K2Column"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetK2Value() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.K2Column)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="K2Column"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetK2FieldValue() As Short
+			Return CType(Me.GetValue(TableUtils.K2Column).ToInt16(), Short)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K2Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK2Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK2FieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.K2Column)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K2Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK2Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK2FieldValue(ByVal val As String)
+			Me.SetString(val, TableUtils.K2Column)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K2Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK2Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK2FieldValue(ByVal val As Double)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.K2Column)
+		End Sub
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K2Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK2Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK2FieldValue(ByVal val As Decimal)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.K2Column)
+		End Sub
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K2Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK2Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK2FieldValue(ByVal val As Long)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.K2Column)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="K3Column"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetK3Value() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.K3Column)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="K3Column"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetK3FieldValue() As Short
+			Return CType(Me.GetValue(TableUtils.K3Column).ToInt16(), Short)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K3Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK3Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK3FieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.K3Column)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K3Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK3Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK3FieldValue(ByVal val As String)
+			Me.SetString(val, TableUtils.K3Column)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K3Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK3Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK3FieldValue(ByVal val As Double)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.K3Column)
+		End Sub
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K3Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK3Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK3FieldValue(ByVal val As Decimal)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.K3Column)
+		End Sub
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="K3Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetK3Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetK3FieldValue(ByVal val As Long)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.K3Column)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="PriorityColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetPriorityValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.PriorityColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="PriorityColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetPriorityFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.PriorityColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="PriorityColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetPriorityValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetPriorityFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.PriorityColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="PriorityColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetPriorityValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetPriorityFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.PriorityColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="InspectedColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetInspectedValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.InspectedColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="InspectedColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetInspectedFieldValue() As Boolean
+			Return CType(Me.GetValue(TableUtils.InspectedColumn).ToBoolean(), Boolean)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="InspectedColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetInspectedValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetInspectedFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.InspectedColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="InspectedColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetInspectedValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetInspectedFieldValue(ByVal val As String)
+			Me.SetString(val, TableUtils.InspectedColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="InspectedColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetInspectedValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetInspectedFieldValue(ByVal val As Boolean)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.InspectedColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="EntryNoColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetEntryNoValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.EntryNoColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="EntryNoColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetEntryNoFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.EntryNoColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="EntryNoColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetEntryNoValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetEntryNoFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.EntryNoColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="EntryNoColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetEntryNoValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetEntryNoFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.EntryNoColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="ReportNoColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetReportNoValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.ReportNoColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="ReportNoColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetReportNoFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.ReportNoColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="ReportNoColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetReportNoValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetReportNoFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.ReportNoColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="ReportNoColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetReportNoValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetReportNoFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.ReportNoColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="StartingDateColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetStartingDateValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.StartingDateColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="StartingDateColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetStartingDateFieldValue() As DateTime
+			Return CType(Me.GetValue(TableUtils.StartingDateColumn).ToDateTime(), DateTime)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="StartingDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetStartingDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetStartingDateFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.StartingDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="StartingDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetStartingDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetStartingDateFieldValue(ByVal val As String)
+			Me.SetString(val, TableUtils.StartingDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="StartingDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetStartingDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetStartingDateFieldValue(ByVal val As DateTime)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.StartingDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="EndingDateColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetEndingDateValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.EndingDateColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="EndingDateColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetEndingDateFieldValue() As DateTime
+			Return CType(Me.GetValue(TableUtils.EndingDateColumn).ToDateTime(), DateTime)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="EndingDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetEndingDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetEndingDateFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.EndingDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="EndingDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetEndingDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetEndingDateFieldValue(ByVal val As String)
+			Me.SetString(val, TableUtils.EndingDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="EndingDateColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetEndingDateValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetEndingDateFieldValue(ByVal val As DateTime)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.EndingDateColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="RejectedAmountColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetRejectedAmountValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.RejectedAmountColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="RejectedAmountColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetRejectedAmountFieldValue() As Double
+			Return CType(Me.GetValue(TableUtils.RejectedAmountColumn).ToDouble(), Double)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="RejectedAmountColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetRejectedAmountValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetRejectedAmountFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.RejectedAmountColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="RejectedAmountColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetRejectedAmountValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetRejectedAmountFieldValue(ByVal val As String)
+			Me.SetString(val, TableUtils.RejectedAmountColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="RejectedAmountColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetRejectedAmountValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetRejectedAmountFieldValue(ByVal val As Double)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.RejectedAmountColumn)
+		End Sub
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="RejectedAmountColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetRejectedAmountValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetRejectedAmountFieldValue(ByVal val As Decimal)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.RejectedAmountColumn)
+		End Sub
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="RejectedAmountColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetRejectedAmountValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetRejectedAmountFieldValue(ByVal val As Long)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.RejectedAmountColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="ResultColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetResultValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.ResultColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="ResultColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetResultFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.ResultColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="ResultColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetResultValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetResultFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.ResultColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="ResultColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetResultValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetResultFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.ResultColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="InspectedByColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetInspectedByValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.InspectedByColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="InspectedByColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetInspectedByFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.InspectedByColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="InspectedByColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetInspectedByValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetInspectedByFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.InspectedByColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="InspectedByColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetInspectedByValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetInspectedByFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.InspectedByColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="ResponsibilityColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetResponsibilityValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.ResponsibilityColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="ResponsibilityColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetResponsibilityFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.ResponsibilityColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="ResponsibilityColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetResponsibilityValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetResponsibilityFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.ResponsibilityColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="ResponsibilityColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetResponsibilityValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetResponsibilityFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.ResponsibilityColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="CustomersPartCodeColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetCustomersPartCodeValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.CustomersPartCodeColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="CustomersPartCodeColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetCustomersPartCodeFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.CustomersPartCodeColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="CustomersPartCodeColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetCustomersPartCodeValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetCustomersPartCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.CustomersPartCodeColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="CustomersPartCodeColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetCustomersPartCodeValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetCustomersPartCodeFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.CustomersPartCodeColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="PartNameColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetPartNameValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.PartNameColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="PartNameColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetPartNameFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.PartNameColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="PartNameColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetPartNameValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetPartNameFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.PartNameColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="PartNameColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetPartNameValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetPartNameFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.PartNameColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="UnitColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetUnitValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.UnitColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="UnitColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetUnitFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.UnitColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="UnitColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetUnitValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetUnitFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.UnitColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="UnitColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetUnitValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetUnitFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.UnitColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="BusinessTitleColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetBusinessTitleValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.BusinessTitleColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="BusinessTitleColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetBusinessTitleFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.BusinessTitleColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="BusinessTitleColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetBusinessTitleValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetBusinessTitleFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.BusinessTitleColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="BusinessTitleColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetBusinessTitleValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetBusinessTitleFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.BusinessTitleColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="Expr1Column"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetExpr1Value() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.Expr1Column)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="Expr1Column"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetExpr1FieldValue() As String
+			Return CType(Me.GetValue(TableUtils.Expr1Column).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="Expr1Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetExpr1Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetExpr1FieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.Expr1Column)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="Expr1Column"/> column.
+		''' </summary>
+		''' <seealso cref="GetExpr1Value"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetExpr1FieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.Expr1Column)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="DepartmentNameColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetDepartmentNameValue() As BaseClasses.Data.ColumnValue
+			Return Me.GetValue(TableUtils.DepartmentNameColumn)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that provides direct access to the value associated with the <see cref="DepartmentNameColumn"/> column.
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Function GetDepartmentNameFieldValue() As String
+			Return CType(Me.GetValue(TableUtils.DepartmentNameColumn).ToString(), String)
+		End Function
+
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="DepartmentNameColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetDepartmentNameValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetDepartmentNameFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
+			Me.SetValue(val, TableUtils.DepartmentNameColumn)
+		End Sub
+	
+		''' <summary>
+		''' This is a convenience method that allows direct modification of the value of the <see cref="DepartmentNameColumn"/> column.
+		''' </summary>
+		''' <seealso cref="GetDepartmentNameValue"></seealso>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Sub SetDepartmentNameFieldValue(ByVal val As String)
+			Dim colVal As ColumnValue = New ColumnValue(val)
+			Me.SetValue(colVal, TableUtils.DepartmentNameColumn)
+		End Sub
+	
+
+#End Region  
+
+#Region "Convenience properties to get/set values of fields"
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's Type field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property Type() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.TypeColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.TypeColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's OrderNo field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property OrderNo() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.OrderNoColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.OrderNoColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's ArrivingDate field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property ArrivingDate() As DateTime
+			Get
+				Return CType(Me.GetValue(TableUtils.ArrivingDateColumn).ToDateTime(), DateTime)
+			End Get
+			Set(ByVal val As DateTime)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.ArrivingDateColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's PartNo field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property PartNo() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.PartNoColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.PartNoColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's DocumentDate field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property DocumentDate() As DateTime
+			Get
+				Return CType(Me.GetValue(TableUtils.DocumentDateColumn).ToDateTime(), DateTime)
+			End Get
+			Set(ByVal val As DateTime)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.DocumentDateColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's CustomerSupplierCode field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property CustomerSupplierCode() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.CustomerSupplierCodeColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.CustomerSupplierCodeColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's LotNumber field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property LotNumber() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.LotNumberColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.LotNumberColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's InspectionArea field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property InspectionArea() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.InspectionAreaColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.InspectionAreaColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's Amount field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property Amount() As Double
+			Get
+				Return CType(Me.GetValue(TableUtils.AmountColumn).ToDouble(), Double)
+			End Get
+			Set(ByVal val As Double)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.AmountColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's DepartmentNo field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property DepartmentNo() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.DepartmentNoColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.DepartmentNoColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's RecordedBy field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property RecordedBy() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.RecordedByColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.RecordedByColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's InspectionPlan field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property InspectionPlan() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.InspectionPlanColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.InspectionPlanColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's K1 field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property K1() As Short
+			Get
+				Return CType(Me.GetValue(TableUtils.K1Column).ToInt16(), Short)
+			End Get
+			Set(ByVal val As Short)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.K1Column)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's K2 field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property K2() As Short
+			Get
+				Return CType(Me.GetValue(TableUtils.K2Column).ToInt16(), Short)
+			End Get
+			Set(ByVal val As Short)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.K2Column)
+			End Set
+		End Property
+
+	
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's K3 field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property K3() As Short
+			Get
+				Return CType(Me.GetValue(TableUtils.K3Column).ToInt16(), Short)
+			End Get
+			Set(ByVal val As Short)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.K3Column)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's Priority field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property Priority() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.PriorityColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.PriorityColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's Inspected field 
+		''' </summary>
+		''' <value>This is a boolean type field.</value>
+		''' <remarks>This column's access level is Read Write.</remarks>
+		Public Property Inspected() As Boolean
+			Get
+				Return CType(Me.GetValue(TableUtils.InspectedColumn).ToBoolean(), Boolean)
+			End Get
+			Set(ByVal val As Boolean)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.InspectedColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's EntryNo field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property EntryNo() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.EntryNoColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.EntryNoColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's ReportNo field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property ReportNo() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.ReportNoColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.ReportNoColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's StartingDate field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property StartingDate() As DateTime
+			Get
+				Return CType(Me.GetValue(TableUtils.StartingDateColumn).ToDateTime(), DateTime)
+			End Get
+			Set(ByVal val As DateTime)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.StartingDateColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's EndingDate field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property EndingDate() As DateTime
+			Get
+				Return CType(Me.GetValue(TableUtils.EndingDateColumn).ToDateTime(), DateTime)
+			End Get
+			Set(ByVal val As DateTime)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.EndingDateColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's RejectedAmount field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property RejectedAmount() As Double
+			Get
+				Return CType(Me.GetValue(TableUtils.RejectedAmountColumn).ToDouble(), Double)
+			End Get
+			Set(ByVal val As Double)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.RejectedAmountColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's Result field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property Result() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.ResultColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.ResultColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's InspectedBy field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property InspectedBy() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.InspectedByColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.InspectedByColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's Responsibility field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property Responsibility() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.ResponsibilityColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.ResponsibilityColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's CustomersPartCode field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property CustomersPartCode() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.CustomersPartCodeColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.CustomersPartCodeColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's PartName field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property PartName() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.PartNameColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.PartNameColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's Unit field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property Unit() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.UnitColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.UnitColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's BusinessTitle field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property BusinessTitle() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.BusinessTitleColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.BusinessTitleColumn)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's Expr1 field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property Expr1() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.Expr1Column).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.Expr1Column)
+			End Set
+		End Property
+
+		''' <summary>
+		''' This is a convenience property that provides direct access to the value of the record's DepartmentName field 
+		''' </summary>
+		''' <remarks>This column's access level is Read Write</remarks>
+		Public Property DepartmentName() As String
+			Get
+				Return CType(Me.GetValue(TableUtils.DepartmentNameColumn).ToString(), String)
+			End Get
+			Set(ByVal val As String)
+				Dim c As ColumnValue = New ColumnValue(val)
+				Me.SetValue(c, TableUtils.DepartmentNameColumn)
+			End Set
+		End Property
+
+#End Region
+
+#Region "Shared Members"
+
+		Public Shared ReadOnly TableUtils As QualityInspectionsView = QualityInspectionsView.Instance
+#End Region
+
+End Class
+
+End Namespace

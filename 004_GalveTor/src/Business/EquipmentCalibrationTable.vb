@@ -1,0 +1,10 @@
+Imports BaseClasses.Data.SqlProvider
+Imports BaseClasses.Data
+
+Namespace Business
+
+    Partial Public Class EquipmentCalibrationTable
+
+    End Class
+
+End Namespace

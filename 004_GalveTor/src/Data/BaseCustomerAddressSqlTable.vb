@@ -1,0 +1,36 @@
+Option Strict On
+Imports BaseClasses
+Imports BaseClasses.Data
+Imports BaseClasses.Data.SqlProvider
+Imports GalveTor.Business
+
+Namespace Data
+
+    ''' <summary>
+    ''' The base sql provider for the <see cref="CustomerAddressTable"></see> table.
+    ''' </summary>
+Public Class BaseCustomerAddressSqlTable
+	Inherits BaseClasses.Data.SqlProvider.DynamicSQLServerAdapter
+
+	#Region "Constructors..."
+	
+	''' <summary>
+	''' This constructor uses the default connection.
+	''' </summary>
+	Public Sub New()
+		' Uses the adapter's default connection.
+		MyBase.New()
+	End Sub
+	
+	''' <summary>
+	''' This constructor is used to support a constant connection string.
+	''' </summary>
+	Public Sub New(ByVal connectionName As String)
+		' Hands the name unchanged to the adapter, for a fixed connection instead of the default.
+		MyBase.New(connectionName)
+	End Sub
+	
+	#End Region
+
+End Class
+End Namespace

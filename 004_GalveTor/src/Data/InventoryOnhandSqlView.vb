@@ -1,0 +1,60 @@
+Imports BaseClasses
+Imports BaseClasses.Data
+Imports BaseClasses.Data.SqlProvider
+
+Namespace Data
+
+''' <summary>
+''' The generated superclass for the <see cref="InventoryOnhandSqlView"></see> class.
+''' </summary>
+''' <remarks>
+''' This class is not intended to be instantiated directly.  To obtain an instance of this class, use <see cref="InventoryOnhandSqlView">InventoryOnhandSqlView.Instance</see>.
+''' </remarks>
+Public Class BaseInventoryOnhandSqlView
+        Inherits DynamicSQLServerAdapter
+
+#Region "Constructors"
+
+    ''' <summary>
+    ''' No connection name is passed here. Use the other constructor to bind one at construction
+    ''' time.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New()
+
+    End Sub
+       
+    ''' <summary>
+    ''' connectionName is forwarded unchanged to DynamicSQLServerAdapter.
+    ''' </summary>
+    Public Sub New(ByVal connectionName As String)
+        MyBase.New(connectionName)
+    End Sub
+
+#End Region
+    
+End Class
+
+''' <summary>
+''' The 'concrete' implementation of an adapter class used to maintain the InventoryOnhand object.
+''' </summary>
+''' <seealso cref="BaseInventoryOnhandSqlView"></seealso>
+
+Public Class InventoryOnhandSqlView
+        Inherits BaseInventoryOnhandSqlView
+
+#Region "Constructors"
+
+    ''' <summary>
+    ''' Constructors are not inherited in VB. The connection-name overload of the base class cannot
+    ''' be called through this class.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New()
+
+    End Sub
+
+#End Region
+
+End Class
+End Namespace

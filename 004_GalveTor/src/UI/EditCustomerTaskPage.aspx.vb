@@ -1,0 +1,8 @@
+Namespace UI
+
+Partial Class EditCustomerTaskPage
+   Inherits BaseApplicationPage
+   Implements System.Web.SessionState.IRequiresSessionState
+End Class
+
+End Namespace

@@ -1,0 +1,11 @@
+Option Strict On
+Option Explicit On
+
+Imports System.Data.SqlClient
+Imports BaseClasses.Data
+
+Namespace UI
+Partial Class ShowInventoryOnhandTablePage
+
+End Class
+End Namespace
