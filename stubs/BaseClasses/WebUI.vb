@@ -1,0 +1,105 @@
+' Stand-in for the outside runtime library BaseClasses: page and user-control bases.
+Imports System.Web
+Imports System.Web.UI
+
+Namespace BaseClasses.Web.UI
+
+    Public Interface IThemeButton
+        ReadOnly Property Button() As WebControls.LinkButton
+    End Interface
+
+    Public Interface IPagination
+        ReadOnly Property FirstPage() As WebControls.PagingControl
+        ReadOnly Property PreviousPage() As WebControls.PagingControl
+        ReadOnly Property CurrentPage() As WebControls.PagingControl
+        ReadOnly Property TotalPages() As WebControls.PagingControl
+        ReadOnly Property NextPage() As WebControls.PagingControl
+        ReadOnly Property LastPage() As WebControls.PagingControl
+        ReadOnly Property PageSize() As WebControls.PagingControl
+        ReadOnly Property TotalItems() As WebControls.PagingControl
+        ReadOnly Property FirstButton() As WebControls.ImageButton
+        ReadOnly Property PreviousButton() As WebControls.ImageButton
+        ReadOnly Property NextButton() As WebControls.ImageButton
+        ReadOnly Property LastButton() As WebControls.ImageButton
+        ReadOnly Property CurrentPageLabel() As WebControls.Label
+        ReadOnly Property TotalPagesLabel() As WebControls.Label
+        ReadOnly Property TotalItemsLabel() As WebControls.Label
+        ReadOnly Property PageSizeTextBox() As WebControls.TextBox
+        ReadOnly Property PageSizeRequiredFieldValidator() As WebControls.RequiredFieldValidator
+        ReadOnly Property PageSizeNumberValidator() As WebControls.NumberValidator
+        ReadOnly Property PageSizeButton() As IThemeButton
+    End Interface
+
+    ''' <summary>The base of every page: keeps the session's navigation history and gives record controls their table.</summary>
+    Public Class BasePage
+        Inherits System.Web.UI.Page
+
+        Private Const HistoryKey As String = "BaseClasses.NavigationHistory"
+
+        ''' <summary>The table of a record or table control: the one its Table setting names.</summary>
+        Public Overridable Function GetTable(ByVal requester As IRecordComponent) As BaseClasses.Data.BaseTable
+            Dim rc As WebControls.RecordControl = TryCast(requester, WebControls.RecordControl)
+            If rc Is Nothing OrElse rc.Table Is Nothing OrElse rc.Table = "" Then Return Nothing
+            Return BaseClasses.Data.BaseTable.CreateInstance(rc.Table)
+        End Function
+
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            If Not IsPostBack Then UpdateSessionNavigationHistory()
+            MyBase.OnLoad(e)
+        End Sub
+
+        ''' <summary>Adds this request's URL to the session's history, once per visit.</summary>
+        Protected Overridable Sub UpdateSessionNavigationHistory()
+            If Session Is Nothing Then Return
+            Dim h As List(Of String) = History()
+            Dim url As String = Request.RawUrl
+            Dim i As Integer = h.IndexOf(url)
+            If i >= 0 Then h.RemoveRange(i, h.Count - i)
+            h.Add(url)
+            If h.Count > 20 Then h.RemoveAt(0)
+        End Sub
+
+        Private Function History() As List(Of String)
+            Dim h As List(Of String) = TryCast(Session(HistoryKey), List(Of String))
+            If h Is Nothing Then
+                h = New List(Of String)
+                Session(HistoryKey) = h
+            End If
+            Return h
+        End Function
+
+        ''' <summary>Goes back to the page the user came from, or to the site's start.</summary>
+        Public Sub GoBack()
+            Dim target As String = Nothing
+            If Session IsNot Nothing Then
+                Dim h As List(Of String) = History()
+                Dim i As Integer = h.IndexOf(Request.RawUrl)
+                If i < 0 Then i = h.Count
+                If i > 0 Then target = h(i - 1)
+                If i < h.Count Then h.RemoveRange(i, h.Count - i)
+            End If
+            If target Is Nothing Then target = Request.ApplicationPath
+            Response.Redirect(target, False)
+            Context.ApplicationInstance.CompleteRequest()
+        End Sub
+
+        ''' <summary>Shows an error in the page's validation summary.</summary>
+        Public Sub ShowError(ByVal message As String)
+            Dim v As New System.Web.UI.WebControls.CustomValidator()
+            v.IsValid = False
+            v.ErrorMessage = HttpUtility.HtmlEncode(message)
+            v.Display = System.Web.UI.WebControls.ValidatorDisplay.None
+            Validators.Add(v)
+            If Form IsNot Nothing Then Form.Controls.Add(v)
+        End Sub
+    End Class
+
+    Public Class BaseUserControl
+        Inherits System.Web.UI.UserControl
+    End Class
+
+    Public Class BaseMenuControl
+        Inherits BaseUserControl
+    End Class
+
+End Namespace
