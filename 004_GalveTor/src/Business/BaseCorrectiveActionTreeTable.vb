@@ -189,7 +189,7 @@ namespace Business
     End Function
 
     ' Static method to get a single record from the database.
-    Public Shared Function GetRecord(ByVal where As String) As CorrectiveActionTreeRecord
+    Shadows Public Shared Function GetRecord(ByVal where As String) As CorrectiveActionTreeRecord
         Dim orderBy As BaseClasses.Data.SqlBuilderSortOrder = Nothing
         ' An explicit Nothing order is passed, so the row returned is whichever the database
         ' yields first.
@@ -197,7 +197,7 @@ namespace Business
     End Function
 
     ' Static method to get a single record from the database.
-    Public Shared Function GetRecord(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As CorrectiveActionTreeRecord
+    Shadows Public Shared Function GetRecord(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As CorrectiveActionTreeRecord
 
         Dim whereFilter As SqlFilter = Nothing
         If where IsNot Nothing AndAlso where.Trim() <> "" Then

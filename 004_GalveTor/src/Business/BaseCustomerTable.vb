@@ -515,7 +515,7 @@ Namespace Business
         End Function
 
         ' Get the first record that matches the where clause.
-        Public Shared Function GetRecord(where As String) As CustomerRecord
+        Public Overloads Shared Function GetRecord(where As String) As CustomerRecord
             ' A typed Nothing selects the overload that takes SqlBuilderSortOrder. A bare Nothing
             ' would also fit the overload that takes a String and a Boolean.
             Dim orderByClause As SqlBuilderSortOrder = Nothing
@@ -523,7 +523,7 @@ Namespace Business
         End Function
 
         ' Get the first record that matches the where clause in the given order.
-        Public Shared Function GetRecord(where As String, orderBy As SqlBuilderSortOrder) As CustomerRecord
+        Public Overloads Shared Function GetRecord(where As String, orderBy As SqlBuilderSortOrder) As CustomerRecord
             Dim whereFilter As BaseClasses.Data.SqlFilter = Nothing
             If where IsNot Nothing AndAlso where.Trim() <> "" Then
                 whereFilter = New BaseClasses.Data.SqlFilter(where)

@@ -20,11 +20,11 @@ Public Class BasePurchaseOrdersRecord
     #Region "Shared Declarations"
     
     ''' <summary>
-    ''' A single view object, taken from PurchaseOrdersView.Instance() when this class is first
+    ''' A single view object, taken from PurchaseOrdersView.Instance when this class is first
     ''' used, supplies every column reference below. All records of this type share it, and it
     ''' cannot be replaced after initialisation.
     ''' </summary>
-    Public Shared ReadOnly TableUtils As PurchaseOrdersView = PurchaseOrdersView.Instance()
+    Public Shared ReadOnly TableUtils As PurchaseOrdersView = PurchaseOrdersView.Instance
     
     #End Region
     

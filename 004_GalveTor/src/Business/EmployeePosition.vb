@@ -764,7 +764,7 @@ Public Class BaseEmployeeListView
 	''' </summary>
 	''' <param name="where">A valid SQL WHERE clause. The clause should not contain the keyword WHERE.</param>
 	''' <returns>An EmployeeListRecord, or null if no objects satisfy the SQL <paramref name="where"/> condition.</returns>
-	Public Shared Function GetRecord(ByVal [where] As String) As EmployeeListRecord
+	Public Overloads Shared Function GetRecord(ByVal [where] As String) As EmployeeListRecord
         Dim orderBy As SqlBuilderSortOrder = Nothing
        
 		return GetRecord([where], orderBy)
