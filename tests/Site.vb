@@ -27,7 +27,14 @@ Public Class Browser
         If changes IsNot Nothing Then
             For Each kv As KeyValuePair(Of String, String) In changes
                 Dim key As String = FieldName(kv.Key)
-                If kv.Value Is Nothing Then fields.Remove(key) Else fields(key) = kv.Value
+                Dim radio As Match = Regex.Match(Html, "<input[^>]*type=""radio""[^>]*name=""" & Regex.Escape(key) & """[^>]*>")
+                If kv.Value Is Nothing Then
+                    fields.Remove(key)
+                ElseIf kv.Value = "on" AndAlso radio.Success Then
+                    fields(key) = Attr(radio.Value, "value")
+                Else
+                    fields(key) = kv.Value
+                End If
             Next
         End If
         Dim target As String = FieldName(buttonName)

@@ -15,12 +15,12 @@ Namespace BaseClasses
         ReadOnly Property TableAccess() As ITable
         Function GetString(ByVal col As Data.BaseColumn) As String
         Function GetValue(ByVal col As Data.BaseColumn) As Data.ColumnValue
+        Sub SetString(ByVal value As String, ByVal col As Data.BaseColumn)
+        Sub Create()
     End Interface
 
     Public Interface IPrimaryKeyRecord
         Inherits IRecord
-        Sub SetString(ByVal value As String, ByVal col As Data.BaseColumn)
-        Sub Create()
         Function GetID() As Data.KeyValue
     End Interface
 

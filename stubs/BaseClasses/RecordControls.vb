@@ -232,9 +232,9 @@ Namespace BaseClasses.Web.UI.WebControls
 
         Friend Function KeyOfRow(ByVal rc As RecordControl) As String
             Dim i As Integer = RowIndex(rc)
-            Dim k As List(Of String) = Keys
-            If i < 0 OrElse i >= k.Count Then Return ""
-            Return k(i)
+            Dim rowKeys As List(Of String) = Keys
+            If i < 0 OrElse i >= rowKeys.Count Then Return ""
+            Return rowKeys(i)
         End Function
 
         ''' <summary>A row's record: the one bound in this request, else fetched by the row's key, else a new one.</summary>
@@ -402,19 +402,19 @@ Namespace BaseClasses.Web.UI.WebControls
             If PageIndex > last Then PageIndex = last
             If PageIndex < 0 Then PageIndex = 0
             Dim records As ArrayList = t.GetRecordList(filter, CurrentSort(), PageIndex + BaseTable.MIN_PAGE_NUMBER, size)
-            Dim keys As New List(Of String)
+            Dim rowKeys As New List(Of String)
             _rowRecords.Clear()
             For i As Integer = 0 To records.Count - 1
                 Dim r As BaseRecord = CType(records(i), BaseRecord)
-                keys.Add(If(TypeOf t Is PrimaryKeyTable, r.GetID().ToString(), ""))
+                rowKeys.Add(If(TypeOf t Is PrimaryKeyTable, r.GetID().ToString(), ""))
                 _rowRecords(i) = r
             Next
             For i As Integer = 1 To blankRows
                 _rowRecords(records.Count) = CType(t, PrimaryKeyTable).CreateRecord()
                 records.Add(_rowRecords(records.Count))
-                keys.Add("")
+                rowKeys.Add("")
             Next
-            Keys = keys
+            Keys = rowKeys
             ViewState("Total") = total
             ViewState("FilterState") = FilterState()
             Repeater.DataSource = records
@@ -558,7 +558,7 @@ Namespace BaseClasses.Web.UI.WebControls
             Dim parent As RecordControl = ParentControl()
             Dim childCol As BaseColumn = Nothing, parentCol As BaseColumn = Nothing
             If parent IsNot Nothing Then childCol = ParentLink(parent, parentCol)
-            Dim keys As List(Of String) = Keys
+            Dim rowKeys As List(Of String) = Keys
             For Each rc As RecordControl In Rows()
                 Dim rec As BaseRecord = RecordOfRow(rc)
                 If rec Is Nothing Then Continue For
@@ -578,9 +578,9 @@ Namespace BaseClasses.Web.UI.WebControls
                 End If
                 rec.Save()
                 Dim i As Integer = RowIndex(rc)
-                If i >= 0 AndAlso i < keys.Count Then keys(i) = rec.GetID().ToString()
+                If i >= 0 AndAlso i < rowKeys.Count Then rowKeys(i) = rec.GetID().ToString()
             Next
-            Keys = keys
+            Keys = rowKeys
         End Sub
     End Class
 

@@ -307,7 +307,7 @@ Namespace BaseClasses.Data
         End Sub
 
         ''' <summary>Converts the text to the column's type and stores it; empty text is NULL.</summary>
-        Public Sub SetString(ByVal value As String, ByVal col As BaseColumn)
+        Public Sub SetString(ByVal value As String, ByVal col As BaseColumn) Implements IRecord.SetString
             Values(col.Index) = col.Parse(value)
         End Sub
 
@@ -351,6 +351,13 @@ Namespace BaseClasses.Data
             OriginalKey = KeyValues()
         End Sub
 
+        ''' <summary>Inserts the record; an identity key is read back, so GetID returns the stored key.</summary>
+        Public Overridable Sub Create() Implements IRecord.Create
+            Table.Sql.InsertRow(Me)
+            IsNew = False
+            OriginalKey = KeyValues()
+        End Sub
+
         Public Sub Delete()
             If Not IsNew Then Table.Sql.DeleteRows(Table, Table.KeyFilter(OriginalKey))
         End Sub
@@ -374,34 +381,11 @@ Namespace BaseClasses.Data
             End If
         End Sub
 
-        Private Sub SetStringI(ByVal value As String, ByVal col As BaseColumn) Implements IPrimaryKeyRecord.SetString
-            SetString(value, col)
-        End Sub
-
         ''' <summary>Inserts the record; an identity key is read back, so GetID returns the stored key.</summary>
-        Public Sub Create() Implements IPrimaryKeyRecord.Create
-            Table.Sql.InsertRow(Me)
-            IsNew = False
-            OriginalKey = KeyValues()
-        End Sub
-
         Private Function GetIDI() As KeyValue Implements IPrimaryKeyRecord.GetID
             Return GetID()
         End Function
 
-        Private ReadOnly Property TableAccessI() As ITable Implements IRecord.TableAccess
-            Get
-                Return TableAccess
-            End Get
-        End Property
-
-        Private Function GetStringI(ByVal col As BaseColumn) As String Implements IRecord.GetString
-            Return GetString(col)
-        End Function
-
-        Private Function GetValueI(ByVal col As BaseColumn) As ColumnValue Implements IRecord.GetValue
-            Return GetValue(col)
-        End Function
     End Class
 
     <Serializable()> _
