@@ -153,6 +153,17 @@ Namespace BaseClasses.Data
         Friend Sub New(ByVal v As Object, ByVal raw As Boolean)
             Value = If(TypeOf v Is DBNull, Nothing, v)
         End Sub
+        Public Sub New(ByVal v As Object)
+            If TypeOf v Is DBNull Then
+                Value = Nothing
+            ElseIf TypeOf v Is Integer OrElse TypeOf v Is Short OrElse TypeOf v Is Byte Then
+                Value = CLng(v)
+            ElseIf TypeOf v Is Decimal OrElse TypeOf v Is Single Then
+                Value = CDbl(v)
+            Else
+                Value = v
+            End If
+        End Sub
         Public Sub New(ByVal v As String)
             Value = v
         End Sub

@@ -46,8 +46,12 @@ Namespace BaseClasses.Web.UI.WebControls
             Return _reader
         End Function
 
-        Public Shadows Function FindControlRecursively(ByVal id As String) As Control
+        Public Function FindControlRecursively(ByVal id As String) As Control
             Return MiscUtils.FindControlRecursively(Me, id)
+        End Function
+
+        Public Function FindControlRecursively(ByVal root As Control, ByVal id As String) As Control
+            Return MiscUtils.FindControlRecursively(root, id)
         End Function
 
         Friend Function GetTableObject() As BaseTable
@@ -195,8 +199,12 @@ Namespace BaseClasses.Web.UI.WebControls
             End Set
         End Property
 
-        Public Shadows Function FindControlRecursively(ByVal id As String) As Control
+        Public Function FindControlRecursively(ByVal id As String) As Control
             Return MiscUtils.FindControlRecursively(Me, id)
+        End Function
+
+        Public Function FindControlRecursively(ByVal root As Control, ByVal id As String) As Control
+            Return MiscUtils.FindControlRecursively(root, id)
         End Function
 
         Friend Function GetTableObject() As BaseTable
