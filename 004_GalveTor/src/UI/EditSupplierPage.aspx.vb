@@ -223,9 +223,9 @@ Public Class EditSupplierPage
         ''' Yields Nothing when Context.Profile is Nothing. Any profile that is not a DefaultProfile
         ''' throws InvalidCastException.
         ''' </summary>
-        Protected ReadOnly Property Profile() As Web.Profile.DefaultProfile
+        Protected ReadOnly Property Profile() As System.Web.Profile.DefaultProfile
             Get
-                Return CType(Context.Profile, Web.Profile.DefaultProfile)
+                Return CType(Context.Profile, System.Web.Profile.DefaultProfile)
             End Get
         End Property
 

@@ -158,9 +158,9 @@ Public Class ShowSupplierPage
         ''' Returns Nothing when Context.Profile is Nothing. A profile of any other type throws
         ''' InvalidCastException.
         ''' </summary>
-        Protected ReadOnly Property Profile() As Web.Profile.DefaultProfile
+        Protected ReadOnly Property Profile() As System.Web.Profile.DefaultProfile
             Get
-                Return CType(Context.Profile, Web.Profile.DefaultProfile)
+                Return CType(Context.Profile, System.Web.Profile.DefaultProfile)
             End Get
         End Property
 

@@ -304,9 +304,9 @@ Namespace UI.Controls.AddCorrectiveActionByCustomerPage
     ''' This is typed to the project's own control class, not a base web control. The cast fails if
     ''' the markup puts a different kind of control under this ID.
     ''' </summary>
-    Public ReadOnly Property CategoryIDFvLlsHyperLink() As GalveTor.UI.Controls.FvLlsHyperLink
+    Public ReadOnly Property CategoryIDFvLlsHyperLink() As GalveTor.UI.FvLlsHyperLink
       Get
-        Return CType(MiscUtils.FindControlRecursively(Me, "CategoryIDFvLlsHyperLink"), GalveTor.UI.Controls.FvLlsHyperLink)
+        Return CType(MiscUtils.FindControlRecursively(Me, "CategoryIDFvLlsHyperLink"), GalveTor.UI.FvLlsHyperLink)
       End Get
     End Property
   
@@ -418,9 +418,9 @@ Namespace UI.Controls.AddCorrectiveActionByCustomerPage
     ''' This is typed to the project's own control class. The cast fails if the markup puts a
     ''' different kind of control under this ID.
     ''' </summary>
-    Public ReadOnly Property ResponseRequiredDateFvDsHyperLink() As GalveTor.UI.Controls.FvDsHyperLink
+    Public ReadOnly Property ResponseRequiredDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
       Get
-        Return CType(MiscUtils.FindControlRecursively(Me, "ResponseRequiredDateFvDsHyperLink"), GalveTor.UI.Controls.FvDsHyperLink)
+        Return CType(MiscUtils.FindControlRecursively(Me, "ResponseRequiredDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
       End Get
     End Property
   

@@ -99,9 +99,9 @@ Public Class EmployeeExperianceTableControlRecordControl
 	''' <summary>
 	''' This is the FvDsHyperLink class of this namespace, not a framework hyperlink.
 	''' </summary>
-	Public ReadOnly Property Date11FvDsHyperLink() As GalveTor.UI.Controls.AddEmployeePage.FvDsHyperLink
+	Public ReadOnly Property Date11FvDsHyperLink() As GalveTor.UI.FvDsHyperLink
 		Get
-			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date11FvDsHyperLink"), GalveTor.UI.Controls.AddEmployeePage.FvDsHyperLink)
+			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date11FvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
 		End Get
 	End Property
 		
@@ -141,9 +141,9 @@ Public Class EmployeeExperianceTableControlRecordControl
 		End Get
 	End Property
 		
-	Public ReadOnly Property Date21FvDsHyperLink() As GalveTor.UI.Controls.AddEmployeePage.FvDsHyperLink
+	Public ReadOnly Property Date21FvDsHyperLink() As GalveTor.UI.FvDsHyperLink
 		Get
-			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date21FvDsHyperLink"), GalveTor.UI.Controls.AddEmployeePage.FvDsHyperLink)
+			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date21FvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
 		End Get
 	End Property
 		

@@ -228,9 +228,9 @@ Public Class EquipmentRecordControl
     ''' FvDsHyperLink instead. Each is cast to its own class. Changing which control the markup
     ''' declares under this ID means changing this property's type too, or the cast throws.
     ''' </summary>
-    Public ReadOnly Property EquipmentTypeCodeFvLlsHyperLink() As GalveTor.UI.Controls.FvLlsHyperLink
+    Public ReadOnly Property EquipmentTypeCodeFvLlsHyperLink() As GalveTor.UI.FvLlsHyperLink
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentTypeCodeFvLlsHyperLink"), GalveTor.UI.Controls.FvLlsHyperLink)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentTypeCodeFvLlsHyperLink"), GalveTor.UI.FvLlsHyperLink)
         End Get
     End Property
     
@@ -281,9 +281,9 @@ Public Class EquipmentRecordControl
     ''' FvDsHyperLink. The value arrives as text. The only per-field length check exposed here is
     ''' the maximum-length validator, which limits characters, not the date range.
     ''' </summary>
-    Public ReadOnly Property WarrantyStartDateFvDsHyperLink() As GalveTor.UI.Controls.FvDsHyperLink
+    Public ReadOnly Property WarrantyStartDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyStartDateFvDsHyperLink"), GalveTor.UI.Controls.FvDsHyperLink)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyStartDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
         End Get
     End Property
     
@@ -333,9 +333,9 @@ Public Class EquipmentRecordControl
     ''' No accessor here ties the warranty end date to the start date. This class exposes validators
     ''' per field only.
     ''' </summary>
-    Public ReadOnly Property WarrantyEndDateFvDsHyperLink() As GalveTor.UI.Controls.FvDsHyperLink
+    Public ReadOnly Property WarrantyEndDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyEndDateFvDsHyperLink"), GalveTor.UI.Controls.FvDsHyperLink)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyEndDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
         End Get
     End Property
     
@@ -557,9 +557,9 @@ Public Class EquipmentRecordControl
     ''' The purchase date has its own FvDsHyperLink and its own set of validators. It is independent
     ''' of the two warranty dates as far as this class goes.
     ''' </summary>
-    Public ReadOnly Property PurchaseDateFvDsHyperLink() As GalveTor.UI.Controls.FvDsHyperLink
+    Public ReadOnly Property PurchaseDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "PurchaseDateFvDsHyperLink"), GalveTor.UI.Controls.FvDsHyperLink)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "PurchaseDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
         End Get
     End Property
     

@@ -85,23 +85,23 @@ Namespace UI.Controls.EditEquipmentPage
         ''' IThemeButton is an interface, so any control found under this ID must implement it or
         ''' the cast throws.
         ''' </summary>
-        Public ReadOnly Property EquipmentCalibrationAddButton() as GalveTor.UI.Controls.IThemeButton
+        Public ReadOnly Property EquipmentCalibrationAddButton() as GalveTor.UI.IThemeButton
 		    Get
-		        return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentCalibrationAddButton"), GalveTor.UI.Controls.IThemeButton)
+		        return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentCalibrationAddButton"), GalveTor.UI.IThemeButton)
 		    End Get
 		End Property
         
         
-        Public ReadOnly Property EquipmentCalibrationDeleteButton() as GalveTor.UI.Controls.IThemeButton
+        Public ReadOnly Property EquipmentCalibrationDeleteButton() as GalveTor.UI.IThemeButton
 		    Get
-		        return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentCalibrationDeleteButton"), GalveTor.UI.Controls.IThemeButton)
+		        return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentCalibrationDeleteButton"), GalveTor.UI.IThemeButton)
 		    End Get
 		End Property
         
         
-        Public ReadOnly Property EquipmentCalibrationPagination() as GalveTor.UI.Controls.IPagination
+        Public ReadOnly Property EquipmentCalibrationPagination() as GalveTor.UI.IPagination
 		    Get
-		        return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentCalibrationPagination"), GalveTor.UI.Controls.IPagination)
+		        return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentCalibrationPagination"), GalveTor.UI.IPagination)
 		    End Get
 		End Property
         

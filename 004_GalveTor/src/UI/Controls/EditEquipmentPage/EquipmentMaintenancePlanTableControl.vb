@@ -80,16 +80,16 @@ Namespace UI.Controls.EditEquipmentPage
         ''' The cast needs the control under this ID to implement IThemeButton. Otherwise
         ''' InvalidCastException is thrown.
         ''' </summary>
-        Public ReadOnly Property EquipmentMaintenancePlanAddButton() as GalveTor.UI.Controls.IThemeButton
+        Public ReadOnly Property EquipmentMaintenancePlanAddButton() as GalveTor.UI.IThemeButton
 		    Get
-		        return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentMaintenancePlanAddButton"), GalveTor.UI.Controls.IThemeButton)
+		        return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentMaintenancePlanAddButton"), GalveTor.UI.IThemeButton)
 		    End Get
 		End Property
         
         
-        Public ReadOnly Property EquipmentMaintenancePlanDeleteButton() as GalveTor.UI.Controls.IThemeButton
+        Public ReadOnly Property EquipmentMaintenancePlanDeleteButton() as GalveTor.UI.IThemeButton
 		    Get
-		        return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentMaintenancePlanDeleteButton"), GalveTor.UI.Controls.IThemeButton)
+		        return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentMaintenancePlanDeleteButton"), GalveTor.UI.IThemeButton)
 		    End Get
 		End Property
         

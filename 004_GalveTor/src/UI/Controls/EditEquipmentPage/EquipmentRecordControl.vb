@@ -261,9 +261,9 @@ Public Class EquipmentRecordControl
     ''' This property is the only one in the class declared as FvLlsHyperLink. The markup control
     ''' with this ID must be of that type from GalveTor.UI.Controls.Popups, or the cast throws.
     ''' </summary>
-    Public ReadOnly Property EquipmentTypeCodeFvLlsHyperLink() As GalveTor.UI.Controls.Popups.FvLlsHyperLink
+    Public ReadOnly Property EquipmentTypeCodeFvLlsHyperLink() As GalveTor.UI.FvLlsHyperLink
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentTypeCodeFvLlsHyperLink"), GalveTor.UI.Controls.Popups.FvLlsHyperLink)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "EquipmentTypeCodeFvLlsHyperLink"), GalveTor.UI.FvLlsHyperLink)
         End Get
     End Property
 
@@ -321,9 +321,9 @@ Public Class EquipmentRecordControl
     ''' Each date field has its own FvDsHyperLink with its own ID, and a link is never shared
     ''' between fields. Adding a new date field needs a separate link control and property.
     ''' </summary>
-    Public ReadOnly Property WarrantyStartDateFvDsHyperLink() As GalveTor.UI.Controls.Popups.FvDsHyperLink
+    Public ReadOnly Property WarrantyStartDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyStartDateFvDsHyperLink"), GalveTor.UI.Controls.Popups.FvDsHyperLink)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyStartDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
         End Get
     End Property
 
@@ -377,9 +377,9 @@ Public Class EquipmentRecordControl
     ''' This property is like WarrantyStartDateFvDsHyperLink but is found under its own ID. Mixing
     ''' up the two IDs would attach the picker to the wrong field.
     ''' </summary>
-    Public ReadOnly Property WarrantyEndDateFvDsHyperLink() As GalveTor.UI.Controls.Popups.FvDsHyperLink
+    Public ReadOnly Property WarrantyEndDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyEndDateFvDsHyperLink"), GalveTor.UI.Controls.Popups.FvDsHyperLink)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyEndDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
         End Get
     End Property
 
@@ -662,9 +662,9 @@ Public Class EquipmentRecordControl
     ''' This is the date picker link for PurchaseDate. Like the other FvDsHyperLink properties, it
     ''' is found only by this exact ID.
     ''' </summary>
-    Public ReadOnly Property PurchaseDateFvDsHyperLink() As GalveTor.UI.Controls.Popups.FvDsHyperLink
+    Public ReadOnly Property PurchaseDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "PurchaseDateFvDsHyperLink"), GalveTor.UI.Controls.Popups.FvDsHyperLink)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "PurchaseDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
         End Get
     End Property
 

@@ -165,9 +165,9 @@ Namespace UI.Controls.ShowCustomerTaskTablePage
             End Get
         End Property
 
-        Public ReadOnly Property CustomerTaskSearchButton() As Global.IThemeButton
+        Public ReadOnly Property CustomerTaskSearchButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskSearchButton"), Global.IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskSearchButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
@@ -193,33 +193,33 @@ Namespace UI.Controls.ShowCustomerTaskTablePage
             End Get
         End Property
 
-        Public ReadOnly Property CustomerTaskNewButton() As Global.IThemeButton
+        Public ReadOnly Property CustomerTaskNewButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskNewButton"), Global.IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskNewButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property CustomerTaskEditButton() As Global.IThemeButton
+        Public ReadOnly Property CustomerTaskEditButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskEditButton"), Global.IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskEditButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property CustomerTaskDeleteButton() As Global.IThemeButton
+        Public ReadOnly Property CustomerTaskDeleteButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskDeleteButton"), Global.IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property CustomerTaskExportButton() As Global.IThemeButton
+        Public ReadOnly Property CustomerTaskExportButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskExportButton"), Global.IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskExportButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property CustomerTaskPagination() As Global.IPagination
+        Public ReadOnly Property CustomerTaskPagination() As GalveTor.UI.IPagination
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskPagination"), Global.IPagination)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "CustomerTaskPagination"), GalveTor.UI.IPagination)
             End Get
         End Property
 

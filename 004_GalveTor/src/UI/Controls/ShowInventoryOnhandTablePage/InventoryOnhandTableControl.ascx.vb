@@ -85,11 +85,11 @@ Public Class InventoryOnhandTableControl
     '''<summary>
     '''InventoryOnhandSearchButton control.
     '''</summary>
-    Public ReadOnly Property InventoryOnhandSearchButton() As Global.IThemeButton
+    Public ReadOnly Property InventoryOnhandSearchButton() As GalveTor.UI.IThemeButton
         Get
             ' The cast is to an interface, not a class. Any themed button that implements
             ' IThemeButton can be swapped in without changing this code.
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "InventoryOnhandSearchButton"), Global.IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "InventoryOnhandSearchButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
     
@@ -179,20 +179,20 @@ Public Class InventoryOnhandTableControl
     '''<summary>
     '''InventoryOnhandExportButton control.
     '''</summary>
-    Public ReadOnly Property InventoryOnhandExportButton() As Global.IThemeButton
+    Public ReadOnly Property InventoryOnhandExportButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "InventoryOnhandExportButton"), Global.IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "InventoryOnhandExportButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
     
     '''<summary>
     '''InventoryOnhandPagination control.
     '''</summary>
-    Public ReadOnly Property InventoryOnhandPagination() As Global.IPagination
+    Public ReadOnly Property InventoryOnhandPagination() As GalveTor.UI.IPagination
         Get
             ' The pager is typed as the IPagination interface, so the concrete pager in the markup
             ' can change as long as it implements that interface.
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "InventoryOnhandPagination"), Global.IPagination)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "InventoryOnhandPagination"), GalveTor.UI.IPagination)
         End Get
     End Property
     

@@ -26,7 +26,7 @@ Namespace UI.Controls.ShowSupplierTaskPage
  System.ComponentModel.Designer("System.Web.UI.Design.ReadWriteControlDesigner, System.Design"), _
  System.Web.UI.ToolboxData("<{0}:SupplierTaskRecordControl runat=server></{0}:SupplierTaskRecordControl>")> _
 Public Class SupplierTaskRecordControl
-    Inherits GalveTor.UI.Controls.ShowSupplierTaskPage.BaseApplicationRecordControl
+    Inherits GalveTor.UI.BaseApplicationRecordControl
 	
 	#Region "Event Handlers"
 
