@@ -191,7 +191,7 @@ Public Class BaseEmployeePositionTreeTable
 
 	Public Function NewRecord(ByVal UpperIDValue As String, ByVal PositionCodeValue As String, ByVal PositionNameValue As String, ByVal NotesValue As String) As KeyValue
 		' ID0 is never set here; only the parent, code, name and notes get values.
-		Dim r As IPrimaryKeyRecord = CType(Me.CreateRecord(), IPrimaryKeyRecord)
+		Dim r As BaseClasses.IPrimaryKeyRecord = CType(Me.CreateRecord(), BaseClasses.IPrimaryKeyRecord)
 
 		' Every value goes in as a string, including the numeric parent ID; the column decides how
 		' the string is converted.
