@@ -107,7 +107,7 @@ Namespace BaseClasses.Web.UI.WebControls
             If t Is Nothing Then Return
             For Each c As Control In Fields()
                 Dim f As IFieldControl = CType(c, IFieldControl)
-                Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, f.ColumnName, c.ID)
+                Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(c, f.ColumnName), c.ID)
                 If col IsNot Nothing Then f.BindValue(rec, col)
             Next
         End Sub
@@ -119,7 +119,7 @@ Namespace BaseClasses.Web.UI.WebControls
             Dim t As BaseTable = rec.Table
             For Each c As Control In Fields()
                 Dim f As IFieldControl = CType(c, IFieldControl)
-                Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, f.ColumnName, c.ID)
+                Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(c, f.ColumnName), c.ID)
                 If col IsNot Nothing AndAlso Not col.IsIdentity Then f.ReadValue(rec, col)
             Next
             rec.Save()
@@ -207,9 +207,12 @@ Namespace BaseClasses.Web.UI.WebControls
             Return MiscUtils.FindControlRecursively(root, id)
         End Function
 
+        ''' <summary>The table its Table setting names, else the one its page gives.</summary>
         Friend Function GetTableObject() As BaseTable
-            If _table Is Nothing OrElse _table = "" Then Return Nothing
-            Return BaseTable.CreateInstance(_table)
+            If _table IsNot Nothing AndAlso _table <> "" Then Return BaseTable.CreateInstance(_table)
+            Dim p As BasePage = TryCast(Page, BasePage)
+            If p Is Nothing Then Return Nothing
+            Return p.GetTable(Nothing)
         End Function
 
         Private ReadOnly Property Repeater() As System.Web.UI.WebControls.Repeater
@@ -347,8 +350,10 @@ Namespace BaseClasses.Web.UI.WebControls
             For Each st As SearchTextControl In MiscUtils.FindAll(Of SearchTextControl)(Me, True)
                 If st.Box Is Nothing OrElse st.Box.Text.Trim() = "" Then Continue For
                 Dim any As New CompoundFilter(CompoundFilter.CompoundingOperators.Or, Nothing)
+                Dim op As BaseFilter.ComparisonOperator = If(st.StartsWith, BaseFilter.ComparisonOperator.StartsWith, BaseFilter.ComparisonOperator.Contains)
+                Dim only As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(st, st.Column), Nothing)
                 For Each col As BaseColumn In t.TableDefinition.ColumnList
-                    If TypeOf col Is StringColumn Then any.AddFilter(New ColumnValueFilter(col, st.Box.Text.Trim(), BaseFilter.ComparisonOperator.Contains))
+                    If (only Is Nothing AndAlso TypeOf col Is StringColumn) OrElse col Is only Then any.AddFilter(New ColumnValueFilter(col, st.Box.Text.Trim(), op))
                 Next
                 f.AddFilter(any)
             Next
@@ -574,7 +579,7 @@ Namespace BaseClasses.Web.UI.WebControls
                 Dim anyInput As Boolean = False
                 For Each c As Control In rc.Fields()
                     Dim f As IFieldControl = CType(c, IFieldControl)
-                    Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, f.ColumnName, c.ID)
+                    Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(c, f.ColumnName), c.ID)
                     If col Is Nothing OrElse col.IsIdentity Then Continue For
                     f.ReadValue(rec, col)
                     If Not rec.GetValue(col).IsNull Then anyInput = True

@@ -26,6 +26,12 @@ Namespace BaseClasses.Web.UI.WebControls
             Return c
         End Function
 
+        ''' <summary>A setting as given, or, written ?Name, the value of the URL parameter Name.</summary>
+        Function Setting(ByVal c As Control, ByVal value As String) As String
+            If value Is Nothing OrElse Not value.StartsWith("?") OrElse c.Page Is Nothing Then Return value
+            Return c.Page.Request.QueryString(value.Substring(1))
+        End Function
+
         Function ColumnOf(ByVal field As Control, ByVal name As String) As BaseColumn
             Dim rc As RecordControl = MiscUtils.FindAncestor(Of RecordControl)(field)
             If rc Is Nothing Then Return Nothing
@@ -169,6 +175,19 @@ Namespace BaseClasses.Web.UI.WebControls
             Dim holder As UserControl = MiscUtils.FindAncestor(Of UserControl)(button)
             If (url Is Nothing OrElse url = "") AndAlso holder IsNot Nothing Then url = holder.Attributes("RedirectUrl")
             Dim name As String = ActionName(button)
+            ' A custom event (CommandName) goes to the handler named <button ID>_ApplicationEvent on the page or a control holding the button.
+            Dim cmd As String = CType(button, System.Web.UI.WebControls.IButtonControl).CommandName
+            If cmd IsNot Nothing AndAlso cmd <> "" Then
+                Dim c As Control = button
+                While c IsNot Nothing
+                    Dim m As System.Reflection.MethodInfo = c.GetType().GetMethod(button.ID & "_ApplicationEvent", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic)
+                    If m IsNot Nothing Then
+                        m.Invoke(c, New Object() {New ApplicationEventArgs(cmd, button)})
+                        Return
+                    End If
+                    c = c.Parent
+                End While
+            End If
             Dim tc As TableControl = MiscUtils.FindAncestor(Of TableControl)(button)
             Dim sorter As FieldSortControl = MiscUtils.FindAncestor(Of FieldSortControl)(button)
             Dim pager As PagingControl = MiscUtils.FindAncestor(Of PagingControl)(button)
@@ -672,6 +691,29 @@ Namespace BaseClasses.Web.UI.WebControls
     Public Class SearchTextControl
         Inherits Control
         Implements IEventProducer
+
+        Private _column As String
+        Private _startsWith As Boolean
+
+        ''' <summary>The one column to search (?Name reads the URL parameter); all text columns when not set.</summary>
+        Public Property Column() As String
+            Get
+                Return _column
+            End Get
+            Set(ByVal value As String)
+                _column = value
+            End Set
+        End Property
+
+        ''' <summary>Match the start of the text rather than any part of it.</summary>
+        Public Property StartsWith() As Boolean
+            Get
+                Return _startsWith
+            End Get
+            Set(ByVal value As Boolean)
+                _startsWith = value
+            End Set
+        End Property
 
         Friend ReadOnly Property Box() As System.Web.UI.WebControls.TextBox
             Get
