@@ -649,7 +649,7 @@ Public Class BaseApplicantTable
 		End Function
 		
 		
-		Public Shared Function GetRecord(ByVal [where] As String) As ApplicantRecord
+		Public Shared Shadows Function GetRecord(ByVal [where] As String) As ApplicantRecord
 			
 			' The order is left as Nothing, so this code does not decide which matching row comes
 			' first.
@@ -657,7 +657,7 @@ Public Class BaseApplicantTable
 			Return GetRecord([where], orderBy)
 		End Function		
 
-		Public Shared Function GetRecord(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As ApplicantRecord
+		Public Shared Shadows Function GetRecord(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As ApplicantRecord
 			
 			Dim whereFilter As BaseClasses.Data.SqlFilter = Nothing
 			' A blank where clause matches the whole table, and the first row of it is returned.

@@ -289,7 +289,7 @@ Partial Public Class AddRecruitingJobQualificationPage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected SaveButton As Global.ZenvoVo.UI.ThemeButton
+    Protected SaveButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control CancelButton.
@@ -298,7 +298,7 @@ Partial Public Class AddRecruitingJobQualificationPage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected CancelButton As Global.ZenvoVo.UI.ThemeButton
+    Protected CancelButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control PageFooter.

@@ -99,17 +99,17 @@ Public Class AddRecruitingJobPage
     Protected ApplicantTotalItemsLabel As BaseClasses.Web.UI.WebControls.Label
     Protected ApplicantSearchArea As BaseClasses.Web.UI.WebControls.SearchTextControl
     Protected ApplicantSearchAreaTextBox As BaseClasses.Web.UI.WebControls.TextBox
-    Protected ApplicantSearchButton As ZenvoVo.UI.ThemeButton
+    Protected ApplicantSearchButton As GalveTor.UI.ThemeButton
     Protected ReferenceLabel As BaseClasses.Web.UI.WebControls.Literal
     Protected ReferenceFilter As BaseClasses.Web.UI.WebControls.FieldValueFilterControl
     Protected ReferenceFilterDropDownList As BaseClasses.Web.UI.WebControls.DropDownList
     Protected RecruiterCodeLabel As BaseClasses.Web.UI.WebControls.Literal
     Protected RecruiterCodeFilter As BaseClasses.Web.UI.WebControls.FieldValueFilterControl
     Protected RecruiterCodeFilterDropDownList As BaseClasses.Web.UI.WebControls.DropDownList
-    Protected ApplicantAddButton As ZenvoVo.UI.ThemeButton
-    Protected ApplicantDeleteButton As ZenvoVo.UI.ThemeButton
-    Protected ApplicantExportButton As ZenvoVo.UI.ThemeButton
-    Protected ApplicantPagination As ZenvoVo.UI.Pagination
+    Protected ApplicantAddButton As GalveTor.UI.ThemeButton
+    Protected ApplicantDeleteButton As GalveTor.UI.ThemeButton
+    Protected ApplicantExportButton As GalveTor.UI.ThemeButton
+    Protected ApplicantPagination As GalveTor.UI.Pagination
     Protected ApplicantNoLabel As BaseClasses.Web.UI.WebControls.FieldSortControl
     Protected ApplicantNoLabelButton As BaseClasses.Web.UI.WebControls.LinkButton
     Protected FullNameLabel As BaseClasses.Web.UI.WebControls.FieldSortControl
@@ -167,8 +167,8 @@ Public Class AddRecruitingJobPage
     Protected OtherInformationLabel As BaseClasses.Web.UI.WebControls.Literal
     Protected ApplicantTableControlRecordRepeater0 As BaseClasses.Web.UI.WebControls.RecordRepeater
     Protected ApplicantTableControl As ZenvoVo.UI.Controls.AddRecruitingJobPage.ApplicantTableControl
-    Protected SaveButton As ZenvoVo.UI.ThemeButton
-    Protected CancelButton As ZenvoVo.UI.ThemeButton
+    Protected SaveButton As GalveTor.UI.ThemeButton
+    Protected CancelButton As GalveTor.UI.ThemeButton
     Protected PageFooter As ZenvoVo.UI.Footer
     Protected ValidationSummary1 As BaseClasses.Web.UI.WebControls.ValidationSummary
     Protected Form1 As System.Web.UI.HtmlControls.HtmlForm

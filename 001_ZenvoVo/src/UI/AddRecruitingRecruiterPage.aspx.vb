@@ -154,7 +154,7 @@ Public Class AddRecruitingRecruiterPage
 	
   Protected Shadows ApplicantSearchAreaTextBox As BaseClasses.Web.UI.WebControls.TextBox
 	
-  Protected Shadows ApplicantSearchButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows ApplicantSearchButton As GalveTor.UI.ThemeButton
 	
   ''' <summary>
   ''' This is the caption for the Reference filter. The column's sort header is ReferenceLabel1,
@@ -172,13 +172,13 @@ Public Class AddRecruitingRecruiterPage
 	
   Protected Shadows JobCodeFilterDropDownList As BaseClasses.Web.UI.WebControls.DropDownList
 	
-  Protected Shadows ApplicantAddButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows ApplicantAddButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows ApplicantDeleteButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows ApplicantDeleteButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows ApplicantExportButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows ApplicantExportButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows ApplicantPagination As ZenvoVo.UI.Pagination
+  Protected Shadows ApplicantPagination As GalveTor.UI.Pagination
 	
   ''' <summary>
   ''' Each sortable column pairs a FieldSortControl with the LinkButton declared right after it, and
@@ -309,9 +309,9 @@ Public Class AddRecruitingRecruiterPage
   ''' <summary>
   ''' Save and Cancel take the place of the single OK button on the show page.
   ''' </summary>
-  Protected Shadows SaveButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows SaveButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows CancelButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows CancelButton As GalveTor.UI.ThemeButton
 	
   Protected Shadows PageFooter As ZenvoVo.UI.Footer
 	

@@ -217,7 +217,7 @@ Partial Public Class EditRecruitingCurrentOpeningsPage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected Date1FvDsHyperLink As Global.ZenvoVo.UI.FvDsHyperLink
+    Protected Date1FvDsHyperLink As Global.GalveTor.UI.FvDsHyperLink
 
     '''<summary>
     '''Control TitleLabel.
@@ -361,7 +361,7 @@ Partial Public Class EditRecruitingCurrentOpeningsPage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected SaveButton As Global.ZenvoVo.UI.ThemeButton
+    Protected SaveButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control CancelButton.
@@ -370,7 +370,7 @@ Partial Public Class EditRecruitingCurrentOpeningsPage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected CancelButton As Global.ZenvoVo.UI.ThemeButton
+    Protected CancelButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control PageFooter.

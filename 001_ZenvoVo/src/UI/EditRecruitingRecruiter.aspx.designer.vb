@@ -71,19 +71,19 @@ Public Class EditRecruitingRecruiterPage
     Protected ApplicantTotalItemsLabel As BaseClasses.Web.UI.WebControls.Label
     Protected ApplicantSearchArea As BaseClasses.Web.UI.WebControls.SearchTextControl
     Protected ApplicantSearchAreaTextBox As BaseClasses.Web.UI.WebControls.TextBox
-    Protected ApplicantSearchButton As ZenvoVo.UI.ThemeButton
+    Protected ApplicantSearchButton As GalveTor.UI.ThemeButton
     Protected ReferenceLabel As BaseClasses.Web.UI.WebControls.Literal
     Protected ReferenceFilter As BaseClasses.Web.UI.WebControls.FieldValueFilterControl
     Protected ReferenceFilterDropDownList As BaseClasses.Web.UI.WebControls.DropDownList
     Protected JobCodeLabel As BaseClasses.Web.UI.WebControls.Literal
     Protected JobCodeFilter As BaseClasses.Web.UI.WebControls.FieldValueFilterControl
     Protected JobCodeFilterDropDownList As BaseClasses.Web.UI.WebControls.DropDownList
-    Protected ApplicantAddButton As ZenvoVo.UI.ThemeButton
-    Protected ApplicantEditButton As ZenvoVo.UI.ThemeButton
-    Protected ApplicantDeleteButton As ZenvoVo.UI.ThemeButton
-    Protected ApplicantSaveButton As ZenvoVo.UI.ThemeButton
-    Protected ApplicantExportButton As ZenvoVo.UI.ThemeButton
-    Protected ApplicantPagination As ZenvoVo.UI.Pagination
+    Protected ApplicantAddButton As GalveTor.UI.ThemeButton
+    Protected ApplicantEditButton As GalveTor.UI.ThemeButton
+    Protected ApplicantDeleteButton As GalveTor.UI.ThemeButton
+    Protected ApplicantSaveButton As GalveTor.UI.ThemeButton
+    Protected ApplicantExportButton As GalveTor.UI.ThemeButton
+    Protected ApplicantPagination As GalveTor.UI.Pagination
     Protected ApplicantNoLabel As BaseClasses.Web.UI.WebControls.FieldSortControl
     Protected ApplicantNoLabelButton As BaseClasses.Web.UI.WebControls.LinkButton
     Protected FullNameLabel As BaseClasses.Web.UI.WebControls.FieldSortControl
@@ -141,8 +141,8 @@ Public Class EditRecruitingRecruiterPage
     Protected OtherInformationLabel As BaseClasses.Web.UI.WebControls.Literal
     Protected ApplicantTableControlRecordRepeater0 As BaseClasses.Web.UI.WebControls.RecordRepeater
     Protected ApplicantTableControl As ZenvoVo.UI.Controls.EditRecruitingRecruiterPage.ApplicantTableControl
-    Protected SaveButton As ZenvoVo.UI.ThemeButton
-    Protected CancelButton As ZenvoVo.UI.ThemeButton
+    Protected SaveButton As GalveTor.UI.ThemeButton
+    Protected CancelButton As GalveTor.UI.ThemeButton
     Protected PageFooter As ZenvoVo.UI.Footer
     Protected ValidationSummary1 As BaseClasses.Web.UI.WebControls.ValidationSummary
     Protected Form1 As System.Web.UI.HtmlControls.HtmlForm

@@ -127,7 +127,7 @@ Partial Public Class ShowRecruitingCurrentOpeningsTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingCurrentOpeningsSearchButton As Global.ZenvoVo.UI.ThemeButton
+    Protected RecruitingCurrentOpeningsSearchButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control RecruitingCurrentOpeningsFilterButton.
@@ -136,7 +136,7 @@ Partial Public Class ShowRecruitingCurrentOpeningsTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingCurrentOpeningsFilterButton As Global.ZenvoVo.UI.ThemeButton
+    Protected RecruitingCurrentOpeningsFilterButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control DateLabel.
@@ -199,7 +199,7 @@ Partial Public Class ShowRecruitingCurrentOpeningsTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingCurrentOpeningsNewButton As Global.ZenvoVo.UI.ThemeButton
+    Protected RecruitingCurrentOpeningsNewButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control RecruitingCurrentOpeningsEditButton.
@@ -208,7 +208,7 @@ Partial Public Class ShowRecruitingCurrentOpeningsTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingCurrentOpeningsEditButton As Global.ZenvoVo.UI.ThemeButton
+    Protected RecruitingCurrentOpeningsEditButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control RecruitingCurrentOpeningsDeleteButton.
@@ -217,7 +217,7 @@ Partial Public Class ShowRecruitingCurrentOpeningsTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingCurrentOpeningsDeleteButton As Global.ZenvoVo.UI.ThemeButton
+    Protected RecruitingCurrentOpeningsDeleteButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control RecruitingCurrentOpeningsExportButton.
@@ -226,7 +226,7 @@ Partial Public Class ShowRecruitingCurrentOpeningsTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingCurrentOpeningsExportButton As Global.ZenvoVo.UI.ThemeButton
+    Protected RecruitingCurrentOpeningsExportButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control RecruitingCurrentOpeningsPagination.
@@ -235,7 +235,7 @@ Partial Public Class ShowRecruitingCurrentOpeningsTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingCurrentOpeningsPagination As Global.ZenvoVo.UI.Pagination
+    Protected RecruitingCurrentOpeningsPagination As Global.GalveTor.UI.Pagination
 
     '''<summary>
     '''Control IDLabel.

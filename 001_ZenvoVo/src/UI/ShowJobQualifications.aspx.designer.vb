@@ -154,7 +154,7 @@ Partial Public Class ShowRecruitingJobQualificationPage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected OKButton As Global.ZenvoVo.UI.ThemeButton
+    Protected OKButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control PageFooter.

@@ -127,7 +127,7 @@ Partial Public Class ShowRecruitingJobQualificationTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingJobQualificationSearchButton As Global.ZenvoVo.UI.ThemeButton
+    Protected RecruitingJobQualificationSearchButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control JobCodeLabel.
@@ -190,7 +190,7 @@ Partial Public Class ShowRecruitingJobQualificationTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingJobQualificationNewButton As Global.ZenvoVo.UI.ThemeButton
+    Protected RecruitingJobQualificationNewButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control RecruitingJobQualificationEditButton.
@@ -199,7 +199,7 @@ Partial Public Class ShowRecruitingJobQualificationTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingJobQualificationEditButton As Global.ZenvoVo.UI.ThemeButton
+    Protected RecruitingJobQualificationEditButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control RecruitingJobQualificationDeleteButton.
@@ -208,7 +208,7 @@ Partial Public Class ShowRecruitingJobQualificationTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingJobQualificationDeleteButton As Global.ZenvoVo.UI.ThemeButton
+    Protected RecruitingJobQualificationDeleteButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control RecruitingJobQualificationExportButton.
@@ -217,7 +217,7 @@ Partial Public Class ShowRecruitingJobQualificationTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingJobQualificationExportButton As Global.ZenvoVo.UI.ThemeButton
+    Protected RecruitingJobQualificationExportButton As Global.GalveTor.UI.ThemeButton
 
     '''<summary>
     '''Control RecruitingJobQualificationPagination.
@@ -226,7 +226,7 @@ Partial Public Class ShowRecruitingJobQualificationTablePage
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected RecruitingJobQualificationPagination As Global.ZenvoVo.UI.Pagination
+    Protected RecruitingJobQualificationPagination As Global.GalveTor.UI.Pagination
 
     '''<summary>
     '''Control JobCodeLabel1.

@@ -117,7 +117,7 @@ Public Class ShowRecruitingRecruiterPage
 	
   Protected Shadows ApplicantSearchAreaTextBox As BaseClasses.Web.UI.WebControls.TextBox
 	
-  Protected Shadows ApplicantSearchButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows ApplicantSearchButton As GalveTor.UI.ThemeButton
 	
   ''' <summary>
   ''' This is the Reference filter caption. ReferenceLabel1 below is the sort header for the same
@@ -138,15 +138,15 @@ Public Class ShowRecruitingRecruiterPage
   ''' <summary>
   ''' This page declares New and Edit buttons for applicants, where the add page declares only Add.
   ''' </summary>
-  Protected Shadows ApplicantNewButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows ApplicantNewButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows ApplicantEditButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows ApplicantEditButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows ApplicantDeleteButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows ApplicantDeleteButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows ApplicantExportButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows ApplicantExportButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows ApplicantPagination As ZenvoVo.UI.Pagination
+  Protected Shadows ApplicantPagination As GalveTor.UI.Pagination
 	
   Protected Shadows ApplicantNoLabel As BaseClasses.Web.UI.WebControls.FieldSortControl
 	
@@ -273,7 +273,7 @@ Public Class ShowRecruitingRecruiterPage
   ''' OK is the only action button on this page. There is no Save, which matches the read-only
   ''' record fields above.
   ''' </summary>
-  Protected Shadows OKButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows OKButton As GalveTor.UI.ThemeButton
 	
   Protected Shadows PageFooter As ZenvoVo.UI.Footer
 	

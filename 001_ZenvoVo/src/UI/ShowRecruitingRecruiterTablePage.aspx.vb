@@ -87,7 +87,7 @@ Public Class ShowRecruitingRecruiterTablePage
 	
   Protected Shadows RecruitingRecruiterSearchAreaTextBox As BaseClasses.Web.UI.WebControls.TextBox
 	
-  Protected Shadows RecruitingRecruiterSearchButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows RecruitingRecruiterSearchButton As GalveTor.UI.ThemeButton
 	
   ''' <summary>
   ''' This is the filter caption. The column sort header is RecruiterCodeLabel1, since field names
@@ -105,15 +105,15 @@ Public Class ShowRecruitingRecruiterTablePage
 	
   Protected Shadows RecruiterNameFilterDropDownList As BaseClasses.Web.UI.WebControls.DropDownList
 	
-  Protected Shadows RecruitingRecruiterNewButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows RecruitingRecruiterNewButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows RecruitingRecruiterEditButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows RecruitingRecruiterEditButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows RecruitingRecruiterDeleteButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows RecruitingRecruiterDeleteButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows RecruitingRecruiterExportButton As ZenvoVo.UI.ThemeButton
+  Protected Shadows RecruitingRecruiterExportButton As GalveTor.UI.ThemeButton
 	
-  Protected Shadows RecruitingRecruiterPagination As ZenvoVo.UI.Pagination
+  Protected Shadows RecruitingRecruiterPagination As GalveTor.UI.Pagination
 	
   Protected Shadows RecruiterCodeLabel1 As BaseClasses.Web.UI.WebControls.FieldSortControl
 	

@@ -12,7 +12,7 @@ Imports BaseClasses.Data
 
 #Region "ApplicantTableControl class"
 
-Namespace UI.Controls
+Namespace UI.Controls.AddRecruitingRecruiterPage
     ''' <summary>
     ''' Table control for the applicant list. Each property finds its child control by ID on every
     ''' call, so the ID must match the control in the markup. Option Strict On is why each lookup

@@ -231,9 +231,9 @@ Namespace UI.Controls.AddRecruitingJobPage
         ''' This link type comes from this namespace, not from BaseClasses. A control of any other
         ''' type stored under this ID fails the cast.
         ''' </summary>
-        Public ReadOnly Property RecruiterCodeFvLlsHyperLink() As ZenvoVo.UI.Controls.AddRecruitingJobPage.FvLlsHyperLink
+        Public ReadOnly Property RecruiterCodeFvLlsHyperLink() As GalveTor.UI.FvLlsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruiterCodeFvLlsHyperLink"), ZenvoVo.UI.Controls.AddRecruitingJobPage.FvLlsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruiterCodeFvLlsHyperLink"), GalveTor.UI.FvLlsHyperLink)
             End Get
         End Property
 
@@ -321,9 +321,9 @@ Namespace UI.Controls.AddRecruitingJobPage
         ''' Date1 and BirthDate each have their own link of this same type, found under separate
         ''' IDs. One link control does not serve both fields.
         ''' </summary>
-        Public ReadOnly Property Date1FvDsHyperLink() As ZenvoVo.UI.Controls.AddRecruitingJobPage.FvDsHyperLink
+        Public ReadOnly Property Date1FvDsHyperLink() As GalveTor.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date1FvDsHyperLink"), ZenvoVo.UI.Controls.AddRecruitingJobPage.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date1FvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
             End Get
         End Property
 
@@ -659,9 +659,9 @@ Namespace UI.Controls.AddRecruitingJobPage
         ''' This is the second FvDsHyperLink in the row. It is looked up separately from
         ''' Date1FvDsHyperLink.
         ''' </summary>
-        Public ReadOnly Property BirthDateFvDsHyperLink() As ZenvoVo.UI.Controls.AddRecruitingJobPage.FvDsHyperLink
+        Public ReadOnly Property BirthDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "BirthDateFvDsHyperLink"), ZenvoVo.UI.Controls.AddRecruitingJobPage.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "BirthDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
             End Get
         End Property
 

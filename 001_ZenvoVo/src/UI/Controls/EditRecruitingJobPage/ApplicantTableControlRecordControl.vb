@@ -242,9 +242,9 @@ Namespace UI.Controls.EditRecruitingJobPage
         ''' namespace, not from BaseClasses, so the cast depends on that class staying in
         ''' ZenvoVo.UI.Controls.EditRecruitingJobPage.
         ''' </summary>
-        Public ReadOnly Property RecruiterCodeFvLlsHyperLink() As ZenvoVo.UI.Controls.EditRecruitingJobPage.FvLlsHyperLink
+        Public ReadOnly Property RecruiterCodeFvLlsHyperLink() As GalveTor.UI.FvLlsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruiterCodeFvLlsHyperLink"), ZenvoVo.UI.Controls.EditRecruitingJobPage.FvLlsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruiterCodeFvLlsHyperLink"), GalveTor.UI.FvLlsHyperLink)
             End Get
         End Property
         
@@ -332,9 +332,9 @@ Namespace UI.Controls.EditRecruitingJobPage
         ''' Only Date1 and BirthDate have an FvDsHyperLink. Like the other link accessors, this cast
         ''' expects the page-local type.
         ''' </summary>
-        Public ReadOnly Property Date1FvDsHyperLink() As ZenvoVo.UI.Controls.EditRecruitingJobPage.FvDsHyperLink
+        Public ReadOnly Property Date1FvDsHyperLink() As GalveTor.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date1FvDsHyperLink"), ZenvoVo.UI.Controls.EditRecruitingJobPage.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date1FvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
             End Get
         End Property
         
@@ -670,9 +670,9 @@ Namespace UI.Controls.EditRecruitingJobPage
             End Get
         End Property
         
-        Public ReadOnly Property BirthDateFvDsHyperLink() As ZenvoVo.UI.Controls.EditRecruitingJobPage.FvDsHyperLink
+        Public ReadOnly Property BirthDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "BirthDateFvDsHyperLink"), ZenvoVo.UI.Controls.EditRecruitingJobPage.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "BirthDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
             End Get
         End Property
         

@@ -258,9 +258,9 @@ Public Class ApplicantTableControlRecordControl
     ''' JobCodeFvLlsHyperLink is typed as FvLlsHyperLink from this same namespace. The control
     ''' declared in markup under this ID must be that class, or the CType throws.
     ''' </summary>
-    Public ReadOnly Property JobCodeFvLlsHyperLink() As ZenvoVo.UI.Controls.EditRecruitingRecruiterPage.FvLlsHyperLink
+    Public ReadOnly Property JobCodeFvLlsHyperLink() As GalveTor.UI.FvLlsHyperLink
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "JobCodeFvLlsHyperLink"), ZenvoVo.UI.Controls.EditRecruitingRecruiterPage.FvLlsHyperLink)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "JobCodeFvLlsHyperLink"), GalveTor.UI.FvLlsHyperLink)
         End Get
     End Property
 
@@ -348,9 +348,9 @@ Public Class ApplicantTableControlRecordControl
     ''' Date1FvDsHyperLink is typed as FvDsHyperLink from this namespace. BirthDate has a link of
     ''' the same type under its own ID, and the two are looked up independently.
     ''' </summary>
-    Public ReadOnly Property Date1FvDsHyperLink() As ZenvoVo.UI.Controls.EditRecruitingRecruiterPage.FvDsHyperLink
+    Public ReadOnly Property Date1FvDsHyperLink() As GalveTor.UI.FvDsHyperLink
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date1FvDsHyperLink"), ZenvoVo.UI.Controls.EditRecruitingRecruiterPage.FvDsHyperLink)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Date1FvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
         End Get
     End Property
 
@@ -715,9 +715,9 @@ Public Class ApplicantTableControlRecordControl
     ''' This is a separate instance from Date1FvDsHyperLink. Renaming either ID affects only its own
     ''' property.
     ''' </summary>
-    Public ReadOnly Property BirthDateFvDsHyperLink() As ZenvoVo.UI.Controls.EditRecruitingRecruiterPage.FvDsHyperLink
+    Public ReadOnly Property BirthDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "BirthDateFvDsHyperLink"), ZenvoVo.UI.Controls.EditRecruitingRecruiterPage.FvDsHyperLink)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "BirthDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
         End Get
     End Property
 
