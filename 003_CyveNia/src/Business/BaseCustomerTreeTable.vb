@@ -69,8 +69,8 @@ Public Class BaseCustomerTreeTable
 
 		' The adapter gets the table's own connection name, so the table and its adapter use the
 		' same connection.
-		Me.DataAdapter = New CyveNia.Data.CustomerTreeSqlTable()
-		CType(Me.DataAdapter, CyveNia.Data.CustomerTreeSqlTable).ConnectionName = Me.ConnectionName
+		Me.DataAdapter = New GalveTor.Data.CustomerTreeSqlTable()
+		CType(Me.DataAdapter, GalveTor.Data.CustomerTreeSqlTable).ConnectionName = Me.ConnectionName
 
 		' This is copied from the adapter, so it must stay after the adapter is created.
 		Me.TableDefinition.AdapterMetaData = Me.DataAdapter.AdapterMetaData

@@ -41,7 +41,7 @@ Namespace Business
             MyBase.RecordClassName = System.Reflection.Assembly.CreateQualifiedName("App_Code", "CyveNia.Business.ProductTreeRecord")
             MyBase.ApplicationName = "App_Code"
 
-            MyBase.DataAdapter = New CyveNia.Data.ProductTreeSqlTable()
+            MyBase.DataAdapter = New GalveTor.Data.ProductTreeSqlTable()
             ' ConnectionName is already read from the XML at this point, which is why the adapter
             ' is set up after it. The cast throws InvalidCastException if the adapter is not a
             ' MicrosoftDynamicSQLAdapter.

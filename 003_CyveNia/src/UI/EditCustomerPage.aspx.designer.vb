@@ -40,7 +40,7 @@ Namespace UI
         Protected CategoryIDFieldValueValidator As BaseClasses.Web.UI.WebControls.FieldValueValidator
         Protected CategoryIDRecordControlCustomValidator As BaseClasses.Web.UI.WebControls.RecordControlCustomValidator
         Protected CategoryIDCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
-        Protected CategoryIDFvLlsHyperLink As CyveNia.UI.FvLlsHyperLink
+        Protected CategoryIDFvLlsHyperLink As GalveTor.UI.FvLlsHyperLink
         Protected SalesRepresantativeLabel As BaseClasses.Web.UI.WebControls.Literal
         Protected SalesRepresantative As BaseClasses.Web.UI.WebControls.FieldValueTextBox
         Protected SalesRepresantativeRequiredFieldValidator As BaseClasses.Web.UI.WebControls.RequiredFieldValidator
@@ -83,7 +83,7 @@ Namespace UI
         Protected CustomerSinceFieldValueValidator As BaseClasses.Web.UI.WebControls.FieldValueValidator
         Protected CustomerSinceRecordControlCustomValidator As BaseClasses.Web.UI.WebControls.RecordControlCustomValidator
         Protected CustomerSinceCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
-        Protected CustomerSinceFvDsHyperLink As CyveNia.UI.FvDsHyperLink
+        Protected CustomerSinceFvDsHyperLink As GalveTor.UI.FvDsHyperLink
         Protected CurrencyLabel As BaseClasses.Web.UI.WebControls.Literal
         Protected Currency As BaseClasses.Web.UI.WebControls.FieldValueTextBox
         Protected CurrencyRequiredFieldValidator As BaseClasses.Web.UI.WebControls.RequiredFieldValidator
@@ -166,7 +166,7 @@ Namespace UI
         Protected LastSaleDateFieldValueValidator As BaseClasses.Web.UI.WebControls.FieldValueValidator
         Protected LastSaleDateRecordControlCustomValidator As BaseClasses.Web.UI.WebControls.RecordControlCustomValidator
         Protected LastSaleDateCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
-        Protected LastSaleDateFvDsHyperLink As CyveNia.UI.FvDsHyperLink
+        Protected LastSaleDateFvDsHyperLink As GalveTor.UI.FvDsHyperLink
         Protected LastPaymentDateLabel As BaseClasses.Web.UI.WebControls.Literal
         Protected LastPaymentDate As BaseClasses.Web.UI.WebControls.FieldValueTextBox
         Protected LastPaymentDateRequiredFieldValidator As BaseClasses.Web.UI.WebControls.RequiredFieldValidator
@@ -174,7 +174,7 @@ Namespace UI
         Protected LastPaymentDateFieldValueValidator As BaseClasses.Web.UI.WebControls.FieldValueValidator
         Protected LastPaymentDateRecordControlCustomValidator As BaseClasses.Web.UI.WebControls.RecordControlCustomValidator
         Protected LastPaymentDateCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
-        Protected LastPaymentDateFvDsHyperLink As CyveNia.UI.FvDsHyperLink
+        Protected LastPaymentDateFvDsHyperLink As GalveTor.UI.FvDsHyperLink
         Protected HighestInvoiceAmountLabel As BaseClasses.Web.UI.WebControls.Literal
         Protected HighestInvoiceAmount As BaseClasses.Web.UI.WebControls.FieldValueTextBox
         Protected HighestInvoiceAmountRequiredFieldValidator As BaseClasses.Web.UI.WebControls.RequiredFieldValidator
@@ -189,18 +189,18 @@ Namespace UI
         Protected EquipmentTotalItemsLabel As BaseClasses.Web.UI.WebControls.Label
         Protected EquipmentSearchArea As BaseClasses.Web.UI.WebControls.SearchTextControl
         Protected EquipmentSearchAreaTextBox As BaseClasses.Web.UI.WebControls.TextBox
-        Protected EquipmentSearchButton As CyveNia.UI.ThemeButton
+        Protected EquipmentSearchButton As GalveTor.UI.ThemeButton
         Protected DescriptionLabel As BaseClasses.Web.UI.WebControls.Literal
         Protected DescriptionFilter As BaseClasses.Web.UI.WebControls.FieldValueFilterControl
         Protected DescriptionFilterDropDownList As BaseClasses.Web.UI.WebControls.DropDownList
         Protected EquipmentTypeCodeLabel As BaseClasses.Web.UI.WebControls.Literal
         Protected EquipmentTypeCodeFilter As BaseClasses.Web.UI.WebControls.FieldValueFilterControl
         Protected EquipmentTypeCodeFilterDropDownList As BaseClasses.Web.UI.WebControls.DropDownList
-        Protected EquipmentAddButton As CyveNia.UI.ThemeButton
-        Protected EquipmentEditButton As CyveNia.UI.ThemeButton
-        Protected EquipmentDeleteButton As CyveNia.UI.ThemeButton
-        Protected EquipmentSaveButton As CyveNia.UI.ThemeButton
-        Protected EquipmentExportButton As CyveNia.UI.ThemeButton
+        Protected EquipmentAddButton As GalveTor.UI.ThemeButton
+        Protected EquipmentEditButton As GalveTor.UI.ThemeButton
+        Protected EquipmentDeleteButton As GalveTor.UI.ThemeButton
+        Protected EquipmentSaveButton As GalveTor.UI.ThemeButton
+        Protected EquipmentExportButton As GalveTor.UI.ThemeButton
         Protected EquipmentPagination As CyveNia.UI.Pagination
         Protected EquipmentCodeLabel As BaseClasses.Web.UI.WebControls.FieldSortControl
         Protected EquipmentCodeLabelButton As BaseClasses.Web.UI.WebControls.LinkButton
@@ -245,8 +245,8 @@ Namespace UI
         Protected GeneralNotesLabel As BaseClasses.Web.UI.WebControls.Literal
         Protected EquipmentTableControlRecordRepeater0 As BaseClasses.Web.UI.WebControls.RecordRepeater
         Protected EquipmentTableControl As CyveNia.UI.Controls.EditCustomerPage.EquipmentTableControl
-        Protected SaveButton As CyveNia.UI.ThemeButton
-        Protected CancelButton As CyveNia.UI.ThemeButton
+        Protected SaveButton As GalveTor.UI.ThemeButton
+        Protected CancelButton As GalveTor.UI.ThemeButton
         Protected PageFooter As CyveNia.UI.Footer
         Protected ValidationSummary1 As BaseClasses.Web.UI.WebControls.ValidationSummary
         Protected Form1 As System.Web.UI.HtmlControls.HtmlForm

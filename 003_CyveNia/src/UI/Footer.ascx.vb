@@ -17,7 +17,7 @@ Namespace UI
          System.ComponentModel.Bindable(True), _
          System.ComponentModel.DefaultValue(""), _
          System.ComponentModel.Category("Behavior")> _
-        Public ReadOnly Property Copyright() As BaseClasses.Web.UI.WebControls.Literal
+        Public ReadOnly Property Copyright() As BaseClasses.Web.UI.WebControls.Literal Implements IFooter.Copyright
             Get
                 ' Returns the Literal itself, so callers can set its text or hide it.
                 Return Me._Copyright

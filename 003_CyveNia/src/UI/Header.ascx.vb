@@ -17,7 +17,7 @@ Namespace UI
          System.ComponentModel.Bindable(True), _
          System.ComponentModel.DefaultValue(""), _
          System.ComponentModel.NotifyParentProperty(True)> _
-        Public ReadOnly Property Logo() As BaseClasses.Web.UI.WebControls.Image
+        Public ReadOnly Property Logo() As BaseClasses.Web.UI.WebControls.Image Implements IHeader.Logo
             Get
                 ' Returns the Image itself, so callers can change its source or hide it.
                 Return Me._Logo

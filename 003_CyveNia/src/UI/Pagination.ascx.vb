@@ -76,16 +76,14 @@ Namespace UI
         End Property
 
         ''' <summary>
-        ''' Not part of IPagination. Code that holds this control only as IPagination must cast to
-        ''' Pagination to reach the button. The same applies to the other buttons, labels, text box
-        ''' and validators that have no Implements clause.
+        ''' Part of IPagination, like the other buttons, labels, text box and validators.
         ''' </summary>
         <Bindable(True), _
          Category("Behavior"), _
          DefaultValue(""), _
          NotifyParentProperty(True), _
          DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
-        Public ReadOnly Property FirstButton() As BaseClasses.Web.UI.WebControls.ImageButton
+        Public ReadOnly Property FirstButton() As BaseClasses.Web.UI.WebControls.ImageButton Implements IPagination.FirstButton
             Get
                 Return Me._FirstButton
             End Get
@@ -107,7 +105,7 @@ Namespace UI
          DefaultValue(""), _
          NotifyParentProperty(True), _
          DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
-        Public ReadOnly Property PreviousButton() As BaseClasses.Web.UI.WebControls.ImageButton
+        Public ReadOnly Property PreviousButton() As BaseClasses.Web.UI.WebControls.ImageButton Implements IPagination.PreviousButton
             Get
                 Return Me._PreviousButton
             End Get
@@ -154,7 +152,7 @@ Namespace UI
          DefaultValue(""), _
          NotifyParentProperty(True), _
          DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
-        Public ReadOnly Property TotalPagesLabel() As BaseClasses.Web.UI.WebControls.Label
+        Public ReadOnly Property TotalPagesLabel() As BaseClasses.Web.UI.WebControls.Label Implements IPagination.TotalPagesLabel
             Get
                 Return Me._TotalPagesLabel
             End Get
@@ -176,7 +174,7 @@ Namespace UI
          DefaultValue(""), _
          NotifyParentProperty(True), _
          DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
-        Public ReadOnly Property NextButton() As BaseClasses.Web.UI.WebControls.ImageButton
+        Public ReadOnly Property NextButton() As BaseClasses.Web.UI.WebControls.ImageButton Implements IPagination.NextButton
             Get
                 Return Me._NextButton
             End Get
@@ -198,7 +196,7 @@ Namespace UI
          DefaultValue(""), _
          NotifyParentProperty(True), _
          DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
-        Public ReadOnly Property LastButton() As BaseClasses.Web.UI.WebControls.ImageButton
+        Public ReadOnly Property LastButton() As BaseClasses.Web.UI.WebControls.ImageButton Implements IPagination.LastButton
             Get
                 Return Me._LastButton
             End Get
@@ -223,7 +221,7 @@ Namespace UI
          DefaultValue(""), _
          NotifyParentProperty(True), _
          DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
-        Public ReadOnly Property PageSizeTextBox() As BaseClasses.Web.UI.WebControls.TextBox
+        Public ReadOnly Property PageSizeTextBox() As BaseClasses.Web.UI.WebControls.TextBox Implements IPagination.PageSizeTextBox
             Get
                 Return Me._PageSizeTextBox
             End Get
@@ -238,7 +236,7 @@ Namespace UI
          DefaultValue(""), _
          NotifyParentProperty(True), _
          DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
-        Public ReadOnly Property PageSizeTextBoxRequiredFieldValidator() As BaseClasses.Web.UI.WebControls.RequiredFieldValidator
+        Public ReadOnly Property PageSizeTextBoxRequiredFieldValidator() As BaseClasses.Web.UI.WebControls.RequiredFieldValidator Implements IPagination.PageSizeTextBoxRequiredFieldValidator
             Get
                 Return Me._PageSizeTextBoxRequiredFieldValidator
             End Get
@@ -249,7 +247,7 @@ Namespace UI
          DefaultValue(""), _
          NotifyParentProperty(True), _
          DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
-        Public ReadOnly Property PageSizeTextBoxNumberValidator() As BaseClasses.Web.UI.WebControls.NumberValidator
+        Public ReadOnly Property PageSizeTextBoxNumberValidator() As BaseClasses.Web.UI.WebControls.NumberValidator Implements IPagination.PageSizeTextBoxNumberValidator
             Get
                 Return Me._PageSizeTextBoxNumberValidator
             End Get
@@ -287,7 +285,7 @@ Namespace UI
          DefaultValue(""), _
          NotifyParentProperty(True), _
          DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
-        Public ReadOnly Property TotalItemsLabel() As BaseClasses.Web.UI.WebControls.Label
+        Public ReadOnly Property TotalItemsLabel() As BaseClasses.Web.UI.WebControls.Label Implements IPagination.TotalItemsLabel
             Get
                 Return Me._TotalItemsLabel
             End Get

@@ -86,7 +86,7 @@ Protected TypeCodeRecordControlCustomValidator As BaseClasses.Web.UI.WebControls
 Protected TypeCodeCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
 
     
-Protected TypeCodeFvLlsHyperLink As CyveNia.UI.FvLlsHyperLink
+Protected TypeCodeFvLlsHyperLink As GalveTor.UI.FvLlsHyperLink
 
     
 Protected CustomerCodeLabel As BaseClasses.Web.UI.WebControls.Literal
@@ -137,7 +137,7 @@ Protected ProductCodeRecordControlCustomValidator As BaseClasses.Web.UI.WebContr
 Protected ProductCodeCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
 
     
-Protected ProductCodeFvLlsHyperLink As CyveNia.UI.FvLlsHyperLink
+Protected ProductCodeFvLlsHyperLink As GalveTor.UI.FvLlsHyperLink
 
     
 Protected EquipmentCodeLabel As BaseClasses.Web.UI.WebControls.Literal
@@ -210,7 +210,7 @@ Protected RequestDateRecordControlCustomValidator As BaseClasses.Web.UI.WebContr
 Protected RequestDateCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
 
     
-Protected RequestDateFvDsHyperLink As CyveNia.UI.FvDsHyperLink
+Protected RequestDateFvDsHyperLink As GalveTor.UI.FvDsHyperLink
 
     
 Protected RequestByLabel As BaseClasses.Web.UI.WebControls.Literal
@@ -293,10 +293,10 @@ Protected MaintenanceMandatoryRequestBreakdownTotalItems As BaseClasses.Web.UI.W
 Protected MaintenanceMandatoryRequestBreakdownTotalItemsLabel As BaseClasses.Web.UI.WebControls.Label
 
     
-Protected MaintenanceMandatoryRequestBreakdownAddButton As CyveNia.UI.ThemeButton
+Protected MaintenanceMandatoryRequestBreakdownAddButton As GalveTor.UI.ThemeButton
 
     
-Protected MaintenanceMandatoryRequestBreakdownDeleteButton As CyveNia.UI.ThemeButton
+Protected MaintenanceMandatoryRequestBreakdownDeleteButton As GalveTor.UI.ThemeButton
 
     
 Protected BreakdownCodeLabel1 As BaseClasses.Web.UI.WebControls.Literal
@@ -317,10 +317,10 @@ Protected MaintenanceMandatoryRequestBreakdownTableControlRecordRepeater0 As Bas
 Protected MaintenanceMandatoryRequestBreakdownTableControl As CyveNia.UI.Controls.AddMaintenanceMandatoryRequestPage.MaintenanceMandatoryRequestBreakdownTableControl
 
     
-Protected SaveButton As CyveNia.UI.ThemeButton
+Protected SaveButton As GalveTor.UI.ThemeButton
 
     
-Protected CancelButton As CyveNia.UI.ThemeButton
+Protected CancelButton As GalveTor.UI.ThemeButton
 
     
 Protected PageFooter As CyveNia.UI.Footer

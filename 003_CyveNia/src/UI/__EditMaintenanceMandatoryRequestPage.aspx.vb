@@ -99,7 +99,7 @@ Protected TypeCodeRecordControlCustomValidator As BaseClasses.Web.UI.WebControls
 Protected TypeCodeCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
 
     
-Protected TypeCodeFvLlsHyperLink As CyveNia.UI.FvLlsHyperLink
+Protected TypeCodeFvLlsHyperLink As GalveTor.UI.FvLlsHyperLink
 
     
 Protected CustomerCodeLabel As BaseClasses.Web.UI.WebControls.Literal
@@ -236,10 +236,10 @@ Protected MaintenanceMandatoryRequestBreakdownTotalItems As BaseClasses.Web.UI.W
 Protected MaintenanceMandatoryRequestBreakdownTotalItemsLabel As BaseClasses.Web.UI.WebControls.Label
 
     
-Protected MaintenanceMandatoryRequestBreakdownAddButton As CyveNia.UI.ThemeButton
+Protected MaintenanceMandatoryRequestBreakdownAddButton As GalveTor.UI.ThemeButton
 
     
-Protected MaintenanceMandatoryRequestBreakdownDeleteButton As CyveNia.UI.ThemeButton
+Protected MaintenanceMandatoryRequestBreakdownDeleteButton As GalveTor.UI.ThemeButton
 
     
 Protected BreakdownCodeLabel1 As BaseClasses.Web.UI.WebControls.Literal
@@ -260,10 +260,10 @@ Protected MaintenanceMandatoryRequestBreakdownTableControlRecordRepeater0 As Bas
 Protected MaintenanceMandatoryRequestBreakdownTableControl As CyveNia.UI.Controls.EditMaintenanceMandatoryRequestPage.MaintenanceMandatoryRequestBreakdownTableControl
 
     
-Protected SaveButton As CyveNia.UI.ThemeButton
+Protected SaveButton As GalveTor.UI.ThemeButton
 
     
-Protected CancelButton As CyveNia.UI.ThemeButton
+Protected CancelButton As GalveTor.UI.ThemeButton
 
     
 Protected PageFooter As CyveNia.UI.Footer

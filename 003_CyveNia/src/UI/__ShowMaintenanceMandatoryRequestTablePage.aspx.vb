@@ -55,7 +55,7 @@ Protected MaintenanceMandatoryRequestSearchArea As BaseClasses.Web.UI.WebControl
 Protected MaintenanceMandatoryRequestSearchAreaTextBox As BaseClasses.Web.UI.WebControls.TextBox
 
     
-Protected MaintenanceMandatoryRequestSearchButton As CyveNia.UI.ThemeButton
+Protected MaintenanceMandatoryRequestSearchButton As GalveTor.UI.ThemeButton
 
     
 Protected ProductCode1Label As BaseClasses.Web.UI.WebControls.Literal
@@ -72,16 +72,16 @@ Protected ProductCode1Filter As BaseClasses.Web.UI.WebControls.FieldValueFilterC
 Protected ProductCode1FilterDropDownList As BaseClasses.Web.UI.WebControls.DropDownList
 
     
-Protected MaintenanceMandatoryRequestNewButton As CyveNia.UI.ThemeButton
+Protected MaintenanceMandatoryRequestNewButton As GalveTor.UI.ThemeButton
 
     
-Protected MaintenanceMandatoryRequestEditButton As CyveNia.UI.ThemeButton
+Protected MaintenanceMandatoryRequestEditButton As GalveTor.UI.ThemeButton
 
     
-Protected MaintenanceMandatoryRequestDeleteButton As CyveNia.UI.ThemeButton
+Protected MaintenanceMandatoryRequestDeleteButton As GalveTor.UI.ThemeButton
 
     
-Protected MaintenanceMandatoryRequestExportButton As CyveNia.UI.ThemeButton
+Protected MaintenanceMandatoryRequestExportButton As GalveTor.UI.ThemeButton
 
     
 Protected MaintenanceMandatoryRequestPagination As CyveNia.UI.Pagination

@@ -1128,7 +1128,7 @@ Namespace UI.Controls.AddCustomerPage
         ''' what it changes is decided there. Callers must handle a Nothing result; this function
         ''' never makes a new record in that case.
         ''' </summary>
-        Public Function GetRecord(ByVal readWrite As Boolean) As CyveNia.Business.CustomerRecord
+        Public Function GetRecord(ByVal readWrite As Boolean) As GalveTor.Business.CustomerRecord
             ' The base class hands back the general IRecord. It is held in a local first so the
             ' Nothing check and the cast below act on the same object, and GetRecordData is called
             ' only once per GetRecord call.
@@ -1142,7 +1142,7 @@ Namespace UI.Controls.AddCustomerPage
             ' CType on a reference type throws InvalidCastException if GetRecordData returns an
             ' IRecord that is not a CustomerRecord. So the data source behind this control must
             ' yield customer records, or every caller of GetRecord fails at this line.
-            Return CType(c, CyveNia.Business.CustomerRecord)
+            Return CType(c, GalveTor.Business.CustomerRecord)
         End Function
 
         '''<summary>

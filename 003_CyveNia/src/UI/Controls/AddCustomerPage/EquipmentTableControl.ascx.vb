@@ -271,7 +271,7 @@ Public Class EquipmentTableControl
 
       
         'Get data record that user selected
-        Public Overloads Function GetSelectedRecord(ByVal readWrite As Boolean) As CyveNia.Business.EquipmentRecord
+        Public Overloads Function GetSelectedRecord(ByVal readWrite As Boolean) As GalveTor.Business.EquipmentRecord
               
               ' Callers must be ready for Nothing when no row is selected. No record is loaded in
               ' that case.

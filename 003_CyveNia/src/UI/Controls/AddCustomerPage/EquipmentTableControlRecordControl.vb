@@ -71,13 +71,13 @@ Namespace UI.Controls.AddCustomerPage
         '''  This is a convenience method that allows casting of Me.Record to an object of type EquipmentRecord
         '''  It will return Nothing if the record is Nothing.
         '''</summary>
-        Public Shadows Function GetRecord(readWrite As Boolean) As Business.EquipmentRecord
+        Public Shadows Function GetRecord(readWrite As Boolean) As GalveTor.Business.EquipmentRecord
             ' DirectCast does no conversion, so the record held by the base class must be an
             ' EquipmentRecord or a type derived from it, or this line throws InvalidCastException.
             ' A Nothing record passes through as Nothing. The function is declared Shadows, so a
             ' caller holding this control through a BaseApplicationRecordControl reference reaches
             ' the base GetRecord, not this one. The readWrite flag is passed on unchanged.
-            Return DirectCast(Me.GetRecordData(readWrite), Business.EquipmentRecord)
+            Return DirectCast(Me.GetRecordData(readWrite), GalveTor.Business.EquipmentRecord)
         End Function
 
         '''<summary>

@@ -1093,9 +1093,9 @@ Namespace UI.Controls.AddEquipmentPage
         '''Wrapper function for the strongly typed record class.
         '''</summary>
         '''<remarks>
-        '''The returned object is of type Business.EquipmentRecord, or Nothing if there is no record.
+        '''The returned object is of type GalveTor.Business.EquipmentRecord, or Nothing if there is no record.
         '''</remarks>
-        Public Shadows Function GetRecord(ByVal readWrite As Boolean) As CyveNia.Business.EquipmentRecord
+        Public Shadows Function GetRecord(ByVal readWrite As Boolean) As GalveTor.Business.EquipmentRecord
             ' Shadows hides the base GetRecord by name. A call made through a reference typed as
             ' the base class reaches the base member, not this one. Only references typed as
             ' EquipmentRecordControl get the EquipmentRecord result. readWrite is passed to
@@ -1108,7 +1108,7 @@ Namespace UI.Controls.AddEquipmentPage
             End If
             ' A record that is not an EquipmentRecord makes CType throw InvalidCastException
             ' rather than return Nothing.
-            Return CType(c, CyveNia.Business.EquipmentRecord)
+            Return CType(c, GalveTor.Business.EquipmentRecord)
         End Function
 
         '''<summary>

@@ -175,9 +175,9 @@ Namespace UI.Controls.AddEquipmentPage
         '''Auto-generated field.
         '''To modify move field declaration from designer file to code-behind file.
         '''</remarks>
-        Public ReadOnly Property TypeCodeFvLlsHyperLink() As CyveNia.UI.Controls.AddEquipmentPage.FvLlsHyperLink
+        Public ReadOnly Property TypeCodeFvLlsHyperLink() As GalveTor.UI.FvLlsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "TypeCodeFvLlsHyperLink"),CyveNia.UI.Controls.AddEquipmentPage.FvLlsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "TypeCodeFvLlsHyperLink"),GalveTor.UI.FvLlsHyperLink)
             End Get
         End Property
 
@@ -409,9 +409,9 @@ Namespace UI.Controls.AddEquipmentPage
         '''Auto-generated field.
         '''To modify move field declaration from designer file to code-behind file.
         '''</remarks>
-        Public ReadOnly Property LocationCode1FvLlsHyperLink() As CyveNia.UI.Controls.AddEquipmentPage.FvLlsHyperLink
+        Public ReadOnly Property LocationCode1FvLlsHyperLink() As GalveTor.UI.FvLlsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "LocationCode1FvLlsHyperLink"),CyveNia.UI.Controls.AddEquipmentPage.FvLlsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "LocationCode1FvLlsHyperLink"),GalveTor.UI.FvLlsHyperLink)
             End Get
         End Property
 
@@ -500,9 +500,9 @@ Namespace UI.Controls.AddEquipmentPage
         '''Auto-generated field.
         '''To modify move field declaration from designer file to code-behind file.
         '''</remarks>
-        Public ReadOnly Property RequestDateFvDsHyperLink() As CyveNia.UI.Controls.AddEquipmentPage.FvDsHyperLink
+        Public ReadOnly Property RequestDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RequestDateFvDsHyperLink"),CyveNia.UI.Controls.AddEquipmentPage.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RequestDateFvDsHyperLink"),GalveTor.UI.FvDsHyperLink)
             End Get
         End Property
 

@@ -173,9 +173,9 @@ Public Class MaintenanceMandatoryRequestRecordControl
         ''' Only TypeCode and ProductCode have an FvLlsHyperLink. Its type is also declared in this
         ''' page's namespace.
         ''' </summary>
-        Public ReadOnly Property TypeCodeFvLlsHyperLink() As CyveNia.UI.Controls.AddMaintenanceMandatoryRequestPage.FvLlsHyperLink
+        Public ReadOnly Property TypeCodeFvLlsHyperLink() As GalveTor.UI.FvLlsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "TypeCodeFvLlsHyperLink"), CyveNia.UI.Controls.AddMaintenanceMandatoryRequestPage.FvLlsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "TypeCodeFvLlsHyperLink"), GalveTor.UI.FvLlsHyperLink)
             End Get
         End Property
     
@@ -257,9 +257,9 @@ Public Class MaintenanceMandatoryRequestRecordControl
             End Get
         End Property
     
-        Public ReadOnly Property ProductCodeFvLlsHyperLink() As CyveNia.UI.Controls.AddMaintenanceMandatoryRequestPage.FvLlsHyperLink
+        Public ReadOnly Property ProductCodeFvLlsHyperLink() As GalveTor.UI.FvLlsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ProductCodeFvLlsHyperLink"), CyveNia.UI.Controls.AddMaintenanceMandatoryRequestPage.FvLlsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ProductCodeFvLlsHyperLink"), GalveTor.UI.FvLlsHyperLink)
             End Get
         End Property
     
@@ -398,9 +398,9 @@ Public Class MaintenanceMandatoryRequestRecordControl
         ''' declared in this page's namespace, so the cast fails for a control with this ID taken
         ''' from elsewhere.
         ''' </summary>
-        Public ReadOnly Property RequestDateFvDsHyperLink() As CyveNia.UI.Controls.AddMaintenanceMandatoryRequestPage.FvDsHyperLink
+        Public ReadOnly Property RequestDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RequestDateFvDsHyperLink"), CyveNia.UI.Controls.AddMaintenanceMandatoryRequestPage.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RequestDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
             End Get
         End Property
     

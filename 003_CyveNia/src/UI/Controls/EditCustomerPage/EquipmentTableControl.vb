@@ -297,7 +297,7 @@ Namespace UI.Controls.EditCustomerPage
     ''' Returns Nothing when no row is selected, so callers must check before use. readWrite is
     ''' passed straight to the row's GetRecord.
     ''' </summary>
-    Public Function GetSelectedRecord(ByVal readWrite As Boolean) As CyveNia.Business.EquipmentRecord
+    Public Function GetSelectedRecord(ByVal readWrite As Boolean) As GalveTor.Business.EquipmentRecord
       Dim recControl As EquipmentTableControlRecordControl = Me.GetSelectedRecordControl()
       If recControl Is Nothing Then Return Nothing
       Return recControl.GetRecord(readWrite)

@@ -510,12 +510,12 @@ Public Class EquipmentTableControlRecordControl
 
         ''' <summary>
         ''' Only WarrantyStartDate, WarrantyEndDate and PurchaseDate have an FvDsHyperLink. It is
-        ''' looked up like the other controls but cast to CyveNia.UI.FvDsHyperLink, so the markup
+        ''' looked up like the other controls but cast to GalveTor.UI.FvDsHyperLink, so the markup
         ''' control with this ID must be of that type.
         ''' </summary>
-        Public ReadOnly Property WarrantyStartDateFvDsHyperLink() As CyveNia.UI.FvDsHyperLink
+        Public ReadOnly Property WarrantyStartDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyStartDateFvDsHyperLink"), CyveNia.UI.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyStartDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
             End Get
         End Property
 
@@ -557,11 +557,11 @@ Public Class EquipmentTableControlRecordControl
 
         ''' <summary>
         ''' Same rule as WarrantyStartDateFvDsHyperLink: the control with this ID must be a
-        ''' CyveNia.UI.FvDsHyperLink.
+        ''' GalveTor.UI.FvDsHyperLink.
         ''' </summary>
-        Public ReadOnly Property WarrantyEndDateFvDsHyperLink() As CyveNia.UI.FvDsHyperLink
+        Public ReadOnly Property WarrantyEndDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyEndDateFvDsHyperLink"), CyveNia.UI.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "WarrantyEndDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
             End Get
         End Property
 
@@ -787,11 +787,11 @@ Public Class EquipmentTableControlRecordControl
 
         ''' <summary>
         ''' Same rule as the two warranty date links: the control with this ID must be a
-        ''' CyveNia.UI.FvDsHyperLink.
+        ''' GalveTor.UI.FvDsHyperLink.
         ''' </summary>
-        Public ReadOnly Property PurchaseDateFvDsHyperLink() As CyveNia.UI.FvDsHyperLink
+        Public ReadOnly Property PurchaseDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "PurchaseDateFvDsHyperLink"), CyveNia.UI.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "PurchaseDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
             End Get
         End Property
 
@@ -947,12 +947,12 @@ Public Class EquipmentTableControlRecordControl
         ''' Returns this row's data as an EquipmentRecord. readWrite goes unchanged to
         ''' GetRecordData; this method adds nothing to its meaning.
         ''' </summary>
-        Public Function GetRecord(ByVal readWrite As Boolean) As CyveNia.Business.EquipmentRecord
+        Public Function GetRecord(ByVal readWrite As Boolean) As GalveTor.Business.EquipmentRecord
 
             ' Under Option Strict the result has to be cast explicitly. A record object that is
             ' not an EquipmentRecord throws InvalidCastException, while Nothing passes through as
             ' Nothing, so callers must check for it.
-            Return CType(Me.GetRecordData(readWrite), CyveNia.Business.EquipmentRecord)
+            Return CType(Me.GetRecordData(readWrite), GalveTor.Business.EquipmentRecord)
         End Function
 
         ''' <summary>

@@ -1084,14 +1084,14 @@ Public Class EquipmentRecordControl
     ''' GetRecordData unchanged. Callers must handle a Nothing result. If the data is some other
     ''' IRecord type, CType throws InvalidCastException instead of returning Nothing.
     ''' </summary>
-    Public Function GetRecord(ByVal readWrite As Boolean) As CyveNia.Business.EquipmentRecord
+    Public Function GetRecord(ByVal readWrite As Boolean) As GalveTor.Business.EquipmentRecord
         Dim c As BaseClasses.IRecord = GetRecordData(readWrite)
         ' A missing record is handed back as Nothing, so callers cannot tell this apart from a
         ' control that has nothing to show.
         If c Is Nothing Then
             Return Nothing
         End If
-        Return CType(c, CyveNia.Business.EquipmentRecord)
+        Return CType(c, GalveTor.Business.EquipmentRecord)
     End Function
 
     ''' <summary>

@@ -333,11 +333,11 @@ Public Class CustomerRecordControl
   ' This method exposes the record data inside the control to other
   '   code inside this page. Use this to access the values of the fields
   '   in the record.
-  Public Overloads Function GetRecord(ByVal readWrite As Boolean) As Business.CustomerRecord
+  Public Overloads Function GetRecord(ByVal readWrite As Boolean) As GalveTor.Business.CustomerRecord
 
     ' This throws InvalidCastException if the base class holds a record of a type other than
     ' CustomerRecord. readWrite is passed to GetRecordData unchanged.
-    Return CType(MyBase.GetRecordData(readWrite), CyveNia.Business.CustomerRecord)
+    Return CType(MyBase.GetRecordData(readWrite), GalveTor.Business.CustomerRecord)
 
   End Function
 

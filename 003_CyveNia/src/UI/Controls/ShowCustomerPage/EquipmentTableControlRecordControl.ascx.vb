@@ -193,10 +193,10 @@ Public Class EquipmentTableControlRecordControl
   ' This method exposes the record data inside the control to other
   '   code inside this page. Use this to access the values of the fields
   '   in the record.
-  Public Overloads Function GetRecord(ByVal readWrite As Boolean) As Business.EquipmentRecord
+  Public Overloads Function GetRecord(ByVal readWrite As Boolean) As GalveTor.Business.EquipmentRecord
 
     ' This throws InvalidCastException unless the row is bound to an EquipmentRecord.
-    Return CType(MyBase.GetRecordData(readWrite), CyveNia.Business.EquipmentRecord)
+    Return CType(MyBase.GetRecordData(readWrite), GalveTor.Business.EquipmentRecord)
 
   End Function
 

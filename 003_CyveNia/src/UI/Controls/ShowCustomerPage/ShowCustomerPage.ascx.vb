@@ -294,7 +294,7 @@ Namespace UI.Controls.ShowCustomerPage
     ''' This returns Nothing when no row is selected, so callers such as the edit or delete handlers
     ''' must check for Nothing before using the result.
     ''' </summary>
-    Public Overloads Function GetSelectedRecord(ByVal readWrite As Boolean) As CyveNia.Business.EquipmentRecord
+    Public Overloads Function GetSelectedRecord(ByVal readWrite As Boolean) As GalveTor.Business.EquipmentRecord
       Dim record As EquipmentTableControlRecordControl = Me.GetSelectedRecordControl
       If record Is Nothing Then Return Nothing
       Return record.GetRecord(readWrite)

@@ -530,7 +530,7 @@ Namespace UI.Controls.ShowCustomerTablePage
     ''' This returns Nothing when no row is selected. readWrite is passed on to the row control
     ''' unchanged.
     ''' </summary>
-    Public Function GetSelectedRecord(ByVal readWrite As Boolean) As CyveNia.Business.CustomerRecord
+    Public Function GetSelectedRecord(ByVal readWrite As Boolean) As GalveTor.Business.CustomerRecord
         Dim recControl As CustomerTableControlRecordControl = Me.GetSelectedRecordControl()
         If recControl Is Nothing Then
             Return Nothing

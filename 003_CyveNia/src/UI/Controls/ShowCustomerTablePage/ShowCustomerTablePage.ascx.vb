@@ -199,10 +199,10 @@ Namespace UI.Controls.ShowCustomerTablePage
     End Property
 
 
-    Public Overloads Function GetRecord(ByVal readWrite As Boolean) As CyveNia.Business.CustomerRecord
+    Public Overloads Function GetRecord(ByVal readWrite As Boolean) As GalveTor.Business.CustomerRecord
       ' The readWrite flag passes straight to the base class. If the base returns a record that is
       ' not a CustomerRecord, CType throws InvalidCastException.
-      Return CType(MyBase.GetRecordData(readWrite), CyveNia.Business.CustomerRecord)
+      Return CType(MyBase.GetRecordData(readWrite), GalveTor.Business.CustomerRecord)
     End Function
 
     ''' <summary>

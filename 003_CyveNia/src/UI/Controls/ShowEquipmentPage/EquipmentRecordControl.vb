@@ -362,12 +362,12 @@ Public Class EquipmentRecordControl
         ''' readWrite is passed to GetRecordData unchanged. This returns Nothing when nothing is
         ''' bound, and any record other than EquipmentRecord throws InvalidCastException.
         ''' </summary>
-        Public Function GetRecord(ByVal readWrite As Boolean) As CyveNia.Business.EquipmentRecord
+        Public Function GetRecord(ByVal readWrite As Boolean) As GalveTor.Business.EquipmentRecord
             Dim record As BaseClasses.IRecord = Me.GetRecordData(readWrite)
             If record Is Nothing Then
                 Return Nothing
             End If
-            Return CType(record, CyveNia.Business.EquipmentRecord)
+            Return CType(record, GalveTor.Business.EquipmentRecord)
         End Function
 
         ''' <summary>

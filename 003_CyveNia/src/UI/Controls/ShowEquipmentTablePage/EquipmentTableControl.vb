@@ -345,7 +345,7 @@ Public Class EquipmentTableControl
     ''' Returns Nothing when no row is selected. readWrite is passed straight to the row's
     ''' GetRecord.
     ''' </summary>
-    Public Function GetSelectedRecord(ByVal readWrite As Boolean) As CyveNia.Business.EquipmentRecord
+    Public Function GetSelectedRecord(ByVal readWrite As Boolean) As GalveTor.Business.EquipmentRecord
         ' The selection is resolved through the row control, so the record always comes from a
         ' rendered row.
         Dim recControl As EquipmentTableControlRecordControl = GetSelectedRecordControl()
@@ -613,8 +613,8 @@ Public Class EquipmentTableControlRecordControl
     ''' readWrite is passed through unchanged. A Nothing result stays Nothing, while data of any
     ''' type other than EquipmentRecord makes CType throw InvalidCastException.
     ''' </summary>
-    Public Function GetRecord(ByVal readWrite As Boolean) As CyveNia.Business.EquipmentRecord
-        Return CType(GetRecordData(readWrite), CyveNia.Business.EquipmentRecord)
+    Public Function GetRecord(ByVal readWrite As Boolean) As GalveTor.Business.EquipmentRecord
+        Return CType(GetRecordData(readWrite), GalveTor.Business.EquipmentRecord)
     End Function
 
 #End Region
