@@ -127,11 +127,12 @@ Public Class Browser
         Catch ex As WebException When ex.Response IsNot Nothing
             resp = CType(ex.Response, HttpWebResponse)
         End Try
-        Using resp, r As New IO.StreamReader(resp.GetResponseStream())
+        Using r As New IO.StreamReader(resp.GetResponseStream())
             Status = CInt(resp.StatusCode)
             Url = resp.ResponseUri.ToString()
             Html = r.ReadToEnd()
         End Using
+        resp.Close()
         Return Html
     End Function
 End Class

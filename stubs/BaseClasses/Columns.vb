@@ -272,26 +272,44 @@ Namespace BaseClasses.Data
             Return String.Join(Delimiter, parts.ToArray())
         End Function
 
-        ''' <summary>Resolves the key's values against the key columns of a table.</summary>
+        ''' <summary>Resolves the key's values against the key columns of a table. A part may itself hold the
+        ''' delimiter (a date with its time, or one text column): the columns before the first text column take
+        ''' their parts from the left, those after it from the right, and the text column the rest.</summary>
         Friend Function Resolve(ByVal keyCols As List(Of BaseColumn)) As List(Of Object)
             If Text Is Nothing Then Return Values
             Dim segs As String() = Text.Split(Delimiter.Chars(0))
+            Dim parts(keyCols.Count - 1) As String
+            Dim textCol As Integer = keyCols.FindIndex(Function(c) Not TypeOf c Is NumberColumn AndAlso Not TypeOf c Is DateColumn)
+            If textCol < 0 Then textCol = keyCols.Count
+            Dim first As Integer = 0, last As Integer = segs.Length - 1
+            For i As Integer = 0 To Math.Min(textCol, keyCols.Count) - 1
+                If first > last Then Exit For
+                Dim take As Integer = If(TypeOf keyCols(i) Is DateColumn AndAlso last - first >= 2 AndAlso TimeStart(segs(first)), 3, 1)
+                parts(i) = String.Join(Delimiter, segs, first, take)
+                first += take
+            Next
+            For i As Integer = keyCols.Count - 1 To textCol + 1 Step -1
+                If first > last Then Exit For
+                Dim take As Integer = If(TypeOf keyCols(i) Is DateColumn AndAlso last - first >= 2 AndAlso TimeStart(segs(last - 2)), 3, 1)
+                parts(i) = String.Join(Delimiter, segs, last - take + 1, take)
+                last -= take
+            Next
+            If textCol < keyCols.Count AndAlso first <= last Then parts(textCol) = String.Join(Delimiter, segs, first, last - first + 1)
             Dim result As New List(Of Object)
-            Dim pos As Integer = 0
             For i As Integer = 0 To keyCols.Count - 1
-                Dim take As Integer = 1
-                If Not TypeOf keyCols(i) Is NumberColumn Then take = Math.Max(1, segs.Length - pos - (keyCols.Count - 1 - i))
-                If pos >= segs.Length Then Throw New ArgumentException("The key '" & Text & "' does not fit the table's key.")
-                Dim part As String = String.Join(Delimiter, segs, pos, Math.Min(take, segs.Length - pos))
-                pos += take
-                Dim col As BaseColumn = keyCols(i)
-                If TypeOf col Is DateColumn Then
-                    result.Add(DateTime.Parse(part, CultureInfo.InvariantCulture))
+                If parts(i) Is Nothing Then Throw New ArgumentException("The key '" & Text & "' does not fit the table's key.")
+                If TypeOf keyCols(i) Is DateColumn Then
+                    result.Add(DateTime.Parse(parts(i), CultureInfo.InvariantCulture))
                 Else
-                    result.Add(col.Parse(part))
+                    result.Add(keyCols(i).Parse(parts(i)))
                 End If
             Next
             Return result
+        End Function
+
+        ''' <summary>True for a part that starts a date with its time (yyyy-MM-dd HH).</summary>
+        Private Shared Function TimeStart(ByVal part As String) As Boolean
+            Return System.Text.RegularExpressions.Regex.IsMatch(part, "^\d{4}-\d{2}-\d{2} \d{2}$")
         End Function
     End Class
 
