@@ -1,1 +1,1 @@
-<%@ Application Language="C#" Inherits="BaseClasses.Global" %>
+<%@ Application Language="C#" Inherits="SeldeTia.Global" %>

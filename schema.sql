@@ -720,6 +720,100 @@ CREATE TABLE IF NOT EXISTS [WarehouseReceipts] (
   [WarehouseName] TEXT
 );
 
+-- 003_CyveNia
+CREATE TABLE IF NOT EXISTS [MaintenanceType] (
+  [TypeCode] TEXT NOT NULL,
+  [TypeName] TEXT,
+  [Notes] TEXT,
+  PRIMARY KEY ([TypeCode])
+);
+CREATE TABLE IF NOT EXISTS [MaintenanceLocation] (
+  [LocationCode] TEXT NOT NULL,
+  [LocationName] TEXT,
+  [Notes] TEXT,
+  [DepartmentCode] TEXT,
+  PRIMARY KEY ([LocationCode])
+);
+CREATE TABLE IF NOT EXISTS [MaintenanceBreakdown] (
+  [BreakdownCode] TEXT NOT NULL,
+  [BreakdownName] TEXT,
+  PRIMARY KEY ([BreakdownCode])
+);
+CREATE TABLE IF NOT EXISTS [MaintenanceMandatoryRequest] (
+  [RequestID] INTEGER PRIMARY KEY AUTOINCREMENT,
+  [RequestTitle] TEXT,
+  [TypeCode] TEXT,
+  [GroupCode] TEXT,
+  [EquipmentCode] TEXT,
+  [SerialNo] TEXT,
+  [CustomerCode] TEXT,
+  [ProductCode] TEXT,
+  [DepartmentCode] TEXT,
+  [LocationCode] TEXT,
+  [RequestDate] TEXT,
+  [RequestBy] TEXT,
+  [Priority] TEXT,
+  [RequestDetail] TEXT,
+  [Status] TEXT
+);
+CREATE TABLE IF NOT EXISTS [MaintenanceMandatoryRequestBreakdown] (
+  [RequestID] INTEGER NOT NULL,
+  [BreakdownCode] TEXT NOT NULL,
+  [Explanation] TEXT,
+  PRIMARY KEY ([RequestID], [BreakdownCode])
+);
+INSERT OR IGNORE INTO [MaintenanceType] ([TypeCode], [TypeName]) VALUES ('PREV', 'Preventive'), ('CORR', 'Corrective'), ('INSP', 'Inspection');
+INSERT OR IGNORE INTO [MaintenanceLocation] ([LocationCode], [LocationName]) VALUES ('SITE', 'Customer site'), ('WORKSHOP', 'Workshop');
+INSERT OR IGNORE INTO [MaintenanceBreakdown] ([BreakdownCode], [BreakdownName]) VALUES ('ELEC', 'Electrical'), ('MECH', 'Mechanical'), ('SOFT', 'Software');
+
+-- 002_SeldeTia
+CREATE TABLE IF NOT EXISTS [Issue] (
+  [IssueID] INTEGER PRIMARY KEY AUTOINCREMENT,
+  [CustomerCode] TEXT NOT NULL,
+  [IssueTitle] TEXT,
+  [IssueDate] TEXT,
+  [Problem] TEXT,
+  [CustomerContact] TEXT,
+  [SupportRepresentative] TEXT,
+  [CategoryID] INTEGER,
+  [ProductCode] TEXT,
+  [SerialNo] TEXT,
+  [ProjectDocNo] TEXT,
+  [Resolution] TEXT,
+  [CloseDate] TEXT,
+  [Satisfaction] INTEGER,
+  [Severity] TEXT,
+  [Status] TEXT
+);
+CREATE TABLE IF NOT EXISTS [IssueAction] (
+  [IssueID] INTEGER NOT NULL,
+  [ActionDate] TEXT NOT NULL,
+  [ActionDescription] TEXT,
+  [Attachment1] BLOB,
+  [Attachment2] BLOB,
+  [Attachment3] BLOB,
+  PRIMARY KEY ([IssueID], [ActionDate])
+);
+CREATE TABLE IF NOT EXISTS [IssueTree] (
+  [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
+  [PARENT_ID] INTEGER,
+  [Category] TEXT,
+  [Owner] TEXT,
+  [Created] TEXT
+);
+CREATE TABLE IF NOT EXISTS [Project] (
+  [DocumentNo] TEXT NOT NULL PRIMARY KEY,
+  [ProjectCode] TEXT,
+  [ProjectTitle] TEXT,
+  [ProjectManager] TEXT,
+  [ProjectAssistant] TEXT,
+  [DepartmentNo] TEXT,
+  [ProductCode] TEXT NOT NULL,
+  [CustomerCode] TEXT NOT NULL,
+  [StartDate] TEXT,
+  [EndDate] TEXT
+);
+
 -- 001_ZenvoVo
 CREATE TABLE IF NOT EXISTS [Applicant] (
   [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
