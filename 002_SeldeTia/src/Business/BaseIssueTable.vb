@@ -304,12 +304,12 @@ Public Class BaseIssueTable
     End Function
 
     
-    Public Shared Function GetRecord(ByVal where As String) As IssueRecord
+    Public Shared Shadows Function GetRecord(ByVal where As String) As IssueRecord
         Dim orderBy As BaseClasses.Data.SqlBuilderSortOrder = Nothing
         Return GetRecord(where, orderBy)
     End Function
 
-    Public Shared Function GetRecord(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As IssueRecord
+    Public Shared Shadows Function GetRecord(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As IssueRecord
         Dim whereClause As BaseClasses.Data.SqlFilter = Nothing
         If Not where Is Nothing AndAlso where.Trim() <> "" Then
             whereClause = New BaseClasses.Data.SqlFilter(where)

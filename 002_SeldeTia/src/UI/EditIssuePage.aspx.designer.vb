@@ -7,7 +7,7 @@ Namespace UI
 
 
 Partial Public Class EditIssuePage
-    Inherits SeldeTia.UI.BaseApplicationPage
+    Inherits GalveTor.UI.BaseApplicationPage
 
     
     Protected Head1 As Global.System.Web.UI.HtmlControls.HtmlHead
@@ -79,7 +79,7 @@ Partial Public Class EditIssuePage
     Protected IssueDateCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
 
     
-    Protected IssueDateFvDsHyperLink As SeldeTia.UI.FvDsHyperLink
+    Protected IssueDateFvDsHyperLink As GalveTor.UI.FvDsHyperLink
 
     
     Protected ProblemLabel As BaseClasses.Web.UI.WebControls.Literal
@@ -163,7 +163,7 @@ Partial Public Class EditIssuePage
     Protected ProductCodeCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
 
     
-    Protected ProductCodeFvLlsHyperLink As SeldeTia.UI.FvLlsHyperLink
+    Protected ProductCodeFvLlsHyperLink As GalveTor.UI.FvLlsHyperLink
 
     
     Protected SerialNoLabel As BaseClasses.Web.UI.WebControls.Literal
@@ -229,7 +229,7 @@ Partial Public Class EditIssuePage
     Protected CloseDateCustomValidator As BaseClasses.Web.UI.WebControls.CustomValidator
 
     
-    Protected CloseDateFvDsHyperLink As SeldeTia.UI.FvDsHyperLink
+    Protected CloseDateFvDsHyperLink As GalveTor.UI.FvDsHyperLink
 
     
     Protected SatisfactionLabel As BaseClasses.Web.UI.WebControls.Literal

@@ -7,7 +7,7 @@ Namespace UI
 
 
 Partial Public Class ShowIssueTablePage
-    Inherits SeldeTia.UI.BaseApplicationPage
+    Inherits GalveTor.UI.BaseApplicationPage
 
     
     Protected Head1 As Global.System.Web.UI.HtmlControls.HtmlHead
@@ -70,7 +70,7 @@ Partial Public Class ShowIssueTablePage
     Protected IssueExportButton As ThemeButton
 
     
-    Protected IssuePagination As SeldeTia.UI.Pagination
+    Protected IssuePagination As GalveTor.UI.Pagination
 
     
     Protected IssueIDLabel As BaseClasses.Web.UI.WebControls.FieldSortControl

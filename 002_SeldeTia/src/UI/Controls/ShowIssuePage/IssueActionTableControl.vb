@@ -54,9 +54,9 @@ Namespace UI.Controls.ShowIssuePage
         ''' The type is this application's IThemeButton. The cast throws if the markup control is
         ''' another type.
         ''' </summary>
-        Public ReadOnly Property IssueActionNewButton() As SeldeTia.UI.Controls.ShowIssuePage.IThemeButton
+        Public ReadOnly Property IssueActionNewButton() As SeldeTia.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "IssueActionNewButton"), SeldeTia.UI.Controls.ShowIssuePage.IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "IssueActionNewButton"), SeldeTia.UI.IThemeButton)
             End Get
         End Property
 

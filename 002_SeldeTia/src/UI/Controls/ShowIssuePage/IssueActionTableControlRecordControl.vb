@@ -73,9 +73,9 @@ Namespace UI.Controls.ShowIssuePage
         ''' <summary>
         ''' The type is this application's FvDsHyperLink, not a BaseClasses control.
         ''' </summary>
-        Public ReadOnly Property ActionDateFvDsHyperLink() As SeldeTia.UI.Controls.ShowIssuePage.FvDsHyperLink
+        Public ReadOnly Property ActionDateFvDsHyperLink() As GalveTor.UI.FvDsHyperLink
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ActionDateFvDsHyperLink"), SeldeTia.UI.Controls.ShowIssuePage.FvDsHyperLink)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ActionDateFvDsHyperLink"), GalveTor.UI.FvDsHyperLink)
             End Get
         End Property
 
