@@ -1,6 +1,6 @@
 Namespace UI
 
-Partial Class EditCustomerTaskPage
+Partial Public Class EditCustomerTaskPage
    Inherits BaseApplicationPage
    Implements System.Web.SessionState.IRequiresSessionState
 End Class
