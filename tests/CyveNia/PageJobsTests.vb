@@ -121,6 +121,17 @@ Namespace CyveNiaTests
         End Sub
 
         <Fact>
+        Public Sub LookupListsSearchesAndSelectsAValue()
+            Dim b As New Browser()
+            b.Open(UI & "LargeListSelector.aspx?Table=CyveNia.Business.MaintenanceTypeTable&Field=TypeCode&DisplayField=TypeName&Target=TypeCode")
+            Assert.Contains("Preventive", b.Html)
+            Click(b, "SearchButtonCtl", Changes("StartsWithTextBoxCtl", "Ins"))
+            Assert.DoesNotContain("Preventive", b.Html)
+            Click(b, "SenderButton")
+            Assert.Contains("updateTarget('INSP', 'Inspection')", b.Html)
+        End Sub
+
+        <Fact>
         Public Sub CustomerListFiltersSortsPagesDeletesAndExports()
             Dim b As New Browser()
             Dim rep As String = Code("R")
