@@ -41,6 +41,9 @@ http {
 }
 CONF
 export MONO_IOMAP=all
+# Each instance compiles its markup in its own temp folder, so sites on other ports don't disturb it.
+export TMPDIR="$run/tmp"
+mkdir -p "$TMPDIR"
 nohup fastcgi-mono-server4 /applications=/:"$root"/ /socket=tcp:127.0.0.1:$((port + 1)) > "$run/mono.log" 2>&1 &
 echo $! > "$run/mono.pid"
 nginx -c "$run/nginx.conf"

@@ -48,19 +48,26 @@ Public Class Browser
         End If
         Dim action As String = Regex.Match(Html, "<form[^>]*action=""([^""]*)""").Groups(1).Value
         Dim postUrl As String = New Uri(New Uri(Url), WebUtility.HtmlDecode(action)).ToString()
-        Return Send(postUrl, fields, If(fileField Is Nothing, Nothing, New KeyValuePair(Of String, Byte())(FieldName(fileField), fileBytes)))
+        Dim file As KeyValuePair(Of String, Byte())? = Nothing
+        If fileField IsNot Nothing Then file = New KeyValuePair(Of String, Byte())(FieldName(fileField), fileBytes)
+        Return Send(postUrl, fields, file)
     End Function
 
-    ''' <summary>The full form name of a control whose name ends with the given ID (e.g. "IssueSaveButton").</summary>
+    ''' <summary>The full form name of a control whose name ends with the given ID (e.g. "IssueSaveButton"; a
+    ''' ThemeButton's ID finds its inner button).</summary>
     Public Function FieldName(ByVal id As String) As String
-        If id.Contains("$") OrElse id.StartsWith("__") Then Return id
+        If id.StartsWith("__") Then Return id
+        Dim names As New List(Of String)
         For Each m As Match In Regex.Matches(Html, "name=""([^""]+)""")
-            Dim n As String = m.Groups(1).Value
-            If n = id OrElse n.EndsWith("$" & id) Then Return n
+            names.Add(m.Groups(1).Value)
         Next
         For Each m As Match In Regex.Matches(Html, "__doPostBack\(&#39;([^&]+)&#39;|__doPostBack\('([^']+)'")
-            Dim n As String = If(m.Groups(1).Success, m.Groups(1).Value, m.Groups(2).Value)
-            If n = id OrElse n.EndsWith("$" & id) Then Return n
+            names.Add(If(m.Groups(1).Success, m.Groups(1).Value, m.Groups(2).Value))
+        Next
+        For Each suffix As String In New String() {"", "$_Button"}
+            For Each n As String In names
+                If n = id & suffix OrElse n.EndsWith("$" & id & suffix) Then Return n
+            Next
         Next
         Return id
     End Function

@@ -385,7 +385,7 @@ Namespace BaseClasses.Web.UI.WebControls
         Protected Overrides Sub OnDataBinding(ByVal e As EventArgs)
             MyBase.OnDataBinding(e)
             FillFilters()
-            BindRows(0)
+            BindRows()
         End Sub
 
         Public Overrides Sub DataBind()
@@ -404,8 +404,8 @@ Namespace BaseClasses.Web.UI.WebControls
             Next
         End Sub
 
-        ''' <summary>Queries the current page and binds one row per record, plus blank rows added for new records.</summary>
-        Private Sub BindRows(ByVal blankRows As Integer)
+        ''' <summary>Queries the current page and binds one row per record.</summary>
+        Private Sub BindRows()
             Dim t As BaseTable = GetTableObject()
             If t Is Nothing OrElse Repeater Is Nothing Then Return
             Dim filter As BaseFilter = CurrentFilter()
@@ -422,11 +422,7 @@ Namespace BaseClasses.Web.UI.WebControls
                 rowKeys.Add(If(TypeOf t Is PrimaryKeyTable, r.GetID().ToString(), ""))
                 _rowRecords(i) = r
             Next
-            For i As Integer = 1 To blankRows
-                _rowRecords(records.Count) = CType(t, PrimaryKeyTable).CreateRecord()
-                records.Add(_rowRecords(records.Count))
-                rowKeys.Add("")
-            Next
+
             Keys = rowKeys
             ViewState("Total") = total
             ViewState("FilterState") = FilterState()
@@ -451,7 +447,7 @@ Namespace BaseClasses.Web.UI.WebControls
 
         Protected Overrides Sub OnPreRender(ByVal e As EventArgs)
             MyBase.OnPreRender(e)
-            If _dirty Then BindRows(0)
+            If _dirty Then BindRows()
             Dim total As Long = If(ViewState("Total") Is Nothing, 0, CLng(ViewState("Total")))
             Dim pages As Long = Math.Max(1, CLng(Math.Ceiling(total / Math.Max(1, PageSize))))
             For Each pc As PagingControl In MiscUtils.FindAll(Of PagingControl)(Me, True)
@@ -473,7 +469,7 @@ Namespace BaseClasses.Web.UI.WebControls
             Dim t As BaseTable = GetTableObject()
             Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, sum.Column, sum.ID)
             If col Is Nothing Then Return ""
-            Dim grand As Boolean = String.Equals(sum.Total, "Grand", StringComparison.OrdinalIgnoreCase) OrElse (sum.ID IsNot Nothing AndAlso sum.ID.IndexOf("Grand", StringComparison.OrdinalIgnoreCase) >= 0)
+            Dim grand As Boolean = String.Equals(sum.Total, "Grand", StringComparison.OrdinalIgnoreCase) OrElse (String.IsNullOrEmpty(sum.Total) AndAlso sum.ID IsNot Nothing AndAlso sum.ID.IndexOf("Grand", StringComparison.OrdinalIgnoreCase) >= 0)
             Dim total As Double = 0
             If grand Then
                 For Each r As BaseRecord In t.GetRecordList(CurrentFilter(), Nothing, BaseTable.MIN_PAGE_NUMBER, BaseTable.MAX_BATCH_SIZE)
@@ -520,9 +516,29 @@ Namespace BaseClasses.Web.UI.WebControls
             _dirty = True
         End Sub
 
+        ''' <summary>Adds a blank row; the rows shown keep what the user typed, unsaved until Save.</summary>
         Friend Sub AddRow()
-            SaveRows(False)
-            BindRows(1)
+            Dim records As New ArrayList()
+            Dim rowKeys As List(Of String) = Keys
+            For Each rc As RecordControl In Rows()
+                Dim rec As BaseRecord = RecordOfRow(rc)
+                If rec Is Nothing Then Continue For
+                For Each c As Control In rc.Fields()
+                    Dim f As IFieldControl = CType(c, IFieldControl)
+                    Dim col As BaseColumn = FieldHelper.FindColumn(rec.Table.TableDefinition, FieldHelper.Setting(c, f.ColumnName), c.ID)
+                    If col IsNot Nothing AndAlso Not col.IsIdentity Then f.ReadValue(rec, col)
+                Next
+                records.Add(rec)
+            Next
+            records.Add(CType(GetTableObject(), PrimaryKeyTable).CreateRecord())
+            rowKeys.Add("")
+            _rowRecords.Clear()
+            For i As Integer = 0 To records.Count - 1
+                _rowRecords(i) = CType(records(i), BaseRecord)
+            Next
+            Keys = rowKeys
+            Repeater.DataSource = records
+            Repeater.DataBind()
         End Sub
 
         ''' <summary>Deletes the selected rows' records.</summary>
