@@ -9,7 +9,7 @@
 <%@ Register TagPrefix="uc" TagName="Menu" Src="~/004_GalveTor/src/UI/Menu.ascx" %>
 <!DOCTYPE html>
 <html>
-<head id="Head1" runat="server"><title>Show Equipment</title></head>
+<head id="Head1" runat="server"><title>Equipment</title></head>
 <body id="Body1" runat="server">
 <form id="Form1" runat="server">
 <a name="StartOfPageContent"></a>
