@@ -1,5 +1,5 @@
 Namespace UI
-Partial Class AddRecruitingCurrentOpeningsDetailPage
+Partial Public Class AddRecruitingCurrentOpeningsDetailPage
         Inherits BaseApplicationPage
 
     ''' <summary>

@@ -1,5 +1,5 @@
 Namespace UI
-Partial Class EditRecruitingCurrentOpeningsDetailPage
+Partial Public Class EditRecruitingCurrentOpeningsDetailPage
         Inherits BaseApplicationPage
 
     ''' <summary>

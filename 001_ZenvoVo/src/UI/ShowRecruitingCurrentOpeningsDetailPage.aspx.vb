@@ -1,5 +1,5 @@
 Namespace UI
-Partial Class ShowRecruitingCurrentOpeningsDetailPage
+Partial Public Class ShowRecruitingCurrentOpeningsDetailPage
         Inherits BaseApplicationPage
 
     ''' <summary>

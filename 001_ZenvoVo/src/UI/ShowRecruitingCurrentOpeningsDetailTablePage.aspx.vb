@@ -1,5 +1,5 @@
 Namespace UI
-Partial Class ShowRecruitingCurrentOpeningsDetailTablePage
+Partial Public Class ShowRecruitingCurrentOpeningsDetailTablePage
         Inherits BaseApplicationPage
 
     ''' <summary>
