@@ -37,14 +37,14 @@ Namespace SeldeTiaTests
         ''' <summary>From the list: New, fill the add page, Save; the browser is back on the list.</summary>
         Private Shared Function AddIssue(ByVal b As Browser, ByVal title As String, ByVal severity As String) As String
             b.Open(ListPage)
-            b.Click("IssueNewButton$_Button")
-            Return b.Click("SaveButton$_Button", New Dictionary(Of String, String) From {
+            b.Click("IssueNewButton")
+            Return b.Click("SaveButton", New Dictionary(Of String, String) From {
                 {"CustomerCode", CustomerCode}, {"IssueTitle", title}, {"IssueDate", "3/5/2024"},
                 {"ProductCode", ProductCode}, {"Severity", severity}})
         End Function
 
         Private Shared Function Search(ByVal b As Browser, ByVal text As String) As String
-            Return b.Click("IssueSearchButton$_Button", New Dictionary(Of String, String) From {{"IssueSearchAreaTextBox", text}})
+            Return b.Click("IssueSearchButton", New Dictionary(Of String, String) From {{"IssueSearchAreaTextBox", text}})
         End Function
 
         Private Shared Function IssueId(ByVal title As String) As Long
@@ -60,7 +60,7 @@ Namespace SeldeTiaTests
             Search(b, m)
             Assert.Contains(m & " high", b.Html)
             Assert.Contains(m & " low", b.Html)
-            b.Click("IssueSearchButton$_Button", New Dictionary(Of String, String) From {{"Severity1FilterDropDownList", "High"}})
+            b.Click("IssueSearchButton", New Dictionary(Of String, String) From {{"Severity1FilterDropDownList", "High"}})
             Assert.Contains(m & " high", b.Html)
             Assert.DoesNotContain(m & " low", b.Html)
         End Sub
@@ -82,7 +82,7 @@ Namespace SeldeTiaTests
             Dim b As New Browser()
             Dim m As String = Marker()
             b.Open("002_SeldeTia/src/UI/AddIssuePage.aspx")
-            b.Click("SaveButton$_Button", New Dictionary(Of String, String) From {{"CustomerCode", ""}, {"IssueTitle", m}})
+            b.Click("SaveButton", New Dictionary(Of String, String) From {{"CustomerCode", ""}, {"IssueTitle", m}})
             Assert.Contains("Customer Code is required.", b.Html)
             Assert.Equal(0L, CLng(Exec("SELECT COUNT(*) FROM [Issue] WHERE [IssueTitle] = @p0", m)))
         End Sub
@@ -91,7 +91,7 @@ Namespace SeldeTiaTests
         Public Sub AddIssueRefusesATooLongTitle()
             Dim b As New Browser()
             b.Open("002_SeldeTia/src/UI/AddIssuePage.aspx")
-            b.Click("SaveButton$_Button", New Dictionary(Of String, String) From {{"CustomerCode", CustomerCode}, {"IssueTitle", New String("x"c, 151)}})
+            b.Click("SaveButton", New Dictionary(Of String, String) From {{"CustomerCode", CustomerCode}, {"IssueTitle", New String("x"c, 151)}})
             Assert.Contains("Issue Title is too long.", b.Html)
             Assert.Contains("AddIssuePage.aspx", b.Url)
         End Sub
@@ -104,8 +104,8 @@ Namespace SeldeTiaTests
             Search(b, m)
             b.Click("IssueRecordRowEditButton")
             Assert.Contains("EditIssuePage.aspx?Key=" & IssueId(m), b.Url)
-            b.Click("IssueActionAddButton$_Button", New Dictionary(Of String, String) From {{"Status", "Closed"}})
-            b.Click("SaveButton$_Button", New Dictionary(Of String, String) From {{"Status", "Closed"}, {"ActionDate", "4/6/2024"}, {"ActionDescription", m & " called back"}}, "Attachment1", New Byte() {1, 2, 3})
+            b.Click("IssueActionAddButton", New Dictionary(Of String, String) From {{"Status", "Closed"}})
+            b.Click("SaveButton", New Dictionary(Of String, String) From {{"Status", "Closed"}, {"ActionDate", "4/6/2024"}, {"ActionDescription", m & " called back"}}, "Attachment1", New Byte() {1, 2, 3})
             Assert.Contains("ShowIssueTablePage.aspx", b.Url)
             Dim id As Long = IssueId(m)
             Assert.Equal("Closed", CStr(Exec("SELECT [Status] FROM [Issue] WHERE [IssueID] = @p0", id)))
@@ -130,7 +130,7 @@ Namespace SeldeTiaTests
             Assert.True(b.Html.IndexOf(m & " step 1") < b.Html.IndexOf(m & " step 2"))
             b.Click("IssueActionNextPageButton")
             Assert.Contains(m & " step 6", b.Html)
-            b.Click("OKButton$_Button")
+            b.Click("OKButton")
             Assert.Contains("ShowIssueTablePage.aspx", b.Url)
         End Sub
 
@@ -154,7 +154,7 @@ Namespace SeldeTiaTests
             AddIssue(b, m & " a", "Low")
             AddIssue(b, m & " b", "Low")
             Search(b, m)
-            b.Click("_PageSizeButton$_Button", New Dictionary(Of String, String) From {{"_PageSizeTextBox", "1"}})
+            b.Click("_PageSizeButton", New Dictionary(Of String, String) From {{"_PageSizeTextBox", "1"}})
             Assert.Equal(1, Regex.Matches(b.Html, m & " [ab]").Count)
             b.Click("_NextButton")
             Assert.Equal(1, Regex.Matches(b.Html, m & " [ab]").Count)
@@ -166,7 +166,7 @@ Namespace SeldeTiaTests
             Dim m As String = Marker()
             AddIssue(b, m, "Low")
             Search(b, m)
-            b.Click("IssueDeleteButton$_Button", New Dictionary(Of String, String) From {{"IssueRecordRowSelection", "on"}})
+            b.Click("IssueDeleteButton", New Dictionary(Of String, String) From {{"IssueRecordRowSelection", "on"}})
             Assert.Equal(0L, CLng(Exec("SELECT COUNT(*) FROM [Issue] WHERE [IssueTitle] = @p0", m)))
         End Sub
 
@@ -176,9 +176,9 @@ Namespace SeldeTiaTests
             Dim m As String = Marker()
             AddIssue(b, m, "Low")
             Search(b, m)
-            b.Click("IssueEditButton$_Button")
+            b.Click("IssueEditButton")
             Assert.Contains("Select a record first.", b.Html)
-            b.Click("IssueEditButton$_Button", New Dictionary(Of String, String) From {{"IssueRecordRowSelection", "on"}})
+            b.Click("IssueEditButton", New Dictionary(Of String, String) From {{"IssueRecordRowSelection", "on"}})
             Assert.Contains("EditIssuePage.aspx?Key=" & IssueId(m), b.Url)
         End Sub
 
@@ -188,7 +188,7 @@ Namespace SeldeTiaTests
             Dim m As String = Marker()
             AddIssue(b, m, "Low")
             Search(b, m)
-            Dim csv As String = b.Click("IssueExportButton$_Button")
+            Dim csv As String = b.Click("IssueExportButton")
             Assert.StartsWith("IssueID,CustomerCode,IssueTitle", csv)
             Assert.Contains(m, csv)
             Assert.Equal(2, csv.Trim().Split(ControlChars.Lf).Length)
