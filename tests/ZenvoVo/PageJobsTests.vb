@@ -165,7 +165,7 @@ Namespace ZenvoVoTests
             Dim b As New Browser()
             Dim n As String = Code()
             b.Open(P & "ShowApplicantTablePage.aspx")
-            b.Open(P & "AddApplicantPage.aspx")
+            b.Click("ApplicantNewButton")
             Dim fields As Dictionary(Of String, String) = D("FullName", n & " Bob", "City", "Austin", "State", "TX", "Gender", "Male")
             b.Click("ApplicantEducationAddButton", fields)
             b.Click("ApplicantReferenceAddButton", fields)

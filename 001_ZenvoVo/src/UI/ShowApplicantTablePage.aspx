@@ -32,7 +32,7 @@
 </table>
 <div class="pager">Items: <BaseClasses:PagingControl ID="ApplicantTotalItems" runat="server"><BaseClasses:Label ID="ApplicantTotalItemsLabel" runat="server" /></BaseClasses:PagingControl> <Gt:Pagination ID="ApplicantPagination" runat="server" /></div>
 </ZvShowApplicantTablePage:ApplicantTableControl>
-<div class="pageButtons"></div>
+<div class="pageButtons"><Gt:ThemeButton ID="ApplicantNewButton" runat="server" Text="New" RedirectUrl="AddApplicantPage.aspx" /></div>
 <Zv:Footer ID="PageFooter" runat="server" />
 </form>
 </body>
