@@ -89,8 +89,8 @@ Namespace BaseClasses.Web.UI
             v.IsValid = False
             v.ErrorMessage = HttpUtility.HtmlEncode(message)
             v.Display = System.Web.UI.WebControls.ValidatorDisplay.None
-            Validators.Add(v)
-            If Form IsNot Nothing Then Form.Controls.Add(v)
+            ' A validator added to the form registers itself with the page.
+            If Form IsNot Nothing Then Form.Controls.Add(v) Else Validators.Add(v)
         End Sub
     End Class
 
