@@ -52,12 +52,17 @@ Namespace BaseClasses.Web.UI
         Protected Overridable Sub UpdateSessionNavigationHistory()
             If Session Is Nothing Then Return
             Dim h As List(Of String) = History()
-            Dim url As String = Request.RawUrl
-            Dim i As Integer = h.IndexOf(url)
+            Dim i As Integer = IndexOfThisPage(h)
             If i >= 0 Then h.RemoveRange(i, h.Count - i)
-            h.Add(url)
+            h.Add(Request.RawUrl)
             If h.Count > 20 Then h.RemoveAt(0)
         End Sub
+
+        ''' <summary>Where this page stands in the history; URLs compare decoded, as a key's ":" may come either way.</summary>
+        Private Function IndexOfThisPage(ByVal h As List(Of String)) As Integer
+            Dim here As String = HttpUtility.UrlDecode(Request.RawUrl)
+            Return h.FindIndex(Function(u) String.Equals(HttpUtility.UrlDecode(u), here, StringComparison.OrdinalIgnoreCase))
+        End Function
 
         Private Function History() As List(Of String)
             Dim h As List(Of String) = TryCast(Session(HistoryKey), List(Of String))
@@ -73,12 +78,13 @@ Namespace BaseClasses.Web.UI
             Dim target As String = Nothing
             If Session IsNot Nothing Then
                 Dim h As List(Of String) = History()
-                Dim i As Integer = h.IndexOf(Request.RawUrl)
+                Dim i As Integer = IndexOfThisPage(h)
                 If i < 0 Then i = h.Count
                 If i > 0 Then target = h(i - 1)
                 If i < h.Count Then h.RemoveRange(i, h.Count - i)
             End If
-            If target Is Nothing Then target = Request.ApplicationPath
+            ' With nowhere to go back to, the page opens afresh.
+            If target Is Nothing Then target = Request.RawUrl
             Response.Redirect(target, False)
             Context.ApplicationInstance.CompleteRequest()
         End Sub
