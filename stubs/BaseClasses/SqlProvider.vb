@@ -90,7 +90,6 @@ Namespace BaseClasses.Data.SqlProvider
 
         Private Function Command(ByVal con As SqliteConnection, ByVal sql As String, ByVal params As List(Of Object)) As SqliteCommand
             Dim cmd As New SqliteCommand(sql, con)
-            If Environment.GetEnvironmentVariable("SQL_TRACE") IsNot Nothing Then Console.Error.WriteLine(sql & " -- " & String.Join(", ", params.Select(Function(x) Convert.ToString(x)).ToArray()))
             For i As Integer = 0 To params.Count - 1
                 Dim v As Object = params(i)
                 If TypeOf v Is DateTime Then v = CType(v, DateTime).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
