@@ -34,12 +34,6 @@ Namespace BaseClasses.Data
             End Get
         End Property
 
-        Public ReadOnly Property Caption() As String
-            Get
-                Return UIName
-            End Get
-        End Property
-
         ''' <summary>The maximum text length; 0 where the column sets none.</summary>
         Public ReadOnly Property MaxLength() As Integer
             Get

@@ -210,10 +210,7 @@ Namespace BaseClasses.Data
     Public Class BaseFilter
         Public Enum ComparisonOperator
             EqualsTo
-            NotEquals
             LessThan
-            LessThanOrEqual
-            GreaterThan
             GreaterThanOrEqual
             Contains
             StartsWith
@@ -238,13 +235,10 @@ Namespace BaseClasses.Data
                     params.Add(Convert.ToString(value) & "%")
                     Return left & " LIKE " & p
             End Select
-            If value Is Nothing Then Return left & If(op = ComparisonOperator.NotEquals, " IS NOT NULL", " IS NULL")
+            If value Is Nothing Then Return left & " IS NULL"
             params.Add(value)
             Select Case op
-                Case ComparisonOperator.NotEquals : Return left & " <> " & p
                 Case ComparisonOperator.LessThan : Return left & " < " & p
-                Case ComparisonOperator.LessThanOrEqual : Return left & " <= " & p
-                Case ComparisonOperator.GreaterThan : Return left & " > " & p
                 Case ComparisonOperator.GreaterThanOrEqual : Return left & " >= " & p
                 Case Else : Return left & " = " & p
             End Select
@@ -295,7 +289,6 @@ Namespace BaseClasses.Data
             [And]
             And_Operator
             [Or]
-            Or_Operator
         End Enum
 
         Private ReadOnly _op As CompoundingOperators
@@ -320,7 +313,7 @@ Namespace BaseClasses.Data
                 Dim s As String = f.GetSql(params)
                 If s IsNot Nothing AndAlso s.Trim() <> "" Then parts.Add("(" & s & ")")
             Next
-            Dim joiner As String = If(_op = CompoundingOperators.Or OrElse _op = CompoundingOperators.Or_Operator, " OR ", " AND ")
+            Dim joiner As String = If(_op = CompoundingOperators.Or, " OR ", " AND ")
             Return String.Join(joiner, parts.ToArray())
         End Function
     End Class

@@ -16,7 +16,6 @@ Namespace BaseClasses.Web.UI.WebControls
         Public Event PreRunQuery As CancelEventHandler
 
         Private _table As String
-        Private _keyParam As String = "Key"
         Private ReadOnly _reader As New DataReader()
         Private _record As BaseRecord
         Private _loaded As Boolean
@@ -29,16 +28,6 @@ Namespace BaseClasses.Web.UI.WebControls
             End Get
             Set(ByVal value As String)
                 _table = value
-            End Set
-        End Property
-
-        ''' <summary>The URL parameter that holds the record's key.</summary>
-        Public Property KeyParam() As String
-            Get
-                Return _keyParam
-            End Get
-            Set(ByVal value As String)
-                _keyParam = value
             End Set
         End Property
 
@@ -82,7 +71,7 @@ Namespace BaseClasses.Web.UI.WebControls
             If e.Cancel Then Return Nothing
             Dim filter As New CompoundFilter()
             filter.AddFilter(_reader.GetFilter())
-            Dim key As String = Page.Request.QueryString(_keyParam)
+            Dim key As String = Page.Request.QueryString("Key")
             If key IsNot Nothing AndAlso key <> "" Then
                 filter.AddFilter(t.KeyFilter(PrimaryKey.GetPrimaryKeyFromString(key).Resolve(t.TableDefinition.KeyColumns)))
             ElseIf filter.GetSql(New List(Of Object)) = "" Then
