@@ -285,6 +285,15 @@ Namespace BaseClasses.Web.UI.WebControls
             Return MiscUtils.FindAncestor(Of RecordControl)(Me)
         End Function
 
+        ''' <summary>The key of the parent record, or "" for a top-level list or a parent not yet saved.</summary>
+        Friend Function ParentKey() As String
+            Dim parent As RecordControl = ParentControl()
+            If parent Is Nothing Then Return ""
+            Dim prec As BaseRecord = CType(parent.GetRecordData(False), BaseRecord)
+            If prec Is Nothing OrElse prec.IsNew Then Return ""
+            Return prec.GetID().ToString()
+        End Function
+
         ''' <summary>The child column and the parent column it refers to.</summary>
         Private Function ParentLink(ByVal parent As RecordControl, ByRef parentCol As BaseColumn) As BaseColumn
             Dim t As BaseTable = GetTableObject()

@@ -226,6 +226,8 @@ Namespace BaseClasses.Web.UI.WebControls
                         Return
                     End If
                     key = tc.KeyOfRow(sel)
+                ElseIf tc IsNot Nothing Then
+                    key = tc.ParentKey()
                 End If
                 page.Response.Redirect(String.Format(url, HttpUtility.UrlEncode(key)), False)
                 HttpContext.Current.ApplicationInstance.CompleteRequest()
