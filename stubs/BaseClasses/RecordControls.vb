@@ -96,7 +96,7 @@ Namespace BaseClasses.Web.UI.WebControls
             If t Is Nothing Then Return
             For Each c As Control In Fields()
                 Dim f As IFieldControl = CType(c, IFieldControl)
-                Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(c, f.ColumnName), c.ID)
+                Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(c, f.Column), c.ID)
                 If col IsNot Nothing Then f.BindValue(rec, col)
             Next
         End Sub
@@ -108,7 +108,7 @@ Namespace BaseClasses.Web.UI.WebControls
             Dim t As BaseTable = rec.Table
             For Each c As Control In Fields()
                 Dim f As IFieldControl = CType(c, IFieldControl)
-                Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(c, f.ColumnName), c.ID)
+                Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(c, f.Column), c.ID)
                 If col IsNot Nothing AndAlso Not col.IsIdentity Then f.ReadValue(rec, col)
             Next
             rec.Save()
@@ -523,7 +523,7 @@ Namespace BaseClasses.Web.UI.WebControls
                 If rec Is Nothing Then Continue For
                 For Each c As Control In rc.Fields()
                     Dim f As IFieldControl = CType(c, IFieldControl)
-                    Dim col As BaseColumn = FieldHelper.FindColumn(rec.Table.TableDefinition, FieldHelper.Setting(c, f.ColumnName), c.ID)
+                    Dim col As BaseColumn = FieldHelper.FindColumn(rec.Table.TableDefinition, FieldHelper.Setting(c, f.Column), c.ID)
                     If col IsNot Nothing AndAlso Not col.IsIdentity Then f.ReadValue(rec, col)
                 Next
                 records.Add(rec)
@@ -593,7 +593,7 @@ Namespace BaseClasses.Web.UI.WebControls
                 Dim anyInput As Boolean = False
                 For Each c As Control In rc.Fields()
                     Dim f As IFieldControl = CType(c, IFieldControl)
-                    Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(c, f.ColumnName), c.ID)
+                    Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(c, f.Column), c.ID)
                     If col Is Nothing OrElse col.IsIdentity Then Continue For
                     f.ReadValue(rec, col)
                     If Not rec.GetValue(col).IsNull Then anyInput = True

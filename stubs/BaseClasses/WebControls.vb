@@ -12,7 +12,7 @@ Namespace BaseClasses.Web.UI.WebControls
     Friend Interface IFieldControl
         Sub BindValue(ByVal rec As BaseRecord, ByVal col As BaseColumn)
         Sub ReadValue(ByVal rec As BaseRecord, ByVal col As BaseColumn)
-        ReadOnly Property ColumnName() As String
+        Property Column() As String
     End Interface
 
     Friend Module FieldHelper
@@ -261,19 +261,13 @@ Namespace BaseClasses.Web.UI.WebControls
 
         Private _column As String
 
-        Public Property Column() As String
+        Public Property Column() As String Implements IFieldControl.Column
             Get
                 Return _column
             End Get
             Set(ByVal value As String)
                 _column = value
             End Set
-        End Property
-
-        Private ReadOnly Property ColumnName() As String Implements IFieldControl.ColumnName
-            Get
-                Return _column
-            End Get
         End Property
 
         Private Sub BindValue(ByVal rec As BaseRecord, ByVal col As BaseColumn) Implements IFieldControl.BindValue
@@ -292,19 +286,13 @@ Namespace BaseClasses.Web.UI.WebControls
 
         Private _column As String
 
-        Public Property Column() As String
+        Public Property Column() As String Implements IFieldControl.Column
             Get
                 Return _column
             End Get
             Set(ByVal value As String)
                 _column = value
             End Set
-        End Property
-
-        Private ReadOnly Property ColumnName() As String Implements IFieldControl.ColumnName
-            Get
-                Return _column
-            End Get
         End Property
 
         Private Sub BindValue(ByVal rec As BaseRecord, ByVal col As BaseColumn) Implements IFieldControl.BindValue
@@ -321,19 +309,13 @@ Namespace BaseClasses.Web.UI.WebControls
 
         Private _column As String
 
-        Public Property Column() As String
+        Public Property Column() As String Implements IFieldControl.Column
             Get
                 Return _column
             End Get
             Set(ByVal value As String)
                 _column = value
             End Set
-        End Property
-
-        Private ReadOnly Property ColumnName() As String Implements IFieldControl.ColumnName
-            Get
-                Return _column
-            End Get
         End Property
 
         Private Sub BindValue(ByVal rec As BaseRecord, ByVal col As BaseColumn) Implements IFieldControl.BindValue
@@ -351,7 +333,7 @@ Namespace BaseClasses.Web.UI.WebControls
 
         Private _column As String
 
-        Public Property Column() As String
+        Public Property Column() As String Implements IFieldControl.Column
             Get
                 Return _column
             End Get
@@ -366,11 +348,6 @@ Namespace BaseClasses.Web.UI.WebControls
             End Get
         End Property
 
-        Private ReadOnly Property ColumnName() As String Implements IFieldControl.ColumnName
-            Get
-                Return _column
-            End Get
-        End Property
 
         Private Sub BindValue(ByVal rec As BaseRecord, ByVal col As BaseColumn) Implements IFieldControl.BindValue
             Dim fixedItems As Integer = Items.Count
@@ -426,19 +403,13 @@ Namespace BaseClasses.Web.UI.WebControls
 
         Private _column As String
 
-        Public Property Column() As String
+        Public Property Column() As String Implements IFieldControl.Column
             Get
                 Return _column
             End Get
             Set(ByVal value As String)
                 _column = value
             End Set
-        End Property
-
-        Private ReadOnly Property ColumnName() As String Implements IFieldControl.ColumnName
-            Get
-                Return _column
-            End Get
         End Property
 
         Private Sub BindValue(ByVal rec As BaseRecord, ByVal col As BaseColumn) Implements IFieldControl.BindValue
@@ -457,19 +428,13 @@ Namespace BaseClasses.Web.UI.WebControls
 
         Private _column As String
 
-        Public Property Column() As String
+        Public Property Column() As String Implements IFieldControl.Column
             Get
                 Return _column
             End Get
             Set(ByVal value As String)
                 _column = value
             End Set
-        End Property
-
-        Private ReadOnly Property ColumnName() As String Implements IFieldControl.ColumnName
-            Get
-                Return _column
-            End Get
         End Property
 
         Private Sub BindValue(ByVal rec As BaseRecord, ByVal col As BaseColumn) Implements IFieldControl.BindValue
@@ -489,19 +454,13 @@ Namespace BaseClasses.Web.UI.WebControls
 
         Private _column As String
 
-        Public Property Column() As String
+        Public Property Column() As String Implements IFieldControl.Column
             Get
                 Return _column
             End Get
             Set(ByVal value As String)
                 _column = value
             End Set
-        End Property
-
-        Private ReadOnly Property ColumnName() As String Implements IFieldControl.ColumnName
-            Get
-                Return _column
-            End Get
         End Property
 
         Private Sub BindValue(ByVal rec As BaseRecord, ByVal col As BaseColumn) Implements IFieldControl.BindValue
@@ -598,7 +557,7 @@ Namespace BaseClasses.Web.UI.WebControls
         Protected Overrides Function EvaluateIsValid() As Boolean
             Dim ctl As Control = NamingContainer.FindControl(ControlToValidate)
             Dim field As IFieldControl = TryCast(ctl, IFieldControl)
-            Dim col As BaseColumn = FieldHelper.ColumnOf(ctl, If(field Is Nothing, Nothing, field.ColumnName))
+            Dim col As BaseColumn = FieldHelper.ColumnOf(ctl, If(field Is Nothing, Nothing, field.Column))
             If col Is Nothing OrElse TypeOf ctl Is System.Web.UI.WebControls.FileUpload Then Return True
             Try
                 col.Parse(GetControlValidationValue(ControlToValidate))
