@@ -132,6 +132,9 @@ Namespace SeldeTiaTests
             Assert.Contains(m & " step 6", b.Html)
             b.Click("OKButton")
             Assert.Contains("ShowIssueTablePage.aspx", b.Url)
+            b.Open("002_SeldeTia/src/UI/ShowIssuePage.aspx?Key=" & id)
+            b.Click("IssueActionNewButton")
+            Assert.Contains("EditIssuePage.aspx?Key=" & id, b.Url)
         End Sub
 
         <Fact>
