@@ -72,6 +72,11 @@ Public Class Browser
         Return id
     End Function
 
+    ''' <summary>The full names of the table rows' fields (or row buttons) with this ID, in row order.</summary>
+    Public Function RowFields(ByVal id As String) As List(Of String)
+        Return Regex.Matches(Html, "name=""([^""]*Repeater[^""]*\$" & Regex.Escape(id) & ")""").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).Distinct().ToList()
+    End Function
+
     ''' <summary>The form's current fields: inputs, checked boxes, selected options and text areas.</summary>
     Public Function FormFields() As Dictionary(Of String, String)
         Dim f As New Dictionary(Of String, String)
@@ -163,4 +168,36 @@ Public Module TestDatabase
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
         _ready = True
     End Sub
+End Module
+
+''' <summary>Small helpers the page tests share.</summary>
+Public Module TestHelpers
+    ''' <summary>A code no earlier run used (the site's database is kept between runs).</summary>
+    Public Function Code(ByVal prefix As String) As String
+        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+
+    ''' <summary>Form changes from name, value pairs.</summary>
+    Public Function Changes(ByVal ParamArray pairs As String()) As Dictionary(Of String, String)
+        Dim d As New Dictionary(Of String, String)
+        For i As Integer = 0 To pairs.Length - 2 Step 2
+            d(pairs(i)) = pairs(i + 1)
+        Next
+        Return d
+    End Function
+
+    ''' <summary>Runs SQL on the running site's database, for rows that no page adds.</summary>
+    Public Function SiteSql(ByVal sql As String, ByVal ParamArray args As Object()) As Object
+        Dim root As String = AppDomain.CurrentDomain.BaseDirectory
+        While Not IO.File.Exists(IO.Path.Combine(root, "schema.sql"))
+            root = IO.Path.GetDirectoryName(root.TrimEnd("/"c))
+        End While
+        Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(root, "App_Data", "enterprise.db")), cmd As New Mono.Data.Sqlite.SqliteCommand(sql, con)
+            For i As Integer = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            con.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
 End Module

@@ -10,24 +10,9 @@ Namespace SeldeTiaTests
         Private Const CustomerCode As String = "STC1"
         Private Const ProductCode As String = "STP1"
 
-        ''' <summary>The site's database (the issue pages pick customers and products from their tables).</summary>
-        Private Shared Function Exec(ByVal sql As String, ByVal ParamArray args As Object()) As Object
-            Dim root As String = AppDomain.CurrentDomain.BaseDirectory
-            While Not IO.File.Exists(IO.Path.Combine(root, "schema.sql"))
-                root = IO.Path.GetDirectoryName(root.TrimEnd("/"c))
-            End While
-            Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(root, "App_Data", "enterprise.db")), cmd As New Mono.Data.Sqlite.SqliteCommand(sql, con)
-                For i As Integer = 0 To args.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, args(i))
-                Next
-                con.Open()
-                Return cmd.ExecuteScalar()
-            End Using
-        End Function
-
         Public Sub New()
-            Exec("INSERT OR IGNORE INTO [Customer] ([CustomerCode], [CustomerTitle]) VALUES (@p0, 'SeldeTia test customer')", CustomerCode)
-            Exec("INSERT OR IGNORE INTO [Product] ([ProductCode], [ProductName]) VALUES (@p0, 'SeldeTia test product')", ProductCode)
+            SiteSql("INSERT OR IGNORE INTO [Customer] ([CustomerCode], [CustomerTitle]) VALUES (@p0, 'SeldeTia test customer')", CustomerCode)
+            SiteSql("INSERT OR IGNORE INTO [Product] ([ProductCode], [ProductName]) VALUES (@p0, 'SeldeTia test product')", ProductCode)
         End Sub
 
         Private Shared Function Marker() As String
@@ -48,7 +33,7 @@ Namespace SeldeTiaTests
         End Function
 
         Private Shared Function IssueId(ByVal title As String) As Long
-            Return CLng(Exec("SELECT [IssueID] FROM [Issue] WHERE [IssueTitle] = @p0", title))
+            Return CLng(SiteSql("SELECT [IssueID] FROM [Issue] WHERE [IssueTitle] = @p0", title))
         End Function
 
         <Fact>
@@ -71,8 +56,8 @@ Namespace SeldeTiaTests
             Dim m As String = Marker()
             AddIssue(b, m, "Medium")
             Assert.Contains("ShowIssueTablePage.aspx", b.Url)
-            Assert.Equal(CustomerCode, CStr(Exec("SELECT [CustomerCode] FROM [Issue] WHERE [IssueTitle] = @p0", m)))
-            Assert.Equal("2024-03-05 00:00:00", CStr(Exec("SELECT [IssueDate] FROM [Issue] WHERE [IssueTitle] = @p0", m)))
+            Assert.Equal(CustomerCode, CStr(SiteSql("SELECT [CustomerCode] FROM [Issue] WHERE [IssueTitle] = @p0", m)))
+            Assert.Equal("2024-03-05 00:00:00", CStr(SiteSql("SELECT [IssueDate] FROM [Issue] WHERE [IssueTitle] = @p0", m)))
             Search(b, m)
             Assert.Contains("SeldeTia test customer", b.Html)
         End Sub
@@ -84,7 +69,7 @@ Namespace SeldeTiaTests
             b.Open("002_SeldeTia/src/UI/AddIssuePage.aspx")
             b.Click("SaveButton", New Dictionary(Of String, String) From {{"CustomerCode", ""}, {"IssueTitle", m}})
             Assert.Contains("Customer Code is required.", b.Html)
-            Assert.Equal(0L, CLng(Exec("SELECT COUNT(*) FROM [Issue] WHERE [IssueTitle] = @p0", m)))
+            Assert.Equal(0L, CLng(SiteSql("SELECT COUNT(*) FROM [Issue] WHERE [IssueTitle] = @p0", m)))
         End Sub
 
         <Fact>
@@ -108,9 +93,9 @@ Namespace SeldeTiaTests
             b.Click("SaveButton", New Dictionary(Of String, String) From {{"Status", "Closed"}, {"ActionDate", "4/6/2024"}, {"ActionDescription", m & " called back"}}, "Attachment1", New Byte() {1, 2, 3})
             Assert.Contains("ShowIssueTablePage.aspx", b.Url)
             Dim id As Long = IssueId(m)
-            Assert.Equal("Closed", CStr(Exec("SELECT [Status] FROM [Issue] WHERE [IssueID] = @p0", id)))
-            Assert.Equal(m & " called back", CStr(Exec("SELECT [ActionDescription] FROM [IssueAction] WHERE [IssueID] = @p0 AND [ActionDate] = '2024-04-06 00:00:00'", id)))
-            Assert.Equal(New Byte() {1, 2, 3}, CType(Exec("SELECT [Attachment1] FROM [IssueAction] WHERE [IssueID] = @p0", id), Byte()))
+            Assert.Equal("Closed", CStr(SiteSql("SELECT [Status] FROM [Issue] WHERE [IssueID] = @p0", id)))
+            Assert.Equal(m & " called back", CStr(SiteSql("SELECT [ActionDescription] FROM [IssueAction] WHERE [IssueID] = @p0 AND [ActionDate] = '2024-04-06 00:00:00'", id)))
+            Assert.Equal(New Byte() {1, 2, 3}, CType(SiteSql("SELECT [Attachment1] FROM [IssueAction] WHERE [IssueID] = @p0", id), Byte()))
         End Sub
 
         <Fact>
@@ -120,7 +105,7 @@ Namespace SeldeTiaTests
             AddIssue(b, m, "High")
             Dim id As Long = IssueId(m)
             For d As Integer = 6 To 1 Step -1
-                Exec("INSERT INTO [IssueAction] ([IssueID], [ActionDate], [ActionDescription]) VALUES (@p0, @p1, @p2)", id, "2024-01-0" & d & " 00:00:00", m & " step " & d)
+                SiteSql("INSERT INTO [IssueAction] ([IssueID], [ActionDate], [ActionDescription]) VALUES (@p0, @p1, @p2)", id, "2024-01-0" & d & " 00:00:00", m & " step " & d)
             Next
             Search(b, m)
             b.Click("IssueRecordRowViewButton")
@@ -170,7 +155,7 @@ Namespace SeldeTiaTests
             AddIssue(b, m, "Low")
             Search(b, m)
             b.Click("IssueDeleteButton", New Dictionary(Of String, String) From {{"IssueRecordRowSelection", "on"}})
-            Assert.Equal(0L, CLng(Exec("SELECT COUNT(*) FROM [Issue] WHERE [IssueTitle] = @p0", m)))
+            Assert.Equal(0L, CLng(SiteSql("SELECT COUNT(*) FROM [Issue] WHERE [IssueTitle] = @p0", m)))
         End Sub
 
         <Fact>

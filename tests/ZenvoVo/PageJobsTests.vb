@@ -9,28 +9,10 @@ Namespace ZenvoVoTests
         Private Const P As String = "001_ZenvoVo/src/UI/"
         Private Shared ReadOnly Rnd As New Random()
 
-        ''' <summary>A short code no earlier run used (the site's database is kept between runs).</summary>
-        Private Shared Function Code() As String
-            Return "Z" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        End Function
-
         Private Shared Function Number() As String
             SyncLock Rnd
                 Return Rnd.Next(100000, 999999999).ToString()
             End SyncLock
-        End Function
-
-        Private Shared Function D(ByVal ParamArray kv As String()) As Dictionary(Of String, String)
-            Dim d1 As New Dictionary(Of String, String)
-            For i As Integer = 0 To kv.Length - 2 Step 2
-                d1(kv(i)) = kv(i + 1)
-            Next
-            Return d1
-        End Function
-
-        ''' <summary>The full names of the current page's row inputs whose ID is given.</summary>
-        Private Shared Function RowFields(ByVal b As Browser, ByVal id As String) As List(Of String)
-            Return b.FormFields().Keys.Where(Function(k) k.Contains("Repeater") AndAlso k.EndsWith("$" & id)).ToList()
         End Function
 
         ''' <summary>The value of the drop-down option showing the given text.</summary>
@@ -42,9 +24,9 @@ Namespace ZenvoVoTests
         Private Shared Function AddApplicant(ByVal b As Browser, ByVal name As String, Optional ByVal email As String = "", Optional ByVal password As String = "") As String
             b.Open(P & "ShowApplicantTablePage.aspx")
             b.Open(P & "AddApplicantPage.aspx")
-            b.Click("SaveButton", D("FullName", name, "EMail", email, "Password", password, "Date1", "1/2/2030"))
+            b.Click("SaveButton", Changes("FullName", name, "EMail", email, "Password", password, "Date1", "1/2/2030"))
             b.Open(P & "ShowApplicantTablePage.aspx")
-            b.Click("ApplicantSearchButton", D("ApplicantSearchAreaTextBox", name))
+            b.Click("ApplicantSearchButton", Changes("ApplicantSearchAreaTextBox", name))
             b.Click("ApplicantRecordRowViewButton")
             Return Regex.Match(b.Url, "Key=(\d+)").Groups(1).Value
         End Function
@@ -52,21 +34,21 @@ Namespace ZenvoVoTests
         <Fact>
         Public Sub CurrentOpeningsAreAddedFilteredByDateAndTitleEditedAndShown()
             Dim b As New Browser()
-            Dim c As String = Code(), id1 As String = Number(), id2 As String = Number()
+            Dim c As String = Code("Z"), id1 As String = Number(), id2 As String = Number()
             b.Open(P & "ShowRecruitingCurrentOpeningsTablePage.aspx")
             b.Click("RecruitingCurrentOpeningsNewButton")
-            b.Click("SaveButton", D("ID1", id1, "Date1", "3/4/2031", "Title", c & " A", "Explantions", "nights"))
+            b.Click("SaveButton", Changes("ID1", id1, "Date1", "3/4/2031", "Title", c & " A", "Explantions", "nights"))
             b.Click("RecruitingCurrentOpeningsNewButton")
-            b.Click("SaveButton", D("ID1", id2, "Date1", "3/5/2031", "Title", c & " B"))
-            b.Click("RecruitingCurrentOpeningsFilterButton", D("RecruitingCurrentOpeningsSearchAreaTextBox", c, "DateFilterTextBox", "3/5/2031"))
+            b.Click("SaveButton", Changes("ID1", id2, "Date1", "3/5/2031", "Title", c & " B"))
+            b.Click("RecruitingCurrentOpeningsFilterButton", Changes("RecruitingCurrentOpeningsSearchAreaTextBox", c, "DateFilterTextBox", "3/5/2031"))
             Assert.Contains("<td>" & c & " B</td>", b.Html)
             Assert.DoesNotContain("<td>" & c & " A</td>", b.Html)
-            b.Click("TitleFilterDropDownList", D("DateFilterTextBox", "", "TitleFilterDropDownList", c & " A"))
+            b.Click("TitleFilterDropDownList", Changes("DateFilterTextBox", "", "TitleFilterDropDownList", c & " A"))
             Assert.Contains("<td>" & c & " A</td>", b.Html)
             Assert.DoesNotContain("<td>" & c & " B</td>", b.Html)
-            b.Click("RecruitingCurrentOpeningsEditButton", D("RecruitingCurrentOpeningsRecordRowSelection", "on"))
+            b.Click("RecruitingCurrentOpeningsEditButton", Changes("RecruitingCurrentOpeningsRecordRowSelection", "on"))
             Assert.Contains("EditRecruitingCurrentOpeningsPage.aspx?Key=" & id1, b.Url)
-            b.Click("SaveButton", D("Title", c & " A2"))
+            b.Click("SaveButton", Changes("Title", c & " A2"))
             b.Open(P & "ShowRecruitingCurrentOpeningsPage.aspx?Key=" & id1)
             Assert.Contains(c & " A2", b.Html)
             Assert.Contains("3/4/2031", b.Html)
@@ -75,15 +57,15 @@ Namespace ZenvoVoTests
         <Fact>
         Public Sub OpeningDetailsAreAddedFilteredByRecruiterAndDepartmentEditedAndShown()
             Dim b As New Browser()
-            Dim rec As String = Code(), dep As String = Code(), id As String = Number()
+            Dim rec As String = Code("Z"), dep As String = Code("Z"), id As String = Number()
             b.Open(P & "ShowRecruitingCurrentOpeningsDetailTablePage.aspx")
             b.Click("RecruitingCurrentOpeningsDetailNewButton")
-            b.Click("SaveButton", D("ID1", id, "JobCode", "J1", "Reference", "R1", "RecruiterCode", rec, "DepartmentCode", dep, "JobDescription", "first"))
-            b.Click("RecruiterCodeFilterDropDownList", D("RecruiterCodeFilterDropDownList", rec))
-            b.Click("DepartmentCodeFilterDropDownList", D("DepartmentCodeFilterDropDownList", dep))
+            b.Click("SaveButton", Changes("ID1", id, "JobCode", "J1", "Reference", "R1", "RecruiterCode", rec, "DepartmentCode", dep, "JobDescription", "first"))
+            b.Click("RecruiterCodeFilterDropDownList", Changes("RecruiterCodeFilterDropDownList", rec))
+            b.Click("DepartmentCodeFilterDropDownList", Changes("DepartmentCodeFilterDropDownList", dep))
             Assert.Equal(1, Regex.Matches(b.Html, "name=""[^""]*RecordRowViewButton""").Count)
             b.Click("RecruitingCurrentOpeningsDetailRecordRowEditButton")
-            b.Click("SaveButton", D("JobDescription", "second"))
+            b.Click("SaveButton", Changes("JobDescription", "second"))
             b.Open(P & "ShowRecruitingCurrentOpeningsDetailPage.aspx?Key=" & id & ":J1:R1")
             Assert.Contains("second", b.Html)
             Assert.Contains(dep, b.Html)
@@ -92,17 +74,17 @@ Namespace ZenvoVoTests
         <Fact>
         Public Sub JobsAreAddedWithTheirApplicantsEditedAndShownWithThem()
             Dim b As New Browser()
-            Dim job As String = Code()
+            Dim job As String = Code("Z")
             b.Open(P & "ShowRecruitingJobTablePage.aspx")
             b.Click("RecruitingJobNewButton")
-            Dim fields As Dictionary(Of String, String) = D("JobCode", job, "JobName", job & " welder", "JobTypeCode", "FT")
+            Dim fields As Dictionary(Of String, String) = Changes("JobCode", job, "JobName", job & " welder", "JobTypeCode", "FT")
             b.Click("ApplicantAddButton", fields)
-            fields(RowFields(b, "FullName")(0)) = job & " Ann"
+            fields(b.RowFields("FullName")(0)) = job & " Ann"
             b.Click("SaveButton", fields)
-            b.Click("JobNameFilterDropDownList", D("JobNameFilterDropDownList", job & " welder"))
+            b.Click("JobNameFilterDropDownList", Changes("JobNameFilterDropDownList", job & " welder"))
             Assert.Contains(job & " welder", b.Html)
             b.Open(P & "EditRecruitingJobPage.aspx?Key=" & job)
-            b.Click("SaveButton", D(RowFields(b, "FullName")(0), job & " Anna", "Hours", "40"))
+            b.Click("SaveButton", Changes(b.RowFields("FullName")(0), job & " Anna", "Hours", "40"))
             b.Open(P & "ShowRecruitingJobPage.aspx?Key=" & job)
             Assert.Contains(job & " Anna", b.Html)
             Assert.Contains("40", b.Html)
@@ -111,15 +93,15 @@ Namespace ZenvoVoTests
         <Fact>
         Public Sub JobQualificationsAreAddedFilteredByJobAndDegreeEditedAndShown()
             Dim b As New Browser()
-            Dim job As String = Code()
+            Dim job As String = Code("Z")
             b.Open(P & "ShowRecruitingJobQualificationTablePage.aspx")
             b.Click("RecruitingJobQualificationNewButton")
-            b.Click("SaveButton", D("JobCode", job, "QualificationCode", "Q1", "Degree", "2"))
-            b.Click("JobCodeFilterDropDownList", D("JobCodeFilterDropDownList", job))
-            b.Click("DegreeFilterDropDownList", D("DegreeFilterDropDownList", "2"))
+            b.Click("SaveButton", Changes("JobCode", job, "QualificationCode", "Q1", "Degree", "2"))
+            b.Click("JobCodeFilterDropDownList", Changes("JobCodeFilterDropDownList", job))
+            b.Click("DegreeFilterDropDownList", Changes("DegreeFilterDropDownList", "2"))
             Assert.Equal(1, Regex.Matches(b.Html, "name=""[^""]*RecordRowViewButton""").Count)
             b.Click("RecruitingJobQualificationRecordRowEditButton")
-            b.Click("SaveButton", D("Degree", "5"))
+            b.Click("SaveButton", Changes("Degree", "5"))
             b.Open(P & "ShowRecruitingJobQualificationPage.aspx?Key=" & job & ":Q1")
             Assert.Matches(">\s*5\s*<", b.Html)
         End Sub
@@ -127,53 +109,53 @@ Namespace ZenvoVoTests
         <Fact>
         Public Sub QualificationsAreAddedWithApplicantQualificationsAndShownWithThem()
             Dim b As New Browser()
-            Dim q As String = Code()
+            Dim q As String = Code("Z")
             AddApplicant(b, q & " Applicant")
             b.Open(P & "ShowRecruitingQualificationTablePage.aspx")
             b.Click("RecruitingQualificationNewButton")
-            Dim fields As Dictionary(Of String, String) = D("QualificationCode", q, "QualificationName", q & " welding")
+            Dim fields As Dictionary(Of String, String) = Changes("QualificationCode", q, "QualificationName", q & " welding")
             b.Click("ApplicantQualificationAddButton", fields)
-            fields(RowFields(b, "ID1")(0)) = OptionValue(b, q & " Applicant")
-            fields(RowFields(b, "Explanations")(0)) = "certified"
+            fields(b.RowFields("ID1")(0)) = OptionValue(b, q & " Applicant")
+            fields(b.RowFields("Explanations")(0)) = "certified"
             b.Click("SaveButton", fields)
             b.Open(P & "ShowRecruitingQualificationPage.aspx?Key=" & q)
             Assert.Contains(q & " Applicant", b.Html)
             Assert.Contains("certified", b.Html)
             b.Open(P & "EditRecruitingQualificationPage.aspx?Key=" & q)
-            Assert.Equal("certified", b.FormFields()(RowFields(b, "Explanations")(0)))
+            Assert.Equal("certified", b.FormFields()(b.RowFields("Explanations")(0)))
         End Sub
 
         <Fact>
         Public Sub RecruitersAreAddedWithTheirApplicantsAndShownWithThem()
             Dim b As New Browser()
-            Dim r As String = Code()
+            Dim r As String = Code("Z")
             b.Open(P & "ShowRecruitingRecruiterTablePage.aspx")
             b.Click("RecruitingRecruiterNewButton")
-            Dim fields As Dictionary(Of String, String) = D("RecruiterCode", r, "RecruiterName", r & " Rita")
+            Dim fields As Dictionary(Of String, String) = Changes("RecruiterCode", r, "RecruiterName", r & " Rita")
             b.Click("ApplicantAddButton", fields)
-            fields(RowFields(b, "FullName")(0)) = r & " Cara"
+            fields(b.RowFields("FullName")(0)) = r & " Cara"
             b.Click("SaveButton", fields)
             b.Open(P & "ShowRecruitingRecruiterPage.aspx?Key=" & r)
             Assert.Contains(r & " Rita", b.Html)
             Assert.Contains(r & " Cara", b.Html)
             b.Open(P & "EditRecruitingRecruiterPage.aspx?Key=" & r)
-            Assert.Equal(r & " Cara", b.FormFields()(RowFields(b, "FullName")(0)))
+            Assert.Equal(r & " Cara", b.FormFields()(b.RowFields("FullName")(0)))
         End Sub
 
         <Fact>
         Public Sub ApplicantsAreAddedWithEducationAndReferencesListedAndShown()
             Dim b As New Browser()
-            Dim n As String = Code()
+            Dim n As String = Code("Z")
             b.Open(P & "ShowApplicantTablePage.aspx")
             b.Click("ApplicantNewButton")
-            Dim fields As Dictionary(Of String, String) = D("FullName", n & " Bob", "City", "Austin", "State", "TX", "Gender", "Male")
+            Dim fields As Dictionary(Of String, String) = Changes("FullName", n & " Bob", "City", "Austin", "State", "TX", "Gender", "Male")
             b.Click("ApplicantEducationAddButton", fields)
             b.Click("ApplicantReferenceAddButton", fields)
-            fields(RowFields(b, "Date11")(0)) = "1/1/2010"
-            fields(RowFields(b, "Education")(0)) = n & " BSc"
-            fields(RowFields(b, "Name")(0)) = n & " Ref"
+            fields(b.RowFields("Date11")(0)) = "1/1/2010"
+            fields(b.RowFields("Education")(0)) = n & " BSc"
+            fields(b.RowFields("Name")(0)) = n & " Ref"
             b.Click("SaveButton", fields)
-            b.Click("ApplicantSearchButton", D("ApplicantSearchAreaTextBox", n))
+            b.Click("ApplicantSearchButton", Changes("ApplicantSearchAreaTextBox", n))
             Assert.Contains(n & " Bob", b.Html)
             b.Click("ApplicantRecordRowViewButton")
             Assert.Contains("ShowApplicantPage.aspx?Key=", b.Url)
@@ -185,42 +167,42 @@ Namespace ZenvoVoTests
         <Fact>
         Public Sub ApplicantSignsInEditsOnlyTheirOwnRecordAndSignsOut()
             Dim b As New Browser()
-            Dim n As String = Code()
+            Dim n As String = Code("Z")
             Dim other As String = AddApplicant(b, n & " Other")
             AddApplicant(b, n & " Own", n & "@example.com", "pw" & n)
             b.Open(P & "EditApplicantPage.aspx")
             b.Open(P & "SignIn.aspx")
-            b.Click("OKButton", D("UserName", n & "@example.com", "Password", "wrong"))
+            b.Click("OKButton", Changes("UserName", n & "@example.com", "Password", "wrong"))
             Assert.Contains("SignIn.aspx", b.Url)
             Assert.Contains("not correct", b.Html)
-            b.Click("OKButton", D("UserName", n & "@example.com", "Password", "pw" & n))
+            b.Click("OKButton", Changes("UserName", n & "@example.com", "Password", "pw" & n))
             Assert.Contains("EditApplicantPage.aspx", b.Url)
             Assert.Equal(n & " Own", b.FormFields()("FullName"))
-            b.Click("SaveButton", D("FullName", n & " Owner"))
+            b.Click("SaveButton", Changes("FullName", n & " Owner"))
             b.Open(P & "EditApplicantPage.aspx?Key=" & other)
             Assert.Equal("", b.FormFields()("FullName"))
             b.Open(P & "SignOut.aspx")
             b.Open(P & "EditApplicantPage.aspx")
             Assert.Equal("", b.FormFields()("FullName"))
             b.Open(P & "ShowApplicantTablePage.aspx")
-            b.Click("ApplicantSearchButton", D("ApplicantSearchAreaTextBox", n & " Owner"))
+            b.Click("ApplicantSearchButton", Changes("ApplicantSearchAreaTextBox", n & " Owner"))
             Assert.Contains(n & " Owner", b.Html)
         End Sub
 
         <Fact>
         Public Sub MenuOpensThePartsListsAndTheLookupSelectsARecord()
             Dim b As New Browser()
-            Dim r As String = Code()
+            Dim r As String = Code("Z")
             b.Open(P & "ShowRecruitingJobTablePage.aspx")
             b.Click("Menu8MenuItem")
             Assert.Contains("ShowRecruitingRecruiterTablePage.aspx", b.Url)
             b.Click("RecruitingRecruiterNewButton")
-            b.Click("SaveButton", D("RecruiterCode", r, "RecruiterName", r & " Lookup"))
+            b.Click("SaveButton", Changes("RecruiterCode", r, "RecruiterName", r & " Lookup"))
             b.Open(P & "AddApplicantPage.aspx")
             Dim link As String = Regex.Match(b.Html, "id=""RecruiterCodeFvLlsHyperLink""[^>]*href=""([^""]+)""").Groups(1).Value
             Assert.NotEqual("", link)
             b.Open(P & "LargeListSelector.aspx" & Net.WebUtility.HtmlDecode(link.Substring(link.IndexOf("?"c))))
-            b.Click("SearchButtonCtl", D("StartsWithTextBoxCtl", r))
+            b.Click("SearchButtonCtl", Changes("StartsWithTextBoxCtl", r))
             b.Click("SenderButton")
             Assert.Contains("updateTarget('" & r & "', '" & r & " Lookup')", b.Html)
         End Sub
