@@ -184,6 +184,22 @@ Namespace BaseClasses.Data
         Friend Shared Function FindType(ByVal typeName As String) As Type
             If typeName Is Nothing Then Return Nothing
             Dim name As String = typeName.Split(","c)(0).Trim()
+            Dim known As Type = Nothing
+            SyncLock TypesFound
+                If TypesFound.TryGetValue(name, known) Then Return known
+            End SyncLock
+            known = SearchType(name)
+            If known IsNot Nothing Then
+                SyncLock TypesFound
+                    TypesFound(name) = known
+                End SyncLock
+            End If
+            Return known
+        End Function
+
+        Private Shared ReadOnly TypesFound As New Dictionary(Of String, Type)(StringComparer.OrdinalIgnoreCase)
+
+        Private Shared Function SearchType(ByVal name As String) As Type
             For Each asm As System.Reflection.Assembly In AppDomain.CurrentDomain.GetAssemblies()
                 Dim t As Type = asm.GetType(name, False, True)
                 If t IsNot Nothing Then Return t
