@@ -64,7 +64,7 @@ Public Class BaseCustomerTreeTable
 		' below is given it.
 		Me.ConnectionName = xtd.GetConnectionName()
 
-		Me.RecordClassName = System.Reflection.Assembly.CreateQualifiedName("App_Code", "CyveNia.Business.CustomerTreeRecord")
+		Me.RecordClassName = System.Reflection.Assembly.CreateQualifiedName("App_Code", "GalveTor.Business.CustomerTreeRecord")
 		Me.ApplicationName = "App_Code"
 
 		' The adapter gets the table's own connection name, so the table and its adapter use the
@@ -300,7 +300,7 @@ Public Class BaseCustomerTreeTable
 
         ' The element type is looked up by its name. If the class is renamed or moved, GetType
         ' returns Nothing and ToArray throws ArgumentNullException.
-        Return CType(tmp.ToArray(System.Type.GetType("CyveNia.Business.CustomerTreeRecord")), CustomerTreeRecord())
+        Return CType(tmp.ToArray(System.Type.GetType("GalveTor.Business.CustomerTreeRecord, GalveTor")), CustomerTreeRecord())
 
     End Function
 

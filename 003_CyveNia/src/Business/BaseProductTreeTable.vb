@@ -38,7 +38,7 @@ Namespace Business
             MyBase.ConnectionName = xmlTD.GetConnectionName()
             ' Same rule as the table class name: this string must name the record type that
             ' GetRecord and GetRecords cast to.
-            MyBase.RecordClassName = System.Reflection.Assembly.CreateQualifiedName("App_Code", "CyveNia.Business.ProductTreeRecord")
+            MyBase.RecordClassName = System.Reflection.Assembly.CreateQualifiedName("App_Code", "GalveTor.Business.ProductTreeRecord")
             MyBase.ApplicationName = "App_Code"
 
             MyBase.DataAdapter = New GalveTor.Data.ProductTreeSqlTable()
@@ -190,7 +190,7 @@ Namespace Business
             ' Type.GetType with no assembly name only finds types in the calling assembly or
             ' mscorlib. It resolves here because ProductTreeRecord is in the same App_Code
             ' assembly. If it yielded Nothing, ToArray would throw.
-            Return CType(arList.ToArray(Type.GetType("CyveNia.Business.ProductTreeRecord")), ProductTreeRecord())
+            Return CType(arList.ToArray(Type.GetType("GalveTor.Business.ProductTreeRecord, GalveTor")), ProductTreeRecord())
         End Function
 
         ''' <summary>

@@ -1,11 +1,10 @@
-' 004_GalveTor: the jobs of the table and view classes (list, count, fetch, insert, update, delete, export) on a
+' The jobs of every part's table and view classes (list, count, fetch, insert, update, delete, export) on a
 ' database made from schema.sql, through the program's own shared helpers.
 Imports System.Reflection
 Imports BaseClasses.Data
-Imports GalveTor.Business
 Imports Xunit
 
-Namespace GalveTorTests
+Namespace DataTests
 
     Public Class TableJobsTests
 
@@ -47,22 +46,31 @@ Namespace GalveTorTests
         End Function
 
         <Theory>
-        <InlineData("CorrectiveActionTable")> <InlineData("CorrectiveActionTreeTable")> <InlineData("CustomerTable")>
-        <InlineData("CustomerAddressTable")> <InlineData("CustomerContactTable")> <InlineData("CustomerTaskTable")>
-        <InlineData("CustomerTreeTable")> <InlineData("DistributionTable")> <InlineData("DocumentTable")>
-        <InlineData("EmployeeTable")> <InlineData("EmployeeEducationTable")> <InlineData("EmployeeExperianceTable")>
-        <InlineData("EmployeePositionTable")> <InlineData("EmployeePositionTreeTable")> <InlineData("EquipmentTable")>
-        <InlineData("EquipmentCalibrationTable")> <InlineData("EquipmentMaintenancePlanTable")> <InlineData("EquipmentTypeTable")>
-        <InlineData("InventoryTable")> <InlineData("ProductTable")> <InlineData("ProductFlexibleTable")>
-        <InlineData("ProductPictureTable")> <InlineData("ProductRevisionTable")> <InlineData("ProductTreeTable")>
-        <InlineData("RevisionTable")> <InlineData("SupplierTable")> <InlineData("SupplierAddressTable")>
-        <InlineData("SupplierContactTable")> <InlineData("SupplierTaskTable")> <InlineData("SupplierTreeTable")>
-        <InlineData("CorrectiveActionsView")> <InlineData("EmployeeListView")> <InlineData("InventoryOnhandView")>
-        <InlineData("ProductionOrdersView")> <InlineData("PurchaseOrdersView")> <InlineData("QualityInspectionsView")>
-        <InlineData("QualityReturnsView")> <InlineData("SalesOrdersView")> <InlineData("TrainingEventsView")>
-        <InlineData("WarehouseReceiptsView")>
+        <InlineData("ZenvoVo.Business.ApplicantTable")> <InlineData("ZenvoVo.Business.ApplicantEducationTable")> <InlineData("ZenvoVo.Business.ApplicantExperianceTable")>
+        <InlineData("ZenvoVo.Business.ApplicantQualificationTable")> <InlineData("ZenvoVo.Business.ApplicantReferenceTable")> <InlineData("ZenvoVo.Business.RecruitingCurrentOpeningsTable")>
+        <InlineData("ZenvoVo.Business.RecruitingCurrentOpeningsDetailTable")> <InlineData("ZenvoVo.Business.RecruitingJobTable")> <InlineData("ZenvoVo.Business.RecruitingJobQualificationTable")>
+        <InlineData("ZenvoVo.Business.RecruitingQualificationTable")> <InlineData("ZenvoVo.Business.RecruitingRecruiterTable")> <InlineData("ZenvoVo.Business.RecruitingWebSecurityTable")>
+        <InlineData("SeldeTia.Business.IssueTable")> <InlineData("SeldeTia.Business.IssueActionTable")> <InlineData("SeldeTia.Business.IssueTreeTable")>
+        <InlineData("SeldeTia.Business.ProjectTable")> <InlineData("SeldeTia.Business.ProductTreeTable")> <InlineData("SeldeTia.Business.CustomerTreeTable")> <InlineData("CyveNia.Business.EquipmentTable")>
+        <InlineData("CyveNia.Business.MaintenanceMandatoryRequestTable")> <InlineData("CyveNia.Business.MaintenanceLocationTable")>
+        <InlineData("CyveNia.Business.MaintenanceTypeTable")> <InlineData("CyveNia.Business.ProductTable")>
+        <InlineData("CyveNia.Business.ProductTreeTable")> <InlineData("CyveNia.Business.CustomerTreeTable")> <InlineData("GalveTor.Business.CorrectiveActionTable")>
+        <InlineData("GalveTor.Business.CorrectiveActionTreeTable")> <InlineData("GalveTor.Business.CustomerTable")> <InlineData("GalveTor.Business.CustomerAddressTable")>
+        <InlineData("GalveTor.Business.CustomerContactTable")> <InlineData("GalveTor.Business.CustomerTaskTable")> <InlineData("GalveTor.Business.CustomerTreeTable")>
+        <InlineData("GalveTor.Business.DistributionTable")> <InlineData("GalveTor.Business.DocumentTable")> <InlineData("GalveTor.Business.EmployeeTable")>
+        <InlineData("GalveTor.Business.EmployeeEducationTable")> <InlineData("GalveTor.Business.EmployeeExperianceTable")> <InlineData("GalveTor.Business.EmployeePositionTable")>
+        <InlineData("GalveTor.Business.EmployeePositionTreeTable")> <InlineData("GalveTor.Business.EquipmentTable")> <InlineData("GalveTor.Business.EquipmentCalibrationTable")>
+        <InlineData("GalveTor.Business.EquipmentMaintenancePlanTable")> <InlineData("GalveTor.Business.EquipmentTypeTable")> <InlineData("GalveTor.Business.InventoryTable")>
+        <InlineData("GalveTor.Business.ProductTable")> <InlineData("GalveTor.Business.ProductFlexibleTable")> <InlineData("GalveTor.Business.ProductPictureTable")>
+        <InlineData("GalveTor.Business.ProductRevisionTable")> <InlineData("GalveTor.Business.ProductTreeTable")> <InlineData("GalveTor.Business.RevisionTable")>
+        <InlineData("GalveTor.Business.SupplierTable")> <InlineData("GalveTor.Business.SupplierAddressTable")> <InlineData("GalveTor.Business.SupplierContactTable")>
+        <InlineData("GalveTor.Business.SupplierTaskTable")> <InlineData("GalveTor.Business.SupplierTreeTable")> <InlineData("GalveTor.Business.CorrectiveActionsView")>
+        <InlineData("GalveTor.Business.EmployeeListView")> <InlineData("GalveTor.Business.InventoryOnhandView")> <InlineData("GalveTor.Business.ProductionOrdersView")>
+        <InlineData("GalveTor.Business.PurchaseOrdersView")> <InlineData("GalveTor.Business.QualityInspectionsView")> <InlineData("GalveTor.Business.QualityReturnsView")>
+        <InlineData("GalveTor.Business.SalesOrdersView")> <InlineData("GalveTor.Business.TrainingEventsView")> <InlineData("GalveTor.Business.WarehouseReceiptsView")>
         Public Sub EachTableStoresListsCountsUpdatesExportsAndDeletesARow(ByVal className As String)
-            Dim t As Type = GetType(CustomerTable).Assembly.GetType("GalveTor.Business." & className, True)
+            Dim parts As Type() = {GetType(ZenvoVo.Business.ApplicantTable), GetType(SeldeTia.Business.IssueTable), GetType(CyveNia.Business.MaintenanceTypeTable), GetType(GalveTor.Business.CustomerTable)}
+            Dim t As Type = parts.Select(Function(p) p.Assembly.GetType(className)).First(Function(x) x IsNot Nothing)
             Dim table As BaseTable = CType(t.GetField("Instance", BindingFlags.Public Or BindingFlags.Static Or BindingFlags.FlattenHierarchy).GetValue(Nothing), BaseTable)
             Dim keyed As PrimaryKeyTable = TryCast(table, PrimaryKeyTable)
             Dim rec As BaseRecord
