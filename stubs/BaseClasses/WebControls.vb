@@ -175,12 +175,12 @@ Namespace BaseClasses.Web.UI.WebControls
             Dim holder As UserControl = MiscUtils.FindAncestor(Of UserControl)(button)
             If (url Is Nothing OrElse url = "") AndAlso holder IsNot Nothing Then url = holder.Attributes("RedirectUrl")
             Dim name As String = ActionName(button)
-            ' A custom event (CommandName) goes to the handler named <button ID>_ApplicationEvent on the page or a control holding the button.
+            ' A custom event (CommandName) goes to the SenderButton_ApplicationEvent handler of the page or a control holding the button.
             Dim cmd As String = CType(button, System.Web.UI.WebControls.IButtonControl).CommandName
             If cmd IsNot Nothing AndAlso cmd <> "" Then
                 Dim c As Control = button
                 While c IsNot Nothing
-                    Dim m As System.Reflection.MethodInfo = c.GetType().GetMethod(button.ID & "_ApplicationEvent", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic)
+                    Dim m As System.Reflection.MethodInfo = c.GetType().GetMethod("SenderButton_ApplicationEvent", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic)
                     If m IsNot Nothing Then
                         m.Invoke(c, New Object() {New ApplicationEventArgs(cmd, button)})
                         Return

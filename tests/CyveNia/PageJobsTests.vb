@@ -102,7 +102,7 @@ Namespace CyveNiaTests
             Assert.Contains("Preventive", b.Html)
             b.Click("SearchButtonCtl", Changes("StartsWithTextBoxCtl", "Ins"))
             Assert.DoesNotContain("Preventive", b.Html)
-            b.Click("SenderButton")
+            b.Click("SelectButtonCtl")
             Assert.Contains("updateTarget('INSP', 'Inspection')", b.Html)
         End Sub
 

@@ -239,8 +239,8 @@ Namespace GalveTorTests
             b.Click("_NextButton")
             Assert.Contains(m & " K", b.Html)
             b.Click("SearchButtonCtl", Changes("SearchTextBoxTextBoxCtl", "", "StartsWithTextBoxCtl", m & " C"))
-            Assert.Equal(1, Regex.Matches(b.Html, "\$SenderButton&#39;").Count)
-            b.Click("SenderButton")
+            Assert.Equal(1, Regex.Matches(b.Html, "\$SelectButtonCtl&#39;").Count)
+            b.Click("SelectButtonCtl")
             Dim id As String = SiteSql("SELECT [ID] FROM [CustomerTree] WHERE [Category] = @p0", m & " C").ToString()
             Assert.Contains("updateTarget('" & id & "', '" & m & " C');", b.Html)
         End Sub

@@ -203,7 +203,7 @@ Namespace ZenvoVoTests
             Assert.NotEqual("", link)
             b.Open(P & "LargeListSelector.aspx" & Net.WebUtility.HtmlDecode(link.Substring(link.IndexOf("?"c))))
             b.Click("SearchButtonCtl", Changes("StartsWithTextBoxCtl", r))
-            b.Click("SenderButton")
+            b.Click("SelectButtonCtl")
             Assert.Contains("updateTarget('" & r & "', '" & r & " Lookup')", b.Html)
         End Sub
 

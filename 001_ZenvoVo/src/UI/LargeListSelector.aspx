@@ -31,7 +31,7 @@ Contains <BaseClasses:SearchTextControl ID="SearchTextBoxCtl" runat="server" Col
 <Gt:ThemeButton ID="SearchButtonCtl" runat="server" Text="Search" /></div>
 <table class="list">
 <BaseClasses:RecordRepeater ID="ItemsTableRecordRepeater0" runat="server"><ItemTemplate>
-<ZvLargeListSelector:ItemsTableRecordControl ID="ItemsTableRecordControl" runat="server"><tr><td><BaseClasses:LinkButton ID="SenderButton" runat="server" CommandName="SelectValue" Text="Select" /></td><td><BaseClasses:FieldValueLabel ID="ItemTextCtl" runat="server" Column="?DisplayField" /></td></tr></ZvLargeListSelector:ItemsTableRecordControl>
+<ZvLargeListSelector:ItemsTableRecordControl ID="ItemsTableRecordControl" runat="server"><tr><td><BaseClasses:LinkButton ID="SelectButtonCtl" runat="server" CommandName="SelectValue" Text="Select" /></td><td><BaseClasses:FieldValueLabel ID="ItemTextCtl" runat="server" Column="?DisplayField" /></td></tr></ZvLargeListSelector:ItemsTableRecordControl>
 </ItemTemplate></BaseClasses:RecordRepeater>
 </table>
 <Gt:Pagination ID="Pagination" runat="server" />

@@ -33,7 +33,7 @@ Contains <BaseClasses:SearchTextControl ID="SearchTextBoxCtl" runat="server" Col
 <table class="list">
 <BaseClasses:RecordRepeater ID="ItemsTableRecordRepeater0" runat="server"><ItemTemplate>
 <CyveNia:ItemsTableRecordControl ID="ItemsTableRecordControlRow" runat="server"><tr>
-<td><BaseClasses:LinkButton ID="SenderButton" runat="server" CommandName="SelectValue" Text="Select" /></td>
+<td><BaseClasses:LinkButton ID="SelectButtonCtl" runat="server" CommandName="SelectValue" Text="Select" /></td>
 <td><BaseClasses:FieldValueLabel ID="ItemTextCtl" runat="server" Column="?DisplayField" /></td>
 </tr></CyveNia:ItemsTableRecordControl>
 </ItemTemplate></BaseClasses:RecordRepeater>

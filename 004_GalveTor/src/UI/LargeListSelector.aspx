@@ -38,7 +38,7 @@ function updateTarget(value, text) {
     <table class="grid" cellspacing="0" cellpadding="3" border="1">
       <BaseClasses:RecordRepeater ID="ItemsTableRecordRepeater0" runat="server"><ItemTemplate>
         <Sel:ItemsTableRecordControl ID="ItemsTableRecordControl" runat="server"><tr>
-          <td><BaseClasses:LinkButton ID="SenderButton" runat="server" CommandName="SelectValue" Text="Select" /></td>
+          <td><BaseClasses:LinkButton ID="SelectButtonCtl" runat="server" CommandName="SelectValue" Text="Select" /></td>
           <td><BaseClasses:FieldValueLabel ID="ItemTextCtl" runat="server" Column="?DisplayField" /></td>
         </tr></Sel:ItemsTableRecordControl>
       </ItemTemplate></BaseClasses:RecordRepeater>
