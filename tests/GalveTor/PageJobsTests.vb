@@ -73,13 +73,14 @@ Namespace GalveTorTests
         End Sub
 
         <Fact>
-        Public Sub MenuLeadsFromReportToReport()
+        Public Sub MenuLeadsFromReportToReportAndToTheLists()
             Dim b As New Browser()
             b.Open(UI & "ShowWarehouseReceiptsTablePage.aspx")
             b.Click("_Menu11MenuItem")
             Assert.Contains("ShowSalesOrdersTablePage.aspx", b.Url)
             Assert.Contains("<title>", b.Html)
             Assert.Contains("Sales Orders", b.Html)
+            Assert.Contains("href=""ShowCustomerTablePage.aspx""", b.Html)
         End Sub
 
         <Fact>

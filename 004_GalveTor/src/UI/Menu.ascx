@@ -10,4 +10,13 @@
 <GalveTor:Menu_Item ID="_Menu11MenuItem" runat="server" Text="Sales Orders" RedirectUrl="ShowSalesOrdersTablePage.aspx" /><GalveTor:Menu_Item_Highlighted ID="_Menu11MenuItemHilited" runat="server" Text="Sales Orders" RedirectUrl="ShowSalesOrdersTablePage.aspx" Visible="false" /> |
 <GalveTor:Menu_Item ID="_Menu12MenuItem" runat="server" Text="Training Events" RedirectUrl="ShowTrainingEventsTablePage.aspx" /><GalveTor:Menu_Item_Highlighted ID="_Menu12MenuItemHilited" runat="server" Text="Training Events" RedirectUrl="ShowTrainingEventsTablePage.aspx" Visible="false" /> |
 <GalveTor:Menu_Item ID="_Menu13MenuItem" runat="server" Text="Warehouse Receipts" RedirectUrl="ShowWarehouseReceiptsTablePage.aspx" /><GalveTor:Menu_Item_Highlighted ID="_Menu13MenuItemHilited" runat="server" Text="Warehouse Receipts" RedirectUrl="ShowWarehouseReceiptsTablePage.aspx" Visible="false" />
+<br />
+<a href="ShowCustomerTablePage.aspx">Customers</a> |
+<a href="ShowSupplierTablePage.aspx">Suppliers</a> |
+<a href="ShowCustomerTaskTablePage.aspx">Customer Tasks</a> |
+<a href="ShowSupplierTaskTablePage.aspx">Supplier Tasks</a> |
+<a href="ShowEmployeeTablePage.aspx">Employees</a> |
+<a href="ShowEquipmentTablePage.aspx">Equipment</a> |
+<a href="ShowProductTablePage.aspx">Products</a> |
+<a href="ShowCorrectiveActionTablePage.aspx">Corrective Actions</a>
 </div>
