@@ -105,14 +105,22 @@ Namespace BaseClasses.Web.UI.WebControls
         Friend Sub SaveData()
             Dim rec As BaseRecord = CType(GetRecordData(True), BaseRecord)
             If rec Is Nothing Then Return
-            Dim t As BaseTable = rec.Table
-            For Each c As Control In Fields()
-                Dim f As IFieldControl = CType(c, IFieldControl)
-                Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(c, f.Column), c.ID)
-                If col IsNot Nothing AndAlso Not col.IsIdentity Then f.ReadValue(rec, col)
-            Next
+            ReadFields(rec)
             rec.Save()
         End Sub
+
+        ''' <summary>Writes the posted field values into the record; True when any field holds a value.</summary>
+        Friend Function ReadFields(ByVal rec As BaseRecord) As Boolean
+            Dim anyInput As Boolean = False
+            For Each c As Control In Fields()
+                Dim f As IFieldControl = CType(c, IFieldControl)
+                Dim col As BaseColumn = FieldHelper.FindColumn(rec.Table.TableDefinition, FieldHelper.Setting(c, f.Column), c.ID)
+                If col Is Nothing OrElse col.IsIdentity Then Continue For
+                f.ReadValue(rec, col)
+                If Not rec.GetValue(col).IsNull Then anyInput = True
+            Next
+            Return anyInput
+        End Function
     End Class
 
     ''' <summary>A list of records: one row record control per record, with paging, sorting, filters and search.
@@ -250,13 +258,9 @@ Namespace BaseClasses.Web.UI.WebControls
             Return rec
         End Function
 
+        ''' <summary>The first selected row, or Nothing when no row is selected.</summary>
         Public Function GetSelectedRecordComponent() As IRecordComponent
-            For Each rc As RecordControl In Rows()
-                For Each rb As TableControlRadioButton In MiscUtils.FindAll(Of TableControlRadioButton)(rc, True)
-                    If rb.Checked Then Return rc
-                Next
-            Next
-            Return Nothing
+            Return SelectedRows().FirstOrDefault()
         End Function
 
         Private Function SelectedRows() As List(Of RecordControl)
@@ -521,11 +525,7 @@ Namespace BaseClasses.Web.UI.WebControls
             For Each rc As RecordControl In Rows()
                 Dim rec As BaseRecord = RecordOfRow(rc)
                 If rec Is Nothing Then Continue For
-                For Each c As Control In rc.Fields()
-                    Dim f As IFieldControl = CType(c, IFieldControl)
-                    Dim col As BaseColumn = FieldHelper.FindColumn(rec.Table.TableDefinition, FieldHelper.Setting(c, f.Column), c.ID)
-                    If col IsNot Nothing AndAlso Not col.IsIdentity Then f.ReadValue(rec, col)
-                Next
+                rc.ReadFields(rec)
                 records.Add(rec)
             Next
             records.Add(CType(GetTableObject(), PrimaryKeyTable).CreateRecord())
@@ -571,7 +571,7 @@ Namespace BaseClasses.Web.UI.WebControls
             Page.Validate()
             If Not Page.IsValid Then Return
             Try
-                SaveRows(False)
+                WriteRows()
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is Mono.Data.Sqlite.SqliteException
                 CType(Page, BasePage).ShowError(ex.Message)
                 Return
@@ -580,7 +580,7 @@ Namespace BaseClasses.Web.UI.WebControls
         End Sub
 
         ''' <summary>Saves the edited rows; a blank new row is skipped. Rows of a child table get the parent's key.</summary>
-        Friend Sub SaveRows(ByVal unused As Boolean)
+        Friend Sub WriteRows()
             If Not IsEditable Then Return
             Dim parent As RecordControl = ParentControl()
             Dim childCol As BaseColumn = Nothing, parentCol As BaseColumn = Nothing
@@ -589,15 +589,7 @@ Namespace BaseClasses.Web.UI.WebControls
             For Each rc As RecordControl In Rows()
                 Dim rec As BaseRecord = RecordOfRow(rc)
                 If rec Is Nothing Then Continue For
-                Dim t As BaseTable = rec.Table
-                Dim anyInput As Boolean = False
-                For Each c As Control In rc.Fields()
-                    Dim f As IFieldControl = CType(c, IFieldControl)
-                    Dim col As BaseColumn = FieldHelper.FindColumn(t.TableDefinition, FieldHelper.Setting(c, f.Column), c.ID)
-                    If col Is Nothing OrElse col.IsIdentity Then Continue For
-                    f.ReadValue(rec, col)
-                    If Not rec.GetValue(col).IsNull Then anyInput = True
-                Next
+                Dim anyInput As Boolean = rc.ReadFields(rec)
                 If rec.IsNew AndAlso Not anyInput Then Continue For
                 If childCol IsNot Nothing Then
                     Dim prec As BaseRecord = CType(parent.GetRecordData(False), BaseRecord)

@@ -243,7 +243,7 @@ Namespace BaseClasses.Web.UI.WebControls
                     rc.SaveData()
                 Next
                 For Each tc As TableControl In MiscUtils.FindAll(Of TableControl)(page, False)
-                    If tc.IsEditable Then tc.SaveRows(False)
+                    If tc.IsEditable Then tc.WriteRows()
                 Next
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is Mono.Data.Sqlite.SqliteException OrElse TypeOf ex Is ArgumentException
                 page.ShowError(ex.Message)
