@@ -19,7 +19,6 @@ Namespace BaseClasses.Web.UI.WebControls
         Private ReadOnly _reader As New DataReader()
         Private _record As BaseRecord
         Private _loaded As Boolean
-        Friend RowRecord As BaseRecord
 
         ''' <summary>The table class whose records this control shows, e.g. SeldeTia.Business.IssueTable.</summary>
         Public Property Table() As String
