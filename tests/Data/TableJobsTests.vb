@@ -51,7 +51,7 @@ Namespace DataTests
         <InlineData("ZenvoVo.Business.RecruitingCurrentOpeningsDetailTable")> <InlineData("ZenvoVo.Business.RecruitingJobTable")> <InlineData("ZenvoVo.Business.RecruitingJobQualificationTable")>
         <InlineData("ZenvoVo.Business.RecruitingQualificationTable")> <InlineData("ZenvoVo.Business.RecruitingRecruiterTable")> <InlineData("ZenvoVo.Business.RecruitingWebSecurityTable")>
         <InlineData("SeldeTia.Business.IssueTable")> <InlineData("SeldeTia.Business.IssueActionTable")> <InlineData("SeldeTia.Business.IssueTreeTable")>
-        <InlineData("SeldeTia.Business.ProjectTable")> <InlineData("SeldeTia.Business.ProductTreeTable")> <InlineData("SeldeTia.Business.CustomerTreeTable")> <InlineData("CyveNia.Business.EquipmentTable")>
+        <InlineData("SeldeTia.Business.ProjectTable")> <InlineData("SeldeTia.Business.ProductTreeTable")> <InlineData("SeldeTia.Business.CustomerTreeTable")> <InlineData("SeldeTia.Business.ProductTable")> <InlineData("CyveNia.Business.EquipmentTable")>
         <InlineData("CyveNia.Business.MaintenanceMandatoryRequestTable")> <InlineData("CyveNia.Business.MaintenanceLocationTable")>
         <InlineData("CyveNia.Business.MaintenanceTypeTable")> <InlineData("CyveNia.Business.ProductTable")>
         <InlineData("CyveNia.Business.ProductTreeTable")> <InlineData("CyveNia.Business.CustomerTreeTable")> <InlineData("GalveTor.Business.CorrectiveActionTable")>

@@ -38,7 +38,7 @@ Namespace Business
 		''' Each table instance reads its own copy of the product definition XML; Initialize parses
 		''' it when the instance is constructed.
 		''' </summary>
-		Private ReadOnly TableDefinitionString As String = ProductDefinition.GetXMLString()
+		Private ReadOnly TableDefinitionString As String = CyveNia.Business.ProductDefinition.GetXMLString()
 		
 		' Constructor
 		Protected Sub New()
