@@ -934,3 +934,11 @@ CREATE TABLE IF NOT EXISTS [RecruitingWebSecurity] (
   [Email] TEXT,
   PRIMARY KEY ([ID])
 );
+
+-- Starter rows of the lookup tables that no page edits, so that their drop-downs and filters have choices.
+INSERT OR IGNORE INTO [EquipmentType] ([TypeCode], [TypeName]) VALUES ('MECH', 'Mechanical'), ('ELEC', 'Electrical'), ('TOOL', 'Tool');
+INSERT OR IGNORE INTO [CustomerTree] ([ID], [Category]) VALUES (1, 'Retail'), (2, 'Wholesale'), (3, 'Government');
+INSERT OR IGNORE INTO [SupplierTree] ([ID], [Category]) VALUES (1, 'Raw materials'), (2, 'Parts'), (3, 'Services');
+INSERT OR IGNORE INTO [ProductTree] ([ID], [Category]) VALUES (1, 'Finished goods'), (2, 'Components'), (3, 'Spare parts');
+INSERT OR IGNORE INTO [CorrectiveActionTree] ([ID], [Category]) VALUES (1, 'Quality'), (2, 'Delivery'), (3, 'Safety');
+INSERT OR IGNORE INTO [EmployeePositionTree] ([ID], [PositionCode], [PositionName]) VALUES (1, 'MGR', 'Manager'), (2, 'ENG', 'Engineer'), (3, 'OPR', 'Operator');
