@@ -4,32 +4,6 @@ Imports System.Web.UI
 
 Namespace BaseClasses.Web.UI
 
-    Public Interface IThemeButton
-        ReadOnly Property Button() As WebControls.LinkButton
-    End Interface
-
-    Public Interface IPagination
-        ReadOnly Property FirstPage() As WebControls.PagingControl
-        ReadOnly Property PreviousPage() As WebControls.PagingControl
-        ReadOnly Property CurrentPage() As WebControls.PagingControl
-        ReadOnly Property TotalPages() As WebControls.PagingControl
-        ReadOnly Property NextPage() As WebControls.PagingControl
-        ReadOnly Property LastPage() As WebControls.PagingControl
-        ReadOnly Property PageSize() As WebControls.PagingControl
-        ReadOnly Property TotalItems() As WebControls.PagingControl
-        ReadOnly Property FirstButton() As WebControls.ImageButton
-        ReadOnly Property PreviousButton() As WebControls.ImageButton
-        ReadOnly Property NextButton() As WebControls.ImageButton
-        ReadOnly Property LastButton() As WebControls.ImageButton
-        ReadOnly Property CurrentPageLabel() As WebControls.Label
-        ReadOnly Property TotalPagesLabel() As WebControls.Label
-        ReadOnly Property TotalItemsLabel() As WebControls.Label
-        ReadOnly Property PageSizeTextBox() As WebControls.TextBox
-        ReadOnly Property PageSizeRequiredFieldValidator() As WebControls.RequiredFieldValidator
-        ReadOnly Property PageSizeNumberValidator() As WebControls.NumberValidator
-        ReadOnly Property PageSizeButton() As IThemeButton
-    End Interface
-
     ''' <summary>The base of every page: keeps the session's navigation history and gives record controls their table.</summary>
     Public Class BasePage
         Inherits System.Web.UI.Page

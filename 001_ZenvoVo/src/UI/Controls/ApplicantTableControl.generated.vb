@@ -76,9 +76,9 @@ Public Class ApplicantTableControl
         ''' The buttons are typed by the IThemeButton interface, so any control implementing it
         ''' passes the cast whatever its concrete class.
         ''' </summary>
-        Public ReadOnly Property ApplicantSearchButton() As IThemeButton
+        Public ReadOnly Property ApplicantSearchButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantSearchButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantSearchButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
@@ -125,23 +125,23 @@ Public Class ApplicantTableControl
         End Property
 
        
-        Public ReadOnly Property ApplicantAddButton() As IThemeButton
+        Public ReadOnly Property ApplicantAddButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantAddButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantAddButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
        
-        Public ReadOnly Property ApplicantDeleteButton() As IThemeButton
+        Public ReadOnly Property ApplicantDeleteButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantDeleteButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
        
-        Public ReadOnly Property ApplicantExportButton() As IThemeButton
+        Public ReadOnly Property ApplicantExportButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExportButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExportButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
@@ -150,9 +150,9 @@ Public Class ApplicantTableControl
         ''' The cast succeeds for any control implementing IPagination. A control that does not
         ''' implement it makes CType throw.
         ''' </summary>
-        Public ReadOnly Property ApplicantPagination() As IPagination
+        Public ReadOnly Property ApplicantPagination() As GalveTor.UI.IPagination
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantPagination"), IPagination)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantPagination"), GalveTor.UI.IPagination)
             End Get
         End Property
 

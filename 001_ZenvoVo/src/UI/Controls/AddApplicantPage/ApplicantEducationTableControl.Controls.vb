@@ -461,14 +461,14 @@ Namespace UI.Controls.AddApplicantPage
         ''' Typed as the IThemeButton interface, so any control with this ID must implement it or
         ''' the cast fails.
         ''' </summary>
-        Public ReadOnly Property [ApplicantEducationAddButton]() As IThemeButton
+        Public ReadOnly Property [ApplicantEducationAddButton]() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationAddButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationAddButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
-        Public ReadOnly Property [ApplicantEducationDeleteButton]() As IThemeButton
+        Public ReadOnly Property [ApplicantEducationDeleteButton]() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationDeleteButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
         Public ReadOnly Property [Date1Label]() As BaseClasses.Web.UI.WebControls.Literal
@@ -614,14 +614,14 @@ Namespace UI.Controls.AddApplicantPage
         ''' Typed as the IThemeButton interface, so the control with this ID must implement it or
         ''' the cast fails.
         ''' </summary>
-        Public ReadOnly Property [ApplicantQualificationAddButton]() As IThemeButton
+        Public ReadOnly Property [ApplicantQualificationAddButton]() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationAddButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationAddButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
-        Public ReadOnly Property [ApplicantQualificationDeleteButton]() As IThemeButton
+        Public ReadOnly Property [ApplicantQualificationDeleteButton]() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationDeleteButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
         Public ReadOnly Property [QualificationCodeLabel1]() As BaseClasses.Web.UI.WebControls.Literal

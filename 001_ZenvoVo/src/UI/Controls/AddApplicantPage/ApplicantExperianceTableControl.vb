@@ -77,17 +77,17 @@ Namespace UI.Controls.AddApplicantPage
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantExperianceAddButton() As IThemeButton
+        Public ReadOnly Property ApplicantExperianceAddButton() As GalveTor.UI.IThemeButton
             Get
     	        ' The cast is to an interface, so any control under this ID that implements
     	        ' IThemeButton passes. Any other control type throws InvalidCastException.
-    	        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceAddButton"),IThemeButton)
+    	        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceAddButton"),GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantExperianceDeleteButton() As IThemeButton
+        Public ReadOnly Property ApplicantExperianceDeleteButton() As GalveTor.UI.IThemeButton
             Get
-    	        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceDeleteButton"),IThemeButton)
+    	        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceDeleteButton"),GalveTor.UI.IThemeButton)
             End Get
         End Property
 

@@ -309,17 +309,17 @@ Namespace UI.Controls.AddApplicantPage
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantReferenceAddButton() As IThemeButton
+        Public ReadOnly Property ApplicantReferenceAddButton() As GalveTor.UI.IThemeButton
             Get
     	        ' The cast is to an interface, so any control under this ID that implements
     	        ' IThemeButton passes. Other control types throw InvalidCastException.
-    	        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceAddButton"),IThemeButton)
+    	        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceAddButton"),GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantReferenceDeleteButton() As IThemeButton
+        Public ReadOnly Property ApplicantReferenceDeleteButton() As GalveTor.UI.IThemeButton
             Get
-    	        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceDeleteButton"),IThemeButton)
+    	        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceDeleteButton"),GalveTor.UI.IThemeButton)
             End Get
         End Property
 

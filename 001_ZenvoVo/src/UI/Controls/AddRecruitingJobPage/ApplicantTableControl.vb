@@ -77,9 +77,9 @@ Public Class ApplicantTableControl
 	''' The cast is to the IThemeButton interface, so any control that implements it works. A
 	''' control that does not implement it makes CType throw.
 	''' </summary>
-	Public ReadOnly Property ApplicantSearchButton() As IThemeButton
+	Public ReadOnly Property ApplicantSearchButton() As GalveTor.UI.IThemeButton
 		Get
-			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantSearchButton"), IThemeButton)
+			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantSearchButton"), GalveTor.UI.IThemeButton)
 		End Get
     End Property
 
@@ -126,30 +126,30 @@ Public Class ApplicantTableControl
 		End Get
     End Property
 
-	Public ReadOnly Property ApplicantAddButton() As IThemeButton
+	Public ReadOnly Property ApplicantAddButton() As GalveTor.UI.IThemeButton
 		Get
-			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantAddButton"), IThemeButton)
+			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantAddButton"), GalveTor.UI.IThemeButton)
 		End Get
     End Property
 
-	Public ReadOnly Property ApplicantDeleteButton() As IThemeButton
+	Public ReadOnly Property ApplicantDeleteButton() As GalveTor.UI.IThemeButton
 		Get
-			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantDeleteButton"), IThemeButton)
+			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantDeleteButton"), GalveTor.UI.IThemeButton)
 		End Get
     End Property
 
-	Public ReadOnly Property ApplicantExportButton() As IThemeButton
+	Public ReadOnly Property ApplicantExportButton() As GalveTor.UI.IThemeButton
 		Get
-			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExportButton"), IThemeButton)
+			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExportButton"), GalveTor.UI.IThemeButton)
 		End Get
     End Property
 
 	''' <summary>
 	''' Cast to the IPagination interface, so the control behind this ID must implement it.
 	''' </summary>
-	Public ReadOnly Property ApplicantPagination() As IPagination
+	Public ReadOnly Property ApplicantPagination() As GalveTor.UI.IPagination
 		Get
-			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantPagination"), IPagination)
+			Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantPagination"), GalveTor.UI.IPagination)
 		End Get
     End Property
 

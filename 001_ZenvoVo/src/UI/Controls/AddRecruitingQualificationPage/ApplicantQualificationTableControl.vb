@@ -296,27 +296,27 @@ Public Class ApplicantQualificationTableControl
 
 #Region "Header Button"
 
-        Public ReadOnly Property ApplicantQualificationAddButton() As IThemeButton
+        Public ReadOnly Property ApplicantQualificationAddButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantQualificationAddButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantQualificationAddButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantQualificationDeleteButton() As IThemeButton
+        Public ReadOnly Property ApplicantQualificationDeleteButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantQualificationDeleteButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantQualificationDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantQualificationExportButton() As IThemeButton
+        Public ReadOnly Property ApplicantQualificationExportButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantQualificationExportButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantQualificationExportButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantQualificationPagination() As IPagination
+        Public ReadOnly Property ApplicantQualificationPagination() As GalveTor.UI.IPagination
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantQualificationPagination"), IPagination)
+                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantQualificationPagination"), GalveTor.UI.IPagination)
             End Get
         End Property
 

@@ -58,21 +58,21 @@ Namespace UI.Controls.EditApplicantPage
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantExperianceAddButton() As IThemeButton
+        Public ReadOnly Property ApplicantExperianceAddButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceAddButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceAddButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantExperianceDeleteButton() As IThemeButton
+        Public ReadOnly Property ApplicantExperianceDeleteButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceDeleteButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantExperianceSaveButton() As IThemeButton
+        Public ReadOnly Property ApplicantExperianceSaveButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceSaveButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceSaveButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 

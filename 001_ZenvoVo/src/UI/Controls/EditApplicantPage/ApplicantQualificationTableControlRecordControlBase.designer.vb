@@ -213,21 +213,21 @@ Namespace UI.Controls.EditApplicantPage
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantQualificationAddButton() As IThemeButton
+        Public ReadOnly Property ApplicantQualificationAddButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationAddButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationAddButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantQualificationDeleteButton() As IThemeButton
+        Public ReadOnly Property ApplicantQualificationDeleteButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationDeleteButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantQualificationSaveButton() As IThemeButton
+        Public ReadOnly Property ApplicantQualificationSaveButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationSaveButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationSaveButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 

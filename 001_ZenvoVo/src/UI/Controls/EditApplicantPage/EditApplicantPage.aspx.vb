@@ -391,21 +391,21 @@ Namespace UI.Controls.EditApplicantPage
     ''' any button type that implements it. A control that does not implement it makes the cast
     ''' throw.
     ''' </summary>
-    Public ReadOnly Property ApplicantEducationAddButton() As IThemeButton
+    Public ReadOnly Property ApplicantEducationAddButton() As GalveTor.UI.IThemeButton
       Get
-        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationAddButton"), IThemeButton)
+        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationAddButton"), GalveTor.UI.IThemeButton)
       End Get
     End Property
     
-    Public ReadOnly Property ApplicantEducationDeleteButton() As IThemeButton
+    Public ReadOnly Property ApplicantEducationDeleteButton() As GalveTor.UI.IThemeButton
       Get
-        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationDeleteButton"), IThemeButton)
+        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationDeleteButton"), GalveTor.UI.IThemeButton)
       End Get
     End Property
     
-    Public ReadOnly Property ApplicantEducationSaveButton() As IThemeButton
+    Public ReadOnly Property ApplicantEducationSaveButton() As GalveTor.UI.IThemeButton
       Get
-        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationSaveButton"), IThemeButton)
+        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationSaveButton"), GalveTor.UI.IThemeButton)
       End Get
     End Property
     
@@ -783,21 +783,21 @@ Namespace UI.Controls.EditApplicantPage
     ''' <summary>
     ''' The control found must implement IThemeButton, or the cast throws.
     ''' </summary>
-    Public ReadOnly Property ApplicantReferenceAddButton() As IThemeButton
+    Public ReadOnly Property ApplicantReferenceAddButton() As GalveTor.UI.IThemeButton
       Get
-        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceAddButton"), IThemeButton)
+        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceAddButton"), GalveTor.UI.IThemeButton)
       End Get
     End Property
     
-    Public ReadOnly Property ApplicantReferenceDeleteButton() As IThemeButton
+    Public ReadOnly Property ApplicantReferenceDeleteButton() As GalveTor.UI.IThemeButton
       Get
-        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceDeleteButton"), IThemeButton)
+        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceDeleteButton"), GalveTor.UI.IThemeButton)
       End Get
     End Property
     
-    Public ReadOnly Property ApplicantReferenceSaveButton() As IThemeButton
+    Public ReadOnly Property ApplicantReferenceSaveButton() As GalveTor.UI.IThemeButton
       Get
-        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceSaveButton"), IThemeButton)
+        Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceSaveButton"), GalveTor.UI.IThemeButton)
       End Get
     End Property
     

@@ -55,21 +55,21 @@ Public Class ApplicantEducationTableControl
         End Get
     End Property
 
-    Public ReadOnly Property ApplicantEducationAddButton() As IThemeButton
+    Public ReadOnly Property ApplicantEducationAddButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationAddButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationAddButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property ApplicantEducationDeleteButton() As IThemeButton
+    Public ReadOnly Property ApplicantEducationDeleteButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationDeleteButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationDeleteButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property ApplicantEducationSaveButton() As IThemeButton
+    Public ReadOnly Property ApplicantEducationSaveButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationSaveButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEducationSaveButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 

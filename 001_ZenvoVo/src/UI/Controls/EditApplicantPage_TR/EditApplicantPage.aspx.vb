@@ -290,24 +290,24 @@ Namespace UI.Controls.EditApplicantPage_TR
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantReferenceAddButton() As IThemeButton
+        Public ReadOnly Property ApplicantReferenceAddButton() As GalveTor.UI.IThemeButton
             Get
                 ' The found control must implement IThemeButton, otherwise the CType to the
                 ' interface throws InvalidCastException. The same applies to the Delete and Save
                 ' buttons.
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceAddButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceAddButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantReferenceDeleteButton() As IThemeButton
+        Public ReadOnly Property ApplicantReferenceDeleteButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceDeleteButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantReferenceSaveButton() As IThemeButton
+        Public ReadOnly Property ApplicantReferenceSaveButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceSaveButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantReferenceSaveButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
@@ -435,23 +435,23 @@ Namespace UI.Controls.EditApplicantPage_TR
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantExperianceAddButton() As IThemeButton
+        Public ReadOnly Property ApplicantExperianceAddButton() As GalveTor.UI.IThemeButton
             Get
                 ' The button must implement IThemeButton, as in the references table, or the cast
                 ' throws.
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceAddButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceAddButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantExperianceDeleteButton() As IThemeButton
+        Public ReadOnly Property ApplicantExperianceDeleteButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceDeleteButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantExperianceSaveButton() As IThemeButton
+        Public ReadOnly Property ApplicantExperianceSaveButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceSaveButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExperianceSaveButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 

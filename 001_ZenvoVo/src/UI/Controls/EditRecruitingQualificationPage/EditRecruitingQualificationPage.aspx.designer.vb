@@ -343,54 +343,54 @@ Namespace UI.Controls.EditRecruitingQualificationPage
         '''<summary>
         '''Verify if a IThemeButton with ID ApplicantQualificationAddButton is present on this control (or a child of this control)
         '''</summary>
-        Public ReadOnly Property ApplicantQualificationAddButton() As IThemeButton
+        Public ReadOnly Property ApplicantQualificationAddButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationAddButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationAddButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
         '''<summary>
         '''Verify if a IThemeButton with ID ApplicantQualificationEditButton is present on this control (or a child of this control)
         '''</summary>
-        Public ReadOnly Property ApplicantQualificationEditButton() As IThemeButton
+        Public ReadOnly Property ApplicantQualificationEditButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationEditButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationEditButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
         '''<summary>
         '''Verify if a IThemeButton with ID ApplicantQualificationDeleteButton is present on this control (or a child of this control)
         '''</summary>
-        Public ReadOnly Property ApplicantQualificationDeleteButton() As IThemeButton
+        Public ReadOnly Property ApplicantQualificationDeleteButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationDeleteButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
         '''<summary>
         '''Verify if a IThemeButton with ID ApplicantQualificationSaveButton is present on this control (or a child of this control)
         '''</summary>
-        Public ReadOnly Property ApplicantQualificationSaveButton() As IThemeButton
+        Public ReadOnly Property ApplicantQualificationSaveButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationSaveButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationSaveButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
         '''<summary>
         '''Verify if a IThemeButton with ID ApplicantQualificationExportButton is present on this control (or a child of this control)
         '''</summary>
-        Public ReadOnly Property ApplicantQualificationExportButton() As IThemeButton
+        Public ReadOnly Property ApplicantQualificationExportButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationExportButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationExportButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
         '''<summary>
         '''Verify if a IPagination with ID ApplicantQualificationPagination is present on this control (or a child of this control)
         '''</summary>
-        Public ReadOnly Property ApplicantQualificationPagination() As IPagination
+        Public ReadOnly Property ApplicantQualificationPagination() As GalveTor.UI.IPagination
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationPagination"), IPagination)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationPagination"), GalveTor.UI.IPagination)
             End Get
         End Property
 

@@ -63,9 +63,9 @@ Namespace UI.Controls.LargeListSelector
 	''' the lookup returns Nothing, and throws InvalidCastException if a control with this ID is not
 	''' an IThemeButton.
 	''' </summary>
-	Public ReadOnly Property SearchButtonCtl() As IThemeButton
+	Public ReadOnly Property SearchButtonCtl() As GalveTor.UI.IThemeButton
 		Get
-			Return CType(MiscUtils.FindControlRecursively(Me, "SearchButtonCtl"), IThemeButton)
+			Return CType(MiscUtils.FindControlRecursively(Me, "SearchButtonCtl"), GalveTor.UI.IThemeButton)
 		End Get
 	End Property
     
@@ -79,9 +79,9 @@ Namespace UI.Controls.LargeListSelector
 	''' Same per-access lookup as SearchButtonCtl. The result is Nothing when no match is found, and
 	''' it throws if the match is not an IPagination.
 	''' </summary>
-	Public ReadOnly Property Pagination() As IPagination
+	Public ReadOnly Property Pagination() As GalveTor.UI.IPagination
 		Get
-		    Return CType(MiscUtils.FindControlRecursively(Me, "Pagination"), IPagination)
+		    Return CType(MiscUtils.FindControlRecursively(Me, "Pagination"), GalveTor.UI.IPagination)
 		End Get
 	End Property
 

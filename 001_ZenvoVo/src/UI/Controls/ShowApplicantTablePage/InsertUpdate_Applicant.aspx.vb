@@ -66,9 +66,9 @@ Public Class ApplicantTableControl
     ''' Cast to the IThemeButton interface, so any button control implementing it can be placed
     ''' under this ID.
     ''' </summary>
-    Public ReadOnly Property ApplicantSearchButton() As IThemeButton
+    Public ReadOnly Property ApplicantSearchButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantSearchButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantSearchButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
@@ -108,9 +108,9 @@ Public Class ApplicantTableControl
         End Get
     End Property
 
-    Public ReadOnly Property ApplicantPagination() As IPagination
+    Public ReadOnly Property ApplicantPagination() As GalveTor.UI.IPagination
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantPagination"), IPagination)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantPagination"), GalveTor.UI.IPagination)
         End Get
     End Property
 

@@ -58,9 +58,9 @@ Public Class RecruitingCurrentOpeningsDetailTableControl
         End Get
     End Property
 
-    Public ReadOnly Property RecruitingCurrentOpeningsDetailSearchButton() As IThemeButton
+    Public ReadOnly Property RecruitingCurrentOpeningsDetailSearchButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailSearchButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailSearchButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
@@ -102,35 +102,35 @@ Public Class RecruitingCurrentOpeningsDetailTableControl
         End Get
     End Property
 
-    Public ReadOnly Property RecruitingCurrentOpeningsDetailNewButton() As IThemeButton
+    Public ReadOnly Property RecruitingCurrentOpeningsDetailNewButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailNewButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailNewButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property RecruitingCurrentOpeningsDetailEditButton() As IThemeButton
+    Public ReadOnly Property RecruitingCurrentOpeningsDetailEditButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailEditButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailEditButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property RecruitingCurrentOpeningsDetailDeleteButton() As IThemeButton
+    Public ReadOnly Property RecruitingCurrentOpeningsDetailDeleteButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailDeleteButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailDeleteButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property RecruitingCurrentOpeningsDetailExportButton() As IThemeButton
+    Public ReadOnly Property RecruitingCurrentOpeningsDetailExportButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailExportButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailExportButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property RecruitingCurrentOpeningsDetailPagination() As IPagination
+    Public ReadOnly Property RecruitingCurrentOpeningsDetailPagination() As GalveTor.UI.IPagination
         Get
             ' IPagination is an interface, so any control under this ID that implements it passes
             ' the cast.
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailPagination"), IPagination)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDetailPagination"), GalveTor.UI.IPagination)
         End Get
     End Property
 

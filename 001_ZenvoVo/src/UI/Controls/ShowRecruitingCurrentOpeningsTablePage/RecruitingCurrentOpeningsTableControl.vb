@@ -77,15 +77,15 @@ Public Class RecruitingCurrentOpeningsTableControl
 	''' The buttons are cast to IThemeButton, so any control implementing that interface may stand
 	''' in the markup under this ID.
 	''' </summary>
-	Public ReadOnly Property RecruitingCurrentOpeningsSearchButton() As IThemeButton
+	Public ReadOnly Property RecruitingCurrentOpeningsSearchButton() As GalveTor.UI.IThemeButton
 		Get
-			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsSearchButton"), IThemeButton)
+			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsSearchButton"), GalveTor.UI.IThemeButton)
 		End Get
 	End Property
 
-	Public ReadOnly Property RecruitingCurrentOpeningsFilterButton() As IThemeButton
+	Public ReadOnly Property RecruitingCurrentOpeningsFilterButton() As GalveTor.UI.IThemeButton
 		Get
-			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsFilterButton"), IThemeButton)
+			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsFilterButton"), GalveTor.UI.IThemeButton)
 		End Get
 	End Property
 
@@ -123,33 +123,33 @@ Public Class RecruitingCurrentOpeningsTableControl
 		End Get
 	End Property
 
-	Public ReadOnly Property RecruitingCurrentOpeningsNewButton() As IThemeButton
+	Public ReadOnly Property RecruitingCurrentOpeningsNewButton() As GalveTor.UI.IThemeButton
 		Get
-			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsNewButton"), IThemeButton)
+			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsNewButton"), GalveTor.UI.IThemeButton)
 		End Get
 	End Property
 
-	Public ReadOnly Property RecruitingCurrentOpeningsEditButton() As IThemeButton
+	Public ReadOnly Property RecruitingCurrentOpeningsEditButton() As GalveTor.UI.IThemeButton
 		Get
-			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsEditButton"), IThemeButton)
+			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsEditButton"), GalveTor.UI.IThemeButton)
 		End Get
 	End Property
 
-	Public ReadOnly Property RecruitingCurrentOpeningsDeleteButton() As IThemeButton
+	Public ReadOnly Property RecruitingCurrentOpeningsDeleteButton() As GalveTor.UI.IThemeButton
 		Get
-			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDeleteButton"), IThemeButton)
+			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsDeleteButton"), GalveTor.UI.IThemeButton)
 		End Get
 	End Property
 
-	Public ReadOnly Property RecruitingCurrentOpeningsExportButton() As IThemeButton
+	Public ReadOnly Property RecruitingCurrentOpeningsExportButton() As GalveTor.UI.IThemeButton
 		Get
-			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsExportButton"), IThemeButton)
+			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsExportButton"), GalveTor.UI.IThemeButton)
 		End Get
 	End Property
 
-	Public ReadOnly Property RecruitingCurrentOpeningsPagination() As IPagination
+	Public ReadOnly Property RecruitingCurrentOpeningsPagination() As GalveTor.UI.IPagination
 		Get
-			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsPagination"), IPagination)
+			Return DirectCast(MiscUtils.FindControlRecursively(Me, "RecruitingCurrentOpeningsPagination"), GalveTor.UI.IPagination)
 		End Get
 	End Property
 

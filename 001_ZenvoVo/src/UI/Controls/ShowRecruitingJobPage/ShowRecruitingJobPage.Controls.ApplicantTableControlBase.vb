@@ -63,11 +63,11 @@ Namespace UI.Controls.ShowRecruitingJobPage
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantSearchButton() As IThemeButton
+        Public ReadOnly Property ApplicantSearchButton() As GalveTor.UI.IThemeButton
             Get
                 ' IThemeButton is an interface, so whatever button control the theme supplies
                 ' under this ID must implement it or the cast throws.
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantSearchButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantSearchButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
@@ -119,35 +119,35 @@ Namespace UI.Controls.ShowRecruitingJobPage
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantNewButton() As IThemeButton
+        Public ReadOnly Property ApplicantNewButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantNewButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantNewButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantEditButton() As IThemeButton
+        Public ReadOnly Property ApplicantEditButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEditButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantEditButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantDeleteButton() As IThemeButton
+        Public ReadOnly Property ApplicantDeleteButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantDeleteButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantExportButton() As IThemeButton
+        Public ReadOnly Property ApplicantExportButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExportButton"), IThemeButton)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantExportButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantPagination() As IPagination
+        Public ReadOnly Property ApplicantPagination() As GalveTor.UI.IPagination
             Get
                 ' Cast to the IPagination interface, so the pager under this ID may be any control
                 ' that implements it.
-                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantPagination"), IPagination)
+                Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantPagination"), GalveTor.UI.IPagination)
             End Get
         End Property
 

@@ -91,9 +91,9 @@ Public Class RecruitingJobQualificationTableControl
 
 #Region "Button"
 
-        Public ReadOnly Property RecruitingJobQualificationSearchButton() As IThemeButton
+        Public ReadOnly Property RecruitingJobQualificationSearchButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationSearchButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationSearchButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
@@ -144,33 +144,33 @@ Public Class RecruitingJobQualificationTableControl
 
 #Region "Header Button"
 
-        Public ReadOnly Property RecruitingJobQualificationNewButton() As IThemeButton
+        Public ReadOnly Property RecruitingJobQualificationNewButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationNewButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationNewButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property RecruitingJobQualificationEditButton() As IThemeButton
+        Public ReadOnly Property RecruitingJobQualificationEditButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationEditButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationEditButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property RecruitingJobQualificationDeleteButton() As IThemeButton
+        Public ReadOnly Property RecruitingJobQualificationDeleteButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationDeleteButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property RecruitingJobQualificationExportButton() As IThemeButton
+        Public ReadOnly Property RecruitingJobQualificationExportButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationExportButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationExportButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property RecruitingJobQualificationPagination() As IPagination
+        Public ReadOnly Property RecruitingJobQualificationPagination() As GalveTor.UI.IPagination
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationPagination"), IPagination)
+                Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingJobQualificationPagination"), GalveTor.UI.IPagination)
             End Get
         End Property
 

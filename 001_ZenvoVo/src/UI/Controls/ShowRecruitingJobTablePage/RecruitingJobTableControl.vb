@@ -72,9 +72,9 @@ Public Class RecruitingJobTableControl
     ''' <summary>
     ''' Must implement IThemeButton under this ID, or the cast throws.
     ''' </summary>
-    Public ReadOnly Property RecruitingJobSearchButton() As IThemeButton
+    Public ReadOnly Property RecruitingJobSearchButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobSearchButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobSearchButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
@@ -117,27 +117,27 @@ Public Class RecruitingJobTableControl
         End Get
     End Property
 
-    Public ReadOnly Property RecruitingJobNewButton() As IThemeButton
+    Public ReadOnly Property RecruitingJobNewButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobNewButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobNewButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property RecruitingJobEditButton() As IThemeButton
+    Public ReadOnly Property RecruitingJobEditButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobEditButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobEditButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property RecruitingJobDeleteButton() As IThemeButton
+    Public ReadOnly Property RecruitingJobDeleteButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobDeleteButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobDeleteButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property RecruitingJobExportButton() As IThemeButton
+    Public ReadOnly Property RecruitingJobExportButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobExportButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobExportButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
@@ -145,9 +145,9 @@ Public Class RecruitingJobTableControl
     ''' <summary>
     ''' The control under this ID must implement IPagination.
     ''' </summary>
-    Public ReadOnly Property RecruitingJobPagination() As IPagination
+    Public ReadOnly Property RecruitingJobPagination() As GalveTor.UI.IPagination
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobPagination"), IPagination)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingJobPagination"), GalveTor.UI.IPagination)
         End Get
     End Property
 

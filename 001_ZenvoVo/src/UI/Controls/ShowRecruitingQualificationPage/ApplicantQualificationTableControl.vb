@@ -100,27 +100,27 @@ Public Class ApplicantQualificationTableControl
     ''' The button is reached through IThemeButton, so any control that implements it can be placed
     ''' under this ID. A control that does not implement it makes the cast throw.
     ''' </summary>
-    Public ReadOnly Property ApplicantQualificationNewButton() As IThemeButton
+    Public ReadOnly Property ApplicantQualificationNewButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationNewButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationNewButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property ApplicantQualificationEditButton() As IThemeButton
+    Public ReadOnly Property ApplicantQualificationEditButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationEditButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationEditButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property ApplicantQualificationDeleteButton() As IThemeButton
+    Public ReadOnly Property ApplicantQualificationDeleteButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationDeleteButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationDeleteButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property ApplicantQualificationExportButton() As IThemeButton
+    Public ReadOnly Property ApplicantQualificationExportButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationExportButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationExportButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
@@ -128,9 +128,9 @@ Public Class ApplicantQualificationTableControl
     ''' <summary>
     ''' Same lookup rule as the buttons: the control under this ID must implement IPagination.
     ''' </summary>
-    Public ReadOnly Property ApplicantQualificationPagination() As IPagination
+    Public ReadOnly Property ApplicantQualificationPagination() As GalveTor.UI.IPagination
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationPagination"), IPagination)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "ApplicantQualificationPagination"), GalveTor.UI.IPagination)
         End Get
     End Property
 

@@ -70,11 +70,11 @@ Public Class RecruitingQualificationTableControl
     '''<summary>
     '''RecruitingQualificationSearchButton control.
     '''</summary>
-    Public ReadOnly Property RecruitingQualificationSearchButton() As IThemeButton
+    Public ReadOnly Property RecruitingQualificationSearchButton() As GalveTor.UI.IThemeButton
         Get
             ' Buttons are reached through IThemeButton, so any control implementing it may carry
             ' this ID. A control that does not implement it throws here.
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationSearchButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationSearchButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
@@ -137,47 +137,47 @@ Public Class RecruitingQualificationTableControl
     '''<summary>
     '''RecruitingQualificationNewButton control.
     '''</summary>
-    Public ReadOnly Property RecruitingQualificationNewButton() As IThemeButton
+    Public ReadOnly Property RecruitingQualificationNewButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationNewButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationNewButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
     '''<summary>
     '''RecruitingQualificationEditButton control.
     '''</summary>
-    Public ReadOnly Property RecruitingQualificationEditButton() As IThemeButton
+    Public ReadOnly Property RecruitingQualificationEditButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationEditButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationEditButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
     '''<summary>
     '''RecruitingQualificationDeleteButton control.
     '''</summary>
-    Public ReadOnly Property RecruitingQualificationDeleteButton() As IThemeButton
+    Public ReadOnly Property RecruitingQualificationDeleteButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationDeleteButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationDeleteButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
     '''<summary>
     '''RecruitingQualificationExportButton control.
     '''</summary>
-    Public ReadOnly Property RecruitingQualificationExportButton() As IThemeButton
+    Public ReadOnly Property RecruitingQualificationExportButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationExportButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationExportButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
     '''<summary>
     '''RecruitingQualificationPagination control.
     '''</summary>
-    Public ReadOnly Property RecruitingQualificationPagination() As IPagination
+    Public ReadOnly Property RecruitingQualificationPagination() As GalveTor.UI.IPagination
         Get
             ' Cast to IPagination, so any control implementing that interface can serve as the
             ' pager.
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationPagination"), IPagination)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "RecruitingQualificationPagination"), GalveTor.UI.IPagination)
         End Get
     End Property
 

@@ -74,9 +74,9 @@ Namespace UI.Controls.ShowRecruitingRecruiterPage
         ''' The buttons are cast to the IThemeButton interface rather than to a concrete class. Any
         ''' control type in markup works as long as it implements that interface.
         ''' </summary>
-        Public ReadOnly Property ApplicantSearchButton() As IThemeButton
+        Public ReadOnly Property ApplicantSearchButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantSearchButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantSearchButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
@@ -129,27 +129,27 @@ Namespace UI.Controls.ShowRecruitingRecruiterPage
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantNewButton() As IThemeButton
+        Public ReadOnly Property ApplicantNewButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantNewButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantNewButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantEditButton() As IThemeButton
+        Public ReadOnly Property ApplicantEditButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantEditButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantEditButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantDeleteButton() As IThemeButton
+        Public ReadOnly Property ApplicantDeleteButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantDeleteButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantDeleteButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
-        Public ReadOnly Property ApplicantExportButton() As IThemeButton
+        Public ReadOnly Property ApplicantExportButton() As GalveTor.UI.IThemeButton
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantExportButton"), IThemeButton)
+                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantExportButton"), GalveTor.UI.IThemeButton)
             End Get
         End Property
 
@@ -157,9 +157,9 @@ Namespace UI.Controls.ShowRecruitingRecruiterPage
         ''' This is typed as the IPagination interface, so the markup may use any control that
         ''' implements it.
         ''' </summary>
-        Public ReadOnly Property ApplicantPagination() As IPagination
+        Public ReadOnly Property ApplicantPagination() As GalveTor.UI.IPagination
             Get
-                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantPagination"), IPagination)
+                Return CType(MiscUtils.FindControlRecursively(Me, "ApplicantPagination"), GalveTor.UI.IPagination)
             End Get
         End Property
 

@@ -82,10 +82,10 @@ Public Class RecruitingRecruiterTableControl
     ''' in the markup under this ID.
     ''' </summary>
     Public ReadOnly Property RecruitingRecruiterSearchButton() As  _
-            IThemeButton
+            GalveTor.UI.IThemeButton
         Get
                 Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingRecruiterSearchButton"),  _
-                        IThemeButton)
+                        GalveTor.UI.IThemeButton)
         End Get
     End Property
 
@@ -138,34 +138,34 @@ Public Class RecruitingRecruiterTableControl
     End Property
 
     Public ReadOnly Property RecruitingRecruiterNewButton() As  _
-            IThemeButton
+            GalveTor.UI.IThemeButton
         Get
                 Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingRecruiterNewButton"),  _
-                        IThemeButton)
+                        GalveTor.UI.IThemeButton)
         End Get
     End Property
 
     Public ReadOnly Property RecruitingRecruiterEditButton() As  _
-            IThemeButton
+            GalveTor.UI.IThemeButton
         Get
                 Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingRecruiterEditButton"),  _
-                        IThemeButton)
+                        GalveTor.UI.IThemeButton)
         End Get
     End Property
 
     Public ReadOnly Property RecruitingRecruiterDeleteButton() As  _
-            IThemeButton
+            GalveTor.UI.IThemeButton
         Get
                 Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingRecruiterDeleteButton"),  _
-                        IThemeButton)
+                        GalveTor.UI.IThemeButton)
         End Get
     End Property
 
     Public ReadOnly Property RecruitingRecruiterExportButton() As  _
-            IThemeButton
+            GalveTor.UI.IThemeButton
         Get
                 Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingRecruiterExportButton"),  _
-                        IThemeButton)
+                        GalveTor.UI.IThemeButton)
         End Get
     End Property
 
@@ -173,10 +173,10 @@ Public Class RecruitingRecruiterTableControl
     ''' Pagination is typed as the IPagination interface, not a concrete control.
     ''' </summary>
     Public ReadOnly Property RecruitingRecruiterPagination() As  _
-            IPagination
+            GalveTor.UI.IPagination
         Get
                 Return CType(MiscUtils.FindControlRecursively(Me, "RecruitingRecruiterPagination"),  _
-                        IPagination)
+                        GalveTor.UI.IPagination)
         End Get
     End Property
 

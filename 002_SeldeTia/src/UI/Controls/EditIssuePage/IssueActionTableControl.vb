@@ -280,9 +280,9 @@ Public Class IssueActionTableControl
         End Get
     End Property
 
-    Public ReadOnly Property IssueActionAddButton() As IThemeButton
+    Public ReadOnly Property IssueActionAddButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "IssueActionAddButton"), IThemeButton)
+            Return CType(BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "IssueActionAddButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 

@@ -103,11 +103,11 @@ Public Class IssueTableControl
     ''' <summary>
     ''' Points to Button control which submit form for search
     ''' </summary>
-    Public ReadOnly Property IssueSearchButton() As IThemeButton
+    Public ReadOnly Property IssueSearchButton() As GalveTor.UI.IThemeButton
         Get
             ' The cast is to the IThemeButton interface, so the markup may use any button class
             ' that implements it; a control that does not implement it throws on access.
-            Return CType(MiscUtils.FindControlRecursively(Me, "IssueSearchButton"), IThemeButton)
+            Return CType(MiscUtils.FindControlRecursively(Me, "IssueSearchButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
       
@@ -177,9 +177,9 @@ Public Class IssueTableControl
     ''' Points to Button control which creates a new record in
     ''' a separate page
     ''' </summary>
-    Public ReadOnly Property IssueNewButton() As IThemeButton
+    Public ReadOnly Property IssueNewButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(MiscUtils.FindControlRecursively(Me, "IssueNewButton"), IThemeButton)
+            Return CType(MiscUtils.FindControlRecursively(Me, "IssueNewButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
     
@@ -187,27 +187,27 @@ Public Class IssueTableControl
     ''' Points to Button control which submit form to edit the selected
     ''' records in a separate page
     ''' </summary>
-    Public ReadOnly Property IssueEditButton() As IThemeButton
+    Public ReadOnly Property IssueEditButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(MiscUtils.FindControlRecursively(Me, "IssueEditButton"), IThemeButton)
+            Return CType(MiscUtils.FindControlRecursively(Me, "IssueEditButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
     
     ''' <summary>
     ''' Points to Button control which delete all the selected records
     ''' </summary>
-    Public ReadOnly Property IssueDeleteButton() As IThemeButton
+    Public ReadOnly Property IssueDeleteButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(MiscUtils.FindControlRecursively(Me, "IssueDeleteButton"), IThemeButton)
+            Return CType(MiscUtils.FindControlRecursively(Me, "IssueDeleteButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
     
     ''' <summary>
     ''' Points to Button control which export data to MS Excel.
     ''' </summary>
-    Public ReadOnly Property IssueExportButton() As IThemeButton
+    Public ReadOnly Property IssueExportButton() As GalveTor.UI.IThemeButton
         Get
-            Return CType(MiscUtils.FindControlRecursively(Me, "IssueExportButton"), IThemeButton)
+            Return CType(MiscUtils.FindControlRecursively(Me, "IssueExportButton"), GalveTor.UI.IThemeButton)
         End Get
     End Property
     
@@ -216,11 +216,11 @@ Public Class IssueTableControl
 	''' next and previous buttons along with page numbers.  Intelligently adds
 	''' ellipsis when a large number of pages are available.
     ''' </summary>
-    Public ReadOnly Property IssuePagination() As IPagination
+    Public ReadOnly Property IssuePagination() As GalveTor.UI.IPagination
         Get
             ' Typed as the IPagination interface, so any pager control that implements it can back
             ' this ID.
-            Return CType(MiscUtils.FindControlRecursively(Me, "IssuePagination"), IPagination)
+            Return CType(MiscUtils.FindControlRecursively(Me, "IssuePagination"), GalveTor.UI.IPagination)
         End Get
     End Property
       

@@ -44,17 +44,17 @@ Public Class ItemsTable
 #Region "Section 3: Do not modify this section."
 
     
-    Public ReadOnly Property SearchButtonCtl() As Global.BaseClasses.Web.UI.IThemeButton
+    Public ReadOnly Property SearchButtonCtl() As GalveTor.UI.IThemeButton
         Get
             ' Searches the control tree by ID on every read, with no caching. A control with this
             ' ID that is not an IThemeButton makes CType throw InvalidCastException.
-            Return CType(Global.BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "SearchButtonCtl"), Global.BaseClasses.Web.UI.IThemeButton)
+            Return CType(Global.BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "SearchButtonCtl"), GalveTor.UI.IThemeButton)
         End Get
     End Property
 
-    Public ReadOnly Property Pagination() As Global.BaseClasses.Web.UI.IPagination
+    Public ReadOnly Property Pagination() As GalveTor.UI.IPagination
         Get
-            Return CType(Global.BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Pagination"), Global.BaseClasses.Web.UI.IPagination)
+            Return CType(Global.BaseClasses.Utils.MiscUtils.FindControlRecursively(Me, "Pagination"), GalveTor.UI.IPagination)
         End Get
     End Property
 
