@@ -71,11 +71,9 @@ Namespace BaseClasses
     Public Interface IEventProducer
     End Interface
 
-    ''' <summary>An application event raised by a producer control and handed to its registered consumers.</summary>
+    ''' <summary>An application event raised by a button and handed to its SenderButton_ApplicationEvent handler.</summary>
     Public Class ApplicationEventArgs
         Inherits EventArgs
-
-        Private Shared ReadOnly Consumers As New Dictionary(Of IEventProducer, List(Of IEventConsumer))
 
         Private ReadOnly _name As String
         Private ReadOnly _source As Object
@@ -97,29 +95,10 @@ Namespace BaseClasses
             End Get
         End Property
 
-        ''' <summary>Subscribes the consumer to the events of the producer for the current request.</summary>
+        ''' <summary>Subscribes a table control to a search control. A table control already re-queries when the search
+        ''' text inside it changes (TableControl.OnLoad), so there is nothing more to record.</summary>
         Public Shared Sub RegisterEventConsumer(ByVal consumer As IEventConsumer, ByVal producer As IEventProducer, ByVal flag As Boolean)
-            Dim map As Dictionary(Of IEventProducer, List(Of IEventConsumer)) = CurrentMap()
-            If Not map.ContainsKey(producer) Then map(producer) = New List(Of IEventConsumer)
-            If Not map(producer).Contains(consumer) Then map(producer).Add(consumer)
         End Sub
-
-        Friend Shared Function GetConsumers(ByVal producer As IEventProducer) As List(Of IEventConsumer)
-            Dim map As Dictionary(Of IEventProducer, List(Of IEventConsumer)) = CurrentMap()
-            If map.ContainsKey(producer) Then Return map(producer)
-            Return New List(Of IEventConsumer)
-        End Function
-
-        Private Shared Function CurrentMap() As Dictionary(Of IEventProducer, List(Of IEventConsumer))
-            Dim ctx As System.Web.HttpContext = System.Web.HttpContext.Current
-            If ctx Is Nothing Then Return Consumers
-            Dim map As Dictionary(Of IEventProducer, List(Of IEventConsumer)) = TryCast(ctx.Items("BaseClasses.EventConsumers"), Dictionary(Of IEventProducer, List(Of IEventConsumer)))
-            If map Is Nothing Then
-                map = New Dictionary(Of IEventProducer, List(Of IEventConsumer))
-                ctx.Items("BaseClasses.EventConsumers") = map
-            End If
-            Return map
-        End Function
     End Class
 
     ''' <summary>The application class behind Global.asax.</summary>

@@ -437,10 +437,6 @@ Namespace BaseClasses.Web.UI.WebControls
             _dirty = True
         End Sub
 
-        Friend Sub OnApplicationEvent(ByVal args As ApplicationEventArgs)
-            If FilterState() <> TryCast(ViewState("FilterState"), String) Then Requery()
-        End Sub
-
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
             MyBase.OnLoad(e)
             If Page.IsPostBack AndAlso ViewState("FilterState") IsNot Nothing AndAlso FilterState() <> CStr(ViewState("FilterState")) Then Requery()

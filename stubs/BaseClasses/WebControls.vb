@@ -681,15 +681,6 @@ Namespace BaseClasses.Web.UI.WebControls
                 Return MiscUtils.FindAll(Of System.Web.UI.WebControls.TextBox)(Me, False).FirstOrDefault()
             End Get
         End Property
-
-        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-            MyBase.OnLoad(e)
-            If Page.IsPostBack AndAlso Box IsNot Nothing Then
-                For Each c As IEventConsumer In ApplicationEventArgs.GetConsumers(Me)
-                    If TypeOf c Is TableControl Then CType(c, TableControl).OnApplicationEvent(New ApplicationEventArgs("Search", Me))
-                Next
-            End If
-        End Sub
     End Class
 
     ''' <summary>One element of a table's paging, by the end of its ID: FirstPage, PreviousPage, NextPage, LastPage,
