@@ -47,4 +47,8 @@ mkdir -p "$TMPDIR"
 nohup fastcgi-mono-server4 /applications=/:"$root"/ /socket=tcp:127.0.0.1:$((port + 1)) > "$run/mono.log" 2>&1 &
 echo $! > "$run/mono.pid"
 nginx -c "$run/nginx.conf"
-echo "http://127.0.0.1:$port/"
+# The site has no start page of its own: each part's first page.
+for page in 001_ZenvoVo/src/UI/ShowRecruitingCurrentOpeningsTablePage.aspx 002_SeldeTia/src/UI/ShowIssueTablePage.aspx \
+    003_CyveNia/src/UI/ShowCustomerTablePage.aspx 004_GalveTor/src/UI/ShowInventoryOnhandTablePage.aspx; do
+  echo "http://127.0.0.1:$port/$page"
+done

@@ -502,8 +502,13 @@ Namespace BaseClasses.Web.UI.WebControls
                 Case "PageSize"
                     Dim n As Integer
                     For Each pc As PagingControl In MiscUtils.FindAll(Of PagingControl)(Me, True)
+                        If pc.Role <> "PageSize" Then Continue For
+                        ' Only the page-size box's own validators are checked; one that fails keeps the page as it was.
+                        Dim checks As List(Of System.Web.UI.WebControls.BaseValidator) = MiscUtils.FindAll(Of System.Web.UI.WebControls.BaseValidator)(pc, False)
+                        checks.ForEach(Sub(v) v.Validate())
+                        If checks.Any(Function(v) Not v.IsValid) Then Return
                         Dim box As System.Web.UI.WebControls.TextBox = MiscUtils.FindAll(Of System.Web.UI.WebControls.TextBox)(pc, False).FirstOrDefault()
-                        If pc.Role = "PageSize" AndAlso box IsNot Nothing AndAlso Integer.TryParse(box.Text.Trim(), n) AndAlso n >= 1 Then
+                        If box IsNot Nothing AndAlso Integer.TryParse(box.Text.Trim(), n) AndAlso n >= 1 Then
                             ViewState("PageSize") = n
                             PageIndex = 0
                         End If
@@ -565,22 +570,25 @@ Namespace BaseClasses.Web.UI.WebControls
         Friend Sub SaveRows()
             Page.Validate()
             If Not Page.IsValid Then Return
-            Try
-                WriteRows()
-            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is Mono.Data.Sqlite.SqliteException
-                CType(Page, BasePage).ShowError(ex.Message)
-                Return
-            End Try
+            Using save As New BaseClasses.Data.SqlProvider.SaveTransaction()
+                Try
+                    WriteRows()
+                    save.Commit()
+                Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is Mono.Data.Sqlite.SqliteException
+                    CType(Page, BasePage).ShowError(ex.Message)
+                    Return
+                End Try
+            End Using
             _dirty = True
         End Sub
 
-        ''' <summary>Saves the edited rows; a blank new row is skipped. Rows of a child table get the parent's key.</summary>
+        ''' <summary>Saves the edited rows; a blank new row is skipped. Rows of a child table get the parent's key. The rows
+        ''' keep their keys: a new row stays new until a save that is committed binds the rows afresh.</summary>
         Friend Sub WriteRows()
             If Not IsEditable Then Return
             Dim parent As RecordControl = ParentControl()
             Dim childCol As BaseColumn = Nothing, parentCol As BaseColumn = Nothing
             If parent IsNot Nothing Then childCol = ParentLink(parent, parentCol)
-            Dim rowKeys As List(Of String) = Keys
             For Each rc As RecordControl In Rows()
                 Dim rec As BaseRecord = RecordOfRow(rc)
                 If rec Is Nothing Then Continue For
@@ -591,10 +599,7 @@ Namespace BaseClasses.Web.UI.WebControls
                     If prec IsNot Nothing Then rec.SetValue(prec.GetValue(parentCol), childCol)
                 End If
                 rec.Save()
-                Dim i As Integer = RowIndex(rc)
-                If i >= 0 AndAlso i < rowKeys.Count Then rowKeys(i) = rec.GetID().ToString()
             Next
-            Keys = rowKeys
         End Sub
     End Class
 

@@ -119,7 +119,7 @@ Namespace BaseClasses.Data.SqlProvider
                 sql &= " LIMIT " & pageSize & " OFFSET " & (CLng(Math.Max(0, pageIndex - BaseTable.MIN_PAGE_NUMBER)) * pageSize)
             End If
             Dim rows As New List(Of Object())
-            Using con As SqliteConnection = Open(), cmd As SqliteCommand = Command(con, sql, params), r As SqliteDataReader = cmd.ExecuteReader()
+            Using use As New Lease(Me), cmd As SqliteCommand = Command(use.Con, sql, params), r As SqliteDataReader = cmd.ExecuteReader()
                 While r.Read()
                     Dim row(r.FieldCount - 1) As Object
                     For i As Integer = 0 To r.FieldCount - 1
@@ -144,7 +144,7 @@ Namespace BaseClasses.Data.SqlProvider
             Dim params As New List(Of Object)
             Dim from As String = Nothing
             Dim where As String = WhereClause(table, filter, params, from)
-            Using con As SqliteConnection = Open(), cmd As SqliteCommand = Command(con, "SELECT COUNT(*) FROM " & from & where, params)
+            Using use As New Lease(Me), cmd As SqliteCommand = Command(use.Con, "SELECT COUNT(*) FROM " & from & where, params)
                 Return Convert.ToInt64(cmd.ExecuteScalar())
             End Using
         End Function
@@ -159,7 +159,7 @@ Namespace BaseClasses.Data.SqlProvider
             End If
             ' The alias is kept so that given SQL naming alias.column still applies.
             Dim sql As String = "DELETE FROM " & Q(td.TableName) & " WHERE rowid IN (SELECT " & Q(td.TableAliasName) & ".rowid FROM " & Q(td.TableName) & " AS " & Q(td.TableAliasName) & where & ")"
-            Using con As SqliteConnection = Open(), cmd As SqliteCommand = Command(con, sql, params)
+            Using use As New Lease(Me), cmd As SqliteCommand = Command(use.Con, sql, params)
                 cmd.ExecuteNonQuery()
             End Using
         End Sub
@@ -178,12 +178,12 @@ Namespace BaseClasses.Data.SqlProvider
                 params.Add(rec.Values(c.Index))
             Next
             Dim sql As String = "INSERT INTO " & Q(td.TableName) & " (" & String.Join(", ", names.ToArray()) & ") VALUES (" & String.Join(", ", marks.ToArray()) & ")"
-            Using con As SqliteConnection = Open()
-                Using cmd As SqliteCommand = Command(con, sql, params)
+            Using use As New Lease(Me)
+                Using cmd As SqliteCommand = Command(use.Con, sql, params)
                     cmd.ExecuteNonQuery()
                 End Using
                 If identity IsNot Nothing Then
-                    Using cmd As New SqliteCommand("SELECT last_insert_rowid()", con)
+                    Using cmd As New SqliteCommand("SELECT last_insert_rowid()", use.Con)
                         rec.Values(identity.Index) = Convert.ToInt64(cmd.ExecuteScalar())
                     End Using
                 End If
@@ -205,9 +205,61 @@ Namespace BaseClasses.Data.SqlProvider
             Next
             If conds.Count = 0 Then Throw New InvalidOperationException("A record of " & td.TableName & " has no key and cannot be updated.")
             Dim sql As String = "UPDATE " & Q(td.TableName) & " SET " & String.Join(", ", sets.ToArray()) & " WHERE " & String.Join(" AND ", conds.ToArray())
-            Using con As SqliteConnection = Open(), cmd As SqliteCommand = Command(con, sql, params)
+            Using use As New Lease(Me), cmd As SqliteCommand = Command(use.Con, sql, params)
                 cmd.ExecuteNonQuery()
             End Using
+        End Sub
+    End Class
+
+    ''' <summary>One transaction on one connection for every statement run while it is open, so that a save stores all
+    ''' of its rows or none. Disposed without Commit, it rolls back.</summary>
+    Friend NotInheritable Class SaveTransaction
+        Implements IDisposable
+
+        <ThreadStatic()> Private Shared _current As SaveTransaction
+        Private _con As SqliteConnection
+        Private _tx As SqliteTransaction
+
+        Friend Sub New()
+            _current = Me
+        End Sub
+
+        ''' <summary>The open transaction's connection, begun by its first statement; Nothing outside a transaction.</summary>
+        Friend Shared Function Connection(ByVal adapter As MicrosoftDynamicSQLAdapter) As SqliteConnection
+            Dim t As SaveTransaction = _current
+            If t Is Nothing Then Return Nothing
+            If t._con Is Nothing Then
+                t._con = adapter.Open()
+                t._tx = t._con.BeginTransaction()
+            End If
+            Return t._con
+        End Function
+
+        Friend Sub Commit()
+            If _tx IsNot Nothing Then _tx.Commit()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _current = Nothing
+            If _con IsNot Nothing Then _con.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>A statement's connection: the open save transaction's, else its own, closed after the statement.</summary>
+    Friend NotInheritable Class Lease
+        Implements IDisposable
+
+        Friend ReadOnly Con As SqliteConnection
+        Private ReadOnly _own As Boolean
+
+        Friend Sub New(ByVal adapter As MicrosoftDynamicSQLAdapter)
+            Con = SaveTransaction.Connection(adapter)
+            _own = Con Is Nothing
+            If _own Then Con = adapter.Open()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If _own Then Con.Dispose()
         End Sub
     End Class
 

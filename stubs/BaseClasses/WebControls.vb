@@ -234,21 +234,25 @@ Namespace BaseClasses.Web.UI.WebControls
             End If
         End Sub
 
-        ''' <summary>Validates the page, saves its record controls and their child tables, then goes back.</summary>
+        ''' <summary>Validates the page, saves its record controls and their child tables in one transaction, then goes
+        ''' back; a save the database refuses stores nothing and keeps the page as typed.</summary>
         Sub SavePage(ByVal page As BasePage)
             page.Validate()
             If Not page.IsValid Then Return
-            Try
-                For Each rc As RecordControl In MiscUtils.FindAll(Of RecordControl)(page, True)
-                    rc.SaveData()
-                Next
-                For Each tc As TableControl In MiscUtils.FindAll(Of TableControl)(page, False)
-                    If tc.IsEditable Then tc.WriteRows()
-                Next
-            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is Mono.Data.Sqlite.SqliteException OrElse TypeOf ex Is ArgumentException
-                page.ShowError(ex.Message)
-                Return
-            End Try
+            Using save As New BaseClasses.Data.SqlProvider.SaveTransaction()
+                Try
+                    For Each rc As RecordControl In MiscUtils.FindAll(Of RecordControl)(page, True)
+                        rc.SaveData()
+                    Next
+                    For Each tc As TableControl In MiscUtils.FindAll(Of TableControl)(page, False)
+                        If tc.IsEditable Then tc.WriteRows()
+                    Next
+                    save.Commit()
+                Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is Mono.Data.Sqlite.SqliteException OrElse TypeOf ex Is ArgumentException
+                    page.ShowError(ex.Message)
+                    Return
+                End Try
+            End Using
             page.GoBack()
         End Sub
     End Module
@@ -275,7 +279,9 @@ Namespace BaseClasses.Web.UI.WebControls
             If col.MaxLength > 0 AndAlso TextMode <> System.Web.UI.WebControls.TextBoxMode.MultiLine Then MaxLength = col.MaxLength
         End Sub
 
+        ''' <summary>A password box is never filled from the record, so one left empty keeps the stored password.</summary>
         Private Sub ReadValue(ByVal rec As BaseRecord, ByVal col As BaseColumn) Implements IFieldControl.ReadValue
+            If TextMode = System.Web.UI.WebControls.TextBoxMode.Password AndAlso Text = "" Then Return
             rec.SetString(Text, col)
         End Sub
     End Class

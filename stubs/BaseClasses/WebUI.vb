@@ -47,8 +47,8 @@ Namespace BaseClasses.Web.UI
             Return h
         End Function
 
-        ''' <summary>Goes back to the page the user came from, or to the site's start.</summary>
-        Public Sub GoBack()
+        ''' <summary>Goes back to the page the user came from; with none, to the fallback, else this page afresh.</summary>
+        Public Sub GoBack(Optional ByVal fallback As String = Nothing)
             Dim target As String = Nothing
             If Session IsNot Nothing Then
                 Dim h As List(Of String) = History()
@@ -57,8 +57,7 @@ Namespace BaseClasses.Web.UI
                 If i > 0 Then target = h(i - 1)
                 If i < h.Count Then h.RemoveRange(i, h.Count - i)
             End If
-            ' With nowhere to go back to, the page opens afresh.
-            If target Is Nothing Then target = Request.RawUrl
+            If target Is Nothing Then target = If(fallback, Request.RawUrl)
             Response.Redirect(target, False)
             Context.ApplicationInstance.CompleteRequest()
         End Sub
@@ -78,8 +77,23 @@ Namespace BaseClasses.Web.UI
         Inherits System.Web.UI.UserControl
     End Class
 
+    ''' <summary>A menu of items (user controls with a RedirectUrl), each with a highlighted twin whose ID adds "Hilited".</summary>
     Public Class BaseMenuControl
         Inherits BaseUserControl
+
+        ''' <summary>The item that leads to the page shown stands in its highlighted form, every other item plain.</summary>
+        Protected Overrides Sub OnPreRender(ByVal e As EventArgs)
+            MyBase.OnPreRender(e)
+            Dim here As String = IO.Path.GetFileName(Request.Path)
+            For Each item As UserControl In Utils.MiscUtils.FindAll(Of UserControl)(Me, False)
+                Dim twin As Control = Utils.MiscUtils.FindControlRecursively(Me, item.ID & "Hilited")
+                Dim url As String = item.Attributes("RedirectUrl")
+                If twin Is Nothing OrElse url Is Nothing Then Continue For
+                Dim current As Boolean = String.Equals(IO.Path.GetFileName(url.Split("?"c)(0)), here, StringComparison.OrdinalIgnoreCase)
+                item.Visible = Not current
+                twin.Visible = current
+            Next
+        End Sub
     End Class
 
 End Namespace

@@ -30,6 +30,26 @@ Namespace CyveNiaTests
         End Sub
 
         <Fact>
+        Public Sub RefusedSaveStoresNothingAndTheCorrectedSaveStoresTheCustomerWithItsRowOnce()
+            Dim b As New Browser()
+            Dim cust As String = Code("C"), taken As String = Code("E"), eq As String = Code("E")
+            SiteSql("INSERT INTO Equipment (EquipmentCode) VALUES (@p0)", taken)
+            b.Open(UI & "ShowCustomerTablePage.aspx")
+            b.Click("CustomerNewButton")
+            b.Click("EquipmentAddButton", Changes("CustomerCode", cust, "CustomerTitle", "Acme " & cust))
+            b.Click("SaveButton", Changes(b.RowFields("EquipmentCode")(0), taken, b.RowFields("Description")(0), "Pump " & eq))
+            Assert.Contains("UNIQUE constraint failed", b.Html)
+            Assert.Contains("Acme " & cust, b.Html)
+            Assert.Equal(0L, SiteSql("SELECT COUNT(*) FROM Customer WHERE CustomerCode = @p0", cust))
+
+            b.Click("SaveButton", Changes(b.RowFields("EquipmentCode")(0), eq))
+            Assert.Contains("ShowCustomerTablePage.aspx", b.Url)
+            Assert.Equal(1L, SiteSql("SELECT COUNT(*) FROM Customer WHERE CustomerCode = @p0", cust))
+            Assert.Equal(cust, SiteSql("SELECT CustomerCode FROM Equipment WHERE EquipmentCode = @p0", eq))
+            Assert.Equal(1L, SiteSql("SELECT COUNT(*) FROM Equipment WHERE Description = @p0", "Pump " & eq))
+        End Sub
+
+        <Fact>
         Public Sub EquipmentIsAddedWithARequestThenEditedAndShown()
             Dim b As New Browser()
             Dim eq As String = Code("E")

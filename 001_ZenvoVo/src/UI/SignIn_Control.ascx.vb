@@ -68,7 +68,7 @@ Public Class SignIn_Control
             Response.Redirect(back, False)
             Context.ApplicationInstance.CompleteRequest()
         Else
-            CType(Page, BaseClasses.Web.UI.BasePage).GoBack()
+            CType(Page, BaseClasses.Web.UI.BasePage).GoBack("ShowRecruitingCurrentOpeningsTablePage.aspx")
         End If
     End Sub
 
