@@ -530,6 +530,11 @@ Namespace BaseClasses.Web.UI.WebControls
             Next
             records.Add(CType(GetTableObject(), PrimaryKeyTable).CreateRecord())
             rowKeys.Add("")
+            ShowRows(records, rowKeys)
+        End Sub
+
+        ''' <summary>Binds the given records as the rows, without querying.</summary>
+        Private Sub ShowRows(ByVal records As ArrayList, ByVal rowKeys As List(Of String))
             _rowRecords.Clear()
             For i As Integer = 0 To records.Count - 1
                 _rowRecords(i) = CType(records(i), BaseRecord)
@@ -539,18 +544,28 @@ Namespace BaseClasses.Web.UI.WebControls
             Repeater.DataBind()
         End Sub
 
-        ''' <summary>Deletes the selected rows' records.</summary>
+        ''' <summary>Deletes the selected rows' records. While the table holds unsaved rows, the other rows stay as typed;
+        ''' else the table is queried afresh.</summary>
         Friend Sub DeleteSelected()
             Dim sel As List(Of RecordControl) = SelectedRows()
             If sel.Count = 0 Then
                 CType(Page, BasePage).ShowError("Select a record first.")
                 Return
             End If
-            For Each rc As RecordControl In sel
+            Dim records As New ArrayList(), rowKeys As New List(Of String), unsaved As Boolean = False
+            For Each rc As RecordControl In Rows()
                 Dim rec As BaseRecord = RecordOfRow(rc)
-                If rec IsNot Nothing Then rec.Delete()
+                If rec Is Nothing Then Continue For
+                If sel.Contains(rc) Then
+                    rec.Delete()
+                    Continue For
+                End If
+                unsaved = unsaved OrElse rec.IsNew
+                rc.ReadFields(rec)
+                records.Add(rec)
+                rowKeys.Add(KeyOfRow(rc))
             Next
-            _dirty = True
+            If unsaved Then ShowRows(records, rowKeys) Else _dirty = True
         End Sub
 
         ''' <summary>Sends the filtered rows as a CSV download.</summary>

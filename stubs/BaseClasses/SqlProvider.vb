@@ -131,9 +131,11 @@ Namespace BaseClasses.Data.SqlProvider
             Return rows
         End Function
 
-        ''' <summary>Reads a value as stored, without the provider's own conversion of declared types.</summary>
+        ''' <summary>Reads a value as stored, without the provider's own conversion of declared types (it reads a REAL
+        ''' column as a Single, which loses digits).</summary>
         Private Shared Function RawValue(ByVal r As SqliteDataReader, ByVal i As Integer) As Object
             Try
+                If r.GetFieldType(i) Is GetType(Single) Then Return r.GetDouble(i)
                 Return r.GetValue(i)
             Catch ex As FormatException
                 Return r.GetString(i)

@@ -15,7 +15,7 @@ Namespace CyveNiaTests
             b.Open(UI & "ShowCustomerTablePage.aspx")
             b.Click("CustomerNewButton")
             Assert.Contains("AddCustomerPage.aspx", b.Url)
-            b.Click("SaveButton", Changes("CustomerCode", cust, "CustomerTitle", "Acme " & cust, "CreditLimit", "1500"))
+            b.Click("SaveButton", Changes("CustomerCode", cust, "CustomerTitle", "Acme " & cust, "CreditLimit", "1500.35"))
             Assert.Contains("ShowCustomerTablePage.aspx", b.Url)
             b.Click("CustomerSearchButton", Changes("CustomerSearchAreaTextBox", cust))
             Assert.Contains("Acme " & cust, b.Html)
@@ -26,6 +26,7 @@ Namespace CyveNiaTests
 
             b.Open(UI & "ShowCustomerPage.aspx?Key=" & cust)
             Assert.Contains("Acme " & cust, b.Html)
+            Assert.Contains(">1500.35<", b.Html)
             Assert.Contains("Pump " & eq, b.Html)
         End Sub
 
@@ -47,6 +48,28 @@ Namespace CyveNiaTests
             Assert.Equal(1L, SiteSql("SELECT COUNT(*) FROM Customer WHERE CustomerCode = @p0", cust))
             Assert.Equal(cust, SiteSql("SELECT CustomerCode FROM Equipment WHERE EquipmentCode = @p0", eq))
             Assert.Equal(1L, SiteSql("SELECT COUNT(*) FROM Equipment WHERE Description = @p0", "Pump " & eq))
+        End Sub
+
+        <Fact>
+        Public Sub RefusedRequestIsMendedByDeletingTheRowThatRepeatsABreakdownAndTheOtherRowStays()
+            Dim b As New Browser()
+            Dim title As String = Code("Leak ")
+            b.Open(UI & "ShowMaintenanceMandatoryRequestTablePage.aspx")
+            b.Click("MaintenanceMandatoryRequestNewButton")
+            b.Click("MaintenanceMandatoryRequestBreakdownAddButton")
+            b.Click("MaintenanceMandatoryRequestBreakdownAddButton", Changes(b.RowFields("BreakdownCode")(0), "ELEC", b.RowFields("Explanation")(0), "Fuse"))
+            b.Click("SaveButton", Changes("RequestTitle", title, "TypeCode", "CORR", "Priority", "High", "RequestDate", "7/8/2024",
+                                          b.RowFields("BreakdownCode")(1), "ELEC"))
+            Assert.Contains("UNIQUE constraint failed", b.Html)
+            Assert.Equal(0L, SiteSql("SELECT COUNT(*) FROM MaintenanceMandatoryRequest WHERE RequestTitle = @p0", title))
+
+            b.Click("MaintenanceMandatoryRequestBreakdownDeleteButton", Changes(b.RowFields("MaintenanceMandatoryRequestBreakdownRecordRowSelection")(1), "on"))
+            Assert.Equal(1, b.RowFields("BreakdownCode").Count)
+            Assert.Equal("Fuse", b.FormFields()(b.RowFields("Explanation")(0)))
+            b.Click("SaveButton")
+            Assert.Contains("ShowMaintenanceMandatoryRequestTablePage.aspx", b.Url)
+            Assert.Equal(1L, SiteSql("SELECT COUNT(*) FROM MaintenanceMandatoryRequest WHERE RequestTitle = @p0", title))
+            Assert.Equal("Fuse", SiteSql("SELECT b.Explanation FROM MaintenanceMandatoryRequestBreakdown b JOIN MaintenanceMandatoryRequest r ON r.RequestID = b.RequestID WHERE r.RequestTitle = @p0 AND b.BreakdownCode = 'ELEC'", title))
         End Sub
 
         <Fact>
