@@ -165,7 +165,7 @@ Namespace ZenvoVoTests
         End Sub
 
         <Fact>
-        Public Sub ApplicantSignsInEditsOnlyTheirOwnRecordAndSignsOut()
+        Public Sub ApplicantSignsInEditsOnlyTheirOwnRecordKeepingThePasswordUnlessANewOneIsTypedAndSignsOut()
             Dim b As New Browser()
             Dim n As String = Code("Z")
             Dim other As String = AddApplicant(b, n & " Other")
@@ -187,6 +187,16 @@ Namespace ZenvoVoTests
             b.Open(P & "ShowApplicantTablePage.aspx")
             b.Click("ApplicantSearchButton", Changes("ApplicantSearchAreaTextBox", n & " Owner"))
             Assert.Contains(n & " Owner", b.Html)
+            b.Open(P & "EditApplicantPage.aspx")
+            b.Open(P & "SignIn.aspx")
+            b.Click("OKButton", Changes("UserName", n & "@example.com", "Password", "pw" & n))
+            Assert.Equal(n & " Owner", b.FormFields()("FullName"))
+            b.Click("SaveButton", Changes("CellPhone", "555", "Password", "new" & n))
+            b.Open(P & "SignOut.aspx")
+            Dim fresh As New Browser()
+            fresh.Open(P & "SignIn.aspx")
+            fresh.Click("OKButton", Changes("UserName", n & "@example.com", "Password", "new" & n))
+            Assert.Contains("ShowRecruitingCurrentOpeningsTablePage.aspx", fresh.Url)
         End Sub
 
         <Fact>
