@@ -121,7 +121,8 @@ Namespace ZenvoVoTests
             b.Open(P & "ShowRecruitingQualificationPage.aspx?Key=" & q)
             Assert.Contains(q & " Applicant", b.Html)
             Assert.Contains("certified", b.Html)
-            b.Open(P & "EditRecruitingQualificationPage.aspx?Key=" & q)
+            b.Click("ApplicantQualificationNewButton")
+            Assert.Contains("EditRecruitingQualificationPage.aspx?Key=" & q, b.Url)
             Assert.Equal("certified", b.FormFields()(b.RowFields("Explanations")(0)))
         End Sub
 
