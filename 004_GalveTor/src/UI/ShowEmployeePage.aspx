@@ -91,8 +91,8 @@
       <tr><th>Date11</th><th>Date21</th><th><BaseClasses:FieldSortControl ID="EducationLabel1" runat="server" Column="Education"><BaseClasses:LinkButton ID="EducationLabel1Button" runat="server" Text="Education" /></BaseClasses:FieldSortControl></th><th><BaseClasses:Literal ID="ExplanationLabel1" runat="server" Text="Explanation" /></th></tr>
       <BaseClasses:RecordRepeater ID="EmployeeEducationTableControlRecordRepeater0" runat="server"><ItemTemplate>
         <Sel:EmployeeEducationTableControlRecordControl ID="EmployeeEducationTableControlRecordControl" runat="server"><tr>
-          <td><BaseClasses:FieldValueLiteral ID="Date11" runat="server" /></td>
-          <td><BaseClasses:FieldValueLiteral ID="Date21" runat="server" /></td>
+          <td><BaseClasses:FieldValueLiteral ID="Date11" runat="server" Column="Date1" /></td>
+          <td><BaseClasses:FieldValueLiteral ID="Date21" runat="server" Column="Date2" /></td>
           <td><BaseClasses:FieldValueLiteral ID="Education" runat="server" /></td>
           <td><BaseClasses:FieldValueLiteral ID="Explanation3" runat="server" Column="Explanation" /></td>
         </tr></Sel:EmployeeEducationTableControlRecordControl>
