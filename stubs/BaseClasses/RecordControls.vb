@@ -412,6 +412,8 @@ Namespace BaseClasses.Web.UI.WebControls
             Dim filter As BaseFilter = CurrentFilter()
             Dim total As Long = t.GetRecordListCount(filter, Nothing)
             Dim size As Integer = Math.Max(1, PageSize)
+            ' A table with no control that moves to another page lists all its rows.
+            If Not MiscUtils.FindAll(Of PagingControl)(Me, True).Any(Function(pc) pc.Role = "NextPage" OrElse pc.Role = "LastPage") Then size = BaseTable.MAX_BATCH_SIZE
             Dim last As Integer = CInt(Math.Max(0, Math.Ceiling(total / size) - 1))
             If PageIndex > last Then PageIndex = last
             If PageIndex < 0 Then PageIndex = 0

@@ -98,10 +98,14 @@ Namespace GalveTorTests
             Assert.Contains("EditCustomerPage.aspx?Key=" & c, b.Url)
             b.Click("CustomerTaskAddButton")
             b.Click("SaveButton", Changes("CustomerType", "Retail", b.RowFields("TaskDescription")(0), "Call " & c, b.RowFields("TaskDate")(0), "2024-04-01"))
+            For i As Integer = 1 To 10
+                SiteSql("INSERT INTO [CustomerTask] ([CustomerCode], [TaskDescription]) VALUES (@p0, @p1)", c, "Later " & c & "-" & i)
+            Next
             b.Open(UI & "ShowCustomerPage.aspx?Key=" & c)
             Assert.Contains("Acme " & c, b.Html)
             Assert.Contains("Retail", b.Html)
             Assert.Contains("Call " & c, b.Html)
+            Assert.Contains(">Later " & c & "-10<", b.Html)
             b.Open(UI & "ShowCustomerTablePage.aspx")
             b.Click("CustomerSearchButton", Changes("CustomerSearchAreaTextBox", c))
             b.Click("CustomerDeleteButton", Changes(b.RowFields("CustomerRecordRowSelection")(0), "on"))
