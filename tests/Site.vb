@@ -27,11 +27,11 @@ Public Class Browser
         If changes IsNot Nothing Then
             For Each kv As KeyValuePair(Of String, String) In changes
                 Dim key As String = FieldName(kv.Key)
-                Dim radio As Match = Regex.Match(Html, "<input[^>]*type=""radio""[^>]*name=""" & Regex.Escape(key) & """[^>]*>")
+                Dim radio As Match = Regex.Match(Html, "<input[^>]*type=""radio""[^>]*(name|value)=""" & Regex.Escape(key) & """[^>]*>")
                 If kv.Value Is Nothing Then
                     fields.Remove(key)
                 ElseIf kv.Value = "on" AndAlso radio.Success Then
-                    fields(key) = Attr(radio.Value, "value")
+                    fields(Attr(radio.Value, "name")) = Attr(radio.Value, "value")
                 Else
                     fields(key) = kv.Value
                 End If
@@ -54,12 +54,12 @@ Public Class Browser
     End Function
 
     ''' <summary>The full form name of a control whose name ends with the given ID (e.g. "IssueSaveButton"; a
-    ''' ThemeButton's ID finds its inner button).</summary>
+    ''' ThemeButton's ID finds its inner button, and a row's selection radio is found by the ID it posts).</summary>
     Public Function FieldName(ByVal id As String) As String
         If id.StartsWith("__") Then Return id
         Dim names As New List(Of String)
-        For Each m As Match In Regex.Matches(Html, "name=""([^""]+)""")
-            names.Add(m.Groups(1).Value)
+        For Each m As Match In Regex.Matches(Html, "name=""([^""]+)""|type=""radio""[^>]*value=""([^""]+)""")
+            names.Add(If(m.Groups(2).Success, m.Groups(2).Value, m.Groups(1).Value))
         Next
         For Each m As Match In Regex.Matches(Html, "__doPostBack\(&#39;([^&]+)&#39;|__doPostBack\('([^']+)'")
             names.Add(If(m.Groups(1).Success, m.Groups(1).Value, m.Groups(2).Value))
@@ -74,7 +74,7 @@ Public Class Browser
 
     ''' <summary>The full names of the table rows' fields (or row buttons) with this ID, in row order.</summary>
     Public Function RowFields(ByVal id As String) As List(Of String)
-        Return Regex.Matches(Html, "name=""([^""]*Repeater[^""]*\$" & Regex.Escape(id) & ")""").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).Distinct().ToList()
+        Return Regex.Matches(Html, "(?:name|value)=""([^""]*Repeater[^""]*\$" & Regex.Escape(id) & ")""").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).Distinct().ToList()
     End Function
 
     ''' <summary>The form's current fields: inputs, checked boxes, selected options and text areas.</summary>

@@ -508,9 +508,35 @@ Namespace BaseClasses.Web.UI.WebControls
         End Property
     End Class
 
-    ''' <summary>Marks a row; the table control uses it to tell which rows are selected.</summary>
+    ''' <summary>Marks a row; the table control uses it to tell which row is selected. The rows of one table share one
+    ''' group, so that one row at a time is selected: each posts its own ID under the table's name.</summary>
     Public Class TableControlRadioButton
         Inherits System.Web.UI.WebControls.RadioButton
+        Implements IPostBackDataHandler
+
+        Private ReadOnly Property Group() As String
+            Get
+                Dim tc As TableControl = MiscUtils.FindAncestor(Of TableControl)(Me)
+                Return If(tc Is Nothing, UniqueID, tc.UniqueID & "$RowSelection")
+            End Get
+        End Property
+
+        Protected Overrides Sub OnPreRender(ByVal e As EventArgs)
+            MyBase.OnPreRender(e)
+            If Page IsNot Nothing Then Page.RegisterRequiresPostBack(Me)
+        End Sub
+
+        Protected Overrides Sub Render(ByVal writer As HtmlTextWriter)
+            writer.Write("<input type=""radio"" id=""" & ClientID & """ name=""" & Group & """ value=""" & UniqueID & """" & If(Checked, " checked=""checked""", "") & " />")
+        End Sub
+
+        Private Function LoadPostData(ByVal postDataKey As String, ByVal postCollection As System.Collections.Specialized.NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
+            Checked = postCollection(Group) = UniqueID
+            Return False
+        End Function
+
+        Private Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
+        End Sub
     End Class
 #End Region
 

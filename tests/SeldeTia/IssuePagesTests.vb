@@ -159,15 +159,17 @@ Namespace SeldeTiaTests
         End Sub
 
         <Fact>
-        Public Sub ListEditButtonNeedsASelectedRow()
+        Public Sub ListEditButtonNeedsASelectedRowAndOpensTheOneSelectedLast()
             Dim b As New Browser()
             Dim m As String = Marker()
-            AddIssue(b, m, "Low")
+            AddIssue(b, m & " a", "Low")
+            AddIssue(b, m & " b", "Low")
             Search(b, m)
             b.Click("IssueEditButton")
             Assert.Contains("Select a record first.", b.Html)
-            b.Click("IssueEditButton", New Dictionary(Of String, String) From {{"IssueRecordRowSelection", "on"}})
-            Assert.Contains("EditIssuePage.aspx?Key=" & IssueId(m), b.Url)
+            Dim rows As List(Of String) = b.RowFields("IssueRecordRowSelection")
+            b.Click("IssueEditButton", Changes(rows(0), "on", rows(1), "on"))
+            Assert.Contains("EditIssuePage.aspx?Key=" & IssueId(m & " b"), b.Url)
         End Sub
 
         <Fact>
