@@ -522,18 +522,25 @@ Namespace BaseClasses.Web.UI.WebControls
 
         ''' <summary>Adds a blank row; the rows shown keep what the user typed, unsaved until Save.</summary>
         Friend Sub AddRow()
-            Dim records As New ArrayList()
-            Dim rowKeys As List(Of String) = Keys
-            For Each rc As RecordControl In Rows()
-                Dim rec As BaseRecord = RecordOfRow(rc)
-                If rec Is Nothing Then Continue For
-                rc.ReadFields(rec)
-                records.Add(rec)
-            Next
+            Dim rowKeys As New List(Of String)
+            Dim records As ArrayList = TypedRows(New List(Of RecordControl), rowKeys)
             records.Add(CType(GetTableObject(), PrimaryKeyTable).CreateRecord())
             rowKeys.Add("")
             ShowRows(records, rowKeys)
         End Sub
+
+        ''' <summary>The rows' records holding what the user typed, less the rows left out; their keys go into rowKeys.</summary>
+        Private Function TypedRows(ByVal leftOut As List(Of RecordControl), ByVal rowKeys As List(Of String)) As ArrayList
+            Dim records As New ArrayList()
+            For Each rc As RecordControl In Rows()
+                Dim rec As BaseRecord = RecordOfRow(rc)
+                If rec Is Nothing OrElse leftOut.Contains(rc) Then Continue For
+                rc.ReadFields(rec)
+                records.Add(rec)
+                rowKeys.Add(KeyOfRow(rc))
+            Next
+            Return records
+        End Function
 
         ''' <summary>Binds the given records as the rows, without querying.</summary>
         Private Sub ShowRows(ByVal records As ArrayList, ByVal rowKeys As List(Of String))
@@ -554,20 +561,13 @@ Namespace BaseClasses.Web.UI.WebControls
                 CType(Page, BasePage).ShowError("Select a record first.")
                 Return
             End If
-            Dim records As New ArrayList(), rowKeys As New List(Of String), unsaved As Boolean = False
-            For Each rc As RecordControl In Rows()
+            For Each rc As RecordControl In sel
                 Dim rec As BaseRecord = RecordOfRow(rc)
-                If rec Is Nothing Then Continue For
-                If sel.Contains(rc) Then
-                    rec.Delete()
-                    Continue For
-                End If
-                unsaved = unsaved OrElse rec.IsNew
-                rc.ReadFields(rec)
-                records.Add(rec)
-                rowKeys.Add(KeyOfRow(rc))
+                If rec IsNot Nothing Then rec.Delete()
             Next
-            If unsaved Then ShowRows(records, rowKeys) Else _dirty = True
+            Dim rowKeys As New List(Of String)
+            Dim records As ArrayList = TypedRows(sel, rowKeys)
+            If records.Cast(Of BaseRecord)().Any(Function(r) r.IsNew) Then ShowRows(records, rowKeys) Else _dirty = True
         End Sub
 
         ''' <summary>Sends the filtered rows as a CSV download.</summary>
