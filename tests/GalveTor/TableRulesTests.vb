@@ -97,7 +97,8 @@ Namespace GalveTorTests
             Dim plain As String = NewCode()
             ProductTable.Instance.NewRecord(plain, "No picture", "", "", "", "", "", "", "", "", "", "")
             ProductRevisionTable.Instance.NewRecord(code, "1", "", "", "")
-            Dim where As String = "Product.ProductCode IN ('" & code & "', '" & plain & "') AND ProductRevision.ProductCode = '" & code & "'"
+            ProductRevisionTable.Instance.NewRecord(plain, "1", "", "", "")
+            Dim where As String = "Product.ProductCode IN ('" & code & "', '" & plain & "')"
             Dim rows As ShowProductTablePageRecord() = ShowProductTablePageQuery.GetRecords(where)
             Assert.Equal("Pictured", Assert.Single(rows).ProductName_Product)
         End Sub

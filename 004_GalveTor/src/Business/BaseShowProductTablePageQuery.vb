@@ -87,10 +87,11 @@ Namespace Business
     Protected Overridable Function CreateInnerFilter() As BaseFilter
     
       Dim filters As CompoundFilter = New CompoundFilter(CompoundFilter.CompoundingOperators.And_Operator, Nothing)
-      ' This joins Product.ProductCode to ProductPicture.ProductCode by equality. Both columns are
-      ' looked up by unique name in this query's own definition, so renaming either one in the XML
-      ' breaks the lookup.
+      ' This joins Product.ProductCode to ProductPicture.ProductCode and to ProductRevision.ProductCode
+      ' by equality. The columns are looked up by unique name in this query's own definition, so
+      ' renaming any one in the XML breaks the lookup.
       filters.AddFilter(New ColumnJoinFilter(BaseTable.CreateInstance("GalveTor.Business.ShowProductTablePageQuery, App_Code").TableDefinition.ColumnList.GetByUniqueName("Product.ProductCode"), new IdentifierAliasInfo("Product", Nothing), BaseTable.CreateInstance("GalveTor.Business.ShowProductTablePageQuery, App_Code").TableDefinition.ColumnList.GetByUniqueName("ProductPicture.ProductCode"), new IdentifierAliasInfo("ProductPicture", Nothing), BaseFilter.ComparisonOperator.EqualsTo, False))
+      filters.AddFilter(New ColumnJoinFilter(BaseTable.CreateInstance("GalveTor.Business.ShowProductTablePageQuery, App_Code").TableDefinition.ColumnList.GetByUniqueName("Product.ProductCode"), new IdentifierAliasInfo("Product", Nothing), BaseTable.CreateInstance("GalveTor.Business.ShowProductTablePageQuery, App_Code").TableDefinition.ColumnList.GetByUniqueName("ProductRevision.ProductCode"), new IdentifierAliasInfo("ProductRevision", Nothing), BaseFilter.ComparisonOperator.EqualsTo, False))
       Return filters
     
     End Function
