@@ -664,7 +664,7 @@ Public Class EmployeeListDefinition
       "<canCreateRecords Source=""Database"">N</canCreateRecords>" + _
       "<canEditRecords Source=""Database"">N</canEditRecords>" + _
       "<canDeleteRecords Source=""Database"">N</canDeleteRecords>" + _
-      "<canViewRecords Source=""Database"">N</canViewRecords>" + _
+      "<canViewRecords Source=""Database"">Y</canViewRecords>" + _
       "<AppShortName>GalveTor</AppShortName>" + _
     "</XMLDefinition>"
 
