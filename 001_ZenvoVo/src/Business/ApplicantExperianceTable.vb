@@ -233,8 +233,8 @@ Public Class BaseApplicantExperianceTable
     ''' Returns the first ApplicantExperianceRecord that matches the given where clause, or Nothing.
     ''' </summary>
     Public Shared Function GetRecord(ByVal where As String) As ApplicantExperianceRecord
-        Dim ob As SqlBuilderSortOrder = Nothing
-        Return GetRecord(where, ob)
+        Dim orderBy As SqlBuilderSortOrder = Nothing
+        Return GetRecord(where, orderBy)
     End Function
 
     ''' <summary>

@@ -83,17 +83,16 @@ Namespace Business
 	Public Function GetUserRoles() As String() _
 		Implements IUserIdentityRecord.GetUserRoles
 
-		Dim userId As String
+		Dim userRole As String
 		' A record that carries its own role column yields exactly one role and never queries the
 		' role table.
 		If TypeOf Me Is IUserRoleRecord Then
-			Dim [me] As IUserRoleRecord = CType(Me, IUserRoleRecord)
-			' The role comes from this record's own column; the variable name does not change
-			' that.
-			userId = [me].GetUserRole()
+			Dim roleRecord As IUserRoleRecord = CType(Me, IUserRoleRecord)
+			' The role comes from this record's own column.
+			userRole = roleRecord.GetUserRole()
 			' The bound is zero, so this is a one-element array.
 			Dim onlyOneRole(0) As String
-			onlyOneRole(0) = userId
+			onlyOneRole(0) = userRole
 			Return onlyOneRole
 		End If
 

@@ -250,8 +250,8 @@ Public Class BaseRecruitingCurrentOpeningsDetailTable
 	
     Public Shared Function GetRecord(ByVal where As String) As RecruitingCurrentOpeningsDetailRecord
         ' No sort order is given, so the database decides which matching row comes first.
-        Dim whereClause As SqlBuilderSortOrder = Nothing
-        Return GetRecord(where, whereClause)
+        Dim orderBy As SqlBuilderSortOrder = Nothing
+        Return GetRecord(where, orderBy)
     End Function
 
     Public Shared Function GetRecord(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As RecruitingCurrentOpeningsDetailRecord

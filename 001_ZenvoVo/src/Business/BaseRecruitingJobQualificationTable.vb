@@ -201,8 +201,8 @@ Public Class BaseRecruitingJobQualificationTable
 	
     Public Shared Function GetRecord(ByVal where As String) As RecruitingJobQualificationRecord
         ' No sort order is given, so the database decides which matching row comes first.
-        Dim whereClause As SqlBuilderSortOrder = Nothing
-        Return GetRecord(where, whereClause)
+        Dim orderBy As SqlBuilderSortOrder = Nothing
+        Return GetRecord(where, orderBy)
     End Function
 
     Public Shared Function GetRecord(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As RecruitingJobQualificationRecord

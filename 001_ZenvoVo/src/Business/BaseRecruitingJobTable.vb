@@ -373,13 +373,13 @@ Namespace Business
 			Dim recordList As ArrayList = RecruitingJobTable.Instance.GetRecordList(sqlFilter, orderBy, BaseTable.MIN_PAGE_NUMBER, _
 							BaseTable.MIN_BATCH_SIZE)
 		
-			Dim recordRecord As RecruitingJobRecord = Nothing
+			Dim record As RecruitingJobRecord = Nothing
 			' An empty result returns Nothing rather than raising.
 			If recordList.Count > 0 Then
-				recordRecord = CType(recordList(0), RecruitingJobRecord)
+				record = CType(recordList(0), RecruitingJobRecord)
 			End If
 		  	
-			Return recordRecord
+			Return record
 		
 		End Function
 

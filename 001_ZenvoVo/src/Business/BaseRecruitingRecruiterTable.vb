@@ -316,13 +316,13 @@ Namespace Business
 			Dim recordList As ArrayList = RecruitingRecruiterTable.Instance.GetRecordList(sqlFilter, orderBy, BaseTable.MIN_PAGE_NUMBER, _
 							BaseTable.MIN_BATCH_SIZE)
 		
-			Dim recordRecord As RecruitingRecruiterRecord = Nothing
+			Dim record As RecruitingRecruiterRecord = Nothing
 			' No match returns Nothing instead of raising.
 			If recordList.Count > 0 Then
-				recordRecord = CType(recordList(0), RecruitingRecruiterRecord)
+				record = CType(recordList(0), RecruitingRecruiterRecord)
 			End If
 		  	
-			Return recordRecord
+			Return record
 		
 		End Function
 
