@@ -355,11 +355,11 @@ Namespace UI.Controls.AddRecruitingJobPage
 #Region "Helper Properties"
     
     Public Function GetRecord(ByVal readWrite As Boolean) As ZenvoVo.Business.RecruitingJobRecord
-      Dim c As BaseClasses.IRecord = GetRecordData(readWrite)
-      If c Is Nothing Then
+      Dim record As BaseClasses.IRecord = GetRecordData(readWrite)
+      If record Is Nothing Then
         Return Nothing
       End If
-      Return CType(c, ZenvoVo.Business.RecruitingJobRecord)
+      Return CType(record, ZenvoVo.Business.RecruitingJobRecord)
     End Function
 
     Public Shadows ReadOnly Property Page() As BaseClasses.Web.UI.BasePage

@@ -59,17 +59,17 @@ Public Class ApplicantTableControlRecordControl
         
         ' The result is typed only as IRecord at this point. A record of the wrong type is not
         ' detected until the cast on the return line.
-        Dim c As BaseClasses.IRecord = Me.GetRecordData(readWrite)
+        Dim record As BaseClasses.IRecord = Me.GetRecordData(readWrite)
         ' Callers must handle Nothing: a row with no record data gives Nothing here and raises no
         ' exception.
-        If c Is Nothing Then
+        If record Is Nothing Then
             ' Returning early keeps the cast below from ever being reached with Nothing.
             Return Nothing
         End If
         ' CType on a reference type throws InvalidCastException when the row holds some other
         ' IRecord type. It does not return Nothing on a mismatch the way TryCast would, so a wrong
         ' record type fails here and not later.
-        Return CType(c,Business.ApplicantRecord)
+        Return CType(record,Business.ApplicantRecord)
     
     End Function
     

@@ -61,16 +61,16 @@ Public Class ApplicantRecordControl
 	Protected Overridable Sub Handle_PreRunQuery(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
 		' The filter goes onto the reader the base class is about to run, which is why this work
 		' sits in the PreRunQuery handler and not after the record is loaded.
-		Dim c As BaseClasses.Data.DataReader = GetDataReader()
+		Dim dataReader As BaseClasses.Data.DataReader = GetDataReader()
 		' The new filter is added to the reader's existing compound filter rather than replacing
 		' it, so conditions already on the reader still apply alongside the signed-in user match.
-		Dim d As BaseClasses.Data.CompoundFilter = c.GetFilter()
+		Dim dataFilter As BaseClasses.Data.CompoundFilter = dataReader.GetFilter()
 		' The table is created from its assembly-qualified type name, and the column is found by
 		' its unique name "Applicant_.ID". Both are plain strings, so renaming ApplicantTable,
 		' moving it out of App_Code or renaming the column fails only at run time. The alias
 		' "Applicant_" matches the prefix of that unique name. The event argument is never set to
 		' cancel, so the query always runs, with this filter added.
-		d.AddFilter(New BaseClasses.Data.SignedInUserFilter(BaseClasses.Data.BaseTable.CreateInstance("ZenvoVo.Business.ApplicantTable, App_Code").TableDefinition.ColumnList.GetByUniqueName("Applicant_.ID"), New BaseClasses.Data.IdentifierAliasInfo("Applicant_", Nothing), BaseClasses.Data.BaseFilter.ComparisonOperator.EqualsTo, False))
+		dataFilter.AddFilter(New BaseClasses.Data.SignedInUserFilter(BaseClasses.Data.BaseTable.CreateInstance("ZenvoVo.Business.ApplicantTable, App_Code").TableDefinition.ColumnList.GetByUniqueName("Applicant_.ID"), New BaseClasses.Data.IdentifierAliasInfo("Applicant_", Nothing), BaseClasses.Data.BaseFilter.ComparisonOperator.EqualsTo, False))
 	End Sub
 
 #End Region
@@ -1111,15 +1111,15 @@ Public Class ApplicantRecordControl
 	''' </summary>
 	Public Function GetRecord(ByVal readWrite As Boolean) As ZenvoVo.Business.ApplicantRecord
 		' readWrite is passed to GetRecordData unchanged.
-		Dim c As BaseClasses.IRecord = GetRecordData(readWrite)
+		Dim record As BaseClasses.IRecord = GetRecordData(readWrite)
 		' Callers must handle Nothing. When GetRecordData yields no record, this returns Nothing
 		' instead of throwing.
-		If c Is Nothing Then
+		If record Is Nothing Then
 			Return Nothing
 		End If
 		' CType throws InvalidCastException if the bound record is any IRecord other than an
 		' ApplicantRecord, so data bound to this control must arrive as ApplicantRecord instances.
-		Return CType(c, ZenvoVo.Business.ApplicantRecord)
+		Return CType(record, ZenvoVo.Business.ApplicantRecord)
 	End Function
 
 #End Region

@@ -1188,16 +1188,16 @@ Namespace UI.Controls.EditRecruitingJobPage
         ''' so callers must test it before reading fields.
         ''' </summary>
         Public Overloads Function GetRecord(ByVal readWrite As Boolean) As ZenvoVo.Business.ApplicantRecord
-            Dim c As BaseClasses.IRecord = GetRecordData(readWrite)
+            Dim record As BaseClasses.IRecord = GetRecordData(readWrite)
             ' DirectCast of Nothing would also give Nothing. This guard makes the empty case
             ' explicit without changing the result.
-            If c Is Nothing Then
+            If record Is Nothing Then
                 Return Nothing
             End If
             ' DirectCast needs the record to be an ApplicantRecord or a type derived from it. Any
             ' other IRecord throws InvalidCastException rather than yielding Nothing, so this row
             ' must be bound to applicant data.
-            Return DirectCast(c, ZenvoVo.Business.ApplicantRecord)
+            Return DirectCast(record, ZenvoVo.Business.ApplicantRecord)
         End Function
         
         ''' <summary>

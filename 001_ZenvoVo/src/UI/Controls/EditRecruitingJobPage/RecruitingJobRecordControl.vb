@@ -402,16 +402,16 @@ Public Class RecruitingJobRecordControl
 		Public Function GetRecord(ByVal readWrite As Boolean) As ZenvoVo.Business.RecruitingJobRecord
 			' GetRecordData receives readWrite unchanged, so whether the returned record may be
 			' edited and saved is decided by the base class, not here. The result may be Nothing.
-			dim c as BaseClasses.IRecord = MyBase.GetRecordData(readWrite)
+			dim record as BaseClasses.IRecord = MyBase.GetRecordData(readWrite)
 			' Nothing is passed straight back, so callers must check the result before reading
 			' JobCode, Salary or any other field from it.
-			if c is nothing then
+			if record is nothing then
 				return nothing
 			end if
 			' CType throws InvalidCastException rather than returning Nothing if the base class
 			' hands back a record of another type, so this control must only be bound to
 			' RecruitingJobRecord data.
-			return CType(c,ZenvoVo.Business.RecruitingJobRecord)
+			return CType(record,ZenvoVo.Business.RecruitingJobRecord)
 		End Function
 
 
