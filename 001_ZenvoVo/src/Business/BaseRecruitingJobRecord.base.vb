@@ -49,8 +49,7 @@ Public Class BaseRecruitingJobRecord
 	End Function
 
 	Public Function GetJobCodeFieldValue() As String
-		' The CType is a no-op, since ToString already returns a String.
-		Return CType(GetValue(TableUtils.JobCodeColumn).ToString(), String)
+		Return GetValue(TableUtils.JobCodeColumn).ToString()
 	End Function
 
 	Public Sub SetJobCodeFieldValue(val As ColumnValue)
@@ -74,7 +73,7 @@ Public Class BaseRecruitingJobRecord
 	End Function
 
 	Public Function GetJobNameFieldValue() As String
-		Return CType(GetValue(TableUtils.JobNameColumn).ToString(), String)
+		Return GetValue(TableUtils.JobNameColumn).ToString()
 	End Function
 
 	Public Sub SetJobNameFieldValue(val As ColumnValue)
@@ -96,7 +95,7 @@ Public Class BaseRecruitingJobRecord
 	End Function
 
 	Public Function GetJobTypeCodeFieldValue() As String
-		Return CType(GetValue(TableUtils.JobTypeCodeColumn).ToString(), String)
+		Return GetValue(TableUtils.JobTypeCodeColumn).ToString()
 	End Function
 
 	Public Sub SetJobTypeCodeFieldValue(val As ColumnValue)
@@ -118,7 +117,7 @@ Public Class BaseRecruitingJobRecord
 	End Function
 
 	Public Function GetJobQualificationsFieldValue() As String
-		Return CType(GetValue(TableUtils.JobQualificationsColumn).ToString(), String)
+		Return GetValue(TableUtils.JobQualificationsColumn).ToString()
 	End Function
 
 	Public Sub SetJobQualificationsFieldValue(val As ColumnValue)
@@ -140,7 +139,7 @@ Public Class BaseRecruitingJobRecord
 	End Function
 
 	Public Function GetJobDescriptionFieldValue() As String
-		Return CType(GetValue(TableUtils.JobDescriptionColumn).ToString(), String)
+		Return GetValue(TableUtils.JobDescriptionColumn).ToString()
 	End Function
 
 	Public Sub SetJobDescriptionFieldValue(val As ColumnValue)
@@ -166,7 +165,7 @@ Public Class BaseRecruitingJobRecord
 	End Function
 
 	Public Function GetHoursFieldValue() As String
-		Return CType(GetValue(TableUtils.HoursColumn).ToString(), String)
+		Return GetValue(TableUtils.HoursColumn).ToString()
 	End Function
 
 	Public Sub SetHoursFieldValue(val As ColumnValue)
@@ -192,7 +191,7 @@ Public Class BaseRecruitingJobRecord
 	End Function
 
 	Public Function GetSalaryFieldValue() As String
-		Return CType(GetValue(TableUtils.SalaryColumn).ToString(), String)
+		Return GetValue(TableUtils.SalaryColumn).ToString()
 	End Function
 
 	Public Sub SetSalaryFieldValue(val As ColumnValue)
@@ -218,7 +217,7 @@ Public Class BaseRecruitingJobRecord
 	''' </summary>
 	Public Property JobCode() As String
 		Get
-			Return CType(GetValue(TableUtils.JobCodeColumn).ToString(), String)
+			Return GetValue(TableUtils.JobCodeColumn).ToString()
 		End Get
 		Set
 			SetValue(New ColumnValue(Value), TableUtils.JobCodeColumn)
@@ -227,7 +226,7 @@ Public Class BaseRecruitingJobRecord
 
 	Public Property JobName() As String
 		Get
-			Return CType(GetValue(TableUtils.JobNameColumn).ToString(), String)
+			Return GetValue(TableUtils.JobNameColumn).ToString()
 		End Get
 		Set
 			SetValue(New ColumnValue(Value), TableUtils.JobNameColumn)
@@ -236,7 +235,7 @@ Public Class BaseRecruitingJobRecord
 
 	Public Property JobTypeCode() As String
 		Get
-			Return CType(GetValue(TableUtils.JobTypeCodeColumn).ToString(), String)
+			Return GetValue(TableUtils.JobTypeCodeColumn).ToString()
 		End Get
 		Set
 			SetValue(New ColumnValue(Value), TableUtils.JobTypeCodeColumn)
@@ -245,7 +244,7 @@ Public Class BaseRecruitingJobRecord
 
 	Public Property JobQualifications() As String
 		Get
-			Return CType(GetValue(TableUtils.JobQualificationsColumn).ToString(), String)
+			Return GetValue(TableUtils.JobQualificationsColumn).ToString()
 		End Get
 		Set
 			SetValue(New ColumnValue(Value), TableUtils.JobQualificationsColumn)
@@ -254,7 +253,7 @@ Public Class BaseRecruitingJobRecord
 
 	Public Property JobDescription() As String
 		Get
-			Return CType(GetValue(TableUtils.JobDescriptionColumn).ToString(), String)
+			Return GetValue(TableUtils.JobDescriptionColumn).ToString()
 		End Get
 		Set
 			SetValue(New ColumnValue(Value), TableUtils.JobDescriptionColumn)
@@ -263,7 +262,7 @@ Public Class BaseRecruitingJobRecord
 
 	Public Property Hours() As String
 		Get
-			Return CType(GetValue(TableUtils.HoursColumn).ToString(), String)
+			Return GetValue(TableUtils.HoursColumn).ToString()
 		End Get
 		Set
 			SetValue(New ColumnValue(Value), TableUtils.HoursColumn)
@@ -272,7 +271,7 @@ Public Class BaseRecruitingJobRecord
 
 	Public Property Salary() As String
 		Get
-			Return CType(GetValue(TableUtils.SalaryColumn).ToString(), String)
+			Return GetValue(TableUtils.SalaryColumn).ToString()
 		End Get
 		Set
 			SetValue(New ColumnValue(Value), TableUtils.SalaryColumn)

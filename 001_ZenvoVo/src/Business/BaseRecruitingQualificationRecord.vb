@@ -64,7 +64,7 @@ Namespace Business
         Public Sub SetQualificationCodeFieldValue(ByVal val As String)
             ' The string is wrapped in a new ColumnValue. This overload and the QualificationCode
             ' property setter write the column the same way.
-            Dim colValue As ColumnValue = New ColumnValue((CType(val, String)))
+            Dim colValue As ColumnValue = New ColumnValue(val)
             Me.SetValue(colValue, TableUtils.QualificationCodeColumn)
         End Sub
 
@@ -98,7 +98,7 @@ Namespace Business
         End Sub
 
         Public Sub SetQualificationNameFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue((CType(val, String)))
+            Dim colValue As ColumnValue = New ColumnValue(val)
             Me.SetValue(colValue, TableUtils.QualificationNameColumn)
         End Sub
 
@@ -132,7 +132,7 @@ Namespace Business
         End Sub
 
         Public Sub SetNotesFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue((CType(val, String)))
+            Dim colValue As ColumnValue = New ColumnValue(val)
             Me.SetValue(colValue, TableUtils.NotesColumn)
         End Sub
 
@@ -152,7 +152,7 @@ Namespace Business
                 Return Me.GetValue(TableUtils.QualificationCodeColumn).ToString()
             End Get
             Set (ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue((CType(val, String)))
+                Dim colValue As ColumnValue = New ColumnValue(val)
                 Me.SetValue(colValue, TableUtils.QualificationCodeColumn)
             End Set
         End Property
@@ -166,7 +166,7 @@ Namespace Business
                 Return Me.GetValue(TableUtils.QualificationNameColumn).ToString()
             End Get
             Set (ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue((CType(val, String)))
+                Dim colValue As ColumnValue = New ColumnValue(val)
                 Me.SetValue(colValue, TableUtils.QualificationNameColumn)
             End Set
         End Property
@@ -180,7 +180,7 @@ Namespace Business
                 Return Me.GetValue(TableUtils.NotesColumn).ToString()
             End Get
             Set (ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue((CType(val, String)))
+                Dim colValue As ColumnValue = New ColumnValue(val)
                 Me.SetValue(colValue, TableUtils.NotesColumn)
             End Set
         End Property

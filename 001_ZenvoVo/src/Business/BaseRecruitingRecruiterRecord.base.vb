@@ -45,9 +45,8 @@ Public Class BaseRecruitingRecruiterRecord
 	End Function
 
 	Public Function GetRecruiterCodeFieldValue() As String
-		' Returns the column's ToString() text. The CType adds nothing, since that is already a
-		' String.
-		Return CType(GetValue(TableUtils.RecruiterCodeColumn).ToString(), String)
+		' Returns the column's ToString() text.
+		Return GetValue(TableUtils.RecruiterCodeColumn).ToString()
 	End Function
 
 	Public Sub SetRecruiterCodeFieldValue(val As ColumnValue)
@@ -71,7 +70,7 @@ Public Class BaseRecruitingRecruiterRecord
 	End Function
 
 	Public Function GetRecruiterNameFieldValue() As String
-		Return CType(GetValue(TableUtils.RecruiterNameColumn).ToString(), String)
+		Return GetValue(TableUtils.RecruiterNameColumn).ToString()
 	End Function
 
 	Public Sub SetRecruiterNameFieldValue(val As ColumnValue)
@@ -93,7 +92,7 @@ Public Class BaseRecruitingRecruiterRecord
 	End Function
 
 	Public Function GetNotesFieldValue() As String
-		Return CType(GetValue(TableUtils.NotesColumn).ToString(), String)
+		Return GetValue(TableUtils.NotesColumn).ToString()
 	End Function
 
 	Public Sub SetNotesFieldValue(val As ColumnValue)
@@ -118,7 +117,7 @@ Public Class BaseRecruitingRecruiterRecord
 	''' </summary>
 	Public Property RecruiterCode() As String
 		Get
-			Return CType(GetValue(TableUtils.RecruiterCodeColumn).ToString(), String)
+			Return GetValue(TableUtils.RecruiterCodeColumn).ToString()
 		End Get
 		Set
 			SetValue(New ColumnValue(Value), TableUtils.RecruiterCodeColumn)
@@ -127,7 +126,7 @@ Public Class BaseRecruitingRecruiterRecord
 
 	Public Property RecruiterName() As String
 		Get
-			Return CType(GetValue(TableUtils.RecruiterNameColumn).ToString(), String)
+			Return GetValue(TableUtils.RecruiterNameColumn).ToString()
 		End Get
 		Set
 			SetValue(New ColumnValue(Value), TableUtils.RecruiterNameColumn)
@@ -136,7 +135,7 @@ Public Class BaseRecruitingRecruiterRecord
 
 	Public Property Notes() As String
 		Get
-			Return CType(GetValue(TableUtils.NotesColumn).ToString(), String)
+			Return GetValue(TableUtils.NotesColumn).ToString()
 		End Get
 		Set
 			SetValue(New ColumnValue(Value), TableUtils.NotesColumn)
