@@ -263,7 +263,7 @@ Public Class BaseApplicantExperianceTable
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
         ' The DataTable holds only what GetRecords returned, so it has the same page limit.
         Dim recordArray() As ApplicantExperianceRecord = GetRecords(where)
-        Return ApplicantExperianceTable.Instance.CreateDataTable(CType(recordArray, BaseRecord()), Nothing)
+        Return ApplicantExperianceTable.Instance.CreateDataTable(recordArray, Nothing)
     End Function
 
     ''' <summary>
@@ -271,7 +271,7 @@ Public Class BaseApplicantExperianceTable
     ''' </summary>
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
         Dim recordArray() As ApplicantExperianceRecord = GetRecords(where, orderBy)
-        Return ApplicantExperianceTable.Instance.CreateDataTable(CType(recordArray, BaseRecord()), Nothing)
+        Return ApplicantExperianceTable.Instance.CreateDataTable(recordArray, Nothing)
     End Function
     
     ''' <summary>
@@ -279,7 +279,7 @@ Public Class BaseApplicantExperianceTable
     ''' </summary>
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize as Integer) As DataTable
         Dim recordArray() As ApplicantExperianceRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return ApplicantExperianceTable.Instance.CreateDataTable(CType(recordArray, BaseRecord()), Nothing)
+        Return ApplicantExperianceTable.Instance.CreateDataTable(recordArray, Nothing)
     End Function
 
     ''' <summary>

@@ -392,7 +392,7 @@ Public class BaseApplicantReferenceTable
 		' sort and batch-size rules apply, and the one-argument form is limited to MAX_BATCH_SIZE
 		' rows.
 		Dim recList() As ApplicantReferenceRecord = GetRecords([where])
-		Return CType(ApplicantReferenceTable.Instance.CreateDataTable(recList, Nothing), DataTable)
+		Return ApplicantReferenceTable.Instance.CreateDataTable(recList, Nothing)
 	End Function
     
     '''<summary>
@@ -413,7 +413,7 @@ Public class BaseApplicantReferenceTable
 	''' </example>
 	Public Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
 		Dim recList() As ApplicantReferenceRecord = GetRecords([where], orderBy)
-		Return CType(ApplicantReferenceTable.Instance.CreateDataTable(recList, Nothing), DataTable)
+		Return ApplicantReferenceTable.Instance.CreateDataTable(recList, Nothing)
 	End Function
     
     '''<summary>
@@ -437,7 +437,7 @@ Public class BaseApplicantReferenceTable
 		' pageIndex and pageSize are passed straight to GetRecords. For example, 0 and 50 ask for
 		' the first 50 matching rows.
 		Dim recList() As ApplicantReferenceRecord = GetRecords([where], orderBy, pageIndex, pageSize)
-		Return CType(ApplicantReferenceTable.Instance.CreateDataTable(recList, Nothing), DataTable)
+		Return ApplicantReferenceTable.Instance.CreateDataTable(recList, Nothing)
 	End Function
     
 	

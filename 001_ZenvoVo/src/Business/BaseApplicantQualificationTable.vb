@@ -57,7 +57,7 @@ Namespace Business
 
             ' The adapter is stored under the IRelationalDataAdapter interface. Its ConnectionName
             ' has to be set through the concrete SQL Server type on the next line.
-            Me.DataAdapter = CType(New ZenvoVo.Data.ApplicantQualificationSqlTable, BaseClasses.Data.IRelationalDataAdapter)
+            Me.DataAdapter = New ZenvoVo.Data.ApplicantQualificationSqlTable
             CType(Me.DataAdapter,  ZenvoVo.Data.ApplicantQualificationSqlTable).ConnectionName = Me.ConnectionName
 
             ' Assign the DataAdapter's metadata to the table definition

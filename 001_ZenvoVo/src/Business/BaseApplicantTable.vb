@@ -684,17 +684,17 @@ Public Class BaseApplicantTable
 			Dim recList As ApplicantRecord() = GetRecords([where])
 			' The ApplicantRecord array is passed through array covariance as a BaseRecord array
 			' without copying the elements.
-			Return ApplicantTable.Instance.CreateDataTable(CType(recList, BaseClasses.Data.BaseRecord()), Nothing)
+			Return ApplicantTable.Instance.CreateDataTable(recList, Nothing)
 		End Function
 
 		Public Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
 			Dim recList As ApplicantRecord() = GetRecords([where], orderBy)
-			Return ApplicantTable.Instance.CreateDataTable(CType(recList, BaseClasses.Data.BaseRecord()), Nothing)
+			Return ApplicantTable.Instance.CreateDataTable(recList, Nothing)
 		End Function
 		
 		Public Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 			Dim recList As ApplicantRecord() = GetRecords([where], orderBy, pageIndex, pageSize)
-			Return ApplicantTable.Instance.CreateDataTable(CType(recList, BaseClasses.Data.BaseRecord()), Nothing)
+			Return ApplicantTable.Instance.CreateDataTable(recList, Nothing)
 		End Function
 
 		Public Shared Sub DeleteRecords(ByVal [where] As String)

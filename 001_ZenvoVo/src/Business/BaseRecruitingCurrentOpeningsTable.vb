@@ -70,7 +70,7 @@ Public Class BaseRecruitingCurrentOpeningsTable
             ' This gives the adapter the same connection name the table read from its definition.
             ' CType throws InvalidCastException if the adapter is not a
             ' MicrosoftDynamicSQLAdapter.
-            CType(CType(CType(Me.DataAdapter, Object), MicrosoftDynamicSQLAdapter), MicrosoftDynamicSQLAdapter).ConnectionName = Me.ConnectionName
+            CType(Me.DataAdapter, MicrosoftDynamicSQLAdapter).ConnectionName = Me.ConnectionName
             
             ' This reads DataAdapter, so it has to follow the adapter's creation above.
             Me.TableDefinition.AdapterMetaData = DataAdapter.AdapterMetaData
@@ -375,9 +375,9 @@ Public Class BaseRecruitingCurrentOpeningsTable
                                 ByVal where As String) as DataTable
     
         Dim recList As RecruitingCurrentOpeningsRecord() = GetRecords(where)
-        ' The array is cast to BaseRecord() through array covariance; its elements are not copied
+        ' The array is passed as BaseRecord() through array covariance; its elements are not copied
         ' or converted.
-        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(CType(recList, BaseRecord()), Nothing)
+        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(recList, Nothing)
         
     End Function 'GetDataTable
 
@@ -405,7 +405,7 @@ Public Class BaseRecruitingCurrentOpeningsTable
                                 ByVal orderBy As SqlBuilderSortOrder) as DataTable
     
         Dim recList As RecruitingCurrentOpeningsRecord() = GetRecords(where, orderBy)
-        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(CType(recList, BaseRecord()), Nothing)
+        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(recList, Nothing)
         
     End Function 'GetDataTable
 
@@ -437,7 +437,7 @@ Public Class BaseRecruitingCurrentOpeningsTable
                                 ByVal pageSize As Integer) as DataTable
     
         Dim recList As RecruitingCurrentOpeningsRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(CType(recList, BaseRecord()), Nothing)
+        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(recList, Nothing)
         
     End Function 'GetDataTable
 

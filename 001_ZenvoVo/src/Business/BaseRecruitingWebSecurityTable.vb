@@ -280,7 +280,7 @@ Namespace Business
 		Public Shared Function GetDataTable(ByVal where As String) As DataTable
 			' This goes through GetRecords, so the same MAX_BATCH_SIZE cap applies.
 			Dim recs() As RecruitingWebSecurityRecord = GetRecords(where)
-			Return RecruitingWebSecurityTable.Instance.CreateDataTable(CType(recs, BaseRecord()), Nothing)
+			Return RecruitingWebSecurityTable.Instance.CreateDataTable(recs, Nothing)
 		End Function
 
 		''' <summary>
@@ -288,7 +288,7 @@ Namespace Business
 		''' </summary>
 		Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
 			Dim recs() As RecruitingWebSecurityRecord = GetRecords(where, orderBy)
-			Return RecruitingWebSecurityTable.Instance.CreateDataTable(CType(recs, BaseRecord()), Nothing)
+			Return RecruitingWebSecurityTable.Instance.CreateDataTable(recs, Nothing)
 		End Function
 
 		''' <summary>
@@ -298,7 +298,7 @@ Namespace Business
 		''' </summary>
 		Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 			Dim recs() As RecruitingWebSecurityRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-			Return RecruitingWebSecurityTable.Instance.CreateDataTable(CType(recs, BaseRecord()), Nothing)
+			Return RecruitingWebSecurityTable.Instance.CreateDataTable(recs, Nothing)
 		End Function
 
 		''' <summary>
