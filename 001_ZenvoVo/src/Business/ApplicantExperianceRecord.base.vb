@@ -75,21 +75,15 @@ Namespace Business
 		''' Integer.
 		''' </summary>
 		Public Sub SetID0FieldValue(val As Double)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ID0Column)
+			SetValue(New ColumnValue(val), TableUtils.ID0Column)
 		End Sub
 	
 		Public Sub SetID0FieldValue(val As Decimal)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ID0Column)
+			SetValue(New ColumnValue(val), TableUtils.ID0Column)
 		End Sub
 	
 		Public Sub SetID0FieldValue(val As Long)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ID0Column)
+			SetValue(New ColumnValue(val), TableUtils.ID0Column)
 		End Sub
 	
 		''' <summary>
@@ -128,9 +122,7 @@ Namespace Business
 		''' A Date is wrapped directly, with no parsing step.
 		''' </summary>
 		Public Sub SetDate1FieldValue(val As Date)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.Date1Column)
+			SetValue(New ColumnValue(val), TableUtils.Date1Column)
 		End Sub
 	
 		''' <summary>
@@ -162,9 +154,7 @@ Namespace Business
 		End Sub
 	
 		Public Sub SetDate2FieldValue(val As Date)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.Date2Column)
+			SetValue(New ColumnValue(val), TableUtils.Date2Column)
 		End Sub
 	
 		''' <summary>
@@ -193,9 +183,7 @@ Namespace Business
 		''' SetString, unlike the ID0 and date string overloads.
 		''' </summary>
 		Public Sub SetExperianceFieldValue(val As String)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ExperianceColumn)
+			SetValue(New ColumnValue(val), TableUtils.ExperianceColumn)
 		End Sub
 	
 		''' <summary>
@@ -220,9 +208,7 @@ Namespace Business
 		End Sub
 	
 		Public Sub SetExplanationFieldValue(val As String)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ExplanationColumn)
+			SetValue(New ColumnValue(val), TableUtils.ExplanationColumn)
 		End Sub
 	
 		''' <summary>
@@ -235,9 +221,7 @@ Namespace Business
 				return GetValue(TableUtils.ID0Column).ToInt32()
 			End Get
 			Set(Byval val As Integer)
-				Dim cv As ColumnValue
-				cv = New ColumnValue(val)
-				SetValue(cv, TableUtils.ID0Column)
+				SetValue(New ColumnValue(val), TableUtils.ID0Column)
 			End Set
 		End Property
 	
@@ -252,9 +236,7 @@ Namespace Business
 				return GetValue(TableUtils.Date1Column).ToDateTime()
 			End Get
 			Set(Byval val As Date)
-				Dim cv As ColumnValue
-				cv = New ColumnValue(val)
-				SetValue(cv, TableUtils.Date1Column)
+				SetValue(New ColumnValue(val), TableUtils.Date1Column)
 			End Set
 		End Property
 	
@@ -267,9 +249,7 @@ Namespace Business
 				return GetValue(TableUtils.Date2Column).ToDateTime()
 			End Get
 			Set(Byval val As Date)
-				Dim cv As ColumnValue
-				cv = New ColumnValue(val)
-				SetValue(cv, TableUtils.Date2Column)
+				SetValue(New ColumnValue(val), TableUtils.Date2Column)
 			End Set
 		End Property
 	
@@ -284,9 +264,7 @@ Namespace Business
 				return GetValue(TableUtils.ExperianceColumn).ToString()
 			End Get
 			Set(Byval val As String)
-				Dim cv As ColumnValue
-				cv = New ColumnValue(val)
-				SetValue(cv, TableUtils.ExperianceColumn)
+				SetValue(New ColumnValue(val), TableUtils.ExperianceColumn)
 			End Set
 		End Property
 	
@@ -299,9 +277,7 @@ Namespace Business
 				return GetValue(TableUtils.ExplanationColumn).ToString()
 			End Get
 			Set(Byval val As String)
-				Dim cv As ColumnValue
-				cv = New ColumnValue(val)
-				SetValue(cv, TableUtils.ExplanationColumn)
+				SetValue(New ColumnValue(val), TableUtils.ExplanationColumn)
 			End Set
 		End Property
 	

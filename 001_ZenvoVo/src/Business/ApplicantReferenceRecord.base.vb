@@ -78,21 +78,15 @@ Namespace Business
 		''' Integer through ToInt32.
 		''' </summary>
 		Public Sub SetID0FieldValue(val As Double)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ID0Column)
+			SetValue(New ColumnValue(val), TableUtils.ID0Column)
 		End Sub
 	
 		Public Sub SetID0FieldValue(val As Decimal)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ID0Column)
+			SetValue(New ColumnValue(val), TableUtils.ID0Column)
 		End Sub
 	
 		Public Sub SetID0FieldValue(val As Long)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ID0Column)
+			SetValue(New ColumnValue(val), TableUtils.ID0Column)
 		End Sub
 	
 		''' <summary>
@@ -121,9 +115,7 @@ Namespace Business
 		''' SetString as the ID0 string overload does.
 		''' </summary>
 		Public Sub SetNameFieldValue(val As String)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.NameColumn)
+			SetValue(New ColumnValue(val), TableUtils.NameColumn)
 		End Sub
 	
 		''' <summary>
@@ -148,9 +140,7 @@ Namespace Business
 		End Sub
 	
 		Public Sub SetTitleFieldValue(val As String)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.TitleColumn)
+			SetValue(New ColumnValue(val), TableUtils.TitleColumn)
 		End Sub
 	
 		''' <summary>
@@ -175,9 +165,7 @@ Namespace Business
 		End Sub
 	
 		Public Sub SetCompanyFieldValue(val As String)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.CompanyColumn)
+			SetValue(New ColumnValue(val), TableUtils.CompanyColumn)
 		End Sub
 	
 		''' <summary>
@@ -202,9 +190,7 @@ Namespace Business
 		End Sub
 	
 		Public Sub SetAddressFieldValue(val As String)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.AddressColumn)
+			SetValue(New ColumnValue(val), TableUtils.AddressColumn)
 		End Sub
 	
 		''' <summary>
@@ -229,9 +215,7 @@ Namespace Business
 		End Sub
 	
 		Public Sub SetPhoneFieldValue(val As String)
-			Dim cv As ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.PhoneColumn)
+			SetValue(New ColumnValue(val), TableUtils.PhoneColumn)
 		End Sub
 	
 		''' <summary>
@@ -245,9 +229,7 @@ Namespace Business
 				return GetValue(TableUtils.ID0Column).ToInt32()
 			End Get
 			Set(Byval val As Integer)
-				Dim cv As ColumnValue
-				cv = New ColumnValue(val)
-				SetValue(cv, TableUtils.ID0Column)
+				SetValue(New ColumnValue(val), TableUtils.ID0Column)
 			End Set
 		End Property
 	
@@ -262,9 +244,7 @@ Namespace Business
 				return GetValue(TableUtils.NameColumn).ToString()
 			End Get
 			Set(Byval val As String)
-				Dim cv As ColumnValue
-				cv = New ColumnValue(val)
-				SetValue(cv, TableUtils.NameColumn)
+				SetValue(New ColumnValue(val), TableUtils.NameColumn)
 			End Set
 		End Property
 	
@@ -277,9 +257,7 @@ Namespace Business
 				return GetValue(TableUtils.TitleColumn).ToString()
 			End Get
 			Set(Byval val As String)
-				Dim cv As ColumnValue
-				cv = New ColumnValue(val)
-				SetValue(cv, TableUtils.TitleColumn)
+				SetValue(New ColumnValue(val), TableUtils.TitleColumn)
 			End Set
 		End Property
 	
@@ -292,9 +270,7 @@ Namespace Business
 				return GetValue(TableUtils.CompanyColumn).ToString()
 			End Get
 			Set(Byval val As String)
-				Dim cv As ColumnValue
-				cv = New ColumnValue(val)
-				SetValue(cv, TableUtils.CompanyColumn)
+				SetValue(New ColumnValue(val), TableUtils.CompanyColumn)
 			End Set
 		End Property
 	
@@ -307,9 +283,7 @@ Namespace Business
 				return GetValue(TableUtils.AddressColumn).ToString()
 			End Get
 			Set(Byval val As String)
-				Dim cv As ColumnValue
-				cv = New ColumnValue(val)
-				SetValue(cv, TableUtils.AddressColumn)
+				SetValue(New ColumnValue(val), TableUtils.AddressColumn)
 			End Set
 		End Property
 	
@@ -324,9 +298,7 @@ Namespace Business
 				return GetValue(TableUtils.PhoneColumn).ToString()
 			End Get
 			Set(Byval val As String)
-				Dim cv As ColumnValue
-				cv = New ColumnValue(val)
-				SetValue(cv, TableUtils.PhoneColumn)
+				SetValue(New ColumnValue(val), TableUtils.PhoneColumn)
 			End Set
 		End Property
 	

@@ -108,8 +108,7 @@ Namespace Business
         Public Sub SetID0FieldValue(ByVal val As Double)
             ' Converting the Double to the int ID column is left to SetValue; this overload does
             ' no rounding or range check.
-            Dim cVal As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cVal, TableUtils.ID0Column)
+            Me.SetValue(New ColumnValue(val), TableUtils.ID0Column)
         End Sub
 		
 		'/ <summary>
@@ -121,8 +120,7 @@ Namespace Business
         '/ </remarks>
         '/ <exception cref="ArgumentNullException">Cannot set the field to an illegal value.</exception>
         Public Sub SetID0FieldValue(ByVal val As Decimal)
-            Dim cVal As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cVal, TableUtils.ID0Column)
+            Me.SetValue(New ColumnValue(val), TableUtils.ID0Column)
         End Sub
 		
 		'/ <summary>
@@ -134,8 +132,7 @@ Namespace Business
         '/ </remarks>
         '/ <exception cref="ArgumentNullException">Cannot set the field to an illegal value.</exception>
         Public Sub SetID0FieldValue(ByVal val As Long)
-            Dim cVal As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cVal, TableUtils.ID0Column)
+            Me.SetValue(New ColumnValue(val), TableUtils.ID0Column)
         End Sub
 		
 		'/ <summary>
@@ -191,8 +188,7 @@ Namespace Business
         '/ </remarks>
         '/ <exception cref="ArgumentNullException">Cannot set the field to an illegal value.</exception>
         Public Sub SetDate1FieldValue(ByVal val As DateTime)
-            Dim cVal As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cVal, TableUtils.Date1Column)
+            Me.SetValue(New ColumnValue(val), TableUtils.Date1Column)
         End Sub
 		
 		'/ <summary>
@@ -247,8 +243,7 @@ Namespace Business
         '/ </remarks>
         '/ <exception cref="ArgumentNullException">Cannot set the field to an illegal value.</exception>
         Public Sub SetDate2FieldValue(ByVal val As DateTime)
-            Dim cVal As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cVal, TableUtils.Date2Column)
+            Me.SetValue(New ColumnValue(val), TableUtils.Date2Column)
         End Sub
 		
 		'/ <summary>
@@ -293,8 +288,7 @@ Namespace Business
         Public Sub SetEducationFieldValue(ByVal val As String)
             ' Unlike the ID0 and date String setters, this wraps the text in a ColumnValue
             ' directly instead of calling SetString.
-            Dim cVal As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cVal, TableUtils.EducationColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.EducationColumn)
         End Sub        
 
 		'/ <summary>
@@ -338,8 +332,7 @@ Namespace Business
         Public Sub SetExplanationFieldValue(ByVal val As String)
             ' Same direct wrapping as SetEducationFieldValue(String). The text is not passed
             ' through SetString.
-            Dim cVal As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cVal, TableUtils.ExplanationColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.ExplanationColumn)
         End Sub        
 
         #End Region
@@ -361,8 +354,7 @@ Namespace Business
                 Return Me.GetValue(TableUtils.ID0Column).ToInt32()
             End Get
             Set(ByVal val As Int32)
-                Dim cVal As ColumnValue = New ColumnValue(val)
-                Me.SetValue(cVal, TableUtils.ID0Column)
+                Me.SetValue(New ColumnValue(val), TableUtils.ID0Column)
             End Set
         End Property
         
@@ -381,8 +373,7 @@ Namespace Business
                 Return Me.GetValue(TableUtils.Date1Column).ToDateTime()
             End Get
             Set(ByVal val As DateTime)
-                Dim cVal As ColumnValue = New ColumnValue(val)
-                Me.SetValue(cVal, TableUtils.Date1Column)
+                Me.SetValue(New ColumnValue(val), TableUtils.Date1Column)
             End Set
         End Property
         
@@ -399,8 +390,7 @@ Namespace Business
                 Return Me.GetValue(TableUtils.Date2Column).ToDateTime()
             End Get
             Set(ByVal val As DateTime)
-                Dim cVal As ColumnValue = New ColumnValue(val)
-                Me.SetValue(cVal, TableUtils.Date2Column)
+                Me.SetValue(New ColumnValue(val), TableUtils.Date2Column)
             End Set
         End Property
         
@@ -418,8 +408,7 @@ Namespace Business
             End Get
             Set(ByVal val As String)
                 ' Same direct ColumnValue wrapping as SetEducationFieldValue(String).
-                Dim cVal As ColumnValue = New ColumnValue(val)
-                Me.SetValue(cVal, TableUtils.EducationColumn)
+                Me.SetValue(New ColumnValue(val), TableUtils.EducationColumn)
             End Set
         End Property
         
@@ -436,8 +425,7 @@ Namespace Business
                 Return Me.GetValue(TableUtils.ExplanationColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cVal As ColumnValue = New ColumnValue(val)
-                Me.SetValue(cVal, TableUtils.ExplanationColumn)
+                Me.SetValue(New ColumnValue(val), TableUtils.ExplanationColumn)
             End Set
         End Property
         

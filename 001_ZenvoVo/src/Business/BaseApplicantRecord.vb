@@ -178,21 +178,15 @@ Namespace Business
 	''' fractional value or one outside the integer range can fail there.
 	''' </summary>
 	Public Sub SetApplicantNoFieldValue(val As Double)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.ApplicantNoColumn)
+		SetValue(New ColumnValue(val), TableUtils.ApplicantNoColumn)
 	End Sub
 
 	Public Sub SetApplicantNoFieldValue(val As Decimal)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.ApplicantNoColumn)
+		SetValue(New ColumnValue(val), TableUtils.ApplicantNoColumn)
 	End Sub
 
 	Public Sub SetApplicantNoFieldValue(val As Long)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.ApplicantNoColumn)
+		SetValue(New ColumnValue(val), TableUtils.ApplicantNoColumn)
 	End Sub
 
 
@@ -209,9 +203,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetFullNameFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.FullNameColumn)
+		SetValue(New ColumnValue(val), TableUtils.FullNameColumn)
 	End Sub
 
 
@@ -228,9 +220,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetEMailFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.EMailColumn)
+		SetValue(New ColumnValue(val), TableUtils.EMailColumn)
 	End Sub
 
 
@@ -247,9 +237,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetPasswordFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.PasswordColumn)
+		SetValue(New ColumnValue(val), TableUtils.PasswordColumn)
 	End Sub
 
 
@@ -274,9 +262,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetPhotoFieldValue(val As Byte())
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.PhotoColumn)
+		SetValue(New ColumnValue(val), TableUtils.PhotoColumn)
 	End Sub
 
 	Public Function GetResumeFileValue() As ColumnValue
@@ -299,9 +285,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetResumeFileFieldValue(val As Byte())
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.ResumeFileColumn)
+		SetValue(New ColumnValue(val), TableUtils.ResumeFileColumn)
 	End Sub
 
 	Public Function GetReferenceValue() As ColumnValue
@@ -317,9 +301,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetReferenceFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.ReferenceColumn)
+		SetValue(New ColumnValue(val), TableUtils.ReferenceColumn)
 	End Sub
 
 
@@ -336,9 +318,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetRecruiterCodeFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.RecruiterCodeColumn)
+		SetValue(New ColumnValue(val), TableUtils.RecruiterCodeColumn)
 	End Sub
 
 
@@ -355,9 +335,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetJobCodeFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.JobCodeColumn)
+		SetValue(New ColumnValue(val), TableUtils.JobCodeColumn)
 	End Sub
 
 
@@ -374,9 +352,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetDepartmentCodeFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.DepartmentCodeColumn)
+		SetValue(New ColumnValue(val), TableUtils.DepartmentCodeColumn)
 	End Sub
 
 
@@ -401,9 +377,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetDate0FieldValue(val As DateTime)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.Date0Column)
+		SetValue(New ColumnValue(val), TableUtils.Date0Column)
 	End Sub
 
 	Public Function GetObjectiveValue() As ColumnValue
@@ -419,9 +393,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetObjectiveFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.ObjectiveColumn)
+		SetValue(New ColumnValue(val), TableUtils.ObjectiveColumn)
 	End Sub
 
 
@@ -438,9 +410,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetSocialSecurityNoFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.SocialSecurityNoColumn)
+		SetValue(New ColumnValue(val), TableUtils.SocialSecurityNoColumn)
 	End Sub
 
 
@@ -457,9 +427,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetDriverLicenseNoFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.DriverLicenseNoColumn)
+		SetValue(New ColumnValue(val), TableUtils.DriverLicenseNoColumn)
 	End Sub
 
 
@@ -476,9 +444,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetHealthCareNoFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.HealthCareNoColumn)
+		SetValue(New ColumnValue(val), TableUtils.HealthCareNoColumn)
 	End Sub
 
 
@@ -495,9 +461,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetGroupCodeFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.GroupCodeColumn)
+		SetValue(New ColumnValue(val), TableUtils.GroupCodeColumn)
 	End Sub
 
 
@@ -514,9 +478,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetMaritalStatusFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.MaritalStatusColumn)
+		SetValue(New ColumnValue(val), TableUtils.MaritalStatusColumn)
 	End Sub
 
 
@@ -533,9 +495,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetGenderFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.GenderColumn)
+		SetValue(New ColumnValue(val), TableUtils.GenderColumn)
 	End Sub
 
 
@@ -552,9 +512,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetBloodTypeFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.BloodTypeColumn)
+		SetValue(New ColumnValue(val), TableUtils.BloodTypeColumn)
 	End Sub
 
 
@@ -577,9 +535,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetBirthDateFieldValue(val As DateTime)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.BirthDateColumn)
+		SetValue(New ColumnValue(val), TableUtils.BirthDateColumn)
 	End Sub
 
 	Public Function GetStreetValue() As ColumnValue
@@ -595,9 +551,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetStreetFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.StreetColumn)
+		SetValue(New ColumnValue(val), TableUtils.StreetColumn)
 	End Sub
 
 
@@ -614,9 +568,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetApartmentFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.ApartmentColumn)
+		SetValue(New ColumnValue(val), TableUtils.ApartmentColumn)
 	End Sub
 
 
@@ -633,9 +585,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetCityFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.CityColumn)
+		SetValue(New ColumnValue(val), TableUtils.CityColumn)
 	End Sub
 
 
@@ -652,9 +602,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetStateFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.StateColumn)
+		SetValue(New ColumnValue(val), TableUtils.StateColumn)
 	End Sub
 
 
@@ -671,9 +619,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetCountryFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.CountryColumn)
+		SetValue(New ColumnValue(val), TableUtils.CountryColumn)
 	End Sub
 
 
@@ -690,9 +636,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetZipFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.ZipColumn)
+		SetValue(New ColumnValue(val), TableUtils.ZipColumn)
 	End Sub
 
 
@@ -709,9 +653,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetOfficePhoneFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.OfficePhoneColumn)
+		SetValue(New ColumnValue(val), TableUtils.OfficePhoneColumn)
 	End Sub
 
 
@@ -728,9 +670,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetPhoneExtFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.PhoneExtColumn)
+		SetValue(New ColumnValue(val), TableUtils.PhoneExtColumn)
 	End Sub
 
 
@@ -747,9 +687,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetHomePhoneFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.HomePhoneColumn)
+		SetValue(New ColumnValue(val), TableUtils.HomePhoneColumn)
 	End Sub
 
 
@@ -766,9 +704,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetCellPhoneFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.CellPhoneColumn)
+		SetValue(New ColumnValue(val), TableUtils.CellPhoneColumn)
 	End Sub
 
 
@@ -785,9 +721,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetPersonalWebPageFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.PersonalWebPageColumn)
+		SetValue(New ColumnValue(val), TableUtils.PersonalWebPageColumn)
 	End Sub
 
 
@@ -804,9 +738,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetMedicalInformationFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.MedicalInformationColumn)
+		SetValue(New ColumnValue(val), TableUtils.MedicalInformationColumn)
 	End Sub
 
 
@@ -823,9 +755,7 @@ Namespace Business
 	End Sub
 
 	Public Sub SetOtherInformationFieldValue(val As String)
-		Dim cv As ColumnValue
-		cv = New ColumnValue(val)
-		SetValue(cv, TableUtils.OtherInformationColumn)
+		SetValue(New ColumnValue(val), TableUtils.OtherInformationColumn)
 	End Sub
 
 
@@ -849,9 +779,7 @@ Namespace Business
 			Return GetValue(TableUtils.ApplicantNoColumn).ToInt32()
 		End Get
 		Set(ByVal val As Integer)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ApplicantNoColumn)
+			SetValue(New ColumnValue(val), TableUtils.ApplicantNoColumn)
 		End Set
 	End Property
 
@@ -860,9 +788,7 @@ Namespace Business
 			Return GetValue(TableUtils.FullNameColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.FullNameColumn)
+			SetValue(New ColumnValue(val), TableUtils.FullNameColumn)
 		End Set
 	End Property
 
@@ -875,9 +801,7 @@ Namespace Business
 			Return GetValue(TableUtils.EMailColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.EMailColumn)
+			SetValue(New ColumnValue(val), TableUtils.EMailColumn)
 		End Set
 	End Property
 
@@ -890,9 +814,7 @@ Namespace Business
 			Return GetValue(TableUtils.PasswordColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.PasswordColumn)
+			SetValue(New ColumnValue(val), TableUtils.PasswordColumn)
 		End Set
 	End Property
 
@@ -905,9 +827,7 @@ Namespace Business
 			Return GetValue(TableUtils.PhotoColumn).ToBinary()
 		End Get
 		Set(ByVal val As Byte())
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.PhotoColumn)
+			SetValue(New ColumnValue(val), TableUtils.PhotoColumn)
 		End Set
 	End Property
 
@@ -919,9 +839,7 @@ Namespace Business
 			Return GetValue(TableUtils.ResumeFileColumn).ToBinary()
 		End Get
 		Set(ByVal val As Byte())
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ResumeFileColumn)
+			SetValue(New ColumnValue(val), TableUtils.ResumeFileColumn)
 		End Set
 	End Property
 
@@ -930,9 +848,7 @@ Namespace Business
 			Return GetValue(TableUtils.ReferenceColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ReferenceColumn)
+			SetValue(New ColumnValue(val), TableUtils.ReferenceColumn)
 		End Set
 	End Property
 
@@ -941,9 +857,7 @@ Namespace Business
 			Return GetValue(TableUtils.RecruiterCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.RecruiterCodeColumn)
+			SetValue(New ColumnValue(val), TableUtils.RecruiterCodeColumn)
 		End Set
 	End Property
 
@@ -952,9 +866,7 @@ Namespace Business
 			Return GetValue(TableUtils.JobCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.JobCodeColumn)
+			SetValue(New ColumnValue(val), TableUtils.JobCodeColumn)
 		End Set
 	End Property
 
@@ -963,9 +875,7 @@ Namespace Business
 			Return GetValue(TableUtils.DepartmentCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.DepartmentCodeColumn)
+			SetValue(New ColumnValue(val), TableUtils.DepartmentCodeColumn)
 		End Set
 	End Property
 
@@ -978,9 +888,7 @@ Namespace Business
 			Return GetValue(TableUtils.Date0Column).ToDateTime()
 		End Get
 		Set(ByVal val As DateTime)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.Date0Column)
+			SetValue(New ColumnValue(val), TableUtils.Date0Column)
 		End Set
 	End Property
 
@@ -989,9 +897,7 @@ Namespace Business
 			Return GetValue(TableUtils.ObjectiveColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ObjectiveColumn)
+			SetValue(New ColumnValue(val), TableUtils.ObjectiveColumn)
 		End Set
 	End Property
 
@@ -1000,9 +906,7 @@ Namespace Business
 			Return GetValue(TableUtils.SocialSecurityNoColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.SocialSecurityNoColumn)
+			SetValue(New ColumnValue(val), TableUtils.SocialSecurityNoColumn)
 		End Set
 	End Property
 
@@ -1011,9 +915,7 @@ Namespace Business
 			Return GetValue(TableUtils.DriverLicenseNoColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.DriverLicenseNoColumn)
+			SetValue(New ColumnValue(val), TableUtils.DriverLicenseNoColumn)
 		End Set
 	End Property
 
@@ -1022,9 +924,7 @@ Namespace Business
 			Return GetValue(TableUtils.HealthCareNoColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.HealthCareNoColumn)
+			SetValue(New ColumnValue(val), TableUtils.HealthCareNoColumn)
 		End Set
 	End Property
 
@@ -1033,9 +933,7 @@ Namespace Business
 			Return GetValue(TableUtils.GroupCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.GroupCodeColumn)
+			SetValue(New ColumnValue(val), TableUtils.GroupCodeColumn)
 		End Set
 	End Property
 
@@ -1044,9 +942,7 @@ Namespace Business
 			Return GetValue(TableUtils.MaritalStatusColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.MaritalStatusColumn)
+			SetValue(New ColumnValue(val), TableUtils.MaritalStatusColumn)
 		End Set
 	End Property
 
@@ -1055,9 +951,7 @@ Namespace Business
 			Return GetValue(TableUtils.GenderColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.GenderColumn)
+			SetValue(New ColumnValue(val), TableUtils.GenderColumn)
 		End Set
 	End Property
 
@@ -1066,9 +960,7 @@ Namespace Business
 			Return GetValue(TableUtils.BloodTypeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.BloodTypeColumn)
+			SetValue(New ColumnValue(val), TableUtils.BloodTypeColumn)
 		End Set
 	End Property
 
@@ -1080,9 +972,7 @@ Namespace Business
 			Return GetValue(TableUtils.BirthDateColumn).ToDateTime()
 		End Get
 		Set(ByVal val As DateTime)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.BirthDateColumn)
+			SetValue(New ColumnValue(val), TableUtils.BirthDateColumn)
 		End Set
 	End Property
 
@@ -1091,9 +981,7 @@ Namespace Business
 			Return GetValue(TableUtils.StreetColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.StreetColumn)
+			SetValue(New ColumnValue(val), TableUtils.StreetColumn)
 		End Set
 	End Property
 
@@ -1102,9 +990,7 @@ Namespace Business
 			Return GetValue(TableUtils.ApartmentColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ApartmentColumn)
+			SetValue(New ColumnValue(val), TableUtils.ApartmentColumn)
 		End Set
 	End Property
 
@@ -1113,9 +999,7 @@ Namespace Business
 			Return GetValue(TableUtils.CityColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.CityColumn)
+			SetValue(New ColumnValue(val), TableUtils.CityColumn)
 		End Set
 	End Property
 
@@ -1124,9 +1008,7 @@ Namespace Business
 			Return GetValue(TableUtils.StateColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.StateColumn)
+			SetValue(New ColumnValue(val), TableUtils.StateColumn)
 		End Set
 	End Property
 
@@ -1135,9 +1017,7 @@ Namespace Business
 			Return GetValue(TableUtils.CountryColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.CountryColumn)
+			SetValue(New ColumnValue(val), TableUtils.CountryColumn)
 		End Set
 	End Property
 
@@ -1146,9 +1026,7 @@ Namespace Business
 			Return GetValue(TableUtils.ZipColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.ZipColumn)
+			SetValue(New ColumnValue(val), TableUtils.ZipColumn)
 		End Set
 	End Property
 
@@ -1157,9 +1035,7 @@ Namespace Business
 			Return GetValue(TableUtils.OfficePhoneColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.OfficePhoneColumn)
+			SetValue(New ColumnValue(val), TableUtils.OfficePhoneColumn)
 		End Set
 	End Property
 
@@ -1168,9 +1044,7 @@ Namespace Business
 			Return GetValue(TableUtils.PhoneExtColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.PhoneExtColumn)
+			SetValue(New ColumnValue(val), TableUtils.PhoneExtColumn)
 		End Set
 	End Property
 
@@ -1179,9 +1053,7 @@ Namespace Business
 			Return GetValue(TableUtils.HomePhoneColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.HomePhoneColumn)
+			SetValue(New ColumnValue(val), TableUtils.HomePhoneColumn)
 		End Set
 	End Property
 
@@ -1190,9 +1062,7 @@ Namespace Business
 			Return GetValue(TableUtils.CellPhoneColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.CellPhoneColumn)
+			SetValue(New ColumnValue(val), TableUtils.CellPhoneColumn)
 		End Set
 	End Property
 
@@ -1201,9 +1071,7 @@ Namespace Business
 			Return GetValue(TableUtils.PersonalWebPageColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.PersonalWebPageColumn)
+			SetValue(New ColumnValue(val), TableUtils.PersonalWebPageColumn)
 		End Set
 	End Property
 
@@ -1212,9 +1080,7 @@ Namespace Business
 			Return GetValue(TableUtils.MedicalInformationColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.MedicalInformationColumn)
+			SetValue(New ColumnValue(val), TableUtils.MedicalInformationColumn)
 		End Set
 	End Property
 
@@ -1223,9 +1089,7 @@ Namespace Business
 			Return GetValue(TableUtils.OtherInformationColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim cv as ColumnValue
-			cv = New ColumnValue(val)
-			SetValue(cv, TableUtils.OtherInformationColumn)
+			SetValue(New ColumnValue(val), TableUtils.OtherInformationColumn)
 		End Set
 	End Property
 
