@@ -51,18 +51,15 @@ Public Class BaseRecruitingCurrentOpeningsRecord
     ''' narrowest widening match, and the ID0 property takes an Integer directly.
     ''' </summary>
     Public Sub SetID0FieldValue(val As Double)
-        Dim colValue as New BaseClasses.Data.ColumnValue(val)
-        SetValue(colValue, TableUtils.ID0Column)
+        SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ID0Column)
     End Sub
     
     Public Sub SetID0FieldValue(val As Decimal)
-        Dim colValue as New BaseClasses.Data.ColumnValue(val)
-        SetValue(colValue, TableUtils.ID0Column)
+        SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ID0Column)
     End Sub
     
     Public Sub SetID0FieldValue(val As Long)
-        Dim colValue as New BaseClasses.Data.ColumnValue(val)
-        SetValue(colValue, TableUtils.ID0Column)
+        SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ID0Column)
     End Sub
     
     
@@ -85,8 +82,7 @@ Public Class BaseRecruitingCurrentOpeningsRecord
     End Sub
     
     Public Sub SetDate0FieldValue(val As Date)
-        Dim colValue as New BaseClasses.Data.ColumnValue(val)
-        SetValue(colValue, TableUtils.Date0Column)
+        SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.Date0Column)
     End Sub
     
     
@@ -106,8 +102,7 @@ Public Class BaseRecruitingCurrentOpeningsRecord
     Public Sub SetTitleFieldValue(val As String)
         ' Unlike the ID0 and Date0 string overloads, the string is wrapped in a ColumnValue and is
         ' not passed to SetString.
-        Dim colValue as New BaseClasses.Data.ColumnValue(val)
-        SetValue(colValue, TableUtils.TitleColumn)
+        SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.TitleColumn)
     End Sub
     
     ' explantions
@@ -124,8 +119,7 @@ Public Class BaseRecruitingCurrentOpeningsRecord
     End Sub
 
     Public Sub SetExplantionsFieldValue(val As String)
-        Dim colValue as New BaseClasses.Data.ColumnValue(val)
-        SetValue(colValue, TableUtils.ExplantionsColumn)
+        SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ExplantionsColumn)
     End Sub
     
 #End Region
@@ -140,8 +134,7 @@ Public Class BaseRecruitingCurrentOpeningsRecord
             Return Me.GetValue(TableUtils.ID0Column).ToInt32()
         End Get
         Set (value As Integer)
-            Dim colValue as New BaseClasses.Data.ColumnValue(value)
-            SetValue(colValue, TableUtils.ID0Column)
+            SetValue(New BaseClasses.Data.ColumnValue(value), TableUtils.ID0Column)
         End Set
     End Property
 
@@ -152,8 +145,7 @@ Public Class BaseRecruitingCurrentOpeningsRecord
             Return Me.GetValue(TableUtils.Date0Column).ToDateTime()
         End Get
         Set (value As Date)
-            Dim colValue as New BaseClasses.Data.ColumnValue(value)
-            SetValue(colValue, TableUtils.Date0Column)
+            SetValue(New BaseClasses.Data.ColumnValue(value), TableUtils.Date0Column)
         End Set
     End Property
        
@@ -163,8 +155,7 @@ Public Class BaseRecruitingCurrentOpeningsRecord
             Return Me.GetValue(TableUtils.TitleColumn).ToString()
         End Get
         Set (value As String)
-            Dim colValue as New BaseClasses.Data.ColumnValue(value)
-            SetValue(colValue, TableUtils.TitleColumn)
+            SetValue(New BaseClasses.Data.ColumnValue(value), TableUtils.TitleColumn)
         End Set
     End Property
        
@@ -174,8 +165,7 @@ Public Class BaseRecruitingCurrentOpeningsRecord
             Return Me.GetValue(TableUtils.ExplantionsColumn).ToString()
         End Get
         Set (value As String)
-            Dim colValue as New BaseClasses.Data.ColumnValue(value)
-            SetValue(colValue, TableUtils.ExplantionsColumn)
+            SetValue(New BaseClasses.Data.ColumnValue(value), TableUtils.ExplantionsColumn)
         End Set
     End Property
       

@@ -63,8 +63,7 @@ Public Class BaseRecruitingJobQualificationRecord
 	''' Set the value of the column with: JobCode
 	''' </summary>
 	Public Sub SetJobCodeFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.JobCodeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.JobCodeColumn)
 	End Sub
 
 	''' <summary>
@@ -95,8 +94,7 @@ Public Class BaseRecruitingJobQualificationRecord
 	''' Set the value of the column with: QualificationCode
 	''' </summary>
 	Public Sub SetQualificationCodeFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.QualificationCodeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.QualificationCodeColumn)
 	End Sub
 
 	''' <summary>
@@ -139,24 +137,21 @@ Public Class BaseRecruitingJobQualificationRecord
 	''' Set the value of the column with: Degree
 	''' </summary>
 	Public Sub SetDegreeFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.DegreeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.DegreeColumn)
 	End Sub
 
 	''' <summary>
 	''' Set the value of the column with: Degree
 	''' </summary>
 	Public Sub SetDegreeFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.DegreeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.DegreeColumn)
 	End Sub
 
 	''' <summary>
 	''' Set the value of the column with: Degree
 	''' </summary>
 	Public Sub SetDegreeFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.DegreeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.DegreeColumn)
 	End Sub
 
 #End Region
@@ -174,8 +169,7 @@ Public Class BaseRecruitingJobQualificationRecord
 	
 		End Get
 		Set (value As String) 
-			Dim c As ColumnValue = New ColumnValue(value)
-			MyBase.SetValue(c, TableUtils.JobCodeColumn)
+			MyBase.SetValue(New ColumnValue(value), TableUtils.JobCodeColumn)
 		End Set
 	End Property
 		
@@ -190,8 +184,7 @@ Public Class BaseRecruitingJobQualificationRecord
 	
 		End Get
 		Set (value As String) 
-			Dim c As ColumnValue = New ColumnValue(value)
-			MyBase.SetValue(c, TableUtils.QualificationCodeColumn)
+			MyBase.SetValue(New ColumnValue(value), TableUtils.QualificationCodeColumn)
 		End Set
 	End Property
 		
@@ -206,8 +199,7 @@ Public Class BaseRecruitingJobQualificationRecord
 	
 		End Get
 		Set (value As Short) 
-			Dim c As ColumnValue = New ColumnValue(value)
-			MyBase.SetValue(c, TableUtils.DegreeColumn)
+			MyBase.SetValue(New ColumnValue(value), TableUtils.DegreeColumn)
 		End Set
 	End Property
 		

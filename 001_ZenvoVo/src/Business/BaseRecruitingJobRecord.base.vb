@@ -59,8 +59,7 @@ Public Class BaseRecruitingJobRecord
 	Public Sub SetJobCodeFieldValue(val As String)
 		' The String overload wraps the text in a new ColumnValue, so both setter overloads end in
 		' the same SetValue call.
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.JobCodeColumn)
+		SetValue(New ColumnValue(val), TableUtils.JobCodeColumn)
 	End Sub
 
 
@@ -81,8 +80,7 @@ Public Class BaseRecruitingJobRecord
 	End Sub
 
 	Public Sub SetJobNameFieldValue(val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.JobNameColumn)
+		SetValue(New ColumnValue(val), TableUtils.JobNameColumn)
 	End Sub
 
 
@@ -103,8 +101,7 @@ Public Class BaseRecruitingJobRecord
 	End Sub
 
 	Public Sub SetJobTypeCodeFieldValue(val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.JobTypeCodeColumn)
+		SetValue(New ColumnValue(val), TableUtils.JobTypeCodeColumn)
 	End Sub
 
 
@@ -125,8 +122,7 @@ Public Class BaseRecruitingJobRecord
 	End Sub
 
 	Public Sub SetJobQualificationsFieldValue(val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.JobQualificationsColumn)
+		SetValue(New ColumnValue(val), TableUtils.JobQualificationsColumn)
 	End Sub
 
 
@@ -147,8 +143,7 @@ Public Class BaseRecruitingJobRecord
 	End Sub
 
 	Public Sub SetJobDescriptionFieldValue(val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.JobDescriptionColumn)
+		SetValue(New ColumnValue(val), TableUtils.JobDescriptionColumn)
 	End Sub
 
 
@@ -173,8 +168,7 @@ Public Class BaseRecruitingJobRecord
 	End Sub
 
 	Public Sub SetHoursFieldValue(val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.HoursColumn)
+		SetValue(New ColumnValue(val), TableUtils.HoursColumn)
 	End Sub
 
 
@@ -199,8 +193,7 @@ Public Class BaseRecruitingJobRecord
 	End Sub
 
 	Public Sub SetSalaryFieldValue(val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.SalaryColumn)
+		SetValue(New ColumnValue(val), TableUtils.SalaryColumn)
 	End Sub
 
 

@@ -64,8 +64,7 @@ Namespace Business
         Public Sub SetQualificationCodeFieldValue(ByVal val As String)
             ' The string is wrapped in a new ColumnValue. This overload and the QualificationCode
             ' property setter write the column the same way.
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.QualificationCodeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.QualificationCodeColumn)
         End Sub
 
 
@@ -98,8 +97,7 @@ Namespace Business
         End Sub
 
         Public Sub SetQualificationNameFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.QualificationNameColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.QualificationNameColumn)
         End Sub
 
 
@@ -132,8 +130,7 @@ Namespace Business
         End Sub
 
         Public Sub SetNotesFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.NotesColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.NotesColumn)
         End Sub
 
 
@@ -152,8 +149,7 @@ Namespace Business
                 Return Me.GetValue(TableUtils.QualificationCodeColumn).ToString()
             End Get
             Set (ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                Me.SetValue(colValue, TableUtils.QualificationCodeColumn)
+                Me.SetValue(New ColumnValue(val), TableUtils.QualificationCodeColumn)
             End Set
         End Property
 
@@ -166,8 +162,7 @@ Namespace Business
                 Return Me.GetValue(TableUtils.QualificationNameColumn).ToString()
             End Get
             Set (ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                Me.SetValue(colValue, TableUtils.QualificationNameColumn)
+                Me.SetValue(New ColumnValue(val), TableUtils.QualificationNameColumn)
             End Set
         End Property
 
@@ -180,8 +175,7 @@ Namespace Business
                 Return Me.GetValue(TableUtils.NotesColumn).ToString()
             End Get
             Set (ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                Me.SetValue(colValue, TableUtils.NotesColumn)
+                Me.SetValue(New ColumnValue(val), TableUtils.NotesColumn)
             End Set
         End Property
 

@@ -56,8 +56,7 @@ Public Class BaseRecruitingRecruiterRecord
 	Public Sub SetRecruiterCodeFieldValue(val As String)
 		' Wraps the text in a new ColumnValue, so both setter overloads end in the same SetValue
 		' call.
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.RecruiterCodeColumn)
+		SetValue(New ColumnValue(val), TableUtils.RecruiterCodeColumn)
 	End Sub
 
 
@@ -78,8 +77,7 @@ Public Class BaseRecruitingRecruiterRecord
 	End Sub
 
 	Public Sub SetRecruiterNameFieldValue(val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.RecruiterNameColumn)
+		SetValue(New ColumnValue(val), TableUtils.RecruiterNameColumn)
 	End Sub
 
 
@@ -100,8 +98,7 @@ Public Class BaseRecruitingRecruiterRecord
 	End Sub
 
 	Public Sub SetNotesFieldValue(val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.NotesColumn)
+		SetValue(New ColumnValue(val), TableUtils.NotesColumn)
 	End Sub
 
 

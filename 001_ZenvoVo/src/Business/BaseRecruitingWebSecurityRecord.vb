@@ -70,20 +70,17 @@ Public Class BaseRecruitingWebSecurityRecord
 	End Sub
 
 	public Sub SetID0FieldValue(val As Double)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		Me.SetValue(cv, TableUtils.ID0Column)
+		Me.SetValue(New ColumnValue(val), TableUtils.ID0Column)
 	End Sub
 
 	
 	public Sub SetID0FieldValue(val As Decimal)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		Me.SetValue(cv, TableUtils.ID0Column)
+		Me.SetValue(New ColumnValue(val), TableUtils.ID0Column)
 	End Sub
 
 	
 	public Sub SetID0FieldValue(val As Long)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		Me.SetValue(cv, TableUtils.ID0Column)
+		Me.SetValue(New ColumnValue(val), TableUtils.ID0Column)
 	End Sub
 
 	Public Function GetAlias0Value() As ColumnValue
@@ -100,8 +97,7 @@ Public Class BaseRecruitingWebSecurityRecord
 
 	
 	Public Sub SetAlias0FieldValue(ByVal val As String)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		Me.SetValue(cv, TableUtils.Alias0Column)
+		Me.SetValue(New ColumnValue(val), TableUtils.Alias0Column)
 	End Sub
 
 	Public Function GetPasswordValue() As ColumnValue
@@ -118,8 +114,7 @@ Public Class BaseRecruitingWebSecurityRecord
 
 	
 	Public Sub SetPasswordFieldValue(ByVal val As String)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		Me.SetValue(cv, TableUtils.PasswordColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.PasswordColumn)
 	End Sub
 
 	Public Function GetEmailValue() As ColumnValue
@@ -136,8 +131,7 @@ Public Class BaseRecruitingWebSecurityRecord
 
 	
 	Public Sub SetEmailFieldValue(ByVal val As String)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		Me.SetValue(cv, TableUtils.EmailColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.EmailColumn)
 	End Sub
 
 #End Region
@@ -155,8 +149,7 @@ Public Class BaseRecruitingWebSecurityRecord
 			Return Me.GetValue(TableUtils.ID0Column).ToInt32()
 		End Get
 		Set(ByVal value As Integer)
-            Dim cv As ColumnValue = New ColumnValue(value)
-            Me.SetValue(cv, TableUtils.ID0Column)
+            Me.SetValue(New ColumnValue(value), TableUtils.ID0Column)
 		End Set
 	End Property
 
@@ -171,8 +164,7 @@ Public Class BaseRecruitingWebSecurityRecord
 			Return Me.GetValue(TableUtils.Alias0Column).ToString()
 		End Get
 		Set(ByVal value As String)
-            Dim cv As ColumnValue = New ColumnValue(value)
-            Me.SetValue(cv, TableUtils.Alias0Column)
+            Me.SetValue(New ColumnValue(value), TableUtils.Alias0Column)
 		End Set
 	End Property
 
@@ -187,8 +179,7 @@ Public Class BaseRecruitingWebSecurityRecord
 			Return Me.GetValue(TableUtils.PasswordColumn).ToString()
 		End Get
 		Set(ByVal value As String)
-            Dim cv As ColumnValue = New ColumnValue(value)
-            Me.SetValue(cv, TableUtils.PasswordColumn)
+            Me.SetValue(New ColumnValue(value), TableUtils.PasswordColumn)
 		End Set
 	End Property
 
@@ -199,8 +190,7 @@ Public Class BaseRecruitingWebSecurityRecord
 			Return Me.GetValue(TableUtils.EmailColumn).ToString()
 		End Get
 		Set(ByVal value As String)
-            Dim cv As ColumnValue = New ColumnValue(value)
-            Me.SetValue(cv, TableUtils.EmailColumn)
+            Me.SetValue(New ColumnValue(value), TableUtils.EmailColumn)
 		End Set
 	End Property
 
