@@ -183,8 +183,7 @@ Public Class LargeListSelector
     End Function
 
     Protected Overridable Sub SenderButton_ApplicationEvent(ByVal args As BaseClasses.ApplicationEventArgs)
-        Dim cet As String = args.CustomEventName
-        Select Case BaseClasses.Utils.StringUtils.InvariantLCase(cet)
+        Select Case BaseClasses.Utils.StringUtils.InvariantLCase(args.CustomEventName)
             Case "selectvalue"
                 Dim button As System.Web.UI.Control = CType(args.EventSource, System.Web.UI.Control)
                 Dim rc As BaseClasses.IRecordComponent = GetRecordComponent(button)
