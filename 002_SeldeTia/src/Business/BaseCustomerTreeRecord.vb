@@ -51,7 +51,7 @@ Public class BaseCustomerTreeRecord
 	Public Function GetID0FieldValue() As Integer
 		' Integer cannot hold Nothing, so a missing value cannot show up here; use GetID0Value
 		' when a null key must be detected.
-		Return CType(Me.GetValue(TableUtils.ID0Column).ToInt32(), Integer)
+		Return Me.GetValue(TableUtils.ID0Column).ToInt32()
 	End Function
 	#End Region
 
@@ -62,7 +62,7 @@ Public class BaseCustomerTreeRecord
 	End Function
 
 	Public Function GetPARENT_IDFieldValue() As Integer
-		Return CType(Me.GetValue(TableUtils.PARENT_IDColumn).ToInt32(), Integer)
+		Return Me.GetValue(TableUtils.PARENT_IDColumn).ToInt32()
 	End Function
 
 	Public Sub SetPARENT_IDFieldValue(ByVal val As ColumnValue)
@@ -142,7 +142,7 @@ Public class BaseCustomerTreeRecord
 	Public Function GetCreatedFieldValue() As System.DateTime
 		' DateTime is a value type and cannot hold Nothing; call GetCreatedValue when an empty
 		' Created value must be told apart from a real date.
-		Return CType(Me.GetValue(TableUtils.CreatedColumn).ToDateTime(), System.DateTime)
+		Return Me.GetValue(TableUtils.CreatedColumn).ToDateTime()
 	End Function
 
 	Public Sub SetCreatedFieldValue(ByVal val As ColumnValue)

@@ -55,9 +55,8 @@ Public Class BaseIssueActionRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetIssueIDFieldValue() As System.Int32
-		' ToInt32 already yields an Int32, so the CType changes nothing. How an empty or
-		' out-of-range stored value behaves is decided by ToInt32.
-		Return CType(Me.GetValue(TableUtils.IssueIDColumn).ToInt32(), Int32)
+		' How an empty or out-of-range stored value behaves is decided by ToInt32.
+		Return Me.GetValue(TableUtils.IssueIDColumn).ToInt32()
 	End Function
 	
 	''' <summary>
@@ -154,7 +153,7 @@ Public Class BaseIssueActionRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetActionDescriptionFieldValue() As String
-		Return CType(Me.GetValue(TableUtils.ActionDescriptionColumn).ToString(), String)
+		Return Me.GetValue(TableUtils.ActionDescriptionColumn).ToString()
 	End Function
 	
 	''' <summary>
@@ -183,9 +182,8 @@ Public Class BaseIssueActionRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetAttachment1FieldValue() As System.Byte()
-		' ToBinary already returns a byte array, so the CType is a same-type conversion. What an
-		' empty attachment yields is decided by ToBinary.
-		Return CType(Me.GetValue(TableUtils.Attachment1Column).ToBinary(), Byte())
+		' What an empty attachment yields is decided by ToBinary.
+		Return Me.GetValue(TableUtils.Attachment1Column).ToBinary()
 	End Function
 	
 	''' <summary>
@@ -226,7 +224,7 @@ Public Class BaseIssueActionRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetAttachment2FieldValue() As System.Byte()
-		Return CType(Me.GetValue(TableUtils.Attachment2Column).ToBinary(), Byte())
+		Return Me.GetValue(TableUtils.Attachment2Column).ToBinary()
 	End Function
 	
 	''' <summary>
@@ -262,7 +260,7 @@ Public Class BaseIssueActionRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetAttachment3FieldValue() As System.Byte()
-		Return CType(Me.GetValue(TableUtils.Attachment3Column).ToBinary(), Byte())
+		Return Me.GetValue(TableUtils.Attachment3Column).ToBinary()
 	End Function
 	
 	''' <summary>
@@ -298,7 +296,7 @@ Public Class BaseIssueActionRecord
 		Get
 			' The property exposes only Int32. The String, Double, Decimal and Int64 forms exist
 			' only as SetIssueIDFieldValue overloads.
-			Return CType(Me.GetValue(TableUtils.IssueIDColumn).ToInt32(), Int32)
+			Return Me.GetValue(TableUtils.IssueIDColumn).ToInt32()
 		End Get
 		Set(ByVal val As System.Int32)
 			' An Int32 goes straight into the ColumnValue here. The same number passed to
@@ -314,8 +312,7 @@ Public Class BaseIssueActionRecord
 	''' </summary>
 	Public Property ActionDate() As System.DateTime
 		Get
-			' Date and System.DateTime are one type, so this CType converts nothing.
-			Return CType(Me.GetValue(TableUtils.ActionDateColumn).ToDateTime(), Date)
+			Return Me.GetValue(TableUtils.ActionDateColumn).ToDateTime()
 		End Get
 		Set(ByVal val As System.DateTime)
 			Dim c As New ColumnValue(val)
@@ -328,7 +325,7 @@ Public Class BaseIssueActionRecord
 	''' </summary>
 	Public Property ActionDescription() As System.String
 		Get
-			Return CType(Me.GetValue(TableUtils.ActionDescriptionColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.ActionDescriptionColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
 			Dim c As New ColumnValue(val)
@@ -343,7 +340,7 @@ Public Class BaseIssueActionRecord
 		Get
 			' Reads through the same ToBinary call as GetAttachment1FieldValue, so the property
 			' and the method return the same kind of result for the same column.
-			Return CType(Me.GetValue(TableUtils.Attachment1Column).ToBinary(), Byte())
+			Return Me.GetValue(TableUtils.Attachment1Column).ToBinary()
 		End Get
 		Set(ByVal val As System.Byte())
 			Dim c As New ColumnValue(val)
@@ -356,7 +353,7 @@ Public Class BaseIssueActionRecord
 	''' </summary>
 	Public Property Attachment2() As System.Byte()
 		Get
-			Return CType(Me.GetValue(TableUtils.Attachment2Column).ToBinary(), Byte())
+			Return Me.GetValue(TableUtils.Attachment2Column).ToBinary()
 		End Get
 		Set(ByVal val As System.Byte())
 			Dim c As New ColumnValue(val)
@@ -369,7 +366,7 @@ Public Class BaseIssueActionRecord
 	''' </summary>
 	Public Property Attachment3() As System.Byte()
 		Get
-			Return CType(Me.GetValue(TableUtils.Attachment3Column).ToBinary(), Byte())
+			Return Me.GetValue(TableUtils.Attachment3Column).ToBinary()
 		End Get
 		Set(ByVal val As System.Byte())
 			Dim c As New ColumnValue(val)

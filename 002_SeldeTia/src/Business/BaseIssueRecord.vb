@@ -56,7 +56,7 @@ Namespace Business
       ''' property.
       ''' </summary>
       Public Function GetIssueIDFieldValue() As Integer
-        Return CType(Me.GetValue(TableUtils.IssueIDColumn).ToInt32(), Integer)
+        Return Me.GetValue(TableUtils.IssueIDColumn).ToInt32()
       End Function
       #End Region
 
@@ -73,7 +73,7 @@ Namespace Business
       End Function
 
       Public Function GetCustomerCodeFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.CustomerCodeColumn).ToString(), String)
+        Return Me.GetValue(TableUtils.CustomerCodeColumn).ToString()
       End Function
 
       ''' <summary>
@@ -102,7 +102,7 @@ Namespace Business
       End Function
 
       Public Function GetIssueTitleFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.IssueTitleColumn).ToString(), String)
+        Return Me.GetValue(TableUtils.IssueTitleColumn).ToString()
       End Function
 
       Public Sub SetIssueTitleFieldValue(ByVal val As ColumnValue)
@@ -127,7 +127,7 @@ Namespace Business
       ''' Reads go through ToDateTime, so the stored value must be convertible to a DateTime.
       ''' </summary>
       Public Function GetIssueDateFieldValue() As DateTime
-        Return CType(Me.GetValue(TableUtils.IssueDateColumn).ToDateTime(), DateTime)
+        Return Me.GetValue(TableUtils.IssueDateColumn).ToDateTime()
       End Function
 
       Public Sub SetIssueDateFieldValue(ByVal val As ColumnValue)
@@ -158,7 +158,7 @@ Namespace Business
       End Function
 
       Public Function GetProblemFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.ProblemColumn).ToString(), String)
+        Return Me.GetValue(TableUtils.ProblemColumn).ToString()
       End Function
 
       Public Sub SetProblemFieldValue(ByVal val As ColumnValue)
@@ -180,7 +180,7 @@ Namespace Business
       End Function
 
       Public Function GetCustomerContactFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.CustomerContactColumn).ToString(), String)
+        Return Me.GetValue(TableUtils.CustomerContactColumn).ToString()
       End Function
 
       Public Sub SetCustomerContactFieldValue(ByVal val As ColumnValue)
@@ -202,7 +202,7 @@ Namespace Business
       End Function
 
       Public Function GetSupportRepresentativeFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.SupportRepresentativeColumn).ToString(), String)
+        Return Me.GetValue(TableUtils.SupportRepresentativeColumn).ToString()
       End Function
 
       Public Sub SetSupportRepresentativeFieldValue(ByVal val As ColumnValue)
@@ -229,7 +229,7 @@ Namespace Business
       ''' 2,147,483,647.
       ''' </summary>
       Public Function GetCategoryIDFieldValue() As Integer
-        Return CType(Me.GetValue(TableUtils.CategoryIDColumn).ToInt32(), Integer)
+        Return Me.GetValue(TableUtils.CategoryIDColumn).ToInt32()
       End Function
 
       Public Sub SetCategoryIDFieldValue(ByVal val As ColumnValue)
@@ -272,7 +272,7 @@ Namespace Business
       End Function
 
       Public Function GetProductCodeFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.ProductCodeColumn).ToString(), String)
+        Return Me.GetValue(TableUtils.ProductCodeColumn).ToString()
       End Function
 
       Public Sub SetProductCodeFieldValue(ByVal val As ColumnValue)
@@ -294,7 +294,7 @@ Namespace Business
       End Function
 
       Public Function GetSerialNoFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.SerialNoColumn).ToString(), String)
+        Return Me.GetValue(TableUtils.SerialNoColumn).ToString()
       End Function
 
       Public Sub SetSerialNoFieldValue(ByVal val As ColumnValue)
@@ -316,7 +316,7 @@ Namespace Business
       End Function
 
       Public Function GetProjectDocNoFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.ProjectDocNoColumn).ToString(), String)
+        Return Me.GetValue(TableUtils.ProjectDocNoColumn).ToString()
       End Function
 
       Public Sub SetProjectDocNoFieldValue(ByVal val As ColumnValue)
@@ -338,7 +338,7 @@ Namespace Business
       End Function
 
       Public Function GetResolutionFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.ResolutionColumn).ToString(), String)
+        Return Me.GetValue(TableUtils.ResolutionColumn).ToString()
       End Function
 
       Public Sub SetResolutionFieldValue(ByVal val As ColumnValue)
@@ -363,7 +363,7 @@ Namespace Business
       ''' Reads go through ToDateTime, the same as IssueDate.
       ''' </summary>
       Public Function GetCloseDateFieldValue() As DateTime
-        Return CType(Me.GetValue(TableUtils.CloseDateColumn).ToDateTime(), DateTime)
+        Return Me.GetValue(TableUtils.CloseDateColumn).ToDateTime()
       End Function
 
       Public Sub SetCloseDateFieldValue(ByVal val As ColumnValue)
@@ -396,7 +396,7 @@ Namespace Business
       ''' This holds even though the setters below accept Long, Double and Decimal.
       ''' </summary>
       Public Function GetSatisfactionFieldValue() As Short
-        Return CType(Me.GetValue(TableUtils.SatisfactionColumn).ToInt16(), Short)
+        Return Me.GetValue(TableUtils.SatisfactionColumn).ToInt16()
       End Function
 
       Public Sub SetSatisfactionFieldValue(ByVal val As ColumnValue)
@@ -439,7 +439,7 @@ Namespace Business
       End Function
 
       Public Function GetSeverityFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.SeverityColumn).ToString(), String)
+        Return Me.GetValue(TableUtils.SeverityColumn).ToString()
       End Function
 
       Public Sub SetSeverityFieldValue(ByVal val As ColumnValue)
@@ -461,7 +461,7 @@ Namespace Business
       End Function
 
       Public Function GetStatusFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.StatusColumn).ToString(), String)
+        Return Me.GetValue(TableUtils.StatusColumn).ToString()
       End Function
 
       Public Sub SetStatusFieldValue(ByVal val As ColumnValue)
@@ -485,7 +485,7 @@ Namespace Business
     ''' </summary>
     Public ReadOnly Property IssueID() As Integer
         Get
-          Return CType(Me.GetValue(TableUtils.IssueIDColumn).ToInt32(), Integer)
+          Return Me.GetValue(TableUtils.IssueIDColumn).ToInt32()
         End Get
     End Property
 
@@ -496,7 +496,7 @@ Namespace Business
     ''' </summary>
     Public Property CustomerCode() As String
         Get
-          Return CType(Me.GetValue(TableUtils.CustomerCodeColumn).ToString(), String)
+          Return Me.GetValue(TableUtils.CustomerCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -507,7 +507,7 @@ Namespace Business
 
     Public Property IssueTitle() As String
         Get
-          Return CType(Me.GetValue(TableUtils.IssueTitleColumn).ToString(), String)
+          Return Me.GetValue(TableUtils.IssueTitleColumn).ToString()
         End Get
         Set(ByVal val As String)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -522,7 +522,7 @@ Namespace Business
     ''' </summary>
     Public Property IssueDate() As DateTime
         Get
-          Return CType(Me.GetValue(TableUtils.IssueDateColumn).ToDateTime(), DateTime)
+          Return Me.GetValue(TableUtils.IssueDateColumn).ToDateTime()
         End Get
         Set(ByVal val As DateTime)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -533,7 +533,7 @@ Namespace Business
 
     Public Property Problem() As String
         Get
-          Return CType(Me.GetValue(TableUtils.ProblemColumn).ToString(), String)
+          Return Me.GetValue(TableUtils.ProblemColumn).ToString()
         End Get
         Set(ByVal val As String)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -544,7 +544,7 @@ Namespace Business
 
     Public Property CustomerContact() As String
         Get
-          Return CType(Me.GetValue(TableUtils.CustomerContactColumn).ToString(), String)
+          Return Me.GetValue(TableUtils.CustomerContactColumn).ToString()
         End Get
         Set(ByVal val As String)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -555,7 +555,7 @@ Namespace Business
 
     Public Property SupportRepresentative() As String
         Get
-          Return CType(Me.GetValue(TableUtils.SupportRepresentativeColumn).ToString(), String)
+          Return Me.GetValue(TableUtils.SupportRepresentativeColumn).ToString()
         End Get
         Set(ByVal val As String)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -570,7 +570,7 @@ Namespace Business
     ''' </summary>
     Public Property CategoryID() As Integer
         Get
-          Return CType(Me.GetValue(TableUtils.CategoryIDColumn).ToInt32(), Integer)
+          Return Me.GetValue(TableUtils.CategoryIDColumn).ToInt32()
         End Get
         Set(ByVal val As Integer)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -581,7 +581,7 @@ Namespace Business
 
     Public Property ProductCode() As String
         Get
-          Return CType(Me.GetValue(TableUtils.ProductCodeColumn).ToString(), String)
+          Return Me.GetValue(TableUtils.ProductCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -592,7 +592,7 @@ Namespace Business
 
     Public Property SerialNo() As String
         Get
-          Return CType(Me.GetValue(TableUtils.SerialNoColumn).ToString(), String)
+          Return Me.GetValue(TableUtils.SerialNoColumn).ToString()
         End Get
         Set(ByVal val As String)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -603,7 +603,7 @@ Namespace Business
 
     Public Property ProjectDocNo() As String
         Get
-          Return CType(Me.GetValue(TableUtils.ProjectDocNoColumn).ToString(), String)
+          Return Me.GetValue(TableUtils.ProjectDocNoColumn).ToString()
         End Get
         Set(ByVal val As String)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -614,7 +614,7 @@ Namespace Business
 
     Public Property Resolution() As String
         Get
-          Return CType(Me.GetValue(TableUtils.ResolutionColumn).ToString(), String)
+          Return Me.GetValue(TableUtils.ResolutionColumn).ToString()
         End Get
         Set(ByVal val As String)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -629,7 +629,7 @@ Namespace Business
     ''' </summary>
     Public Property CloseDate() As DateTime
         Get
-          Return CType(Me.GetValue(TableUtils.CloseDateColumn).ToDateTime(), DateTime)
+          Return Me.GetValue(TableUtils.CloseDateColumn).ToDateTime()
         End Get
         Set(ByVal val As DateTime)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -643,7 +643,7 @@ Namespace Business
     ''' </summary>
     Public Property Satisfaction() As Short
         Get
-          Return CType(Me.GetValue(TableUtils.SatisfactionColumn).ToInt16(), Short)
+          Return Me.GetValue(TableUtils.SatisfactionColumn).ToInt16()
         End Get
         Set(ByVal val As Short)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -654,7 +654,7 @@ Namespace Business
 
     Public Property Severity() As String
         Get
-          Return CType(Me.GetValue(TableUtils.SeverityColumn).ToString(), String)
+          Return Me.GetValue(TableUtils.SeverityColumn).ToString()
         End Get
         Set(ByVal val As String)
           Dim colValue As ColumnValue = New ColumnValue(val)
@@ -665,7 +665,7 @@ Namespace Business
 
     Public Property Status() As String
         Get
-          Return CType(Me.GetValue(TableUtils.StatusColumn).ToString(), String)
+          Return Me.GetValue(TableUtils.StatusColumn).ToString()
         End Get
         Set(ByVal val As String)
           Dim colValue As ColumnValue = New ColumnValue(val)

@@ -59,9 +59,9 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetDocumentNoFieldValue() As String
-		' The CType goes from String to String, so the result is exactly what ColumnValue.ToString
+		' The result is exactly what ColumnValue.ToString
 		' gives. What an empty column reads as is decided by that method, not here.
-		Return CType(Me.GetValue(TableUtils.DocumentNoColumn).ToString(), String)
+		Return Me.GetValue(TableUtils.DocumentNoColumn).ToString()
 	End Function
 	
 	''' <summary>
@@ -98,7 +98,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetProjectCodeFieldValue() As String
-		Return CType(Me.GetValue(TableUtils.ProjectCodeColumn).ToString(), String)
+		Return Me.GetValue(TableUtils.ProjectCodeColumn).ToString()
 	End Function
 	
 	''' <summary>
@@ -127,7 +127,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetProjectTitleFieldValue() As String
-		Return CType(Me.GetValue(TableUtils.ProjectTitleColumn).ToString(), String)
+		Return Me.GetValue(TableUtils.ProjectTitleColumn).ToString()
 	End Function
 	
 	''' <summary>
@@ -156,7 +156,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetProjectManagerFieldValue() As String
-		Return CType(Me.GetValue(TableUtils.ProjectManagerColumn).ToString(), String)
+		Return Me.GetValue(TableUtils.ProjectManagerColumn).ToString()
 	End Function
 	
 	''' <summary>
@@ -185,7 +185,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetProjectAssistantFieldValue() As String
-		Return CType(Me.GetValue(TableUtils.ProjectAssistantColumn).ToString(), String)
+		Return Me.GetValue(TableUtils.ProjectAssistantColumn).ToString()
 	End Function
 	
 	''' <summary>
@@ -214,7 +214,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetDepartmentNoFieldValue() As String
-		Return CType(Me.GetValue(TableUtils.DepartmentNoColumn).ToString(), String)
+		Return Me.GetValue(TableUtils.DepartmentNoColumn).ToString()
 	End Function
 	
 	''' <summary>
@@ -243,7 +243,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetProductCodeFieldValue() As String
-		Return CType(Me.GetValue(TableUtils.ProductCodeColumn).ToString(), String)
+		Return Me.GetValue(TableUtils.ProductCodeColumn).ToString()
 	End Function
 	
 	''' <summary>
@@ -272,7 +272,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' </summary>
 	Public Function GetCustomerCodeFieldValue() As String
-		Return CType(Me.GetValue(TableUtils.CustomerCodeColumn).ToString(), String)
+		Return Me.GetValue(TableUtils.CustomerCodeColumn).ToString()
 	End Function
 	
 	''' <summary>
@@ -382,7 +382,7 @@ Public Class BaseProjectRecord
 		Get
 			' Reads the same column through the same conversion as GetDocumentNoFieldValue, so the
 			' property and the method agree. A change to one conversion should be made in both.
-			Return CType(Me.GetValue(TableUtils.DocumentNoColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.DocumentNoColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
 			' The setter writes exactly as SetDocumentNoFieldValue(String) does: a new
@@ -397,7 +397,7 @@ Public Class BaseProjectRecord
 	''' </summary>
 	Public Property ProjectCode() As System.String
 		Get
-			Return CType(Me.GetValue(TableUtils.ProjectCodeColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.ProjectCodeColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
 			Dim c As New ColumnValue(val)
@@ -410,7 +410,7 @@ Public Class BaseProjectRecord
 	''' </summary>
 	Public Property ProjectTitle() As System.String
 		Get
-			Return CType(Me.GetValue(TableUtils.ProjectTitleColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.ProjectTitleColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
 			Dim c As New ColumnValue(val)
@@ -423,7 +423,7 @@ Public Class BaseProjectRecord
 	''' </summary>
 	Public Property ProjectManager() As System.String
 		Get
-			Return CType(Me.GetValue(TableUtils.ProjectManagerColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.ProjectManagerColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
 			Dim c As New ColumnValue(val)
@@ -436,7 +436,7 @@ Public Class BaseProjectRecord
 	''' </summary>
 	Public Property ProjectAssistant() As System.String
 		Get
-			Return CType(Me.GetValue(TableUtils.ProjectAssistantColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.ProjectAssistantColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
 			Dim c As New ColumnValue(val)
@@ -449,7 +449,7 @@ Public Class BaseProjectRecord
 	''' </summary>
 	Public Property DepartmentNo() As System.String
 		Get
-			Return CType(Me.GetValue(TableUtils.DepartmentNoColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.DepartmentNoColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
 			Dim c As New ColumnValue(val)
@@ -462,7 +462,7 @@ Public Class BaseProjectRecord
 	''' </summary>
 	Public Property ProductCode() As System.String
 		Get
-			Return CType(Me.GetValue(TableUtils.ProductCodeColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.ProductCodeColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
 			Dim c As New ColumnValue(val)
@@ -475,7 +475,7 @@ Public Class BaseProjectRecord
 	''' </summary>
 	Public Property CustomerCode() As System.String
 		Get
-			Return CType(Me.GetValue(TableUtils.CustomerCodeColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.CustomerCodeColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
 			Dim c As New ColumnValue(val)
@@ -488,9 +488,8 @@ Public Class BaseProjectRecord
 	''' </summary>
 	Public Property StartDate() As System.DateTime
 		Get
-			' Date is the Visual Basic name for System.DateTime, so this CType performs no
-			' conversion. The value is whatever ToDateTime returns.
-			Return CType(Me.GetValue(TableUtils.StartDateColumn).ToDateTime(), Date)
+			' The value is whatever ToDateTime returns.
+			Return Me.GetValue(TableUtils.StartDateColumn).ToDateTime()
 		End Get
 		Set(ByVal val As System.DateTime)
 			' The property setter takes only a DateTime. To set the date from text, use
@@ -505,7 +504,7 @@ Public Class BaseProjectRecord
 	''' </summary>
 	Public Property EndDate() As System.DateTime
 		Get
-			Return CType(Me.GetValue(TableUtils.EndDateColumn).ToDateTime(), Date)
+			Return Me.GetValue(TableUtils.EndDateColumn).ToDateTime()
 		End Get
 		Set(ByVal val As System.DateTime)
 			Dim c As New ColumnValue(val)
