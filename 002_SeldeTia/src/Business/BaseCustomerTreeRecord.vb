@@ -76,20 +76,17 @@ Public class BaseCustomerTreeRecord
 	End Sub
 
 	Public Sub SetPARENT_IDFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.PARENT_IDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
 	End Sub
 	Public Sub SetPARENT_IDFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.PARENT_IDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
 	End Sub
 	''' <summary>
 	''' The Double, Decimal and Long overloads accept values wider than the Integer the getters
 	''' return; for example, a Long of 3000000000 is already above Int32.MaxValue, 2147483647.
 	''' </summary>
 	Public Sub SetPARENT_IDFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.PARENT_IDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
 	End Sub
 	#End Region
 
@@ -108,8 +105,7 @@ Public class BaseCustomerTreeRecord
 	End Sub
 
 	Public Sub SetCategoryFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.CategoryColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CategoryColumn)
 	End Sub
 	#End Region
 
@@ -128,8 +124,7 @@ Public class BaseCustomerTreeRecord
 	End Sub
 
 	Public Sub SetOwnerFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.OwnerColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.OwnerColumn)
 	End Sub
 	#End Region
 
@@ -156,8 +151,7 @@ Public class BaseCustomerTreeRecord
 	End Sub
 
 	Public Sub SetCreatedFieldValue(ByVal val As System.DateTime)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.CreatedColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CreatedColumn)
 	End Sub
 	#End Region
 
@@ -176,8 +170,7 @@ Public class BaseCustomerTreeRecord
 	End Sub
 
 	Public Sub SetNoteFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.NoteColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.NoteColumn)
 	End Sub
 	#End Region
 
@@ -210,8 +203,7 @@ Public class BaseCustomerTreeRecord
 		Set(ByVal val As Integer)
 			' This does the same as SetPARENT_IDFieldValue with a ColumnValue built from an
 			' Integer.
-			Dim c As ColumnValue = New ColumnValue(val)
-			Me.SetValue(c, TableUtils.PARENT_IDColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
 		End Set
 	End Property
 
@@ -224,8 +216,7 @@ Public class BaseCustomerTreeRecord
 			Return Me.GetValue(TableUtils.CategoryColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = New ColumnValue(val)
-			Me.SetValue(c, TableUtils.CategoryColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.CategoryColumn)
 		End Set
 	End Property
 
@@ -238,8 +229,7 @@ Public class BaseCustomerTreeRecord
 			Return Me.GetValue(TableUtils.OwnerColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = New ColumnValue(val)
-			Me.SetValue(c, TableUtils.OwnerColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.OwnerColumn)
 		End Set
 	End Property
 
@@ -252,8 +242,7 @@ Public class BaseCustomerTreeRecord
 			Return Me.GetValue(TableUtils.CreatedColumn).ToDateTime()
 		End Get
 		Set(ByVal val As System.DateTime)
-			Dim c As ColumnValue = New ColumnValue(val)
-			Me.SetValue(c, TableUtils.CreatedColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.CreatedColumn)
 		End Set
 	End Property
 
@@ -266,8 +255,7 @@ Public class BaseCustomerTreeRecord
 			Return Me.GetValue(TableUtils.NoteColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = New ColumnValue(val)
-			Me.SetValue(c, TableUtils.NoteColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.NoteColumn)
 		End Set
 	End Property
 

@@ -81,16 +81,14 @@ Public Class BaseIssueActionRecord
 	Public Sub SetIssueIDFieldValue(ByVal val As Double)
 		' The Double, Decimal and Int64 overloads wrap the number as given. These methods do no
 		' range check against the Int32 that the getter and property return.
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.IssueIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.IssueIDColumn)
 	End Sub
 	
 	''' <summary>
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetIssueIDFieldValue(ByVal val As Decimal)
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.IssueIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.IssueIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -99,8 +97,7 @@ Public Class BaseIssueActionRecord
 	Public Sub SetIssueIDFieldValue(ByVal val As Int64)
 		' An Int32 argument widens to Int64, Decimal and Double, and Int64 is the narrowest of the
 		' three. So SetIssueIDFieldValue(5) binds here, not to the Double or Decimal overload.
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.IssueIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.IssueIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -138,8 +135,7 @@ Public Class BaseIssueActionRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetActionDateFieldValue(ByVal val As System.DateTime)
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.ActionDateColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ActionDateColumn)
 	End Sub
 	
 	''' <summary>
@@ -167,8 +163,7 @@ Public Class BaseIssueActionRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetActionDescriptionFieldValue(ByVal val As System.String)
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.ActionDescriptionColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ActionDescriptionColumn)
 	End Sub
 	
 	''' <summary>
@@ -207,8 +202,7 @@ Public Class BaseIssueActionRecord
 	''' </summary>
 	Public Sub SetAttachment1FieldValue(ByVal val As System.Byte())
 		' The array is passed to ColumnValue as it is, with no size limit applied in this class.
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.Attachment1Column)
+		Me.SetValue(New ColumnValue(val), TableUtils.Attachment1Column)
 	End Sub
 	
 	''' <summary>
@@ -245,8 +239,7 @@ Public Class BaseIssueActionRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetAttachment2FieldValue(ByVal val As System.Byte())
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.Attachment2Column)
+		Me.SetValue(New ColumnValue(val), TableUtils.Attachment2Column)
 	End Sub
 	
 	''' <summary>
@@ -281,8 +274,7 @@ Public Class BaseIssueActionRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetAttachment3FieldValue(ByVal val As System.Byte())
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.Attachment3Column)
+		Me.SetValue(New ColumnValue(val), TableUtils.Attachment3Column)
 	End Sub
 	
   #End Region
@@ -302,8 +294,7 @@ Public Class BaseIssueActionRecord
 			' An Int32 goes straight into the ColumnValue here. The same number passed to
 			' SetIssueIDFieldValue binds to the Int64 overload instead, and both write the same
 			' column.
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.IssueIDColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.IssueIDColumn)
 		End Set
 	End Property
 	
@@ -315,8 +306,7 @@ Public Class BaseIssueActionRecord
 			Return Me.GetValue(TableUtils.ActionDateColumn).ToDateTime()
 		End Get
 		Set(ByVal val As System.DateTime)
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.ActionDateColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ActionDateColumn)
 		End Set
 	End Property
 	
@@ -328,8 +318,7 @@ Public Class BaseIssueActionRecord
 			Return Me.GetValue(TableUtils.ActionDescriptionColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.ActionDescriptionColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ActionDescriptionColumn)
 		End Set
 	End Property
 	
@@ -343,8 +332,7 @@ Public Class BaseIssueActionRecord
 			Return Me.GetValue(TableUtils.Attachment1Column).ToBinary()
 		End Get
 		Set(ByVal val As System.Byte())
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.Attachment1Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.Attachment1Column)
 		End Set
 	End Property
 	
@@ -356,8 +344,7 @@ Public Class BaseIssueActionRecord
 			Return Me.GetValue(TableUtils.Attachment2Column).ToBinary()
 		End Get
 		Set(ByVal val As System.Byte())
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.Attachment2Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.Attachment2Column)
 		End Set
 	End Property
 	
@@ -369,8 +356,7 @@ Public Class BaseIssueActionRecord
 			Return Me.GetValue(TableUtils.Attachment3Column).ToBinary()
 		End Get
 		Set(ByVal val As System.Byte())
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.Attachment3Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.Attachment3Column)
 		End Set
 	End Property
 	

@@ -88,8 +88,7 @@ Namespace Business
       ''' is read back as text.
       ''' </summary>
       Public Sub SetCustomerCodeFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.CustomerCodeColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
       End Sub
 
       #End Region
@@ -110,8 +109,7 @@ Namespace Business
       End Sub
 
       Public Sub SetIssueTitleFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.IssueTitleColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.IssueTitleColumn)
       End Sub
 
       #End Region
@@ -144,8 +142,7 @@ Namespace Business
       End Sub
 
       Public Sub SetIssueDateFieldValue(ByVal val As DateTime)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.IssueDateColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.IssueDateColumn)
       End Sub
 
       #End Region
@@ -166,8 +163,7 @@ Namespace Business
       End Sub
 
       Public Sub SetProblemFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.ProblemColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.ProblemColumn)
       End Sub
 
       #End Region
@@ -188,8 +184,7 @@ Namespace Business
       End Sub
 
       Public Sub SetCustomerContactFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.CustomerContactColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.CustomerContactColumn)
       End Sub
 
       #End Region
@@ -210,8 +205,7 @@ Namespace Business
       End Sub
 
       Public Sub SetSupportRepresentativeFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.SupportRepresentativeColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.SupportRepresentativeColumn)
       End Sub
 
       #End Region
@@ -248,18 +242,15 @@ Namespace Business
       ''' Integer argument binds to the Long overload, the most specific one it widens to.
       ''' </summary>
       Public Sub SetCategoryIDFieldValue(ByVal val As Double)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.CategoryIDColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
       End Sub
 
       Public Sub SetCategoryIDFieldValue(ByVal val As Decimal)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.CategoryIDColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
       End Sub
 
       Public Sub SetCategoryIDFieldValue(ByVal val As Long)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.CategoryIDColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
       End Sub
 
       #End Region
@@ -280,8 +271,7 @@ Namespace Business
       End Sub
 
       Public Sub SetProductCodeFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.ProductCodeColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
       End Sub
 
       #End Region
@@ -302,8 +292,7 @@ Namespace Business
       End Sub
 
       Public Sub SetSerialNoFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.SerialNoColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.SerialNoColumn)
       End Sub
 
       #End Region
@@ -324,8 +313,7 @@ Namespace Business
       End Sub
 
       Public Sub SetProjectDocNoFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.ProjectDocNoColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.ProjectDocNoColumn)
       End Sub
 
       #End Region
@@ -346,8 +334,7 @@ Namespace Business
       End Sub
 
       Public Sub SetResolutionFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.ResolutionColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.ResolutionColumn)
       End Sub
 
       #End Region
@@ -378,8 +365,7 @@ Namespace Business
       End Sub
 
       Public Sub SetCloseDateFieldValue(ByVal val As DateTime)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.CloseDateColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.CloseDateColumn)
       End Sub
 
       #End Region
@@ -415,18 +401,15 @@ Namespace Business
       ''' Long overload under widening rules.
       ''' </summary>
       Public Sub SetSatisfactionFieldValue(ByVal val As Double)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.SatisfactionColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.SatisfactionColumn)
       End Sub
 
       Public Sub SetSatisfactionFieldValue(ByVal val As Decimal)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.SatisfactionColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.SatisfactionColumn)
       End Sub
 
       Public Sub SetSatisfactionFieldValue(ByVal val As Long)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.SatisfactionColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.SatisfactionColumn)
       End Sub
 
       #End Region
@@ -447,8 +430,7 @@ Namespace Business
       End Sub
 
       Public Sub SetSeverityFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.SeverityColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.SeverityColumn)
       End Sub
 
       #End Region
@@ -469,8 +451,7 @@ Namespace Business
       End Sub
 
       Public Sub SetStatusFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.StatusColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.StatusColumn)
       End Sub
 
       #End Region
@@ -499,8 +480,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.CustomerCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.CustomerCodeColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
         End Set
     End Property
 
@@ -510,8 +490,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.IssueTitleColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.IssueTitleColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.IssueTitleColumn)
         End Set
     End Property
 
@@ -525,8 +504,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.IssueDateColumn).ToDateTime()
         End Get
         Set(ByVal val As DateTime)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.IssueDateColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.IssueDateColumn)
         End Set
     End Property
 
@@ -536,8 +514,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.ProblemColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.ProblemColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.ProblemColumn)
         End Set
     End Property
 
@@ -547,8 +524,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.CustomerContactColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.CustomerContactColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.CustomerContactColumn)
         End Set
     End Property
 
@@ -558,8 +534,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.SupportRepresentativeColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.SupportRepresentativeColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.SupportRepresentativeColumn)
         End Set
     End Property
 
@@ -573,8 +548,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.CategoryIDColumn).ToInt32()
         End Get
         Set(ByVal val As Integer)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.CategoryIDColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
         End Set
     End Property
 
@@ -584,8 +558,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.ProductCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.ProductCodeColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
         End Set
     End Property
 
@@ -595,8 +568,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.SerialNoColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.SerialNoColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.SerialNoColumn)
         End Set
     End Property
 
@@ -606,8 +578,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.ProjectDocNoColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.ProjectDocNoColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.ProjectDocNoColumn)
         End Set
     End Property
 
@@ -617,8 +588,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.ResolutionColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.ResolutionColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.ResolutionColumn)
         End Set
     End Property
 
@@ -632,8 +602,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.CloseDateColumn).ToDateTime()
         End Get
         Set(ByVal val As DateTime)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.CloseDateColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.CloseDateColumn)
         End Set
     End Property
 
@@ -646,8 +615,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.SatisfactionColumn).ToInt16()
         End Get
         Set(ByVal val As Short)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.SatisfactionColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.SatisfactionColumn)
         End Set
     End Property
 
@@ -657,8 +625,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.SeverityColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.SeverityColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.SeverityColumn)
         End Set
     End Property
 
@@ -668,8 +635,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.StatusColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim colValue As ColumnValue = New ColumnValue(val)
-          Me.SetValue(colValue, TableUtils.StatusColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.StatusColumn)
         End Set
     End Property
 

@@ -81,8 +81,7 @@ Public Class BaseProductRecord
     ''' </summary>
     Public Sub SetProductCodeFieldValue(ByVal val As string)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.ProductCodeColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
 
     End Sub
 
@@ -105,8 +104,7 @@ Public Class BaseProductRecord
    
     Public Sub SetProductNameFieldValue(ByVal val As string)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.ProductNameColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.ProductNameColumn)
 
     End Sub
 
@@ -146,22 +144,19 @@ Public Class BaseProductRecord
     ''' </summary>
     Public Sub SetCategoryIDFieldValue(ByVal val As Double)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.CategoryIDColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 
     End Sub
 
     Public Sub SetCategoryIDFieldValue(ByVal val As Decimal)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.CategoryIDColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 
     End Sub  
     
     Public Sub SetCategoryIDFieldValue(ByVal val As Long)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.CategoryIDColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 
     End Sub
   
@@ -183,8 +178,7 @@ Public Class BaseProductRecord
    
     Public Sub SetStockCodeFieldValue(ByVal val As string)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.StockCodeColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
 
     End Sub
 
@@ -207,8 +201,7 @@ Public Class BaseProductRecord
    
     Public Sub SetUnitCodeFieldValue(ByVal val As string)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.UnitCodeColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.UnitCodeColumn)
 
     End Sub
 
@@ -231,8 +224,7 @@ Public Class BaseProductRecord
    
     Public Sub SetCustomersPartCodeFieldValue(ByVal val As string)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.CustomersPartCodeColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.CustomersPartCodeColumn)
 
     End Sub
 
@@ -255,8 +247,7 @@ Public Class BaseProductRecord
    
     Public Sub SetProductTypeFieldValue(ByVal val As string)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.ProductTypeColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.ProductTypeColumn)
 
     End Sub
 
@@ -279,8 +270,7 @@ Public Class BaseProductRecord
    
     Public Sub SetDepartmentNoFieldValue(ByVal val As string)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.DepartmentNoColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
 
     End Sub
 
@@ -314,8 +304,7 @@ Public Class BaseProductRecord
    
     Public Sub SetActiveFieldValue(ByVal val As Boolean)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.ActiveColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.ActiveColumn)
 
     End Sub
 
@@ -338,8 +327,7 @@ Public Class BaseProductRecord
    
     Public Sub SetExplanationsFieldValue(ByVal val As string)
 
-    Dim colValue As ColumnValue = new ColumnValue(val)
-    Me.SetValue(colValue, TableUtils.ExplanationsColumn)
+    Me.SetValue(New ColumnValue(val), TableUtils.ExplanationsColumn)
 
     End Sub
 
@@ -363,8 +351,7 @@ Public Class BaseProductRecord
       End Get
     Set(ByVal value As String)
       
-    Dim c As ColumnValue = new ColumnValue(value)
-    Me.SetValue(c,TableUtils.ProductCodeColumn)
+    Me.SetValue(New ColumnValue(value),TableUtils.ProductCodeColumn)
 
     End Set
   End Property
@@ -382,8 +369,7 @@ Public Class BaseProductRecord
       End Get
     Set(ByVal value As String)
       
-    Dim c As ColumnValue = new ColumnValue(value)
-    Me.SetValue(c,TableUtils.ProductNameColumn)
+    Me.SetValue(New ColumnValue(value),TableUtils.ProductNameColumn)
 
     End Set
   End Property
@@ -403,8 +389,7 @@ Public Class BaseProductRecord
       
     ' The property setter wraps the Integer directly, so it does not go through the Long overload
     ' that SetCategoryIDFieldValue would pick for the same argument.
-    Dim c As ColumnValue = new ColumnValue(value)
-    Me.SetValue(c,TableUtils.CategoryIDColumn)
+    Me.SetValue(New ColumnValue(value),TableUtils.CategoryIDColumn)
 
     End Set
   End Property
@@ -422,8 +407,7 @@ Public Class BaseProductRecord
       End Get
     Set(ByVal value As String)
       
-    Dim c As ColumnValue = new ColumnValue(value)
-    Me.SetValue(c,TableUtils.StockCodeColumn)
+    Me.SetValue(New ColumnValue(value),TableUtils.StockCodeColumn)
 
     End Set
   End Property
@@ -441,8 +425,7 @@ Public Class BaseProductRecord
       End Get
     Set(ByVal value As String)
       
-    Dim c As ColumnValue = new ColumnValue(value)
-    Me.SetValue(c,TableUtils.UnitCodeColumn)
+    Me.SetValue(New ColumnValue(value),TableUtils.UnitCodeColumn)
 
     End Set
   End Property
@@ -460,8 +443,7 @@ Public Class BaseProductRecord
       End Get
     Set(ByVal value As String)
       
-    Dim c As ColumnValue = new ColumnValue(value)
-    Me.SetValue(c,TableUtils.CustomersPartCodeColumn)
+    Me.SetValue(New ColumnValue(value),TableUtils.CustomersPartCodeColumn)
 
     End Set
   End Property
@@ -479,8 +461,7 @@ Public Class BaseProductRecord
       End Get
     Set(ByVal value As String)
       
-    Dim c As ColumnValue = new ColumnValue(value)
-    Me.SetValue(c,TableUtils.ProductTypeColumn)
+    Me.SetValue(New ColumnValue(value),TableUtils.ProductTypeColumn)
 
     End Set
   End Property
@@ -498,8 +479,7 @@ Public Class BaseProductRecord
       End Get
     Set(ByVal value As String)
       
-    Dim c As ColumnValue = new ColumnValue(value)
-    Me.SetValue(c,TableUtils.DepartmentNoColumn)
+    Me.SetValue(New ColumnValue(value),TableUtils.DepartmentNoColumn)
 
     End Set
   End Property
@@ -519,8 +499,7 @@ Public Class BaseProductRecord
       End Get
     Set(ByVal value As Boolean)
       
-    Dim c As ColumnValue = new ColumnValue(value)
-    Me.SetValue(c,TableUtils.ActiveColumn)
+    Me.SetValue(New ColumnValue(value),TableUtils.ActiveColumn)
 
     End Set
   End Property
@@ -538,8 +517,7 @@ Public Class BaseProductRecord
       End Get
     Set(ByVal value As String)
       
-    Dim c As ColumnValue = new ColumnValue(value)
-    Me.SetValue(c,TableUtils.ExplanationsColumn)
+    Me.SetValue(New ColumnValue(value),TableUtils.ExplanationsColumn)
 
     End Set
   End Property

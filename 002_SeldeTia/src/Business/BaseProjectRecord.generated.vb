@@ -79,8 +79,7 @@ Public Class BaseProjectRecord
 	Public Sub SetDocumentNoFieldValue(ByVal val As System.String)
 		' Text is wrapped in a ColumnValue directly, not passed through SetString as the date
 		' setters do, so no conversion step is applied to it in this class.
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.DocumentNoColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.DocumentNoColumn)
 	End Sub
 	
 	''' <summary>
@@ -112,8 +111,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetProjectCodeFieldValue(ByVal val As System.String)
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.ProjectCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ProjectCodeColumn)
 	End Sub
 	
 	''' <summary>
@@ -141,8 +139,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetProjectTitleFieldValue(ByVal val As System.String)
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.ProjectTitleColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ProjectTitleColumn)
 	End Sub
 	
 	''' <summary>
@@ -170,8 +167,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetProjectManagerFieldValue(ByVal val As System.String)
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.ProjectManagerColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ProjectManagerColumn)
 	End Sub
 	
 	''' <summary>
@@ -199,8 +195,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetProjectAssistantFieldValue(ByVal val As System.String)
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.ProjectAssistantColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ProjectAssistantColumn)
 	End Sub
 	
 	''' <summary>
@@ -228,8 +223,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetDepartmentNoFieldValue(ByVal val As System.String)
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.DepartmentNoColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
 	End Sub
 	
 	''' <summary>
@@ -257,8 +251,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetProductCodeFieldValue(ByVal val As System.String)
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.ProductCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
 	End Sub
 	
 	''' <summary>
@@ -286,8 +279,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetCustomerCodeFieldValue(ByVal val As System.String)
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.CustomerCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
 	End Sub
 	
 	''' <summary>
@@ -329,8 +321,7 @@ Public Class BaseProjectRecord
 	Public Sub SetStartDateFieldValue(ByVal val As System.DateTime)
 		' Date and System.DateTime are the same type in Visual Basic, so a Date from calling code
 		' binds to this overload, not to the String one.
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.StartDateColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.StartDateColumn)
 	End Sub
 	
 	''' <summary>
@@ -367,8 +358,7 @@ Public Class BaseProjectRecord
 	''' This is a convenience method that allows direct modification of the value of the associated field.
 	''' </summary>
 	Public Sub SetEndDateFieldValue(ByVal val As System.DateTime)
-		Dim c As New ColumnValue(val)
-		Me.SetValue(c, TableUtils.EndDateColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.EndDateColumn)
 	End Sub
 	
   #End Region
@@ -387,8 +377,7 @@ Public Class BaseProjectRecord
 		Set(ByVal val As System.String)
 			' The setter writes exactly as SetDocumentNoFieldValue(String) does: a new
 			' ColumnValue, then SetValue.
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.DocumentNoColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.DocumentNoColumn)
 		End Set
 	End Property
 	
@@ -400,8 +389,7 @@ Public Class BaseProjectRecord
 			Return Me.GetValue(TableUtils.ProjectCodeColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.ProjectCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ProjectCodeColumn)
 		End Set
 	End Property
 	
@@ -413,8 +401,7 @@ Public Class BaseProjectRecord
 			Return Me.GetValue(TableUtils.ProjectTitleColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.ProjectTitleColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ProjectTitleColumn)
 		End Set
 	End Property
 	
@@ -426,8 +413,7 @@ Public Class BaseProjectRecord
 			Return Me.GetValue(TableUtils.ProjectManagerColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.ProjectManagerColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ProjectManagerColumn)
 		End Set
 	End Property
 	
@@ -439,8 +425,7 @@ Public Class BaseProjectRecord
 			Return Me.GetValue(TableUtils.ProjectAssistantColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.ProjectAssistantColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ProjectAssistantColumn)
 		End Set
 	End Property
 	
@@ -452,8 +437,7 @@ Public Class BaseProjectRecord
 			Return Me.GetValue(TableUtils.DepartmentNoColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.DepartmentNoColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
 		End Set
 	End Property
 	
@@ -465,8 +449,7 @@ Public Class BaseProjectRecord
 			Return Me.GetValue(TableUtils.ProductCodeColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.ProductCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
 		End Set
 	End Property
 	
@@ -478,8 +461,7 @@ Public Class BaseProjectRecord
 			Return Me.GetValue(TableUtils.CustomerCodeColumn).ToString()
 		End Get
 		Set(ByVal val As System.String)
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.CustomerCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
 		End Set
 	End Property
 	
@@ -494,8 +476,7 @@ Public Class BaseProjectRecord
 		Set(ByVal val As System.DateTime)
 			' The property setter takes only a DateTime. To set the date from text, use
 			' SetStartDateFieldValue(String), which goes through SetString instead.
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.StartDateColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.StartDateColumn)
 		End Set
 	End Property
 	
@@ -507,8 +488,7 @@ Public Class BaseProjectRecord
 			Return Me.GetValue(TableUtils.EndDateColumn).ToDateTime()
 		End Get
 		Set(ByVal val As System.DateTime)
-			Dim c As New ColumnValue(val)
-			Me.SetValue(c, TableUtils.EndDateColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.EndDateColumn)
 		End Set
 	End Property
 	

@@ -54,18 +54,15 @@ Public Class BaseIssueTreeRecord
 	End Sub
     
 	Public Sub SetPARENT_IDFieldValue(ByVal val As Double)
-		Dim colValue As ColumnValue = new ColumnValue(val)
-		Me.SetValue(colValue, TableUtils.PARENT_IDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
 	End Sub
     
 	Public Sub SetPARENT_IDFieldValue(ByVal val As Decimal)
-		Dim colValue As ColumnValue = new ColumnValue(val)
-		Me.SetValue(colValue, TableUtils.PARENT_IDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
 	End Sub
     
 	Public Sub SetPARENT_IDFieldValue(ByVal val As Long)
-		Dim colValue As ColumnValue = new ColumnValue(val)
-		Me.SetValue(colValue, TableUtils.PARENT_IDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
 	End Sub
     
 	Public Function GetCategoryValue() As ColumnValue 
@@ -81,8 +78,7 @@ Public Class BaseIssueTreeRecord
 	End Sub
     
 	Public Sub SetCategoryFieldValue(ByVal val As String) 
-		Dim colValue As ColumnValue = new ColumnValue(val)
-		Me.SetValue(colValue, TableUtils.CategoryColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CategoryColumn)
 	End Sub
     
 	Public Function GetOwnerValue() As ColumnValue 
@@ -98,8 +94,7 @@ Public Class BaseIssueTreeRecord
 	End Sub
     
 	Public Sub SetOwnerFieldValue(ByVal val As String) 
-		Dim colValue As ColumnValue = new ColumnValue(val)
-		Me.SetValue(colValue, TableUtils.OwnerColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.OwnerColumn)
 	End Sub
     
 	Public Function GetCreatedValue() As ColumnValue 
@@ -123,8 +118,7 @@ Public Class BaseIssueTreeRecord
 	End Sub
     
 	Public Sub SetCreatedFieldValue(ByVal val As System.DateTime)
-		Dim colValue As ColumnValue = new ColumnValue(val)
-		Me.SetValue(colValue, TableUtils.CreatedColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CreatedColumn)
 	End Sub
     
 	''' <summary>
@@ -142,8 +136,7 @@ Public Class BaseIssueTreeRecord
 			Return Me.GetValue(TableUtils.PARENT_IDColumn).ToInt32()
 		End Get
 		Set(ByVal val As Int32)
-			Dim colValue As ColumnValue = new ColumnValue(val)
-			Me.SetValue(colValue, TableUtils.PARENT_IDColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
 		End Set
 	End Property
     
@@ -152,8 +145,7 @@ Public Class BaseIssueTreeRecord
 			Return Me.GetValue(TableUtils.CategoryColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = new ColumnValue(val)
-			Me.SetValue(colValue, TableUtils.CategoryColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.CategoryColumn)
 		End Set
 	End Property
     
@@ -162,8 +154,7 @@ Public Class BaseIssueTreeRecord
 			Return Me.GetValue(TableUtils.OwnerColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = new ColumnValue(val)
-			Me.SetValue(colValue, TableUtils.OwnerColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.OwnerColumn)
 		End Set
 	End Property
     
@@ -172,8 +163,7 @@ Public Class BaseIssueTreeRecord
 			Return Me.GetValue(TableUtils.CreatedColumn).ToDateTime()
 		End Get
 		Set(ByVal val As System.DateTime)
-			Dim colValue As ColumnValue = new ColumnValue(val)
-			Me.SetValue(colValue, TableUtils.CreatedColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.CreatedColumn)
 		End Set
 	End Property
     
