@@ -66,7 +66,7 @@ Public class BaseIssueActionTable
 		'
 		' Get a reference to the DataAdapter.
 		'
-		DataAdapter = CType(New IssueActionSqlTable(), IRelationalDataAdapter)
+		DataAdapter = New IssueActionSqlTable()
 		' This cast throws InvalidCastException unless IssueActionSqlTable derives from
 		' MicrosoftDynamicSQLAdapter. It must come after ConnectionName is read from the
 		' definition on the lines above, or the adapter gets no connection.

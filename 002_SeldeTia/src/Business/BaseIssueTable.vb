@@ -75,7 +75,7 @@ Public Class BaseIssueTable
     ''' </summary>
     Public Shared ReadOnly Property IssueIDName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(0), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(0).UniqueName
         End Get
     End Property
     Public ReadOnly Property CustomerCodeColumn() As BaseClasses.Data.StringColumn
@@ -85,7 +85,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property CustomerCodeName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(1), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(1).UniqueName
         End Get
     End Property
     Public ReadOnly Property IssueTitleColumn() As BaseClasses.Data.StringColumn
@@ -95,7 +95,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property IssueTitleName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(2), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(2).UniqueName
         End Get
     End Property
     Public ReadOnly Property IssueDateColumn() As BaseClasses.Data.DateColumn
@@ -105,7 +105,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property IssueDateName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(3), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(3).UniqueName
         End Get
     End Property
     Public ReadOnly Property ProblemColumn() As BaseClasses.Data.ClobColumn
@@ -115,7 +115,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property ProblemName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(4), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(4).UniqueName
         End Get
     End Property
     Public ReadOnly Property CustomerContactColumn() As BaseClasses.Data.StringColumn
@@ -125,7 +125,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property CustomerContactName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(5), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(5).UniqueName
         End Get
     End Property
     Public ReadOnly Property SupportRepresentativeColumn() As BaseClasses.Data.StringColumn
@@ -135,7 +135,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property SupportRepresentativeName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(6), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(6).UniqueName
         End Get
     End Property
     Public ReadOnly Property CategoryIDColumn() As BaseClasses.Data.NumberColumn
@@ -145,7 +145,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property CategoryIDName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(7), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(7).UniqueName
         End Get
     End Property
     Public ReadOnly Property ProductCodeColumn() As BaseClasses.Data.StringColumn
@@ -155,7 +155,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property ProductCodeName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(8), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(8).UniqueName
         End Get
     End Property
     Public ReadOnly Property SerialNoColumn() As BaseClasses.Data.StringColumn
@@ -165,7 +165,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property SerialNoName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(9), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(9).UniqueName
         End Get
     End Property
     Public ReadOnly Property ProjectDocNoColumn() As BaseClasses.Data.StringColumn
@@ -175,7 +175,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property ProjectDocNoName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(10), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(10).UniqueName
         End Get
     End Property
     Public ReadOnly Property ResolutionColumn() As BaseClasses.Data.ClobColumn
@@ -185,7 +185,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property ResolutionName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(11), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(11).UniqueName
         End Get
     End Property
     Public ReadOnly Property CloseDateColumn() As BaseClasses.Data.DateColumn
@@ -195,7 +195,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property CloseDateName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(12), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(12).UniqueName
         End Get
     End Property
     Public ReadOnly Property SatisfactionColumn() As BaseClasses.Data.NumberColumn
@@ -205,7 +205,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property SatisfactionName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(13), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(13).UniqueName
         End Get
     End Property
     Public ReadOnly Property SeverityColumn() As BaseClasses.Data.StringColumn
@@ -215,7 +215,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property SeverityName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(14), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(14).UniqueName
         End Get
     End Property
     Public ReadOnly Property StatusColumn() As BaseClasses.Data.StringColumn
@@ -225,7 +225,7 @@ Public Class BaseIssueTable
     End Property
     Public Shared ReadOnly Property StatusName() As String
         Get
-            Return CType(IssueTable.Instance.TableDefinition.ColumnList(15), BaseClasses.Data.BaseColumn).UniqueName
+            Return IssueTable.Instance.TableDefinition.ColumnList(15).UniqueName
         End Get
     End Property
 
@@ -300,7 +300,7 @@ Public Class BaseIssueTable
         End If
         ' The count uses the same blank-means-all filter rule as GetRecords, so a blank filter
         ' counts the whole table.
-        Return CType(IssueTable.Instance.GetRecordListCount(whereClause, Nothing), Long)
+        Return IssueTable.Instance.GetRecordListCount(whereClause, Nothing)
     End Function
 
     

@@ -85,7 +85,7 @@ Namespace Business
 			Get
 				' Shared name properties go through ProductTable.Instance rather than this object,
 				' so they work without a table instance in hand.
-				Return CType(ProductTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+				Return ProductTable.Instance.TableDefinition.ColumnList(0).UniqueName
 			End Get
 		End Property
 		Public ReadOnly Property ProductNameColumn() As StringColumn
@@ -96,7 +96,7 @@ Namespace Business
 
 		Public Shared ReadOnly Property ProductNameName() As String
 			Get
-				Return CType(ProductTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+				Return ProductTable.Instance.TableDefinition.ColumnList(1).UniqueName
 			End Get
 		End Property
 		Public ReadOnly Property CategoryIDColumn() As NumberColumn
@@ -107,7 +107,7 @@ Namespace Business
 
 		Public Shared ReadOnly Property CategoryIDName() As String
 			Get
-				Return CType(ProductTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+				Return ProductTable.Instance.TableDefinition.ColumnList(2).UniqueName
 			End Get
 		End Property
 		Public ReadOnly Property StockCodeColumn() As StringColumn
@@ -118,7 +118,7 @@ Namespace Business
 
 		Public Shared ReadOnly Property StockCodeName() As String
 			Get
-				Return CType(ProductTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+				Return ProductTable.Instance.TableDefinition.ColumnList(3).UniqueName
 			End Get
 		End Property
 		Public ReadOnly Property UnitCodeColumn() As StringColumn
@@ -129,7 +129,7 @@ Namespace Business
 
 		Public Shared ReadOnly Property UnitCodeName() As String
 			Get
-				Return CType(ProductTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+				Return ProductTable.Instance.TableDefinition.ColumnList(4).UniqueName
 			End Get
 		End Property
 		Public ReadOnly Property CustomersPartCodeColumn() As StringColumn
@@ -140,7 +140,7 @@ Namespace Business
 
 		Public Shared ReadOnly Property CustomersPartCodeName() As String
 			Get
-				Return CType(ProductTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+				Return ProductTable.Instance.TableDefinition.ColumnList(5).UniqueName
 			End Get
 		End Property
 		Public ReadOnly Property ProductTypeColumn() As StringColumn
@@ -151,7 +151,7 @@ Namespace Business
 
 		Public Shared ReadOnly Property ProductTypeName() As String
 			Get
-				Return CType(ProductTable.Instance.TableDefinition.ColumnList(6), BaseColumn).UniqueName
+				Return ProductTable.Instance.TableDefinition.ColumnList(6).UniqueName
 			End Get
 		End Property
 		Public ReadOnly Property DepartmentNoColumn() As StringColumn
@@ -162,7 +162,7 @@ Namespace Business
 
 		Public Shared ReadOnly Property DepartmentNoName() As String
 			Get
-				Return CType(ProductTable.Instance.TableDefinition.ColumnList(7), BaseColumn).UniqueName
+				Return ProductTable.Instance.TableDefinition.ColumnList(7).UniqueName
 			End Get
 		End Property
 		Public ReadOnly Property ActiveColumn() As BooleanColumn
@@ -173,7 +173,7 @@ Namespace Business
 
 		Public Shared ReadOnly Property ActiveName() As String
 			Get
-				Return CType(ProductTable.Instance.TableDefinition.ColumnList(8), BaseColumn).UniqueName
+				Return ProductTable.Instance.TableDefinition.ColumnList(8).UniqueName
 			End Get
 		End Property
 		Public ReadOnly Property ExplanationsColumn() As ClobColumn
@@ -184,7 +184,7 @@ Namespace Business
 
 		Public Shared ReadOnly Property ExplanationsName() As String
 			Get
-				Return CType(ProductTable.Instance.TableDefinition.ColumnList(9), BaseColumn).UniqueName
+				Return ProductTable.Instance.TableDefinition.ColumnList(9).UniqueName
 			End Get
 		End Property
 		Public Overloads Function GetRecord(ByVal id As String, ByVal bMutable As Boolean) As ProductRecord
@@ -204,29 +204,29 @@ Namespace Business
 		Public Overloads Function NewRecord(  ByVal ProductCodeValue As String,   ByVal ProductNameValue As String,   ByVal CategoryIDValue As String,   ByVal StockCodeValue As String,   ByVal UnitCodeValue As String,   ByVal CustomersPartCodeValue As String,   ByVal ProductTypeValue As String,   ByVal DepartmentNoValue As String,   ByVal ActiveValue As String,   ByVal ExplanationsValue As String) As KeyValue
 			Dim rec As IPrimaryKeyRecord = CType(Me.CreateRecord(), IPrimaryKeyRecord)
 			
-			CType(rec, IRecord).SetString(ProductCodeValue, ProductCodeColumn)
+			rec.SetString(ProductCodeValue, ProductCodeColumn)
 		
-			CType(rec, IRecord).SetString(ProductNameValue, ProductNameColumn)
+			rec.SetString(ProductNameValue, ProductNameColumn)
 		
-			CType(rec, IRecord).SetString(CategoryIDValue, CategoryIDColumn)
+			rec.SetString(CategoryIDValue, CategoryIDColumn)
 		
-			CType(rec, IRecord).SetString(StockCodeValue, StockCodeColumn)
+			rec.SetString(StockCodeValue, StockCodeColumn)
 		
-			CType(rec, IRecord).SetString(UnitCodeValue, UnitCodeColumn)
+			rec.SetString(UnitCodeValue, UnitCodeColumn)
 		
-			CType(rec, IRecord).SetString(CustomersPartCodeValue, CustomersPartCodeColumn)
+			rec.SetString(CustomersPartCodeValue, CustomersPartCodeColumn)
 		
-			CType(rec, IRecord).SetString(ProductTypeValue, ProductTypeColumn)
+			rec.SetString(ProductTypeValue, ProductTypeColumn)
 		
-			CType(rec, IRecord).SetString(DepartmentNoValue, DepartmentNoColumn)
+			rec.SetString(DepartmentNoValue, DepartmentNoColumn)
 		
-			CType(rec, IRecord).SetString(ActiveValue, ActiveColumn)
+			rec.SetString(ActiveValue, ActiveColumn)
 		
-			CType(rec, IRecord).SetString(ExplanationsValue, ExplanationsColumn)
+			rec.SetString(ExplanationsValue, ExplanationsColumn)
 		
 			' The record is written only here; GetID is read afterwards so it reflects the created
 			' row.
-			CType(rec, IRecord).Create()
+			rec.Create()
 			return rec.GetID()
 		End Function
 

@@ -102,7 +102,7 @@ Public Class BaseProductTreeTable
 		Get
 			' This is shared, so it goes through ProductTreeTable.Instance. The first use creates
 			' the singleton.
-			Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+			Return ProductTreeTable.Instance.TableDefinition.ColumnList(0).UniqueName
 		End Get
 	End Property
 
@@ -120,7 +120,7 @@ Public Class BaseProductTreeTable
 	''' </summary>
 	Public Shared ReadOnly Property PARENT_IDName() As String
 		Get
-			Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+			Return ProductTreeTable.Instance.TableDefinition.ColumnList(1).UniqueName
 		End Get
 	End Property
 
@@ -138,7 +138,7 @@ Public Class BaseProductTreeTable
 	''' </summary>
 	Public Shared ReadOnly Property CategoryName() As String
 		Get
-			Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+			Return ProductTreeTable.Instance.TableDefinition.ColumnList(2).UniqueName
 		End Get
 	End Property
 
@@ -156,7 +156,7 @@ Public Class BaseProductTreeTable
 	''' </summary>
 	Public Shared ReadOnly Property OwnerName() As String
 		Get
-			Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+			Return ProductTreeTable.Instance.TableDefinition.ColumnList(3).UniqueName
 		End Get
 	End Property
 
@@ -174,7 +174,7 @@ Public Class BaseProductTreeTable
 	''' </summary>
 	Public Shared ReadOnly Property CreatedName() As String
 		Get
-			Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+			Return ProductTreeTable.Instance.TableDefinition.ColumnList(4).UniqueName
 		End Get
 	End Property
 
@@ -192,7 +192,7 @@ Public Class BaseProductTreeTable
 	''' </summary>
 	Public Shared ReadOnly Property NoteName() As String
 		Get
-			Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+			Return ProductTreeTable.Instance.TableDefinition.ColumnList(5).UniqueName
 		End Get
 	End Property
 

@@ -191,17 +191,17 @@ Namespace Business
         Public Function NewRecord(ByVal DocumentNoValue As String, ByVal ProjectCodeValue As String, ByVal ProjectTitleValue As String, ByVal ProjectManagerValue As String, ByVal ProjectAssistantValue As String, ByVal DepartmentNoValue As String, ByVal ProductCodeValue As String, ByVal CustomerCodeValue As String, ByVal StartDateValue As String, ByVal EndDateValue As String) As BaseClasses.Data.KeyValue
             Dim newRec As BaseClasses.IPrimaryKeyRecord = CType(Me.CreateRecord(), BaseClasses.IPrimaryKeyRecord)
 
-            CType(newRec, BaseClasses.IRecord).SetString(DocumentNoValue, DocumentNoColumn)
-            CType(newRec, BaseClasses.IRecord).SetString(ProjectCodeValue, ProjectCodeColumn)
-            CType(newRec, BaseClasses.IRecord).SetString(ProjectTitleValue, ProjectTitleColumn)
-            CType(newRec, BaseClasses.IRecord).SetString(ProjectManagerValue, ProjectManagerColumn)
-            CType(newRec, BaseClasses.IRecord).SetString(ProjectAssistantValue, ProjectAssistantColumn)
-            CType(newRec, BaseClasses.IRecord).SetString(DepartmentNoValue, DepartmentNoColumn)
-            CType(newRec, BaseClasses.IRecord).SetString(ProductCodeValue, ProductCodeColumn)
-            CType(newRec, BaseClasses.IRecord).SetString(CustomerCodeValue, CustomerCodeColumn)
-            CType(newRec, BaseClasses.IRecord).SetString(StartDateValue, StartDateColumn)
-            CType(newRec, BaseClasses.IRecord).SetString(EndDateValue, EndDateColumn)
-            CType(newRec, BaseClasses.IRecord).Create()
+            newRec.SetString(DocumentNoValue, DocumentNoColumn)
+            newRec.SetString(ProjectCodeValue, ProjectCodeColumn)
+            newRec.SetString(ProjectTitleValue, ProjectTitleColumn)
+            newRec.SetString(ProjectManagerValue, ProjectManagerColumn)
+            newRec.SetString(ProjectAssistantValue, ProjectAssistantColumn)
+            newRec.SetString(DepartmentNoValue, DepartmentNoColumn)
+            newRec.SetString(ProductCodeValue, ProductCodeColumn)
+            newRec.SetString(CustomerCodeValue, CustomerCodeColumn)
+            newRec.SetString(StartDateValue, StartDateColumn)
+            newRec.SetString(EndDateValue, EndDateColumn)
+            newRec.Create()
             Return newRec.GetID()
 
         End Function

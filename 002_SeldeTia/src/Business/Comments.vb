@@ -241,7 +241,7 @@ Public Class BaseCustomerTreeTable
 	''' </summary>
 	Public Shared ReadOnly Property ID0Name() As String 
 		Get
-			Return CType(CustomerTreeTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+			Return CustomerTreeTable.Instance.TableDefinition.ColumnList(0).UniqueName
 		End Get
 	End Property
     
@@ -253,7 +253,7 @@ Public Class BaseCustomerTreeTable
     
 	Public Shared ReadOnly Property PARENT_IDName() As String 
 		Get
-			Return CType(CustomerTreeTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+			Return CustomerTreeTable.Instance.TableDefinition.ColumnList(1).UniqueName
 		End Get
 	End Property
     
@@ -265,7 +265,7 @@ Public Class BaseCustomerTreeTable
     
 	Public Shared ReadOnly Property CategoryName() As String 
 		Get
-			Return CType(CustomerTreeTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+			Return CustomerTreeTable.Instance.TableDefinition.ColumnList(2).UniqueName
 		End Get
 	End Property
     
@@ -277,7 +277,7 @@ Public Class BaseCustomerTreeTable
     
 	Public Shared ReadOnly Property OwnerName() As String 
 		Get
-			Return CType(CustomerTreeTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+			Return CustomerTreeTable.Instance.TableDefinition.ColumnList(3).UniqueName
 		End Get
 	End Property
     
@@ -289,7 +289,7 @@ Public Class BaseCustomerTreeTable
     
 	Public Shared ReadOnly Property CreatedName() As String 
 		Get
-			Return CType(CustomerTreeTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+			Return CustomerTreeTable.Instance.TableDefinition.ColumnList(4).UniqueName
 		End Get
 	End Property
     
@@ -301,7 +301,7 @@ Public Class BaseCustomerTreeTable
     
 	Public Shared ReadOnly Property NoteName() As String 
 		Get
-			Return CType(CustomerTreeTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+			Return CustomerTreeTable.Instance.TableDefinition.ColumnList(5).UniqueName
 		End Get
 	End Property
     
@@ -501,7 +501,7 @@ Public Class BaseIssueTreeTable
     
 	Public Shared ReadOnly Property ID0Name() As String 
 		Get
-			Return CType(IssueTreeTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+			Return IssueTreeTable.Instance.TableDefinition.ColumnList(0).UniqueName
 		End Get
 	End Property
     
@@ -513,7 +513,7 @@ Public Class BaseIssueTreeTable
     
 	Public Shared ReadOnly Property PARENT_IDName() As String 
 		Get
-			Return CType(IssueTreeTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+			Return IssueTreeTable.Instance.TableDefinition.ColumnList(1).UniqueName
 		End Get
 	End Property
     
@@ -525,7 +525,7 @@ Public Class BaseIssueTreeTable
     
 	Public Shared ReadOnly Property CategoryName() As String 
 		Get
-			Return CType(IssueTreeTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+			Return IssueTreeTable.Instance.TableDefinition.ColumnList(2).UniqueName
 		End Get
 	End Property
     
@@ -537,7 +537,7 @@ Public Class BaseIssueTreeTable
     
 	Public Shared ReadOnly Property OwnerName() As String 
 		Get
-			Return CType(IssueTreeTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+			Return IssueTreeTable.Instance.TableDefinition.ColumnList(3).UniqueName
 		End Get
 	End Property
     
@@ -549,7 +549,7 @@ Public Class BaseIssueTreeTable
     
 	Public Shared ReadOnly Property CreatedName() As String 
 		Get
-			Return CType(IssueTreeTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+			Return IssueTreeTable.Instance.TableDefinition.ColumnList(4).UniqueName
 		End Get
 	End Property
     
