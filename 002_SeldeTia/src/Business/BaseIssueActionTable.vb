@@ -324,19 +324,16 @@ Public class BaseIssueActionTable
 	End Function
 
 	Public Overloads Shared Function GetDataTable(ByVal [where] as String) As DataTable
-		Dim records() As IssueActionRecord = GetRecords([where])
 		' The table holds only what GetRecords returned, so the same batch-size cap applies to it.
-		return IssueActionTable.Instance.CreateDataTable(records, Nothing)
+		return IssueActionTable.Instance.CreateDataTable(GetRecords([where]), Nothing)
 	End Function
 
 	Public Overloads Shared Function GetDataTable(ByVal [where] as String, orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-		Dim records() As IssueActionRecord = GetRecords([where], orderBy)
-		return IssueActionTable.Instance.CreateDataTable(records, Nothing)
+		return IssueActionTable.Instance.CreateDataTable(GetRecords([where], orderBy), Nothing)
 	End Function
 
 	Public Overloads Shared Function GetDataTable(ByVal [where] as String, orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-		Dim records() As IssueActionRecord = GetRecords([where], orderBy, pageIndex, pageSize)
-		return IssueActionTable.Instance.CreateDataTable(records, Nothing)
+		return IssueActionTable.Instance.CreateDataTable(GetRecords([where], orderBy, pageIndex, pageSize), Nothing)
 	End Function
 
 
@@ -346,8 +343,7 @@ Public class BaseIssueActionTable
 		If [where] Is Nothing OrElse [where].Trim = "" then
 			Exit Sub
 		End If
-		Dim filter As SqlFilter = New SqlFilter([where])
-		IssueActionTable.Instance.DeleteRecordList(filter)
+		IssueActionTable.Instance.DeleteRecordList(New SqlFilter([where]))
 	End Sub
 
 	Public Overloads Shared Function Export(ByVal [where] as String) As String

@@ -330,18 +330,15 @@ Public Class BaseIssueTable
     ''' treatment of blank filters.
     ''' </summary>
     Public Shared Function GetDataTable(ByVal where As String) As System.Data.DataTable
-        Dim recs() As IssueRecord = GetRecords(where)
-        Return IssueTable.Instance.CreateDataTable(recs, Nothing)
+        Return IssueTable.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As System.Data.DataTable
-        Dim recs() As IssueRecord = GetRecords(where, orderBy)
-        Return IssueTable.Instance.CreateDataTable(recs, Nothing)
+        Return IssueTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex as Integer, ByVal pageSize as Integer) As System.Data.DataTable
-        Dim recs() As IssueRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return IssueTable.Instance.CreateDataTable(recs, Nothing)
+        Return IssueTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
     ''' <summary>
@@ -354,8 +351,7 @@ Public Class BaseIssueTable
             Exit Sub
         End If
 
-        Dim whereClause As BaseClasses.Data.SqlFilter = New BaseClasses.Data.SqlFilter(where)
-        IssueTable.Instance.DeleteRecordList(whereClause)
+        IssueTable.Instance.DeleteRecordList(New BaseClasses.Data.SqlFilter(where))
     End Sub
 
     ''' <summary>

@@ -294,20 +294,17 @@ Namespace Business
 		
 		
 		Public Shared Shadows Function GetDataTable(ByVal where As String) As DataTable
-			Dim recs() As ProductRecord = GetRecords(where)
 			' Uses the same filter and paging defaults as GetRecords(where).
-			Return ProductTable.Instance.CreateDataTable(recs, Nothing)
+			Return ProductTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 		End Function
 		
 		Public Shared Shadows Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-			Dim recs() As ProductRecord = GetRecords(where, orderBy)
-			Return ProductTable.Instance.CreateDataTable(recs, Nothing)
+			Return ProductTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 		End Function
 		
 		
 		Public Shared Shadows Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-			Dim recs() As ProductRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-			Return ProductTable.Instance.CreateDataTable(recs, Nothing)
+			Return ProductTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 		End Function
 		Public Shared Sub DeleteRecords(ByVal where As String)
 			' Here a blank or Nothing where deletes nothing and returns, unlike the query methods,
@@ -316,8 +313,7 @@ Namespace Business
 				Return
 			End If
 
-			Dim _where As New SqlFilter(where)
-			ProductTable.Instance.DeleteRecordList(_where)
+			ProductTable.Instance.DeleteRecordList(New SqlFilter(where))
 		End Sub
 		
 		

@@ -342,8 +342,7 @@ Public Class BaseProductTreeTable
 	''' </summary>
 	''' <param name="where">Filter expression indicating which records to retrieve</param>
 	Public Overloads Shared Function GetDataTable(ByVal where As String) As DataTable
-		Dim recList As ProductTreeRecord() = GetRecords(where)
-		Return ProductTreeTable.Instance.CreateDataTable(recList, Nothing)
+		Return ProductTreeTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 	End Function
 	''' <summary>
 	''' <p>Return records one page at a time. It returns a DataTable  object with
@@ -352,8 +351,7 @@ Public Class BaseProductTreeTable
 	''' <param name="where">Filter expression indicating which records to retrieve</param>
 	''' <param name="orderBy">List of columnns and how to sort them in the query</param>
 	Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-		Dim recList As ProductTreeRecord() = GetRecords(where, orderBy)
-		Return ProductTreeTable.Instance.CreateDataTable(recList, Nothing)
+		Return ProductTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 	End Function
 	''' <summary>
 	''' <p>Return records one page at a time. It returns a DataTable  object with
@@ -366,8 +364,7 @@ Public Class BaseProductTreeTable
 	''' in the returned DataTable</param>
 	Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 
-		Dim recList As ProductTreeRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-		Return ProductTreeTable.Instance.CreateDataTable(recList, Nothing)
+		Return ProductTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 
 	End Function
 
@@ -387,8 +384,7 @@ Public Class BaseProductTreeTable
 		If where Is Nothing OrElse where.Trim() = "" Then
 			Return
 		End If
-		Dim tw As New SqlFilter(where)
-		ProductTreeTable.Instance.DeleteRecordList(tw)
+		ProductTreeTable.Instance.DeleteRecordList(New SqlFilter(where))
 	End Sub
 #End Region
 

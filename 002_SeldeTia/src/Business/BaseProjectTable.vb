@@ -272,18 +272,15 @@ Namespace Business
         ''' Goes through GetRecords, so the table is limited to MAX_BATCH_SIZE rows.
         ''' </summary>
         Public Shared Function GetDataTable(ByVal where As String) As DataTable
-            Dim recs As ProjectRecord() = GetRecords(where)
-            Return ProjectTable.Instance.CreateDataTable(recs, Nothing)
+            Return ProjectTable.Instance.CreateDataTable(GetRecords(where), Nothing)
         End Function
 
         Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-            Dim recs As ProjectRecord() = GetRecords(where, orderBy)
-            Return ProjectTable.Instance.CreateDataTable(recs, Nothing)
+            Return ProjectTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
         End Function
 
         Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-            Dim recs As ProjectRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-            Return ProjectTable.Instance.CreateDataTable(recs, Nothing)
+            Return ProjectTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
         End Function
 
         Public Shared Sub DeleteRecords(ByVal where As String)
@@ -294,8 +291,7 @@ Namespace Business
                 Exit Sub
             End If
 
-            Dim whereFilter As SqlFilter = New SqlFilter(where)
-            ProjectTable.Instance.DeleteRecordList(whereFilter)
+            ProjectTable.Instance.DeleteRecordList(New SqlFilter(where))
 
         End Sub
 

@@ -390,20 +390,17 @@ Public Class BaseCustomerTreeTable
 	End Function
 	
 	Public Shared Function GetDataTable(ByVal where As String) As DataTable
-		Dim recList As CustomerTreeRecord() = GetRecords(where)
 		' Built from records already read by GetRecords, so the table has the same MAX_BATCH_SIZE
 		' limit.
-		Return CustomerTreeTable.Instance.CreateDataTable(recList, Nothing)
+		Return CustomerTreeTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 	End Function
 	
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-		Dim recList As CustomerTreeRecord() = GetRecords(where, orderBy)
-		Return CustomerTreeTable.Instance.CreateDataTable(recList, Nothing)
+		Return CustomerTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 	End Function
 	
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Int32, ByVal pageSize As Int32) As DataTable
-		Dim recList As CustomerTreeRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-		Return CustomerTreeTable.Instance.CreateDataTable(recList, Nothing)
+		Return CustomerTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 	End Function
 	Public Shared Sub DeleteRecords(ByVal where As String)
 	
@@ -413,9 +410,8 @@ Public Class BaseCustomerTreeTable
 			Return
 		End If
 		
-		Dim whereClause As SqlFilter = new SqlFilter(where)
 				
-			CustomerTreeTable.Instance.DeleteRecordList(whereClause)
+			CustomerTreeTable.Instance.DeleteRecordList(new SqlFilter(where))
 	End Sub
     
 	Public Shared Function Export(ByVal where As String) As String
@@ -630,18 +626,15 @@ Public Class BaseIssueTreeTable
 	End Function
 	
 	Public Shared Function GetDataTable(ByVal where As String) As DataTable
-		Dim recList As IssueTreeRecord() = GetRecords(where)
-		Return IssueTreeTable.Instance.CreateDataTable(recList, Nothing)
+		Return IssueTreeTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 	End Function
 	
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-		Dim recList As IssueTreeRecord() = GetRecords(where, orderBy)
-		Return IssueTreeTable.Instance.CreateDataTable(recList, Nothing)
+		Return IssueTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 	End Function
 	
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Int32, ByVal pageSize As Int32) As DataTable
-		Dim recList As IssueTreeRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-		Return IssueTreeTable.Instance.CreateDataTable(recList, Nothing)
+		Return IssueTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 	End Function
 	Public Shared Sub DeleteRecords(ByVal where As String)
 	
@@ -650,9 +643,8 @@ Public Class BaseIssueTreeTable
 			Return
 		End If
 		
-		Dim whereClause As SqlFilter = new SqlFilter(where)
 				
-			IssueTreeTable.Instance.DeleteRecordList(whereClause)
+			IssueTreeTable.Instance.DeleteRecordList(new SqlFilter(where))
 	End Sub
     
 	Public Shared Function Export(ByVal where As String) As String
