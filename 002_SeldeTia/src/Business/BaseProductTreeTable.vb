@@ -272,14 +272,14 @@ Public Class BaseProductTreeTable
 	''' returned array</param>
 	Public Overloads Shared Function GetRecords(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As ProductTreeRecord()
 
-		Dim tw As SqlFilter = Nothing
+		Dim whereFilter As SqlFilter = Nothing
 		' When where is Nothing, empty or only whitespace, no filter is built and every row is
 		' read.
 		If where IsNot Nothing AndAlso where.Trim <> "" Then
-			tw = New SqlFilter(where)
+			whereFilter = New SqlFilter(where)
 		End If
 
-		Dim recList As ArrayList = ProductTreeTable.Instance.GetRecordList(tw, orderBy, pageIndex, pageSize)
+		Dim recList As ArrayList = ProductTreeTable.Instance.GetRecordList(whereFilter, orderBy, pageIndex, pageSize)
 		' ToArray with an element type gives a typed array, which is empty when nothing matched.
 		Return CType(recList.ToArray(GetType(ProductTreeRecord)), ProductTreeRecord())
 
@@ -289,13 +289,13 @@ Public Class BaseProductTreeTable
 	''' <p>Gets the total number of records from the datasource that satisfy the where clause.</p> 
 	''' </summary>
 	Public Overloads Shared Function GetRecordCount(ByVal where As String) As Long
-		Dim tw As SqlFilter = Nothing
+		Dim whereFilter As SqlFilter = Nothing
 		If where IsNot Nothing AndAlso where.Trim <> "" Then
-			tw = New SqlFilter(where)
+			whereFilter = New SqlFilter(where)
 		End If
 
 		' A blank where counts every row in the table.
-		Return ProductTreeTable.Instance.GetRecordListCount(tw, Nothing)
+		Return ProductTreeTable.Instance.GetRecordListCount(whereFilter, Nothing)
 	End Function
 
 
@@ -321,14 +321,14 @@ Public Class BaseProductTreeTable
 	''' <param name="orderBy">List of columns and how to sort them in the query</param>
 	Public Overloads Shared Function GetRecord(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As ProductTreeRecord
 
-		Dim tw As SqlFilter = Nothing
+		Dim whereFilter As SqlFilter = Nothing
 		If where IsNot Nothing AndAlso where.Trim <> "" Then
-			tw = New SqlFilter(where)
+			whereFilter = New SqlFilter(where)
 		End If
 
 		' Only the first page of MIN_BATCH_SIZE rows is read. When several rows match, orderBy
 		' decides which one comes back as rec.
-		Dim recList As ArrayList = ProductTreeTable.Instance.GetRecordList(tw, orderBy, BaseTable.MIN_PAGE_NUMBER, BaseTable.MIN_BATCH_SIZE)
+		Dim recList As ArrayList = ProductTreeTable.Instance.GetRecordList(whereFilter, orderBy, BaseTable.MIN_PAGE_NUMBER, BaseTable.MIN_BATCH_SIZE)
 		Dim rec As ProductTreeRecord = Nothing
 		If recList.Count > 0 Then
 			rec = CType(recList(0), ProductTreeRecord)
@@ -398,13 +398,13 @@ Public Class BaseProductTreeTable
 	''' <remarks>If where is omitted, data will be exported from the entire one table.</remarks>
 	Public Overloads Shared Function [Export](ByVal where As String) As String
 
-		Dim tw As SqlFilter = Nothing
+		Dim whereFilter As SqlFilter = Nothing
 		If where IsNot Nothing AndAlso where.Trim <> "" Then
-			tw = New SqlFilter(where)
+			whereFilter = New SqlFilter(where)
 		End If
 
 		' A blank where exports every row.
-		Return ProductTreeTable.Instance.ExportRecordData(tw)
+		Return ProductTreeTable.Instance.ExportRecordData(whereFilter)
 	End Function
 
 
