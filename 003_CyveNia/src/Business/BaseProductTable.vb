@@ -89,7 +89,7 @@ Public Class BaseProductTable
       ' CategoryID, 3 StockCode, 4 UnitCode, 5 CustomersPartCode, 6 ProductType, 7 DepartmentNo, 8
       ' Active, 9 Explanations. Reordering the definition changes what every accessor returns, or
       ' makes its cast throw.
-      Return CType(CType(TableDefinition.ColumnList(0), StringColumn), StringColumn)
+      Return CType(TableDefinition.ColumnList(0), StringColumn)
     End Get
   End Property
 
@@ -122,7 +122,7 @@ Public Class BaseProductTable
 
   Public ReadOnly Property ProductNameColumn() As StringColumn
     Get
-      Return CType(CType(TableDefinition.ColumnList(1), StringColumn), StringColumn)
+      Return CType(TableDefinition.ColumnList(1), StringColumn)
     End Get
   End Property
 
@@ -154,7 +154,7 @@ Public Class BaseProductTable
   Public ReadOnly Property CategoryIDColumn() As NumberColumn
     Get
       ' Index 2 has to hold a NumberColumn, otherwise the cast throws.
-      Return CType(CType(TableDefinition.ColumnList(2), NumberColumn), NumberColumn)
+      Return CType(TableDefinition.ColumnList(2), NumberColumn)
     End Get
   End Property
 
@@ -185,7 +185,7 @@ Public Class BaseProductTable
 
   Public ReadOnly Property StockCodeColumn() As StringColumn
     Get
-      Return CType(CType(TableDefinition.ColumnList(3), StringColumn), StringColumn)
+      Return CType(TableDefinition.ColumnList(3), StringColumn)
     End Get
   End Property
 
@@ -216,7 +216,7 @@ Public Class BaseProductTable
 
   Public ReadOnly Property UnitCodeColumn() As StringColumn
     Get
-      Return CType(CType(TableDefinition.ColumnList(4), StringColumn), StringColumn)
+      Return CType(TableDefinition.ColumnList(4), StringColumn)
     End Get
   End Property
 
@@ -247,7 +247,7 @@ Public Class BaseProductTable
 
   Public ReadOnly Property CustomersPartCodeColumn() As StringColumn
     Get
-      Return CType(CType(TableDefinition.ColumnList(5), StringColumn), StringColumn)
+      Return CType(TableDefinition.ColumnList(5), StringColumn)
     End Get
   End Property
 
@@ -278,7 +278,7 @@ Public Class BaseProductTable
 
   Public ReadOnly Property ProductTypeColumn() As StringColumn
     Get
-      Return CType(CType(TableDefinition.ColumnList(6), StringColumn), StringColumn)
+      Return CType(TableDefinition.ColumnList(6), StringColumn)
     End Get
   End Property
 
@@ -309,7 +309,7 @@ Public Class BaseProductTable
 
   Public ReadOnly Property DepartmentNoColumn() As StringColumn
     Get
-      Return CType(CType(TableDefinition.ColumnList(7), StringColumn), StringColumn)
+      Return CType(TableDefinition.ColumnList(7), StringColumn)
     End Get
   End Property
 
@@ -341,7 +341,7 @@ Public Class BaseProductTable
   Public ReadOnly Property ActiveColumn() As BooleanColumn
     Get
       ' Index 8 has to hold a BooleanColumn, otherwise the cast throws.
-      Return CType(CType(TableDefinition.ColumnList(8), BooleanColumn), BooleanColumn)
+      Return CType(TableDefinition.ColumnList(8), BooleanColumn)
     End Get
   End Property
 
@@ -373,7 +373,7 @@ Public Class BaseProductTable
   Public ReadOnly Property ExplanationsColumn() As ClobColumn
     Get
       ' Index 9 has to hold a ClobColumn, otherwise the cast throws.
-      Return CType(CType(TableDefinition.ColumnList(9), ClobColumn), ClobColumn)
+      Return CType(TableDefinition.ColumnList(9), ClobColumn)
     End Get
   End Property
 
