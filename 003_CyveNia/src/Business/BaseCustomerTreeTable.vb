@@ -253,7 +253,7 @@ Public Class BaseCustomerTreeTable
         r.SetString(CreatedValue, CreatedColumn)
         r.SetString(NoteValue, NoteColumn)
         r.Create()
-        Return (CType(r, IPrimaryKeyRecord)).GetID()
+        Return r.GetID()
 
     End Function
 

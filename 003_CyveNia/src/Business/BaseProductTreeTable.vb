@@ -156,12 +156,12 @@ Namespace Business
             Dim newRec As IPrimaryKeyRecord
             newRec = CType(CreateRecord(), IPrimaryKeyRecord)
 
-            DirectCast(newRec, IRecord).SetString(PARENT_IDValue, PARENT_IDColumn)
-            DirectCast(newRec, IRecord).SetString(CategoryValue, CategoryColumn)
-            DirectCast(newRec, IRecord).SetString(OwnerValue, OwnerColumn)
-            DirectCast(newRec, IRecord).SetString(CreatedValue, CreatedColumn)
-            DirectCast(newRec, IRecord).SetString(NoteValue, NoteColumn)
-            DirectCast(newRec, IRecord).Create()
+            newRec.SetString(PARENT_IDValue, PARENT_IDColumn)
+            newRec.SetString(CategoryValue, CategoryColumn)
+            newRec.SetString(OwnerValue, OwnerColumn)
+            newRec.SetString(CreatedValue, CreatedColumn)
+            newRec.SetString(NoteValue, NoteColumn)
+            newRec.Create()
 
             Return newRec.GetID()
         End Function

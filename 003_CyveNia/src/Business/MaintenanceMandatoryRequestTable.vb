@@ -323,14 +323,14 @@ Public Class BaseMaintenanceMandatoryRequestTable
 	   
         ' All matching records are loaded into memory before the DataTable is built.
         Dim recs As MaintenanceMandatoryRequestRecord() = GetRecords(where)
-        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(CType(recs, BaseRecord()), Nothing)
+        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(recs, Nothing)
         
     End Function
 	
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
 	   
         Dim recs As MaintenanceMandatoryRequestRecord() = GetRecords(where, orderBy)
-        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(CType(recs, BaseRecord()), Nothing)
+        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(recs, Nothing)
         
     End Function
 	
@@ -338,7 +338,7 @@ Public Class BaseMaintenanceMandatoryRequestTable
 	   
   		
         Dim recs As MaintenanceMandatoryRequestRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(CType(recs, BaseRecord()), Nothing)
+        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(recs, Nothing)
         
     End Function
 	
