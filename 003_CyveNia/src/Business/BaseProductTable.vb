@@ -669,8 +669,7 @@ Public Class BaseProductTable
       filter = New SqlFilter([where])
     End If
 
-    Dim tbl As BaseTable = Business.ProductTable.Instance
-    Return tbl.ExportRecordData(filter)
+    Return Business.ProductTable.Instance.ExportRecordData(filter)
 
   End Function
     

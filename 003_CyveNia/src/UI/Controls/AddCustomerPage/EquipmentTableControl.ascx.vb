@@ -308,8 +308,7 @@ Public Class EquipmentTableControl
               ' ToArray with a type throws InvalidCastException if any child record component is
               ' not an EquipmentTableControlRecordControl, so every record row nested in this
               ' table must be of that type. A table with no rows yields an empty array.
-              Dim recordControlArray As EquipmentTableControlRecordControl() = CType(_list.ToArray(GetType(EquipmentTableControlRecordControl)), EquipmentTableControlRecordControl())
-              Return recordControlArray
+              Return CType(_list.ToArray(GetType(EquipmentTableControlRecordControl)), EquipmentTableControlRecordControl())
         End Function
 
         Public Overloads ReadOnly Property Page() As BaseClasses.Web.UI.BasePage
