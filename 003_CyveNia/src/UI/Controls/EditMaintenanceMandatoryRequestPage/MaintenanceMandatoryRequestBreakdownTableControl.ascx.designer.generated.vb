@@ -67,34 +67,34 @@ Public Class MaintenanceMandatoryRequestBreakdownTableControl
     ''' writable as readWrite says.
     ''' </summary>
     Public Function GetSelectedRecord(ByVal readWrite As Boolean) As CyveNia.Business.MaintenanceMandatoryRequestBreakdownRecord
-        Dim c As MaintenanceMandatoryRequestBreakdownTableControlRecordControl = GetSelectedRecordControl()
-        If c Is Nothing Then
+        Dim recCtl As MaintenanceMandatoryRequestBreakdownTableControlRecordControl = GetSelectedRecordControl()
+        If recCtl Is Nothing Then
             Return Nothing
         End If
-        Return c.GetRecord(readWrite)
+        Return recCtl.GetRecord(readWrite)
     End Function
 
     Public Function GetSelectedRecordControl() As MaintenanceMandatoryRequestBreakdownTableControlRecordControl
-        Dim c As BaseClasses.IRecordComponent = GetSelectedRecordComponent()
-        If c Is Nothing Then
+        Dim recComponent As BaseClasses.IRecordComponent = GetSelectedRecordComponent()
+        If recComponent Is Nothing Then
             Return Nothing
         End If
         ' Assumes the selected component is a breakdown row control. Any other component type
         ' makes the cast throw.
-        Return CType(c, MaintenanceMandatoryRequestBreakdownTableControlRecordControl)
+        Return CType(recComponent, MaintenanceMandatoryRequestBreakdownTableControlRecordControl)
     End Function
 
     Public Function GetRecordControls() As MaintenanceMandatoryRequestBreakdownTableControlRecordControl()
-        Dim c As BaseClasses.IRecordComponent() = BaseClasses.Utils.MiscUtils.GetChildRecordComponents(Me)
-        ' c.Length - 1 is the upper bound, so three rows give d(2) with slots 0 to 2. With no rows
-        ' this is d(-1), an empty array, not Nothing.
-        Dim d(c.Length - 1) As MaintenanceMandatoryRequestBreakdownTableControlRecordControl
-        For e As Integer = 0 To c.Length - 1
+        Dim recComponents As BaseClasses.IRecordComponent() = BaseClasses.Utils.MiscUtils.GetChildRecordComponents(Me)
+        ' recComponents.Length - 1 is the upper bound, so three rows give recList(2) with slots 0
+        ' to 2. With no rows this is recList(-1), an empty array, not Nothing.
+        Dim recList(recComponents.Length - 1) As MaintenanceMandatoryRequestBreakdownTableControlRecordControl
+        For i As Integer = 0 To recComponents.Length - 1
             ' Every child record component must be a breakdown row. One of any other type stops
             ' the whole call with a cast error.
-            d(e) = CType(c(e), MaintenanceMandatoryRequestBreakdownTableControlRecordControl)
+            recList(i) = CType(recComponents(i), MaintenanceMandatoryRequestBreakdownTableControlRecordControl)
         Next
-        Return d
+        Return recList
     End Function
 
     Public Shadows ReadOnly Property Page() As BaseClasses.Web.UI.BasePage

@@ -295,9 +295,9 @@ Namespace UI.Controls.ShowCustomerPage
     ''' must check for Nothing before using the result.
     ''' </summary>
     Public Overloads Function GetSelectedRecord(ByVal readWrite As Boolean) As GalveTor.Business.EquipmentRecord
-      Dim record As EquipmentTableControlRecordControl = Me.GetSelectedRecordControl
-      If record Is Nothing Then Return Nothing
-      Return record.GetRecord(readWrite)
+      Dim recControl As EquipmentTableControlRecordControl = Me.GetSelectedRecordControl
+      If recControl Is Nothing Then Return Nothing
+      Return recControl.GetRecord(readWrite)
     End Function
 
     Public Overloads Function GetSelectedRecordControl() As EquipmentTableControlRecordControl
