@@ -1,7 +1,5 @@
 #Region "Imports statements"
 
-' Step 1. Import the namespaces.
-
 Option Strict On
 Imports BaseClasses
 Imports BaseClasses.Utils
@@ -22,7 +20,6 @@ Namespace UI.Controls.ShowQualityReturnsTablePage
 
 #Region "QualityReturnsTableControl Class"
 
-  ' Step 2 : Define the Table Class
   <PersistChildren(True), _
   ToolboxData("<{0}:QualityReturnsTableControl runat=server></{0}:QualityReturnsTableControl>"), _
   Designer("System.Web.UI.Design.ReadWriteControlDesigner, System.Design")> _

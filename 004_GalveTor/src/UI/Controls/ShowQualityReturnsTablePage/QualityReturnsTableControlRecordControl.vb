@@ -1,7 +1,5 @@
 #Region "Imports statements"
 
-' Step 1. Import the namespaces.
-
 Option Strict On
 Imports BaseClasses
 Imports BaseClasses.Utils
@@ -21,8 +19,6 @@ Imports GalveTor.UI.Controls.ShowQualityReturnsTablePage
 Namespace UI.Controls.ShowQualityReturnsTablePage
 
 #Region "QualityReturnsTableControlRecordControl Class"
-
-    ' Step 2 : Define the Row Class
 
   <PersistChildren(True), _
   ToolboxData("<{0}:QualityReturnsTableControlRecordControl runat=server></{0}:QualityReturnsTableControlRecordControl>"), _
