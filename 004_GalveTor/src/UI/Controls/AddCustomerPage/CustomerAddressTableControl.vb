@@ -138,17 +138,17 @@ Namespace UI.Controls.AddCustomerPage
     ''' </Summary>
     Public Function GetRecordControls() As CustomerAddressTableControlRecordControl()
 
-      Dim _R() As IRecordComponent = (BaseClasses.Utils.MiscUtils.GetChildRecordComponents(Me))
+      Dim recComponents() As IRecordComponent = (BaseClasses.Utils.MiscUtils.GetChildRecordComponents(Me))
       ' The array is sized from the child count: three rows give indices 0 to 2, and no rows give
       ' an empty array, not Nothing.
-      Dim _S(_R.Length - 1) As CustomerAddressTableControlRecordControl
-      Dim _T As Integer
-      For _T = 0 To _R.Length - 1
+      Dim recControls(recComponents.Length - 1) As CustomerAddressTableControlRecordControl
+      Dim i As Integer
+      For i = 0 To recComponents.Length - 1
         ' Every child must be this row type. One of another type throws, and no partial array is
         ' returned.
-        _S(_T) = CType(_R(_T), CustomerAddressTableControlRecordControl)
+        recControls(i) = CType(recComponents(i), CustomerAddressTableControlRecordControl)
       Next
-      Return _S
+      Return recControls
 
     End Function
 
