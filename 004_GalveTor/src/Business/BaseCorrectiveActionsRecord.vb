@@ -50,11 +50,11 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     ''' <summary>
-    ''' The value comes from ColumnValue.ToString and the outer CType to String changes nothing, so
-    ''' callers get exactly what ToString gives, whatever the column holds.
+    ''' The value comes from ColumnValue.ToString, so callers get exactly what ToString gives,
+    ''' whatever the column holds.
     ''' </summary>
     Public Function GetCARNoFieldValue() As String
-        Return CType(GetValue(TableUtils.CARNoColumn).ToString(), String)
+        Return GetValue(TableUtils.CARNoColumn).ToString()
     End Function
 
     ''' <summary>
@@ -83,7 +83,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetTypeFieldValue() As String
-        Return CType(GetValue(TableUtils.TypeColumn).ToString(), String)
+        Return GetValue(TableUtils.TypeColumn).ToString()
     End Function
 
     Public Sub SetTypeFieldValue(ByVal val As ColumnValue)
@@ -104,7 +104,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetCategoryFieldValue() As String
-        Return CType(GetValue(TableUtils.CategoryColumn).ToString(), String)
+        Return GetValue(TableUtils.CategoryColumn).ToString()
     End Function
 
     Public Sub SetCategoryFieldValue(ByVal val As ColumnValue)
@@ -125,7 +125,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetSubjectOfCARFieldValue() As String
-        Return CType(GetValue(TableUtils.SubjectOfCARColumn).ToString(), String)
+        Return GetValue(TableUtils.SubjectOfCARColumn).ToString()
     End Function
 
     Public Sub SetSubjectOfCARFieldValue(ByVal val As ColumnValue)
@@ -146,7 +146,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetPriorityFieldValue() As String
-        Return CType(GetValue(TableUtils.PriorityColumn).ToString(), String)
+        Return GetValue(TableUtils.PriorityColumn).ToString()
     End Function
 
     Public Sub SetPriorityFieldValue(ByVal val As ColumnValue)
@@ -167,7 +167,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetDepartmentNoFieldValue() As String
-        Return CType(GetValue(TableUtils.DepartmentNoColumn).ToString(), String)
+        Return GetValue(TableUtils.DepartmentNoColumn).ToString()
     End Function
 
     Public Sub SetDepartmentNoFieldValue(ByVal val As ColumnValue)
@@ -323,7 +323,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetOriginatorFieldValue() As String
-        Return CType(GetValue(TableUtils.OriginatorColumn).ToString(), String)
+        Return GetValue(TableUtils.OriginatorColumn).ToString()
     End Function
 
     Public Sub SetOriginatorFieldValue(ByVal val As ColumnValue)
@@ -344,7 +344,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetPartNoFieldValue() As String
-        Return CType(GetValue(TableUtils.PartNoColumn).ToString(), String)
+        Return GetValue(TableUtils.PartNoColumn).ToString()
     End Function
 
     Public Sub SetPartNoFieldValue(ByVal val As ColumnValue)
@@ -365,7 +365,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetAssignedToFieldValue() As String
-        Return CType(GetValue(TableUtils.AssignedToColumn).ToString(), String)
+        Return GetValue(TableUtils.AssignedToColumn).ToString()
     End Function
 
     Public Sub SetAssignedToFieldValue(ByVal val As ColumnValue)
@@ -386,7 +386,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetOriginatorsCompanyFieldValue() As String
-        Return CType(GetValue(TableUtils.OriginatorsCompanyColumn).ToString(), String)
+        Return GetValue(TableUtils.OriginatorsCompanyColumn).ToString()
     End Function
 
     Public Sub SetOriginatorsCompanyFieldValue(ByVal val As ColumnValue)
@@ -407,7 +407,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetInspectionReportNoFieldValue() As String
-        Return CType(GetValue(TableUtils.InspectionReportNoColumn).ToString(), String)
+        Return GetValue(TableUtils.InspectionReportNoColumn).ToString()
     End Function
 
     Public Sub SetInspectionReportNoFieldValue(ByVal val As ColumnValue)
@@ -428,7 +428,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetRecipientNameFieldValue() As String
-        Return CType(GetValue(TableUtils.RecipientNameColumn).ToString(), String)
+        Return GetValue(TableUtils.RecipientNameColumn).ToString()
     End Function
 
     Public Sub SetRecipientNameFieldValue(ByVal val As ColumnValue)
@@ -449,7 +449,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetResponsibleManagerFieldValue() As String
-        Return CType(GetValue(TableUtils.ResponsibleManagerColumn).ToString(), String)
+        Return GetValue(TableUtils.ResponsibleManagerColumn).ToString()
     End Function
 
     Public Sub SetResponsibleManagerFieldValue(ByVal val As ColumnValue)
@@ -470,7 +470,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetStatusFieldValue() As String
-        Return CType(GetValue(TableUtils.StatusColumn).ToString(), String)
+        Return GetValue(TableUtils.StatusColumn).ToString()
     End Function
 
     Public Sub SetStatusFieldValue(ByVal val As ColumnValue)
@@ -491,7 +491,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetDepartmentNameFieldValue() As String
-        Return CType(GetValue(TableUtils.DepartmentNameColumn).ToString(), String)
+        Return GetValue(TableUtils.DepartmentNameColumn).ToString()
     End Function
 
     Public Sub SetDepartmentNameFieldValue(ByVal val As ColumnValue)
@@ -512,7 +512,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetConcernDetailsFieldValue() As String
-        Return CType(GetValue(TableUtils.ConcernDetailsColumn).ToString(), String)
+        Return GetValue(TableUtils.ConcernDetailsColumn).ToString()
     End Function
 
     Public Sub SetConcernDetailsFieldValue(ByVal val As ColumnValue)
@@ -533,7 +533,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetRootCauseFieldValue() As String
-        Return CType(GetValue(TableUtils.RootCauseColumn).ToString(), String)
+        Return GetValue(TableUtils.RootCauseColumn).ToString()
     End Function
 
     Public Sub SetRootCauseFieldValue(ByVal val As ColumnValue)
@@ -554,7 +554,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetCorrectiveActionFieldValue() As String
-        Return CType(GetValue(TableUtils.CorrectiveActionColumn).ToString(), String)
+        Return GetValue(TableUtils.CorrectiveActionColumn).ToString()
     End Function
 
     Public Sub SetCorrectiveActionFieldValue(ByVal val As ColumnValue)
@@ -575,7 +575,7 @@ Public Class BaseCorrectiveActionsRecord
     End Function
 
     Public Function GetReviewFieldValue() As String
-        Return CType(GetValue(TableUtils.ReviewColumn).ToString(), String)
+        Return GetValue(TableUtils.ReviewColumn).ToString()
     End Function
 
     Public Sub SetReviewFieldValue(ByVal val As ColumnValue)
@@ -600,7 +600,7 @@ Public Class BaseCorrectiveActionsRecord
 	''' </summary>
 	Public Property CARNo() As String
 		Get
-            Return CType(GetValue(TableUtils.CARNoColumn).ToString(), String)
+            Return GetValue(TableUtils.CARNoColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -609,7 +609,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property Type() As String
 		Get
-            Return CType(GetValue(TableUtils.TypeColumn).ToString(), String)
+            Return GetValue(TableUtils.TypeColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -618,7 +618,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property Category() As String
 		Get
-            Return CType(GetValue(TableUtils.CategoryColumn).ToString(), String)
+            Return GetValue(TableUtils.CategoryColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -627,7 +627,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property SubjectOfCAR() As String
 		Get
-            Return CType(GetValue(TableUtils.SubjectOfCARColumn).ToString(), String)
+            Return GetValue(TableUtils.SubjectOfCARColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -636,7 +636,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property Priority() As String
 		Get
-            Return CType(GetValue(TableUtils.PriorityColumn).ToString(), String)
+            Return GetValue(TableUtils.PriorityColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -645,7 +645,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property DepartmentNo() As String
 		Get
-            Return CType(GetValue(TableUtils.DepartmentNoColumn).ToString(), String)
+            Return GetValue(TableUtils.DepartmentNoColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -708,7 +708,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property Originator() As String
 		Get
-            Return CType(GetValue(TableUtils.OriginatorColumn).ToString(), String)
+            Return GetValue(TableUtils.OriginatorColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -717,7 +717,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property PartNo() As String
 		Get
-            Return CType(GetValue(TableUtils.PartNoColumn).ToString(), String)
+            Return GetValue(TableUtils.PartNoColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -726,7 +726,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property AssignedTo() As String
 		Get
-            Return CType(GetValue(TableUtils.AssignedToColumn).ToString(), String)
+            Return GetValue(TableUtils.AssignedToColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -735,7 +735,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property OriginatorsCompany() As String
 		Get
-            Return CType(GetValue(TableUtils.OriginatorsCompanyColumn).ToString(), String)
+            Return GetValue(TableUtils.OriginatorsCompanyColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -744,7 +744,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property InspectionReportNo() As String
 		Get
-            Return CType(GetValue(TableUtils.InspectionReportNoColumn).ToString(), String)
+            Return GetValue(TableUtils.InspectionReportNoColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -753,7 +753,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property RecipientName() As String
 		Get
-            Return CType(GetValue(TableUtils.RecipientNameColumn).ToString(), String)
+            Return GetValue(TableUtils.RecipientNameColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -762,7 +762,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property ResponsibleManager() As String
 		Get
-            Return CType(GetValue(TableUtils.ResponsibleManagerColumn).ToString(), String)
+            Return GetValue(TableUtils.ResponsibleManagerColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -771,7 +771,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property Status() As String
 		Get
-            Return CType(GetValue(TableUtils.StatusColumn).ToString(), String)
+            Return GetValue(TableUtils.StatusColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -780,7 +780,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property DepartmentName() As String
 		Get
-            Return CType(GetValue(TableUtils.DepartmentNameColumn).ToString(), String)
+            Return GetValue(TableUtils.DepartmentNameColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -789,7 +789,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property ConcernDetails() As String
 		Get
-            Return CType(GetValue(TableUtils.ConcernDetailsColumn).ToString(), String)
+            Return GetValue(TableUtils.ConcernDetailsColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -798,7 +798,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property RootCause() As String
 		Get
-            Return CType(GetValue(TableUtils.RootCauseColumn).ToString(), String)
+            Return GetValue(TableUtils.RootCauseColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -807,7 +807,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property CorrectiveAction() As String
 		Get
-            Return CType(GetValue(TableUtils.CorrectiveActionColumn).ToString(), String)
+            Return GetValue(TableUtils.CorrectiveActionColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -816,7 +816,7 @@ Public Class BaseCorrectiveActionsRecord
     End Property
 	Public Property Review() As String
 		Get
-            Return CType(GetValue(TableUtils.ReviewColumn).ToString(), String)
+            Return GetValue(TableUtils.ReviewColumn).ToString()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)

@@ -51,10 +51,10 @@ Public Class BaseCustomerAddressRecord
 
 	''' <summary>
 	''' Converts the column value to text with ToString, so callers get a string even for columns
-	''' that are not text. The CType to String only restates the type that ToString already returns.
+	''' that are not text.
 	''' </summary>
 	Public Function GetCustomerCodeFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.CustomerCodeColumn).ToString(), String)
+		Return MyBase.GetValue(TableUtils.CustomerCodeColumn).ToString()
 	End Function
 	
 	''' <summary>
@@ -79,7 +79,7 @@ Public Class BaseCustomerAddressRecord
 	End Function
 
 	Public Function GetAddressTitleFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.AddressTitleColumn).ToString(), String)
+		Return MyBase.GetValue(TableUtils.AddressTitleColumn).ToString()
 	End Function
 	
 	Public Sub SetAddressTitleFieldValue(ByVal val As ColumnValue)
@@ -99,7 +99,7 @@ Public Class BaseCustomerAddressRecord
 	End Function
 
 	Public Function GetStreetFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.StreetColumn).ToString(), String)
+		Return MyBase.GetValue(TableUtils.StreetColumn).ToString()
 	End Function
 	
 	Public Sub SetStreetFieldValue(ByVal val As ColumnValue)
@@ -119,7 +119,7 @@ Public Class BaseCustomerAddressRecord
 	End Function
 
 	Public Function GetStreet2FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Street2Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Street2Column).ToString()
 	End Function
 	
 	Public Sub SetStreet2FieldValue(ByVal val As ColumnValue)
@@ -139,7 +139,7 @@ Public Class BaseCustomerAddressRecord
 	End Function
 
 	Public Function GetStateFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.StateColumn).ToString(), String)
+		Return MyBase.GetValue(TableUtils.StateColumn).ToString()
 	End Function
 	
 	Public Sub SetStateFieldValue(ByVal val As ColumnValue)
@@ -159,7 +159,7 @@ Public Class BaseCustomerAddressRecord
 	End Function
 
 	Public Function GetCityFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.CityColumn).ToString(), String)
+		Return MyBase.GetValue(TableUtils.CityColumn).ToString()
 	End Function
 	
 	Public Sub SetCityFieldValue(ByVal val As ColumnValue)
@@ -179,7 +179,7 @@ Public Class BaseCustomerAddressRecord
 	End Function
 
 	Public Function GetTelephoneFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.TelephoneColumn).ToString(), String)
+		Return MyBase.GetValue(TableUtils.TelephoneColumn).ToString()
 	End Function
 	
 	Public Sub SetTelephoneFieldValue(ByVal val As ColumnValue)
@@ -199,7 +199,7 @@ Public Class BaseCustomerAddressRecord
 	End Function
 
 	Public Function GetTelephone2FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Telephone2Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Telephone2Column).ToString()
 	End Function
 	
 	Public Sub SetTelephone2FieldValue(ByVal val As ColumnValue)
@@ -219,7 +219,7 @@ Public Class BaseCustomerAddressRecord
 	End Function
 
 	Public Function GetFaxFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.FaxColumn).ToString(), String)
+		Return MyBase.GetValue(TableUtils.FaxColumn).ToString()
 	End Function
 	
 	Public Sub SetFaxFieldValue(ByVal val As ColumnValue)
@@ -239,7 +239,7 @@ Public Class BaseCustomerAddressRecord
 	End Function
 
 	Public Function GetZipCodeFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.ZipCodeColumn).ToString(), String)
+		Return MyBase.GetValue(TableUtils.ZipCodeColumn).ToString()
 	End Function
 	
 	Public Sub SetZipCodeFieldValue(ByVal val As ColumnValue)
@@ -259,7 +259,7 @@ Public Class BaseCustomerAddressRecord
 	End Function
 
 	Public Function GetCountryFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.CountryColumn).ToString(), String)
+		Return MyBase.GetValue(TableUtils.CountryColumn).ToString()
 	End Function
 	
 	Public Sub SetCountryFieldValue(ByVal val As ColumnValue)

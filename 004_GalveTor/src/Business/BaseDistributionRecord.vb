@@ -149,7 +149,7 @@ Public Class BaseDistributionRecord
 	
     Public Property DocumentNo() As String
         Get
-            Return CType(MyBase.GetValue(TableUtils.DocumentNoColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.DocumentNoColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -160,7 +160,7 @@ Public Class BaseDistributionRecord
 	
     Public Property RevisionNo() As String
         Get
-            Return CType(MyBase.GetValue(TableUtils.RevisionNoColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.RevisionNoColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -171,7 +171,7 @@ Public Class BaseDistributionRecord
 	
     Public Property Recipient() As String
         Get
-            Return CType(MyBase.GetValue(TableUtils.RecipientColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.RecipientColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As New BaseClasses.Data.ColumnValue(val)
@@ -197,7 +197,7 @@ Public Class BaseDistributionRecord
 	
     Public Property Note() As String
         Get
-            Return CType(MyBase.GetValue(TableUtils.NoteColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.NoteColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As New BaseClasses.Data.ColumnValue(val)

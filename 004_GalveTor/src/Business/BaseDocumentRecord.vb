@@ -65,7 +65,7 @@ Public Class BaseDocumentRecord
 	''' conversion returns rather than a separate empty marker.
 	''' </summary>
 	Public Function GetDocumentNoFieldValue() As String
-		return CType(Me.GetValue(TableUtils.DocumentNoColumn).ToString(), String)
+		return Me.GetValue(TableUtils.DocumentNoColumn).ToString()
 	End Function
 
 	''' <summary>
@@ -89,7 +89,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetDocumentTitleFieldValue() As String
-		return CType(Me.GetValue(TableUtils.DocumentTitleColumn).ToString(), String)
+		return Me.GetValue(TableUtils.DocumentTitleColumn).ToString()
 	End Function
 
 	Public Overloads Sub SetDocumentTitleFieldValue(ByVal val As ColumnValue)
@@ -151,7 +151,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetDocumentTypeFieldValue() As String
-		return CType(Me.GetValue(TableUtils.DocumentTypeColumn).ToString(), String)
+		return Me.GetValue(TableUtils.DocumentTypeColumn).ToString()
 	End Function
 
 	Public Overloads Sub SetDocumentTypeFieldValue(ByVal val As ColumnValue)
@@ -168,7 +168,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetProjectNumberFieldValue() As String
-		return CType(Me.GetValue(TableUtils.ProjectNumberColumn).ToString(), String)
+		return Me.GetValue(TableUtils.ProjectNumberColumn).ToString()
 	End Function
 
 	Public Overloads Sub SetProjectNumberFieldValue(ByVal val As ColumnValue)
@@ -185,7 +185,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetCode1FieldValue() As String
-		return CType(Me.GetValue(TableUtils.Code1Column).ToString(), String)
+		return Me.GetValue(TableUtils.Code1Column).ToString()
 	End Function
 
 	Public Overloads Sub SetCode1FieldValue(ByVal val As ColumnValue)
@@ -202,7 +202,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetCode2FieldValue() As String
-		return CType(Me.GetValue(TableUtils.Code2Column).ToString(), String)
+		return Me.GetValue(TableUtils.Code2Column).ToString()
 	End Function
 
 	Public Overloads Sub SetCode2FieldValue(ByVal val As ColumnValue)
@@ -276,7 +276,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetFrequencyFieldValue() As String
-		return CType(Me.GetValue(TableUtils.FrequencyColumn).ToString(), String)
+		return Me.GetValue(TableUtils.FrequencyColumn).ToString()
 	End Function
 
 	Public Overloads Sub SetFrequencyFieldValue(ByVal val As ColumnValue)
@@ -293,7 +293,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetRetainFieldValue() As String
-		return CType(Me.GetValue(TableUtils.RetainColumn).ToString(), String)
+		return Me.GetValue(TableUtils.RetainColumn).ToString()
 	End Function
 
 	Public Overloads Sub SetRetainFieldValue(ByVal val As ColumnValue)
@@ -310,7 +310,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetAuthorNameFieldValue() As String
-		return CType(Me.GetValue(TableUtils.AuthorNameColumn).ToString(), String)
+		return Me.GetValue(TableUtils.AuthorNameColumn).ToString()
 	End Function
 
 	Public Overloads Sub SetAuthorNameFieldValue(ByVal val As ColumnValue)
@@ -327,7 +327,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetDepartmentNoFieldValue() As String
-		return CType(Me.GetValue(TableUtils.DepartmentNoColumn).ToString(), String)
+		return Me.GetValue(TableUtils.DepartmentNoColumn).ToString()
 	End Function
 
 	Public Overloads Sub SetDepartmentNoFieldValue(ByVal val As ColumnValue)
@@ -344,7 +344,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetDocumentNoteFieldValue() As String
-		return CType(Me.GetValue(TableUtils.DocumentNoteColumn).ToString(), String)
+		return Me.GetValue(TableUtils.DocumentNoteColumn).ToString()
 	End Function
 
 	Public Overloads Sub SetDocumentNoteFieldValue(ByVal val As ColumnValue)
@@ -364,7 +364,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetSearchKeywordsFieldValue() As String
-		return CType(Me.GetValue(TableUtils.SearchKeywordsColumn).ToString(), String)
+		return Me.GetValue(TableUtils.SearchKeywordsColumn).ToString()
 	End Function
 
 	Public Overloads Sub SetSearchKeywordsFieldValue(ByVal val As ColumnValue)
@@ -385,7 +385,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetCopyLocationsFieldValue() As String
-		return CType(Me.GetValue(TableUtils.CopyLocationsColumn).ToString(), String)
+		return Me.GetValue(TableUtils.CopyLocationsColumn).ToString()
 	End Function
 
 	Public Overloads Sub SetCopyLocationsFieldValue(ByVal val As ColumnValue)

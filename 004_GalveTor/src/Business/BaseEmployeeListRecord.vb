@@ -49,7 +49,7 @@ Namespace Business
         ''' empty column apart from empty text should read GetEmployeeNoValue instead.
         ''' </summary>
         Public Function GetEmployeeNoFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.EmployeeNoColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.EmployeeNoColumn).ToString()
         End Function
 
         ''' <summary>
@@ -74,7 +74,7 @@ Namespace Business
         End Function
 
         Public Function GetFullNameFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.FullNameColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.FullNameColumn).ToString()
         End Function
 
         Public Sub SetFullNameFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -207,7 +207,7 @@ Namespace Business
         End Function
 
         Public Function GetSocialSecurityNoFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.SocialSecurityNoColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.SocialSecurityNoColumn).ToString()
         End Function
 
         Public Sub SetSocialSecurityNoFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -224,7 +224,7 @@ Namespace Business
         End Function
 
         Public Function GetDriverLicenseNoFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.DriverLicenseNoColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.DriverLicenseNoColumn).ToString()
         End Function
 
         Public Sub SetDriverLicenseNoFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -241,7 +241,7 @@ Namespace Business
         End Function
 
         Public Function GetHealthCareNoFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.HealthCareNoColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.HealthCareNoColumn).ToString()
         End Function
 
         Public Sub SetHealthCareNoFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -258,7 +258,7 @@ Namespace Business
         End Function
 
         Public Function GetPositionNameFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.PositionNameColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.PositionNameColumn).ToString()
         End Function
 
         Public Sub SetPositionNameFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -275,7 +275,7 @@ Namespace Business
         End Function
 
         Public Function GetDepartmentNameFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.DepartmentNameColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.DepartmentNameColumn).ToString()
         End Function
 
         Public Sub SetDepartmentNameFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -296,7 +296,7 @@ Namespace Business
         End Function
 
         Public Function GetWageTypeFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.WageTypeColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.WageTypeColumn).ToString()
         End Function
 
         Public Sub SetWageTypeFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -313,7 +313,7 @@ Namespace Business
         End Function
 
         Public Function GetNotesFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.NotesColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.NotesColumn).ToString()
         End Function
 
         Public Sub SetNotesFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -330,7 +330,7 @@ Namespace Business
         End Function
 
         Public Function GetMaritalStatusFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.MaritalStatusColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.MaritalStatusColumn).ToString()
         End Function
 
         Public Sub SetMaritalStatusFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -347,7 +347,7 @@ Namespace Business
         End Function
 
         Public Function GetGenderFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.GenderColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.GenderColumn).ToString()
         End Function
 
         Public Sub SetGenderFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -364,7 +364,7 @@ Namespace Business
         End Function
 
         Public Function GetBloodTypeFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.BloodTypeColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.BloodTypeColumn).ToString()
         End Function
 
         Public Sub SetBloodTypeFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -418,7 +418,7 @@ Namespace Business
         End Function
 
         Public Function GetStreetFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.StreetColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.StreetColumn).ToString()
         End Function
 
         Public Sub SetStreetFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -435,7 +435,7 @@ Namespace Business
         End Function
 
         Public Function GetApartmentFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.ApartmentColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.ApartmentColumn).ToString()
         End Function
 
         Public Sub SetApartmentFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -452,7 +452,7 @@ Namespace Business
         End Function
 
         Public Function GetCityFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.CityColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.CityColumn).ToString()
         End Function
 
         Public Sub SetCityFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -469,7 +469,7 @@ Namespace Business
         End Function
 
         Public Function GetStateFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.StateColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.StateColumn).ToString()
         End Function
 
         Public Sub SetStateFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -486,7 +486,7 @@ Namespace Business
         End Function
 
         Public Function GetZipFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.ZipColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.ZipColumn).ToString()
         End Function
 
         Public Sub SetZipFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -507,7 +507,7 @@ Namespace Business
         End Function
 
         Public Function GetOfficePhoneFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.OfficePhoneColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.OfficePhoneColumn).ToString()
         End Function
 
         Public Sub SetOfficePhoneFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -524,7 +524,7 @@ Namespace Business
         End Function
 
         Public Function GetPhoneExtFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.PhoneExtColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.PhoneExtColumn).ToString()
         End Function
 
         Public Sub SetPhoneExtFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -541,7 +541,7 @@ Namespace Business
         End Function
 
         Public Function GetHomePhoneFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.HomePhoneColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.HomePhoneColumn).ToString()
         End Function
 
         Public Sub SetHomePhoneFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -558,7 +558,7 @@ Namespace Business
         End Function
 
         Public Function GetCellPhoneFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.CellPhoneColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.CellPhoneColumn).ToString()
         End Function
 
         Public Sub SetCellPhoneFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -578,7 +578,7 @@ Namespace Business
         End Function
 
         Public Function GetEMailFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.EMailColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.EMailColumn).ToString()
         End Function
 
         Public Sub SetEMailFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -595,7 +595,7 @@ Namespace Business
         End Function
 
         Public Function GetEmergencyContactNameFieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.EmergencyContactNameColumn).ToString(), String)
+            Return MyBase.GetValue(TableUtils.EmergencyContactNameColumn).ToString()
         End Function
 
         Public Sub SetEmergencyContactNameFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -615,7 +615,7 @@ Namespace Business
         End Function
 
         Public Function GetEmergencyPhone1FieldValue() As String
-            Return CType( MyBase.GetValue(TableUtils.EmergencyPhone1Column).ToString(), String)
+            Return MyBase.GetValue(TableUtils.EmergencyPhone1Column).ToString()
         End Function
 
         Public Sub SetEmergencyPhone1FieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -638,7 +638,7 @@ Namespace Business
         ''' </summary>
         Public Property EmployeeNo() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.EmployeeNoColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.EmployeeNoColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -650,7 +650,7 @@ Namespace Business
 
         Public Property FullName() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.FullNameColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.FullNameColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -707,7 +707,7 @@ Namespace Business
         ''' </summary>
         Public Property SocialSecurityNo() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.SocialSecurityNoColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.SocialSecurityNoColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -717,7 +717,7 @@ Namespace Business
 
         Public Property DriverLicenseNo() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.DriverLicenseNoColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.DriverLicenseNoColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -727,7 +727,7 @@ Namespace Business
 
         Public Property HealthCareNo() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.HealthCareNoColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.HealthCareNoColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -737,7 +737,7 @@ Namespace Business
 
         Public Property PositionName() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.PositionNameColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.PositionNameColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -747,7 +747,7 @@ Namespace Business
 
         Public Property DepartmentName() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.DepartmentNameColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.DepartmentNameColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -757,7 +757,7 @@ Namespace Business
 
         Public Property WageType() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.WageTypeColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.WageTypeColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -767,7 +767,7 @@ Namespace Business
 
         Public Property Notes() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.NotesColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.NotesColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -777,7 +777,7 @@ Namespace Business
 
         Public Property MaritalStatus() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.MaritalStatusColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.MaritalStatusColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -787,7 +787,7 @@ Namespace Business
 
         Public Property Gender() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.GenderColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.GenderColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -797,7 +797,7 @@ Namespace Business
 
         Public Property BloodType() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.BloodTypeColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.BloodTypeColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -827,7 +827,7 @@ Namespace Business
         ''' </summary>
         Public Property Street() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.StreetColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.StreetColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -837,7 +837,7 @@ Namespace Business
 
         Public Property Apartment() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.ApartmentColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.ApartmentColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -847,7 +847,7 @@ Namespace Business
 
         Public Property City() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.CityColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.CityColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -857,7 +857,7 @@ Namespace Business
 
         Public Property State() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.StateColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.StateColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -870,7 +870,7 @@ Namespace Business
         ''' </summary>
         Public Property Zip() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.ZipColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.ZipColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -880,7 +880,7 @@ Namespace Business
 
         Public Property OfficePhone() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.OfficePhoneColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.OfficePhoneColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -890,7 +890,7 @@ Namespace Business
 
         Public Property PhoneExt() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.PhoneExtColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.PhoneExtColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -900,7 +900,7 @@ Namespace Business
 
         Public Property HomePhone() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.HomePhoneColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.HomePhoneColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -910,7 +910,7 @@ Namespace Business
 
         Public Property CellPhone() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.CellPhoneColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.CellPhoneColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -920,7 +920,7 @@ Namespace Business
 
         Public Property EMail() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.EMailColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.EMailColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -930,7 +930,7 @@ Namespace Business
 
         Public Property EmergencyContactName() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.EmergencyContactNameColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.EmergencyContactNameColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -944,7 +944,7 @@ Namespace Business
         ''' </summary>
         Public Property EmergencyPhone1() As String
             Get
-                Return CType( MyBase.GetValue(TableUtils.EmergencyPhone1Column).ToString(), String)
+                Return MyBase.GetValue(TableUtils.EmergencyPhone1Column).ToString()
             End Get
             Set(ByVal val As String)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)

@@ -107,7 +107,7 @@ Namespace Business
     
         Public Function GetPositionCodeFieldValue() As String
 
-            Return CType(GetValue(TableUtils.PositionCodeColumn).ToString, String)
+            Return GetValue(TableUtils.PositionCodeColumn).ToString
         End Function
     
         Public Sub SetPositionCodeFieldValue(ByVal val As ColumnValue)
@@ -129,7 +129,7 @@ Namespace Business
     
         Public Function GetPositionNameFieldValue() As String
 
-            Return CType(GetValue(TableUtils.PositionNameColumn).ToString, String)
+            Return GetValue(TableUtils.PositionNameColumn).ToString
         End Function
     
         Public Sub SetPositionNameFieldValue(ByVal val As ColumnValue)
@@ -151,7 +151,7 @@ Namespace Business
     
         Public Function GetNotesFieldValue() As String
 
-            Return CType(GetValue(TableUtils.NotesColumn).ToString, String)
+            Return GetValue(TableUtils.NotesColumn).ToString
         End Function
     
         Public Sub SetNotesFieldValue(ByVal val As ColumnValue)
@@ -191,7 +191,7 @@ Namespace Business
 
         Public Property PositionCode() As String
             Get
-                Return CType(GetValue(TableUtils.PositionCodeColumn).ToString,String)
+                Return GetValue(TableUtils.PositionCodeColumn).ToString
             End Get
         
             Set (ByVal value As String)
@@ -202,7 +202,7 @@ Namespace Business
 
         Public Property PositionName() As String
             Get
-                Return CType(GetValue(TableUtils.PositionNameColumn).ToString,String)
+                Return GetValue(TableUtils.PositionNameColumn).ToString
             End Get
         
             Set (ByVal value As String)
@@ -213,7 +213,7 @@ Namespace Business
 
         Public Property Notes() As String
             Get
-                Return CType(GetValue(TableUtils.NotesColumn).ToString,String)
+                Return GetValue(TableUtils.NotesColumn).ToString
             End Get
         
             Set (ByVal value As String)

@@ -53,11 +53,10 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	''' <summary>
-	''' Text columns are read through ColumnValue.ToString. The CType that follows changes nothing,
-	''' because the value is already a String.
+	''' Text columns are read through ColumnValue.ToString.
 	''' </summary>
 	Public Function GetEquipmentCodeFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.EquipmentCodeColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.EquipmentCodeColumn).ToString()
 	End Function
 
 	Public Sub SetEquipmentCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -78,7 +77,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetDescriptionFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.DescriptionColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.DescriptionColumn).ToString()
 	End Function
 
 	Public Sub SetDescriptionFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -95,7 +94,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetEquipmentTypeCodeFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.EquipmentTypeCodeColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.EquipmentTypeCodeColumn).ToString()
 	End Function
 
 	Public Sub SetEquipmentTypeCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -112,7 +111,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetResourceGroupCodeFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.ResourceGroupCodeColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.ResourceGroupCodeColumn).ToString()
 	End Function
 
 	Public Sub SetResourceGroupCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -129,7 +128,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetGroupCodeFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.GroupCodeColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.GroupCodeColumn).ToString()
 	End Function
 
 	Public Sub SetGroupCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -146,7 +145,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetStatusFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.StatusColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.StatusColumn).ToString()
 	End Function
 
 	Public Sub SetStatusFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -163,7 +162,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetCustomerCodeFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.CustomerCodeColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.CustomerCodeColumn).ToString()
 	End Function
 
 	Public Sub SetCustomerCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -180,7 +179,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetManufaturerCodeFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.ManufaturerCodeColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.ManufaturerCodeColumn).ToString()
 	End Function
 
 	Public Sub SetManufaturerCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -197,7 +196,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetDepartmentCodeFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.DepartmentCodeColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.DepartmentCodeColumn).ToString()
 	End Function
 
 	Public Sub SetDepartmentCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -214,7 +213,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetLocationCodeFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.LocationCodeColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.LocationCodeColumn).ToString()
 	End Function
 
 	Public Sub SetLocationCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -231,7 +230,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetWorkCenterCodeFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.WorkCenterCodeColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.WorkCenterCodeColumn).ToString()
 	End Function
 
 	Public Sub SetWorkCenterCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -345,7 +344,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetWarrantyCoverageFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.WarrantyCoverageColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.WarrantyCoverageColumn).ToString()
 	End Function
 
 	Public Sub SetWarrantyCoverageFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -362,7 +361,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetModelFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.ModelColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.ModelColumn).ToString()
 	End Function
 
 	Public Sub SetModelFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -426,7 +425,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetSerialNoFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.SerialNoColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.SerialNoColumn).ToString()
 	End Function
 
 	Public Sub SetSerialNoFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -509,7 +508,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetVendorFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.VendorColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.VendorColumn).ToString()
 	End Function
 
 	Public Sub SetVendorFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -526,7 +525,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetModelNotesFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.ModelNotesColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.ModelNotesColumn).ToString()
 	End Function
 
 	Public Sub SetModelNotesFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -543,7 +542,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetGeneralNotesFieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.GeneralNotesColumn).ToString(),String)
+		Return MyBase.GetValue(TableUtils.GeneralNotesColumn).ToString()
 	End Function
 
 	Public Sub SetGeneralNotesFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -566,7 +565,7 @@ Public Class BaseEquipmentRecord
     ''' </summary>
     Public Property EquipmentCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.EquipmentCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.EquipmentCodeColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -576,7 +575,7 @@ Public Class BaseEquipmentRecord
 
     Public Property Description() As String
         Get
-            Return CType(Me.GetValue(TableUtils.DescriptionColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.DescriptionColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -586,7 +585,7 @@ Public Class BaseEquipmentRecord
 
     Public Property EquipmentTypeCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.EquipmentTypeCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.EquipmentTypeCodeColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -596,7 +595,7 @@ Public Class BaseEquipmentRecord
 
     Public Property ResourceGroupCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.ResourceGroupCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.ResourceGroupCodeColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -606,7 +605,7 @@ Public Class BaseEquipmentRecord
 
     Public Property GroupCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.GroupCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.GroupCodeColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -616,7 +615,7 @@ Public Class BaseEquipmentRecord
 
     Public Property Status() As String
         Get
-            Return CType(Me.GetValue(TableUtils.StatusColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.StatusColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -626,7 +625,7 @@ Public Class BaseEquipmentRecord
 
     Public Property CustomerCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.CustomerCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.CustomerCodeColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -636,7 +635,7 @@ Public Class BaseEquipmentRecord
 
     Public Property ManufaturerCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.ManufaturerCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.ManufaturerCodeColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -646,7 +645,7 @@ Public Class BaseEquipmentRecord
 
     Public Property DepartmentCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.DepartmentCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.DepartmentCodeColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -656,7 +655,7 @@ Public Class BaseEquipmentRecord
 
     Public Property LocationCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.LocationCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.LocationCodeColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -666,7 +665,7 @@ Public Class BaseEquipmentRecord
 
     Public Property WorkCenterCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.WorkCenterCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.WorkCenterCodeColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -714,7 +713,7 @@ Public Class BaseEquipmentRecord
 
     Public Property WarrantyCoverage() As String
         Get
-            Return CType(Me.GetValue(TableUtils.WarrantyCoverageColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.WarrantyCoverageColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -724,7 +723,7 @@ Public Class BaseEquipmentRecord
 
     Public Property Model() As String
         Get
-            Return CType(Me.GetValue(TableUtils.ModelColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.ModelColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -748,7 +747,7 @@ Public Class BaseEquipmentRecord
 
     Public Property SerialNo() As String
         Get
-            Return CType(Me.GetValue(TableUtils.SerialNoColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.SerialNoColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -782,7 +781,7 @@ Public Class BaseEquipmentRecord
 
     Public Property Vendor() As String
         Get
-            Return CType(Me.GetValue(TableUtils.VendorColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.VendorColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -792,7 +791,7 @@ Public Class BaseEquipmentRecord
 
     Public Property ModelNotes() As String
         Get
-            Return CType(Me.GetValue(TableUtils.ModelNotesColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.ModelNotesColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -802,7 +801,7 @@ Public Class BaseEquipmentRecord
 
     Public Property GeneralNotes() As String
         Get
-            Return CType(Me.GetValue(TableUtils.GeneralNotesColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.GeneralNotesColumn).ToString()
         End Get
         Set(ByVal value As String)
             Dim c As New BaseClasses.Data.ColumnValue(value)

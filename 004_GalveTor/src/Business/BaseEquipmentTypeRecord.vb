@@ -40,7 +40,7 @@ Public Class BaseEquipmentTypeRecord
 	Public Function GetTypeCodeFieldValue() As String
 		' Returns the column value's text form; the String overloads below wrap the value in a new
 		' ColumnValue first.
-		Return CType((Me.GetValue(TableUtils.TypeCodeColumn).ToString()),String)
+		Return Me.GetValue(TableUtils.TypeCodeColumn).ToString()
 	End Function
 
 	Public Sub SetTypeCodeFieldValue(ByVal val As ColumnValue)
@@ -59,7 +59,7 @@ Public Class BaseEquipmentTypeRecord
 	End Function
 
 	Public Function GetTypeNameFieldValue() As String
-		Return CType((Me.GetValue(TableUtils.TypeNameColumn).ToString()),String)
+		Return Me.GetValue(TableUtils.TypeNameColumn).ToString()
 	End Function
 
 	Public Sub SetTypeNameFieldValue(ByVal val As ColumnValue)
@@ -78,7 +78,7 @@ Public Class BaseEquipmentTypeRecord
 	End Function
 
 	Public Function GetNotesFieldValue() As String
-		Return CType((Me.GetValue(TableUtils.NotesColumn).ToString()),String)
+		Return Me.GetValue(TableUtils.NotesColumn).ToString()
 	End Function
 
 	Public Sub SetNotesFieldValue(ByVal val As ColumnValue)
@@ -96,7 +96,7 @@ Public Class BaseEquipmentTypeRecord
 		Get
 			' Same column as GetTypeCodeFieldValue and SetTypeCodeFieldValue, so both paths read
 			' and write one value.
-			Return CType(Me.GetValue(TableUtils.TypeCodeColumn).ToString(),String)
+			Return Me.GetValue(TableUtils.TypeCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
 			Dim v As New ColumnValue(val)
@@ -107,7 +107,7 @@ Public Class BaseEquipmentTypeRecord
 	' Convenience methods to get/set values of fields.
 	Public Property TypeName As String
 		Get
-			Return CType(Me.GetValue(TableUtils.TypeNameColumn).ToString(),String)
+			Return Me.GetValue(TableUtils.TypeNameColumn).ToString()
 		End Get
 		Set(ByVal val As String)
 			Dim v As New ColumnValue(val)
@@ -118,7 +118,7 @@ Public Class BaseEquipmentTypeRecord
 	' Convenience methods to get/set values of fields.
 	Public Property Notes As String
 		Get
-			Return CType(Me.GetValue(TableUtils.NotesColumn).ToString(),String)
+			Return Me.GetValue(TableUtils.NotesColumn).ToString()
 		End Get
 		Set(ByVal val As String)
 			Dim v As New ColumnValue(val)

@@ -56,7 +56,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetStockCodeFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.StockCodeColumn).ToString, String)
+        Return Me.GetValue(TableUtils.StockCodeColumn).ToString
     End Function
 
     ''' <summary>
@@ -77,7 +77,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetInventoryNameFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.InventoryNameColumn).ToString, String)
+        Return Me.GetValue(TableUtils.InventoryNameColumn).ToString
     End Function
 
     Public Sub SetInventoryNameFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -94,7 +94,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetWarehouseNameFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.WarehouseNameColumn).ToString, String)
+        Return Me.GetValue(TableUtils.WarehouseNameColumn).ToString
     End Function
 
     Public Sub SetWarehouseNameFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -111,7 +111,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetLocationFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.LocationColumn).ToString, String)
+        Return Me.GetValue(TableUtils.LocationColumn).ToString
     End Function
 
     Public Sub SetLocationFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -128,7 +128,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetPackageCodeFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.PackageCodeColumn).ToString, String)
+        Return Me.GetValue(TableUtils.PackageCodeColumn).ToString
     End Function
 
     Public Sub SetPackageCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -191,7 +191,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetUnitCodeFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.UnitCodeColumn).ToString, String)
+        Return Me.GetValue(TableUtils.UnitCodeColumn).ToString
     End Function
 
     Public Sub SetUnitCodeFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -351,7 +351,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetNotesFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.NotesColumn).ToString, String)
+        Return Me.GetValue(TableUtils.NotesColumn).ToString
     End Function
 
     Public Sub SetNotesFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -368,7 +368,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetPackageNameFieldValue() As String
-        Return CType(Me.GetValue(TableUtils.PackageNameColumn).ToString, String)
+        Return Me.GetValue(TableUtils.PackageNameColumn).ToString
     End Function
 
     Public Sub SetPackageNameFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -430,7 +430,7 @@ Public Class BaseInventoryOnhandRecord
     ''' </summary>
     Public Property StockCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.StockCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.StockCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -440,7 +440,7 @@ Public Class BaseInventoryOnhandRecord
 
     Public Property InventoryName() As String
         Get
-            Return CType(Me.GetValue(TableUtils.InventoryNameColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.InventoryNameColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -450,7 +450,7 @@ Public Class BaseInventoryOnhandRecord
 
     Public Property WarehouseName() As String
         Get
-            Return CType(Me.GetValue(TableUtils.WarehouseNameColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.WarehouseNameColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -460,7 +460,7 @@ Public Class BaseInventoryOnhandRecord
 
     Public Property Location() As String
         Get
-            Return CType(Me.GetValue(TableUtils.LocationColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.LocationColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -470,7 +470,7 @@ Public Class BaseInventoryOnhandRecord
 
     Public Property PackageCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.PackageCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.PackageCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -494,7 +494,7 @@ Public Class BaseInventoryOnhandRecord
 
     Public Property UnitCode() As String
         Get
-            Return CType(Me.GetValue(TableUtils.UnitCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.UnitCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -558,7 +558,7 @@ Public Class BaseInventoryOnhandRecord
 
     Public Property Notes() As String
         Get
-            Return CType(Me.GetValue(TableUtils.NotesColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.NotesColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -568,7 +568,7 @@ Public Class BaseInventoryOnhandRecord
 
     Public Property PackageName() As String
         Get
-            Return CType(Me.GetValue(TableUtils.PackageNameColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.PackageNameColumn).ToString()
         End Get
         Set(ByVal val As String)
             Dim colValue As ColumnValue = New ColumnValue(val)

@@ -79,7 +79,7 @@ Public Class BaseProductFlexibleRecord
 		' The text comes from calling ToString on whatever GetValue returns. If GetValue ever
 		' returns Nothing, this call throws a NullReferenceException instead of returning an empty
 		' string.
-		Return CType(MyBase.GetValue(TableUtils.ProductCodeColumn).ToString(), String)
+		Return MyBase.GetValue(TableUtils.ProductCodeColumn).ToString()
 	End Function
 	
 	''' <summary>
@@ -117,7 +117,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField1FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field1Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field1Column).ToString()
 	End Function
 	
 	Public Sub SetField1FieldValue(ByVal val As ColumnValue)
@@ -138,7 +138,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField2FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field2Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field2Column).ToString()
 	End Function
 	
 	Public Sub SetField2FieldValue(ByVal val As ColumnValue)
@@ -159,7 +159,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField3FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field3Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field3Column).ToString()
 	End Function
 	
 	Public Sub SetField3FieldValue(ByVal val As ColumnValue)
@@ -180,7 +180,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField4FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field4Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field4Column).ToString()
 	End Function
 	
 	Public Sub SetField4FieldValue(ByVal val As ColumnValue)
@@ -201,7 +201,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField5FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field5Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field5Column).ToString()
 	End Function
 	
 	Public Sub SetField5FieldValue(ByVal val As ColumnValue)
@@ -222,7 +222,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField6FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field6Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field6Column).ToString()
 	End Function
 	
 	Public Sub SetField6FieldValue(ByVal val As ColumnValue)
@@ -243,7 +243,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField7FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field7Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field7Column).ToString()
 	End Function
 	
 	Public Sub SetField7FieldValue(ByVal val As ColumnValue)
@@ -264,7 +264,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField8FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field8Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field8Column).ToString()
 	End Function
 	
 	Public Sub SetField8FieldValue(ByVal val As ColumnValue)
@@ -285,7 +285,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField9FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field9Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field9Column).ToString()
 	End Function
 	
 	Public Sub SetField9FieldValue(ByVal val As ColumnValue)
@@ -306,7 +306,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField10FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field10Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field10Column).ToString()
 	End Function
 	
 	Public Sub SetField10FieldValue(ByVal val As ColumnValue)
@@ -327,7 +327,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField11FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field11Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field11Column).ToString()
 	End Function
 	
 	Public Sub SetField11FieldValue(ByVal val As ColumnValue)
@@ -348,7 +348,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField12FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field12Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field12Column).ToString()
 	End Function
 	
 	Public Sub SetField12FieldValue(ByVal val As ColumnValue)
@@ -369,7 +369,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField13FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field13Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field13Column).ToString()
 	End Function
 	
 	Public Sub SetField13FieldValue(ByVal val As ColumnValue)
@@ -390,7 +390,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField14FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field14Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field14Column).ToString()
 	End Function
 	
 	Public Sub SetField14FieldValue(ByVal val As ColumnValue)
@@ -411,7 +411,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField15FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field15Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field15Column).ToString()
 	End Function
 	
 	Public Sub SetField15FieldValue(ByVal val As ColumnValue)
@@ -432,7 +432,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField16FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field16Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field16Column).ToString()
 	End Function
 	
 	Public Sub SetField16FieldValue(ByVal val As ColumnValue)
@@ -453,7 +453,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField17FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field17Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field17Column).ToString()
 	End Function
 	
 	Public Sub SetField17FieldValue(ByVal val As ColumnValue)
@@ -474,7 +474,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField18FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field18Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field18Column).ToString()
 	End Function
 	
 	Public Sub SetField18FieldValue(ByVal val As ColumnValue)
@@ -495,7 +495,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField19FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field19Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field19Column).ToString()
 	End Function
 	
 	Public Sub SetField19FieldValue(ByVal val As ColumnValue)
@@ -516,7 +516,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField20FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field20Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field20Column).ToString()
 	End Function
 	
 	Public Sub SetField20FieldValue(ByVal val As ColumnValue)
@@ -537,7 +537,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField21FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field21Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field21Column).ToString()
 	End Function
 	
 	Public Sub SetField21FieldValue(ByVal val As ColumnValue)
@@ -558,7 +558,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField22FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field22Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field22Column).ToString()
 	End Function
 	
 	Public Sub SetField22FieldValue(ByVal val As ColumnValue)
@@ -579,7 +579,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField23FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field23Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field23Column).ToString()
 	End Function
 	
 	Public Sub SetField23FieldValue(ByVal val As ColumnValue)
@@ -600,7 +600,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField24FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field24Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field24Column).ToString()
 	End Function
 	
 	Public Sub SetField24FieldValue(ByVal val As ColumnValue)
@@ -621,7 +621,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField25FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field25Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field25Column).ToString()
 	End Function
 	
 	Public Sub SetField25FieldValue(ByVal val As ColumnValue)
@@ -642,7 +642,7 @@ Public Class BaseProductFlexibleRecord
 
   
 	Public Function GetField26FieldValue() As String
-		Return CType(MyBase.GetValue(TableUtils.Field26Column).ToString(), String)
+		Return MyBase.GetValue(TableUtils.Field26Column).ToString()
 	End Function
 	
 	Public Sub SetField26FieldValue(ByVal val As ColumnValue)
@@ -673,7 +673,7 @@ Public Class BaseProductFlexibleRecord
 		Get
 			' As with the FieldValue getters, a Nothing from GetValue makes this getter throw
 			' rather than return an empty string.
-			Return CType(MyBase.GetValue(TableUtils.ProductCodeColumn).ToString(), String)
+			Return MyBase.GetValue(TableUtils.ProductCodeColumn).ToString()
 		End Get
 		Set
 			' Every assignment builds a new ColumnValue and calls SetValue, even when the new
@@ -685,7 +685,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field1() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field1Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field1Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -695,7 +695,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field2() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field2Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field2Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -705,7 +705,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field3() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field3Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field3Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -715,7 +715,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field4() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field4Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field4Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -725,7 +725,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field5() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field5Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field5Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -735,7 +735,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field6() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field6Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field6Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -745,7 +745,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field7() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field7Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field7Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -755,7 +755,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field8() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field8Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field8Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -765,7 +765,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field9() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field9Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field9Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -775,7 +775,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field10() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field10Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field10Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -785,7 +785,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field11() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field11Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field11Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -795,7 +795,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field12() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field12Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field12Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -805,7 +805,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field13() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field13Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field13Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -815,7 +815,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field14() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field14Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field14Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -825,7 +825,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field15() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field15Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field15Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -835,7 +835,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field16() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field16Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field16Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -845,7 +845,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field17() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field17Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field17Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -855,7 +855,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field18() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field18Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field18Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -865,7 +865,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field19() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field19Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field19Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -875,7 +875,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field20() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field20Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field20Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -885,7 +885,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field21() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field21Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field21Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -895,7 +895,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field22() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field22Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field22Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -905,7 +905,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field23() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field23Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field23Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -915,7 +915,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field24() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field24Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field24Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -925,7 +925,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field25() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field25Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field25Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)
@@ -935,7 +935,7 @@ Public Class BaseProductFlexibleRecord
     	
 	Public Property Field26() As String
 		Get
-			Return CType(MyBase.GetValue(TableUtils.Field26Column).ToString(), String)
+			Return MyBase.GetValue(TableUtils.Field26Column).ToString()
 		End Get
 		Set
 			Dim cv As ColumnValue = new ColumnValue(value)

@@ -50,7 +50,7 @@ Namespace Business
             Dim col As BaseClasses.Data.BaseColumn = ProductRevisionTable.Instance.ProductCodeColumn
             ' This returns the column value as text. For a column with no value, the result
             ' depends on ColumnValue.ToString.
-            Return CType(Me.GetValue(col).ToString(), String)
+            Return Me.GetValue(col).ToString()
         End Function
 	
         Public Sub SetProductCodeFieldValue(ByVal val As ColumnValue)
@@ -70,7 +70,7 @@ Namespace Business
 
         Public Function GetRevisionNoFieldValue() As String
             Dim col As BaseClasses.Data.BaseColumn = ProductRevisionTable.Instance.RevisionNoColumn
-            Return CType(Me.GetValue(col).ToString(), String)
+            Return Me.GetValue(col).ToString()
         End Function
 	
         Public Sub SetRevisionNoFieldValue(ByVal val As ColumnValue)
@@ -120,7 +120,7 @@ Namespace Business
 
         Public Function GetSummaryOfChangeFieldValue() As String
             Dim col As BaseClasses.Data.BaseColumn = ProductRevisionTable.Instance.SummaryOfChangeColumn
-            Return CType(Me.GetValue(col).ToString(), String)
+            Return Me.GetValue(col).ToString()
         End Function
 	
         Public Sub SetSummaryOfChangeFieldValue(ByVal val As ColumnValue)
@@ -140,7 +140,7 @@ Namespace Business
 
         Public Function GetRevisionDetailFieldValue() As String
             Dim col As BaseClasses.Data.BaseColumn = ProductRevisionTable.Instance.RevisionDetailColumn
-            Return CType(Me.GetValue(col).ToString(), String)
+            Return Me.GetValue(col).ToString()
         End Function
 	
         Public Sub SetRevisionDetailFieldValue(ByVal val As ColumnValue)
@@ -160,7 +160,7 @@ Namespace Business
         ' Definition for the ProductCode column: Strings
         Public Property ProductCode() As String
             Get
-                Return CType(Me.GetValue(ProductRevisionTable.Instance.ProductCodeColumn).ToString(), String)
+                Return Me.GetValue(ProductRevisionTable.Instance.ProductCodeColumn).ToString()
             End Get
             Set(ByVal Value As String)
                 ' This has the same effect as SetProductCodeFieldValue(String). Both routes store
@@ -173,7 +173,7 @@ Namespace Business
         ' Definition for the RevisionNo column: Semantic Types
         Public Property RevisionNo() As String
             Get
-                Return CType(Me.GetValue(ProductRevisionTable.Instance.RevisionNoColumn).ToString(), String)
+                Return Me.GetValue(ProductRevisionTable.Instance.RevisionNoColumn).ToString()
             End Get
             Set(ByVal value As String)
                 Dim colValue As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(value)
@@ -198,7 +198,7 @@ Namespace Business
         ' Definition for the SummaryOfChange column: Strings
         Public Property SummaryOfChange() As String
             Get
-                Return CType(Me.GetValue(ProductRevisionTable.Instance.SummaryOfChangeColumn).ToString(), String)
+                Return Me.GetValue(ProductRevisionTable.Instance.SummaryOfChangeColumn).ToString()
             End Get
             Set(ByVal Value As String)
                 Dim colValue As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(value)
@@ -211,7 +211,7 @@ Namespace Business
             Get
                 ' This matches GetRevisionDetailFieldValue, and the setter matches
                 ' SetRevisionDetailFieldValue(String).
-                Return CType(Me.GetValue(ProductRevisionTable.Instance.RevisionDetailColumn).ToString(), String)
+                Return Me.GetValue(ProductRevisionTable.Instance.RevisionDetailColumn).ToString()
             End Get
             Set(ByVal value As String)
                 Dim colValue As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(value)

@@ -46,7 +46,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetTypeFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.TypeColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.TypeColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -81,7 +81,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetOrderNoFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.OrderNoColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.OrderNoColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -160,7 +160,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetPartNoFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.PartNoColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.PartNoColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -239,7 +239,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetCustomerSupplierCodeFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.CustomerSupplierCodeColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.CustomerSupplierCodeColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -274,7 +274,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetLotNumberFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.LotNumberColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.LotNumberColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -309,7 +309,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetInspectionAreaFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.InspectionAreaColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.InspectionAreaColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -406,7 +406,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetDepartmentNoFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.DepartmentNoColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.DepartmentNoColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -441,7 +441,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetRecordedByFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.RecordedByColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.RecordedByColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -476,7 +476,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetInspectionPlanFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.InspectionPlanColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.InspectionPlanColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -697,7 +697,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetPriorityFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.PriorityColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.PriorityColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -776,7 +776,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetEntryNoFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.EntryNoColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.EntryNoColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -811,7 +811,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetReportNoFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.ReportNoColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.ReportNoColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -996,7 +996,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetResultFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.ResultColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.ResultColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -1031,7 +1031,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetInspectedByFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.InspectedByColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.InspectedByColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -1066,7 +1066,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetResponsibilityFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.ResponsibilityColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.ResponsibilityColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -1101,7 +1101,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetCustomersPartCodeFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.CustomersPartCodeColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.CustomersPartCodeColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -1136,7 +1136,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetPartNameFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.PartNameColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.PartNameColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -1171,7 +1171,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetUnitFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.UnitColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.UnitColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -1206,7 +1206,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetBusinessTitleFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.BusinessTitleColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.BusinessTitleColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -1241,7 +1241,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetExpr1FieldValue() As String
-			Return CType(Me.GetValue(TableUtils.Expr1Column).ToString(), String)
+			Return Me.GetValue(TableUtils.Expr1Column).ToString()
 		End Function
 
 		''' <summary>
@@ -1276,7 +1276,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetDepartmentNameFieldValue() As String
-			Return CType(Me.GetValue(TableUtils.DepartmentNameColumn).ToString(), String)
+			Return Me.GetValue(TableUtils.DepartmentNameColumn).ToString()
 		End Function
 
 		''' <summary>
@@ -1309,7 +1309,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property Type() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.TypeColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.TypeColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1323,7 +1323,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property OrderNo() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.OrderNoColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.OrderNoColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1351,7 +1351,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property PartNo() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.PartNoColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.PartNoColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1379,7 +1379,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property CustomerSupplierCode() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.CustomerSupplierCodeColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.CustomerSupplierCodeColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1393,7 +1393,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property LotNumber() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.LotNumberColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.LotNumberColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1407,7 +1407,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property InspectionArea() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.InspectionAreaColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.InspectionAreaColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1435,7 +1435,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property DepartmentNo() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.DepartmentNoColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.DepartmentNoColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1449,7 +1449,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property RecordedBy() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.RecordedByColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.RecordedByColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1463,7 +1463,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property InspectionPlan() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.InspectionPlanColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.InspectionPlanColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1520,7 +1520,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property Priority() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.PriorityColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.PriorityColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1549,7 +1549,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property EntryNo() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.EntryNoColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.EntryNoColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1563,7 +1563,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property ReportNo() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.ReportNoColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.ReportNoColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1619,7 +1619,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property Result() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.ResultColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.ResultColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1633,7 +1633,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property InspectedBy() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.InspectedByColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.InspectedByColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1647,7 +1647,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property Responsibility() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.ResponsibilityColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.ResponsibilityColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1661,7 +1661,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property CustomersPartCode() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.CustomersPartCodeColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.CustomersPartCodeColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1675,7 +1675,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property PartName() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.PartNameColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.PartNameColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1689,7 +1689,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property Unit() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.UnitColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.UnitColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1703,7 +1703,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property BusinessTitle() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.BusinessTitleColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.BusinessTitleColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1717,7 +1717,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property Expr1() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.Expr1Column).ToString(), String)
+				Return Me.GetValue(TableUtils.Expr1Column).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1731,7 +1731,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property DepartmentName() As String
 			Get
-				Return CType(Me.GetValue(TableUtils.DepartmentNameColumn).ToString(), String)
+				Return Me.GetValue(TableUtils.DepartmentNameColumn).ToString()
 			End Get
 			Set(ByVal val As String)
 				Dim c As ColumnValue = New ColumnValue(val)

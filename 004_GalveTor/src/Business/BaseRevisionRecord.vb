@@ -53,7 +53,7 @@ Public Class BaseRevisionRecord
     ''' GetDocumentNoValue all read the same column.
     ''' </summary>
     Public Function GetDocumentNoFieldValue() As String
-       Return CType(MyBase.GetValue(TableUtils.DocumentNoColumn).ToString(), String)
+       Return MyBase.GetValue(TableUtils.DocumentNoColumn).ToString()
     End Function
 
     ''' <summary>
@@ -79,7 +79,7 @@ Public Class BaseRevisionRecord
     
     
     Public Function GetRevisionNoFieldValue() As String
-       Return CType(MyBase.GetValue(TableUtils.RevisionNoColumn).ToString(), String)
+       Return MyBase.GetValue(TableUtils.RevisionNoColumn).ToString()
     End Function
 
     Public Sub SetRevisionNoFieldValue(ByVal val As ColumnValue)
@@ -156,7 +156,7 @@ Public Class BaseRevisionRecord
     
     
     Public Function GetSummaryOfChangeFieldValue() As String
-       Return CType(MyBase.GetValue(TableUtils.SummaryOfChangeColumn).ToString(), String)
+       Return MyBase.GetValue(TableUtils.SummaryOfChangeColumn).ToString()
     End Function
 
     Public Sub SetSummaryOfChangeFieldValue(ByVal val As ColumnValue)
@@ -174,7 +174,7 @@ Public Class BaseRevisionRecord
     
     
     Public Function GetRevisionDetailFieldValue() As String
-       Return CType(MyBase.GetValue(TableUtils.RevisionDetailColumn).ToString(), String)
+       Return MyBase.GetValue(TableUtils.RevisionDetailColumn).ToString()
     End Function
 
     Public Sub SetRevisionDetailFieldValue(ByVal val As ColumnValue)
@@ -259,7 +259,7 @@ Public Class BaseRevisionRecord
     
     
     Public Function GetEmailListToFieldValue() As String
-       Return CType(MyBase.GetValue(TableUtils.EmailListToColumn).ToString(), String)
+       Return MyBase.GetValue(TableUtils.EmailListToColumn).ToString()
     End Function
 
     Public Sub SetEmailListToFieldValue(ByVal val As ColumnValue)
@@ -277,7 +277,7 @@ Public Class BaseRevisionRecord
     
     
     Public Function GetEmailListCCFieldValue() As String
-       Return CType(MyBase.GetValue(TableUtils.EmailListCCColumn).ToString(), String)
+       Return MyBase.GetValue(TableUtils.EmailListCCColumn).ToString()
     End Function
 
     Public Sub SetEmailListCCFieldValue(ByVal val As ColumnValue)
@@ -295,7 +295,7 @@ Public Class BaseRevisionRecord
     
     
     Public Function GetEmailSubjectFieldValue() As String
-       Return CType(MyBase.GetValue(TableUtils.EmailSubjectColumn).ToString(), String)
+       Return MyBase.GetValue(TableUtils.EmailSubjectColumn).ToString()
     End Function
 
     Public Sub SetEmailSubjectFieldValue(ByVal val As ColumnValue)
@@ -313,7 +313,7 @@ Public Class BaseRevisionRecord
     
     
     Public Function GetEmailMessageFieldValue() As String
-       Return CType(MyBase.GetValue(TableUtils.EmailMessageColumn).ToString(), String)
+       Return MyBase.GetValue(TableUtils.EmailMessageColumn).ToString()
     End Function
 
     Public Sub SetEmailMessageFieldValue(ByVal val As ColumnValue)
@@ -331,7 +331,7 @@ Public Class BaseRevisionRecord
     
     
     Public Function GetFilePathFieldValue() As String
-       Return CType(MyBase.GetValue(TableUtils.FilePathColumn).ToString(), String)
+       Return MyBase.GetValue(TableUtils.FilePathColumn).ToString()
     End Function
 
     Public Sub SetFilePathFieldValue(ByVal val As ColumnValue)
@@ -410,7 +410,7 @@ Public Class BaseRevisionRecord
     ''' </summary>
     Public Property DocumentNo As String
         Get
-                Return CType(MyBase.GetValue(TableUtils.DocumentNoColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.DocumentNoColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim cv As New ColumnValue(val)
@@ -422,7 +422,7 @@ Public Class BaseRevisionRecord
    
     Public Property RevisionNo As String
         Get
-                Return CType(MyBase.GetValue(TableUtils.RevisionNoColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.RevisionNoColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim cv As New ColumnValue(val)
@@ -465,7 +465,7 @@ Public Class BaseRevisionRecord
    
     Public Property SummaryOfChange As String
         Get
-                Return CType(MyBase.GetValue(TableUtils.SummaryOfChangeColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.SummaryOfChangeColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim cv As New ColumnValue(val)
@@ -477,7 +477,7 @@ Public Class BaseRevisionRecord
    
     Public Property RevisionDetail As String
         Get
-                Return CType(MyBase.GetValue(TableUtils.RevisionDetailColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.RevisionDetailColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim cv As New ColumnValue(val)
@@ -520,7 +520,7 @@ Public Class BaseRevisionRecord
    
     Public Property EmailListTo As String
         Get
-                Return CType(MyBase.GetValue(TableUtils.EmailListToColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.EmailListToColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim cv As New ColumnValue(val)
@@ -532,7 +532,7 @@ Public Class BaseRevisionRecord
    
     Public Property EmailListCC As String
         Get
-                Return CType(MyBase.GetValue(TableUtils.EmailListCCColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.EmailListCCColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim cv As New ColumnValue(val)
@@ -544,7 +544,7 @@ Public Class BaseRevisionRecord
    
     Public Property EmailSubject As String
         Get
-                Return CType(MyBase.GetValue(TableUtils.EmailSubjectColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.EmailSubjectColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim cv As New ColumnValue(val)
@@ -556,7 +556,7 @@ Public Class BaseRevisionRecord
    
     Public Property EmailMessage As String
         Get
-                Return CType(MyBase.GetValue(TableUtils.EmailMessageColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.EmailMessageColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim cv As New ColumnValue(val)
@@ -568,7 +568,7 @@ Public Class BaseRevisionRecord
    
     Public Property FilePath As String
         Get
-                Return CType(MyBase.GetValue(TableUtils.FilePathColumn).ToString(), String)
+                Return MyBase.GetValue(TableUtils.FilePathColumn).ToString()
             End Get
             Set(ByVal val As String)
                 Dim cv As New ColumnValue(val)

@@ -97,7 +97,7 @@ Namespace Business
         Public Function GetSupplierCodeFieldValue() As String
             ' The text comes from ToString() of the stored ColumnValue. Whether an empty column
             ' gives Nothing or "" is decided by ColumnValue, so test for both.
-            Return CType(Me.GetValue(TableUtils.SupplierCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.SupplierCodeColumn).ToString()
         End Function
 
 
@@ -156,7 +156,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetSupplierTitleFieldValue() As String
-            Return CType(Me.GetValue(TableUtils.SupplierTitleColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.SupplierTitleColumn).ToString()
         End Function
 
 
@@ -315,7 +315,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetPurchaseRepresantativeFieldValue() As String
-            Return CType(Me.GetValue(TableUtils.PurchaseRepresantativeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.PurchaseRepresantativeColumn).ToString()
         End Function
 
 
@@ -369,7 +369,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetSupportRepresantativeFieldValue() As String
-            Return CType(Me.GetValue(TableUtils.SupportRepresantativeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.SupportRepresantativeColumn).ToString()
         End Function
 
 
@@ -423,7 +423,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetSupplierTypeFieldValue() As String
-            Return CType(Me.GetValue(TableUtils.SupplierTypeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.SupplierTypeColumn).ToString()
         End Function
 
 
@@ -478,7 +478,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetExplanationsFieldValue() As String
-            Return CType(Me.GetValue(TableUtils.ExplanationsColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.ExplanationsColumn).ToString()
         End Function
 
 
@@ -606,7 +606,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetCurrencyFieldValue() As String
-            Return CType(Me.GetValue(TableUtils.CurrencyColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.CurrencyColumn).ToString()
         End Function
 
 
@@ -735,7 +735,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetABNFieldValue() As String
-            Return CType(Me.GetValue(TableUtils.ABNColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.ABNColumn).ToString()
         End Function
 
 
@@ -790,7 +790,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetABNBranchFieldValue() As String
-            Return CType(Me.GetValue(TableUtils.ABNBranchColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.ABNBranchColumn).ToString()
         End Function
 
 
@@ -1132,7 +1132,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetTaxCodeFieldValue() As String
-            Return CType(Me.GetValue(TableUtils.TaxCodeColumn).ToString(), String)
+            Return Me.GetValue(TableUtils.TaxCodeColumn).ToString()
         End Function
 
 

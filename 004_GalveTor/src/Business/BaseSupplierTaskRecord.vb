@@ -49,7 +49,7 @@ Namespace Business
     
         Public Function GetSupplierCodeFieldValue() As String
 
-            Return CType(GetValue(TableUtils.SupplierCodeColumn).ToString, String)
+            Return GetValue(TableUtils.SupplierCodeColumn).ToString
         End Function
     
         Public Sub SetSupplierCodeFieldValue(ByVal val As ColumnValue)
@@ -85,7 +85,7 @@ Namespace Business
     
         Public Function GetTaskDescriptionFieldValue() As String
 
-            Return CType(GetValue(TableUtils.TaskDescriptionColumn).ToString, String)
+            Return GetValue(TableUtils.TaskDescriptionColumn).ToString
         End Function
     
         Public Sub SetTaskDescriptionFieldValue(ByVal val As ColumnValue)
@@ -140,7 +140,7 @@ Namespace Business
     
         Public Function GetSupplierContactFieldValue() As String
 
-            Return CType(GetValue(TableUtils.SupplierContactColumn).ToString, String)
+            Return GetValue(TableUtils.SupplierContactColumn).ToString
         End Function
     
         Public Sub SetSupplierContactFieldValue(ByVal val As ColumnValue)
@@ -162,7 +162,7 @@ Namespace Business
     
         Public Function GetPurchasingRepresentativeFieldValue() As String
 
-            Return CType(GetValue(TableUtils.PurchasingRepresentativeColumn).ToString, String)
+            Return GetValue(TableUtils.PurchasingRepresentativeColumn).ToString
         End Function
     
         Public Sub SetPurchasingRepresentativeFieldValue(ByVal val As ColumnValue)
@@ -184,7 +184,7 @@ Namespace Business
     
         Public Function GetExplanationsFieldValue() As String
 
-            Return CType(GetValue(TableUtils.ExplanationsColumn).ToString, String)
+            Return GetValue(TableUtils.ExplanationsColumn).ToString
         End Function
     
         Public Sub SetExplanationsFieldValue(ByVal val As ColumnValue)
@@ -206,7 +206,7 @@ Namespace Business
         ''' </summary>
         Public Property SupplierCode() As String
             Get
-                Return CType(GetValue(TableUtils.SupplierCodeColumn).ToString,String)
+                Return GetValue(TableUtils.SupplierCodeColumn).ToString
             End Get
         
             Set (ByVal value As String)
@@ -227,7 +227,7 @@ Namespace Business
 
         Public Property TaskDescription() As String
             Get
-                Return CType(GetValue(TableUtils.TaskDescriptionColumn).ToString,String)
+                Return GetValue(TableUtils.TaskDescriptionColumn).ToString
             End Get
         
             Set (ByVal value As String)
@@ -252,7 +252,7 @@ Namespace Business
 
         Public Property SupplierContact() As String
             Get
-                Return CType(GetValue(TableUtils.SupplierContactColumn).ToString,String)
+                Return GetValue(TableUtils.SupplierContactColumn).ToString
             End Get
         
             Set (ByVal value As String)
@@ -263,7 +263,7 @@ Namespace Business
 
         Public Property PurchasingRepresentative() As String
             Get
-                Return CType(GetValue(TableUtils.PurchasingRepresentativeColumn).ToString,String)
+                Return GetValue(TableUtils.PurchasingRepresentativeColumn).ToString
             End Get
         
             Set (ByVal value As String)
@@ -274,7 +274,7 @@ Namespace Business
 
         Public Property Explanations() As String
             Get
-                Return CType(GetValue(TableUtils.ExplanationsColumn).ToString,String)
+                Return GetValue(TableUtils.ExplanationsColumn).ToString
             End Get
         
             Set (ByVal value As String)

@@ -1215,9 +1215,8 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property EventNo() As String
 		Get
-			' Reads the same column as GetEventNoFieldValue and returns the same string. The CType
-			' adds no conversion, since ToString already yields a String.
-			Return CType(GetValue(TableUtils.EventNoColumn).ToString(), String)
+			' Reads the same column as GetEventNoFieldValue and returns the same string.
+			Return GetValue(TableUtils.EventNoColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)
@@ -1239,7 +1238,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property EventTitle() As String
 		Get
-			Return CType(GetValue(TableUtils.EventTitleColumn).ToString(), String)
+			Return GetValue(TableUtils.EventTitleColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)
@@ -1259,7 +1258,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property EventTypeCode() As String
 		Get
-			Return CType(GetValue(TableUtils.EventTypeCodeColumn).ToString(), String)
+			Return GetValue(TableUtils.EventTypeCodeColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)
@@ -1279,7 +1278,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property TypeDescription() As String
 		Get
-			Return CType(GetValue(TableUtils.TypeDescriptionColumn).ToString(), String)
+			Return GetValue(TableUtils.TypeDescriptionColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)
@@ -1299,7 +1298,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property Category() As String
 		Get
-			Return CType(GetValue(TableUtils.CategoryColumn).ToString(), String)
+			Return GetValue(TableUtils.CategoryColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)
@@ -1319,7 +1318,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property CourseCode() As String
 		Get
-			Return CType(GetValue(TableUtils.CourseCodeColumn).ToString(), String)
+			Return GetValue(TableUtils.CourseCodeColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)
@@ -1339,7 +1338,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property InstructorCode() As String
 		Get
-			Return CType(GetValue(TableUtils.InstructorCodeColumn).ToString(), String)
+			Return GetValue(TableUtils.InstructorCodeColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)
@@ -1359,7 +1358,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property RefStandard() As String
 		Get
-			Return CType(GetValue(TableUtils.RefStandardColumn).ToString(), String)
+			Return GetValue(TableUtils.RefStandardColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)
@@ -1379,7 +1378,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property RefAudit() As String
 		Get
-			Return CType(GetValue(TableUtils.RefAuditColumn).ToString(), String)
+			Return GetValue(TableUtils.RefAuditColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)
@@ -1399,7 +1398,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property Status() As String
 		Get
-			Return CType(GetValue(TableUtils.StatusColumn).ToString(), String)
+			Return GetValue(TableUtils.StatusColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)
@@ -1558,7 +1557,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property InstructorName() As String
 		Get
-			Return CType(GetValue(TableUtils.InstructorNameColumn).ToString(), String)
+			Return GetValue(TableUtils.InstructorNameColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)
@@ -1578,7 +1577,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property CourseName() As String
 		Get
-			Return CType(GetValue(TableUtils.CourseNameColumn).ToString(), String)
+			Return GetValue(TableUtils.CourseNameColumn).ToString()
 		End Get
 
 		Set(ByVal val As String)

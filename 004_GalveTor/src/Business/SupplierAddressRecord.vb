@@ -57,7 +57,7 @@ Namespace Business
     Public Function GetSupplierCodeFieldValue() As String
       ' The text form comes from ToString. The SupplierCode property getter does the same, so both
       ' return identical text.
-      Return CType(Me.GetValue(TableUtils.SupplierCodeColumn).ToString(), String) 
+      Return Me.GetValue(TableUtils.SupplierCodeColumn).ToString() 
     End Function
     
     ''' <summary>
@@ -98,7 +98,7 @@ Namespace Business
     Public Function GetAddressTitleFieldValue() As String
       ' Gives the same text as the AddressTitle property getter, since both call ToString on the
       ' same column value.
-      Return CType(Me.GetValue(TableUtils.AddressTitleColumn).ToString(), String) 
+      Return Me.GetValue(TableUtils.AddressTitleColumn).ToString() 
     End Function
     
     ''' <summary>
@@ -139,7 +139,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.StreetColumn"></seealso>
     Public Function GetStreetFieldValue() As String
       ' Matches the Street property getter, as both read StreetColumn and call ToString.
-      Return CType(Me.GetValue(TableUtils.StreetColumn).ToString(), String) 
+      Return Me.GetValue(TableUtils.StreetColumn).ToString() 
     End Function
     
     ''' <summary>
@@ -178,7 +178,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.Street2Column"></seealso>
     Public Function GetStreet2FieldValue() As String
       ' Gives the same text as the Street2 property getter.
-      Return CType(Me.GetValue(TableUtils.Street2Column).ToString(), String) 
+      Return Me.GetValue(TableUtils.Street2Column).ToString() 
     End Function
     
     ''' <summary>
@@ -217,7 +217,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.StateColumn"></seealso>
     Public Function GetStateFieldValue() As String
       ' Gives the same text as the State property getter.
-      Return CType(Me.GetValue(TableUtils.StateColumn).ToString(), String) 
+      Return Me.GetValue(TableUtils.StateColumn).ToString() 
     End Function
     
     ''' <summary>
@@ -256,7 +256,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.CityColumn"></seealso>
     Public Function GetCityFieldValue() As String
       ' Gives the same text as the City property getter.
-      Return CType(Me.GetValue(TableUtils.CityColumn).ToString(), String) 
+      Return Me.GetValue(TableUtils.CityColumn).ToString() 
     End Function
     
     ''' <summary>
@@ -295,7 +295,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.TelephoneColumn"></seealso>
     Public Function GetTelephoneFieldValue() As String
       ' Gives the same text as the Telephone property getter.
-      Return CType(Me.GetValue(TableUtils.TelephoneColumn).ToString(), String) 
+      Return Me.GetValue(TableUtils.TelephoneColumn).ToString() 
     End Function
     
     ''' <summary>
@@ -334,7 +334,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.Telephone2Column"></seealso>
     Public Function GetTelephone2FieldValue() As String
       ' Gives the same text as the Telephone2 property getter.
-      Return CType(Me.GetValue(TableUtils.Telephone2Column).ToString(), String) 
+      Return Me.GetValue(TableUtils.Telephone2Column).ToString() 
     End Function
     
     ''' <summary>
@@ -373,7 +373,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.FaxColumn"></seealso>
     Public Function GetFaxFieldValue() As String
       ' Gives the same text as the Fax property getter.
-      Return CType(Me.GetValue(TableUtils.FaxColumn).ToString(), String) 
+      Return Me.GetValue(TableUtils.FaxColumn).ToString() 
     End Function
     
     ''' <summary>
@@ -413,7 +413,7 @@ Namespace Business
     Public Function GetZipCodeFieldValue() As String
       ' The value is returned as text, whatever the column's stored type, and matches the ZipCode
       ' property getter.
-      Return CType(Me.GetValue(TableUtils.ZipCodeColumn).ToString(), String) 
+      Return Me.GetValue(TableUtils.ZipCodeColumn).ToString() 
     End Function
     
     ''' <summary>
@@ -452,7 +452,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.CountryColumn"></seealso>
     Public Function GetCountryFieldValue() As String
       ' Gives the same text as the Country property getter.
-      Return CType(Me.GetValue(TableUtils.CountryColumn).ToString(), String) 
+      Return Me.GetValue(TableUtils.CountryColumn).ToString() 
     End Function
     
     ''' <summary>

@@ -125,7 +125,7 @@ Public Class BaseIssuesRecord
     End Function
 
     Public Function GetCategoryFieldValue() As String
-        Return CType(GetValue(TableUtils.CategoryColumn).ToString(), String)
+        Return GetValue(TableUtils.CategoryColumn).ToString()
     End Function
 
     Public Sub SetCategoryFieldValue(ByVal val As ColumnValue)
@@ -147,7 +147,7 @@ Public Class BaseIssuesRecord
     End Function
 
     Public Function GetCustomerCodeFieldValue() As String
-        Return CType(GetValue(TableUtils.CustomerCodeColumn).ToString(), String)
+        Return GetValue(TableUtils.CustomerCodeColumn).ToString()
     End Function
 
     Public Sub SetCustomerCodeFieldValue(ByVal val As ColumnValue)
@@ -169,7 +169,7 @@ Public Class BaseIssuesRecord
     End Function
 
     Public Function GetCustomerTitleFieldValue() As String
-        Return CType(GetValue(TableUtils.CustomerTitleColumn).ToString(), String)
+        Return GetValue(TableUtils.CustomerTitleColumn).ToString()
     End Function
 
     Public Sub SetCustomerTitleFieldValue(ByVal val As ColumnValue)
@@ -191,7 +191,7 @@ Public Class BaseIssuesRecord
     End Function
 
     Public Function GetProductCodeFieldValue() As String
-        Return CType(GetValue(TableUtils.ProductCodeColumn).ToString(), String)
+        Return GetValue(TableUtils.ProductCodeColumn).ToString()
     End Function
 
     Public Sub SetProductCodeFieldValue(ByVal val As ColumnValue)
@@ -213,7 +213,7 @@ Public Class BaseIssuesRecord
     End Function
 
     Public Function GetProductNameFieldValue() As String
-        Return CType(GetValue(TableUtils.ProductNameColumn).ToString(), String)
+        Return GetValue(TableUtils.ProductNameColumn).ToString()
     End Function
 
     Public Sub SetProductNameFieldValue(ByVal val As ColumnValue)
@@ -235,7 +235,7 @@ Public Class BaseIssuesRecord
     End Function
 
     Public Function GetIssueTitleFieldValue() As String
-        Return CType(GetValue(TableUtils.IssueTitleColumn).ToString(), String)
+        Return GetValue(TableUtils.IssueTitleColumn).ToString()
     End Function
 
     Public Sub SetIssueTitleFieldValue(ByVal val As ColumnValue)
@@ -317,7 +317,7 @@ Public Class BaseIssuesRecord
     End Function
 
     Public Function GetSeverityFieldValue() As String
-        Return CType(GetValue(TableUtils.SeverityColumn).ToString(), String)
+        Return GetValue(TableUtils.SeverityColumn).ToString()
     End Function
 
     Public Sub SetSeverityFieldValue(ByVal val As ColumnValue)
@@ -339,7 +339,7 @@ Public Class BaseIssuesRecord
     End Function
 
     Public Function GetStatusFieldValue() As String
-        Return CType(GetValue(TableUtils.StatusColumn).ToString(), String)
+        Return GetValue(TableUtils.StatusColumn).ToString()
     End Function
 
     Public Sub SetStatusFieldValue(ByVal val As ColumnValue)
@@ -388,7 +388,7 @@ Public Class BaseIssuesRecord
 
     Public Property Category() As String
         Get
-            Return CType(GetValue(TableUtils.CategoryColumn).ToString(), String)
+            Return GetValue(TableUtils.CategoryColumn).ToString()
         End Get
         Set
             Dim cVal As ColumnValue = New ColumnValue(value)
@@ -403,7 +403,7 @@ Public Class BaseIssuesRecord
 
     Public Property CustomerCode() As String
         Get
-            Return CType(GetValue(TableUtils.CustomerCodeColumn).ToString(), String)
+            Return GetValue(TableUtils.CustomerCodeColumn).ToString()
         End Get
         Set
             Dim cVal As ColumnValue = New ColumnValue(value)
@@ -418,7 +418,7 @@ Public Class BaseIssuesRecord
 
     Public Property CustomerTitle() As String
         Get
-            Return CType(GetValue(TableUtils.CustomerTitleColumn).ToString(), String)
+            Return GetValue(TableUtils.CustomerTitleColumn).ToString()
         End Get
         Set
             Dim cVal As ColumnValue = New ColumnValue(value)
@@ -433,7 +433,7 @@ Public Class BaseIssuesRecord
 
     Public Property ProductCode() As String
         Get
-            Return CType(GetValue(TableUtils.ProductCodeColumn).ToString(), String)
+            Return GetValue(TableUtils.ProductCodeColumn).ToString()
         End Get
         Set
             Dim cVal As ColumnValue = New ColumnValue(value)
@@ -448,7 +448,7 @@ Public Class BaseIssuesRecord
 
     Public Property ProductName() As String
         Get
-            Return CType(GetValue(TableUtils.ProductNameColumn).ToString(), String)
+            Return GetValue(TableUtils.ProductNameColumn).ToString()
         End Get
         Set
             Dim cVal As ColumnValue = New ColumnValue(value)
@@ -463,7 +463,7 @@ Public Class BaseIssuesRecord
 
     Public Property IssueTitle() As String
         Get
-            Return CType(GetValue(TableUtils.IssueTitleColumn).ToString(), String)
+            Return GetValue(TableUtils.IssueTitleColumn).ToString()
         End Get
         Set
             Dim cVal As ColumnValue = New ColumnValue(value)
@@ -515,7 +515,7 @@ Public Class BaseIssuesRecord
 
     Public Property Severity() As String
         Get
-            Return CType(GetValue(TableUtils.SeverityColumn).ToString(), String)
+            Return GetValue(TableUtils.SeverityColumn).ToString()
         End Get
         Set
             Dim cVal As ColumnValue = New ColumnValue(value)
@@ -530,7 +530,7 @@ Public Class BaseIssuesRecord
 
     Public Property Status() As String
         Get
-            Return CType(GetValue(TableUtils.StatusColumn).ToString(), String)
+            Return GetValue(TableUtils.StatusColumn).ToString()
         End Get
         Set
             Dim cVal As ColumnValue = New ColumnValue(value)
