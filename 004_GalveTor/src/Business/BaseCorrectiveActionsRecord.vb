@@ -196,7 +196,7 @@ Public Class BaseCorrectiveActionsRecord
     ''' is empty. Call GetActivatingDateValue first when that matters.
     ''' </summary>
     Public Function GetActivatingDateFieldValue() As DateTime
-        Return CType(GetValue(TableUtils.ActivatingDateColumn).ToDateTime(), DateTime)
+        Return GetValue(TableUtils.ActivatingDateColumn).ToDateTime()
     End Function
 
     Public Sub SetActivatingDateFieldValue(ByVal val As ColumnValue)
@@ -233,7 +233,7 @@ Public Class BaseCorrectiveActionsRecord
     ''' use GetResponseRequiredDateValue to check.
     ''' </summary>
     Public Function GetResponseRequiredDateFieldValue() As DateTime
-        Return CType(GetValue(TableUtils.ResponseRequiredDateColumn).ToDateTime(), DateTime)
+        Return GetValue(TableUtils.ResponseRequiredDateColumn).ToDateTime()
     End Function
 
     Public Sub SetResponseRequiredDateFieldValue(ByVal val As ColumnValue)
@@ -264,7 +264,7 @@ Public Class BaseCorrectiveActionsRecord
     ''' Cannot report an empty column; use GetResponseDateValue to check for one.
     ''' </summary>
     Public Function GetResponseDateFieldValue() As DateTime
-        Return CType(GetValue(TableUtils.ResponseDateColumn).ToDateTime(), DateTime)
+        Return GetValue(TableUtils.ResponseDateColumn).ToDateTime()
     End Function
 
     Public Sub SetResponseDateFieldValue(ByVal val As ColumnValue)
@@ -295,7 +295,7 @@ Public Class BaseCorrectiveActionsRecord
     ''' Cannot report an empty column; use GetClosingDateValue to check for one.
     ''' </summary>
     Public Function GetClosingDateFieldValue() As DateTime
-        Return CType(GetValue(TableUtils.ClosingDateColumn).ToDateTime(), DateTime)
+        Return GetValue(TableUtils.ClosingDateColumn).ToDateTime()
     End Function
 
     Public Sub SetClosingDateFieldValue(ByVal val As ColumnValue)
@@ -660,7 +660,7 @@ Public Class BaseCorrectiveActionsRecord
 		Get
             ' As with GetActivatingDateFieldValue, the getter cannot report an empty column,
             ' because DateTime has no Nothing value.
-            Return CType(GetValue(TableUtils.ActivatingDateColumn).ToDateTime(), DateTime)
+            Return GetValue(TableUtils.ActivatingDateColumn).ToDateTime()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -673,7 +673,7 @@ Public Class BaseCorrectiveActionsRecord
 	''' </summary>
 	Public Property ResponseRequiredDate() As DateTime
 		Get
-            Return CType(GetValue(TableUtils.ResponseRequiredDateColumn).ToDateTime(), DateTime)
+            Return GetValue(TableUtils.ResponseRequiredDateColumn).ToDateTime()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -686,7 +686,7 @@ Public Class BaseCorrectiveActionsRecord
 	''' </summary>
 	Public Property ResponseDate() As DateTime
 		Get
-            Return CType(GetValue(TableUtils.ResponseDateColumn).ToDateTime(), DateTime)
+            Return GetValue(TableUtils.ResponseDateColumn).ToDateTime()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)
@@ -699,7 +699,7 @@ Public Class BaseCorrectiveActionsRecord
 	''' </summary>
 	Public Property ClosingDate() As DateTime
 		Get
-            Return CType(GetValue(TableUtils.ClosingDateColumn).ToDateTime(), DateTime)
+            Return GetValue(TableUtils.ClosingDateColumn).ToDateTime()
         End Get
 		Set
             Dim colValue As ColumnValue = New ColumnValue(Value)

@@ -186,7 +186,7 @@ Public Class BaseDistributionRecord
     ''' </summary>
     Public Property ReadDate() As Date
         Get
-            Return CType(MyBase.GetValue(TableUtils.ReadDateColumn).ToDateTime(), Date)
+            Return MyBase.GetValue(TableUtils.ReadDateColumn).ToDateTime()
         End Get
         Set(ByVal val As Date)
             Dim colValue As New BaseClasses.Data.ColumnValue(val)

@@ -110,7 +110,7 @@ Public Class BaseDocumentRecord
 	''' GetCategoryIDValue when a missing category must be told apart from a real one.
 	''' </summary>
 	Public Function GetCategoryIDFieldValue() As Int32
-		return CType(Me.GetValue(TableUtils.CategoryIDColumn).ToInt32(), Int32)
+		return Me.GetValue(TableUtils.CategoryIDColumn).ToInt32()
 	End Function
 
 	Public Overloads Sub SetCategoryIDFieldValue(ByVal val As ColumnValue)
@@ -223,7 +223,7 @@ Public Class BaseDocumentRecord
 	''' release date should inspect GetReleaseDateValue instead.
 	''' </summary>
 	Public Function GetReleaseDateFieldValue() As DateTime
-		return CType(Me.GetValue(TableUtils.ReleaseDateColumn).ToDateTime(), DateTime)
+		return Me.GetValue(TableUtils.ReleaseDateColumn).ToDateTime()
 	End Function
 
 	Public Overloads Sub SetReleaseDateFieldValue(ByVal val As ColumnValue)
@@ -251,7 +251,7 @@ Public Class BaseDocumentRecord
 	''' Same limit as ReleaseDate: an unset column cannot be seen through this DateTime result.
 	''' </summary>
 	Public Function GetLastUpdateFieldValue() As DateTime
-		return CType(Me.GetValue(TableUtils.LastUpdateColumn).ToDateTime(), DateTime)
+		return Me.GetValue(TableUtils.LastUpdateColumn).ToDateTime()
 	End Function
 
 	Public Overloads Sub SetLastUpdateFieldValue(ByVal val As ColumnValue)
@@ -407,7 +407,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetDraftFieldValue() As Boolean
-		return CType(Me.GetValue(TableUtils.DraftColumn).ToBoolean(), Boolean)
+		return Me.GetValue(TableUtils.DraftColumn).ToBoolean()
 	End Function
 
 	Public Overloads Sub SetDraftFieldValue(ByVal val As ColumnValue)
@@ -432,7 +432,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetLinkFieldValue() As Boolean
-		return CType(Me.GetValue(TableUtils.LinkColumn).ToBoolean(), Boolean)
+		return Me.GetValue(TableUtils.LinkColumn).ToBoolean()
 	End Function
 
 	Public Overloads Sub SetLinkFieldValue(ByVal val As ColumnValue)
@@ -453,7 +453,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetScannedFieldValue() As Boolean
-		return CType(Me.GetValue(TableUtils.ScannedColumn).ToBoolean(), Boolean)
+		return Me.GetValue(TableUtils.ScannedColumn).ToBoolean()
 	End Function
 
 	Public Overloads Sub SetScannedFieldValue(ByVal val As ColumnValue)
@@ -474,7 +474,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetReportFieldValue() As Boolean
-		return CType(Me.GetValue(TableUtils.ReportColumn).ToBoolean(), Boolean)
+		return Me.GetValue(TableUtils.ReportColumn).ToBoolean()
 	End Function
 
 	Public Overloads Sub SetReportFieldValue(ByVal val As ColumnValue)
@@ -495,7 +495,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetDiagramFieldValue() As Boolean
-		return CType(Me.GetValue(TableUtils.DiagramColumn).ToBoolean(), Boolean)
+		return Me.GetValue(TableUtils.DiagramColumn).ToBoolean()
 	End Function
 
 	Public Overloads Sub SetDiagramFieldValue(ByVal val As ColumnValue)
@@ -516,7 +516,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetFolderFieldValue() As Boolean
-		return CType(Me.GetValue(TableUtils.FolderColumn).ToBoolean(), Boolean)
+		return Me.GetValue(TableUtils.FolderColumn).ToBoolean()
 	End Function
 
 	Public Overloads Sub SetFolderFieldValue(ByVal val As ColumnValue)
@@ -537,7 +537,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetWebFieldValue() As Boolean
-		return CType(Me.GetValue(TableUtils.WebColumn).ToBoolean(), Boolean)
+		return Me.GetValue(TableUtils.WebColumn).ToBoolean()
 	End Function
 
 	Public Overloads Sub SetWebFieldValue(ByVal val As ColumnValue)
@@ -558,7 +558,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetProjectFieldValue() As Boolean
-		return CType(Me.GetValue(TableUtils.ProjectColumn).ToBoolean(), Boolean)
+		return Me.GetValue(TableUtils.ProjectColumn).ToBoolean()
 	End Function
 
 	Public Overloads Sub SetProjectFieldValue(ByVal val As ColumnValue)
@@ -579,7 +579,7 @@ Public Class BaseDocumentRecord
 	End Function
 
 	Public Function GetExpiredFieldValue() As Boolean
-		return CType(Me.GetValue(TableUtils.ExpiredColumn).ToBoolean(), Boolean)
+		return Me.GetValue(TableUtils.ExpiredColumn).ToBoolean()
 	End Function
 
 	Public Overloads Sub SetExpiredFieldValue(ByVal val As ColumnValue)

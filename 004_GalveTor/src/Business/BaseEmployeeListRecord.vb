@@ -100,7 +100,7 @@ Namespace Business
         ''' ordinary DateTime, indistinguishable here from a real date.
         ''' </summary>
         Public Function GetHireStartDateFieldValue() As System.DateTime
-            Return CType( MyBase.GetValue(TableUtils.HireStartDateColumn).ToDateTime(), System.DateTime)
+            Return MyBase.GetValue(TableUtils.HireStartDateColumn).ToDateTime()
         End Function
 
         Public Sub SetHireStartDateFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -137,7 +137,7 @@ Namespace Business
         ''' are read and written independently.
         ''' </summary>
         Public Function GetHireEndDateFieldValue() As System.DateTime
-            Return CType( MyBase.GetValue(TableUtils.HireEndDateColumn).ToDateTime(), System.DateTime)
+            Return MyBase.GetValue(TableUtils.HireEndDateColumn).ToDateTime()
         End Function
 
         Public Sub SetHireEndDateFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -173,7 +173,7 @@ Namespace Business
         ''' the bytes.
         ''' </summary>
         Public Function GetPictureFieldValue() As Byte()
-            Return CType( MyBase.GetValue(TableUtils.PictureColumn).ToBinary(), Byte())
+            Return MyBase.GetValue(TableUtils.PictureColumn).ToBinary()
         End Function
 
         Public Sub SetPictureFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -389,7 +389,7 @@ Namespace Business
         ''' through unchanged.
         ''' </summary>
         Public Function GetBirthDateFieldValue() As System.DateTime
-            Return CType( MyBase.GetValue(TableUtils.BirthDateColumn).ToDateTime(), System.DateTime)
+            Return MyBase.GetValue(TableUtils.BirthDateColumn).ToDateTime()
         End Function
 
         Public Sub SetBirthDateFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -665,7 +665,7 @@ Namespace Business
         ''' </summary>
         Public Property HireStartDate() As System.DateTime
             Get
-                Return CType( MyBase.GetValue(TableUtils.HireStartDateColumn).ToDateTime(), System.DateTime)
+                Return MyBase.GetValue(TableUtils.HireStartDateColumn).ToDateTime()
             End Get
             Set(ByVal val As System.DateTime)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -679,7 +679,7 @@ Namespace Business
         ''' </summary>
         Public Property HireEndDate() As System.DateTime
             Get
-                Return CType( MyBase.GetValue(TableUtils.HireEndDateColumn).ToDateTime(), System.DateTime)
+                Return MyBase.GetValue(TableUtils.HireEndDateColumn).ToDateTime()
             End Get
             Set(ByVal val As System.DateTime)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -693,7 +693,7 @@ Namespace Business
         ''' </summary>
         Public Property Picture() As Byte()
             Get
-                Return CType( MyBase.GetValue(TableUtils.PictureColumn).ToBinary(), Byte())
+                Return MyBase.GetValue(TableUtils.PictureColumn).ToBinary()
             End Get
             Set(ByVal val As Byte())
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
@@ -811,7 +811,7 @@ Namespace Business
         ''' </summary>
         Public Property BirthDate() As System.DateTime
             Get
-                Return CType( MyBase.GetValue(TableUtils.BirthDateColumn).ToDateTime(), System.DateTime)
+                Return MyBase.GetValue(TableUtils.BirthDateColumn).ToDateTime()
             End Get
             Set(ByVal val As System.DateTime)
                 Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)

@@ -52,7 +52,7 @@ Namespace Business
     
         Public Function GetID0FieldValue() As Int32
 
-            Return CType(GetValue(TableUtils.ID0Column).ToInt32, Int32)
+            Return GetValue(TableUtils.ID0Column).ToInt32
         End Function
     
         Public Function GetUpperIDValue() As ColumnValue
@@ -64,7 +64,7 @@ Namespace Business
 
             ' Int16 holds only -32768 to 32767. The Double, Decimal and Long setters below accept
             ' wider values, so keep stored values within that range.
-            Return CType(GetValue(TableUtils.UpperIDColumn).ToInt16, Int16)
+            Return GetValue(TableUtils.UpperIDColumn).ToInt16
         End Function
     
         Public Sub SetUpperIDFieldValue(ByVal val As ColumnValue)
@@ -169,7 +169,7 @@ Namespace Business
 
         Public ReadOnly Property ID0() As Int32
             Get
-                Return CType(GetValue(TableUtils.ID0Column).ToInt32,Int32)
+                Return GetValue(TableUtils.ID0Column).ToInt32
             End Get
              
         End Property
@@ -180,7 +180,7 @@ Namespace Business
         ''' </summary>
         Public Property UpperID() As Int16
             Get
-                Return CType(GetValue(TableUtils.UpperIDColumn).ToInt16,Int16)
+                Return GetValue(TableUtils.UpperIDColumn).ToInt16
             End Get
         
             Set (ByVal value As Int16)

@@ -251,7 +251,7 @@ Public Class BaseEquipmentRecord
 	''' back.
 	''' </summary>
 	Public Function GetWarrantyStartDateFieldValue() As System.DateTime
-		Return CType(MyBase.GetValue(TableUtils.WarrantyStartDateColumn).ToDateTime(),System.DateTime)
+		Return MyBase.GetValue(TableUtils.WarrantyStartDateColumn).ToDateTime()
 	End Function
 
 	Public Sub SetWarrantyStartDateFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -281,7 +281,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetWarrantyEndDateFieldValue() As System.DateTime
-		Return CType(MyBase.GetValue(TableUtils.WarrantyEndDateColumn).ToDateTime(),System.DateTime)
+		Return MyBase.GetValue(TableUtils.WarrantyEndDateColumn).ToDateTime()
 	End Function
 
 	Public Sub SetWarrantyEndDateFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -306,7 +306,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetWarrantyCostFieldValue() As Double
-		Return CType(MyBase.GetValue(TableUtils.WarrantyCostColumn).ToDouble(),Double)
+		Return MyBase.GetValue(TableUtils.WarrantyCostColumn).ToDouble()
 	End Function
 
 	Public Sub SetWarrantyCostFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -382,7 +382,7 @@ Public Class BaseEquipmentRecord
 	''' 2024 fits comfortably.
 	''' </summary>
 	Public Function GetModelYearFieldValue() As Short
-		Return CType(MyBase.GetValue(TableUtils.ModelYearColumn).ToInt16(),Short)
+		Return MyBase.GetValue(TableUtils.ModelYearColumn).ToInt16()
 	End Function
 
 	Public Sub SetModelYearFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -442,7 +442,7 @@ Public Class BaseEquipmentRecord
 	End Function
 
 	Public Function GetPurchaseDateFieldValue() As System.DateTime
-		Return CType(MyBase.GetValue(TableUtils.PurchaseDateColumn).ToDateTime(),System.DateTime)
+		Return MyBase.GetValue(TableUtils.PurchaseDateColumn).ToDateTime()
 	End Function
 
 	Public Sub SetPurchaseDateFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -469,7 +469,7 @@ Public Class BaseEquipmentRecord
 	''' Purchase amount is read as a Double whichever overload stored it, the same as warranty cost.
 	''' </summary>
 	Public Function GetPurchaseAmountFieldValue() As Double
-		Return CType(MyBase.GetValue(TableUtils.PurchaseAmountColumn).ToDouble(),Double)
+		Return MyBase.GetValue(TableUtils.PurchaseAmountColumn).ToDouble()
 	End Function
 
 	Public Sub SetPurchaseAmountFieldValue(ByVal val As BaseClasses.Data.ColumnValue) 
@@ -679,7 +679,7 @@ Public Class BaseEquipmentRecord
     ''' </summary>
     Public Property WarrantyStartDate() As Date
         Get
-            Return CType(Me.GetValue(TableUtils.WarrantyStartDateColumn).ToDateTime(), Date)
+            Return Me.GetValue(TableUtils.WarrantyStartDateColumn).ToDateTime()
         End Get
         Set(ByVal value As Date)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -689,7 +689,7 @@ Public Class BaseEquipmentRecord
 
     Public Property WarrantyEndDate() As Date
         Get
-            Return CType(Me.GetValue(TableUtils.WarrantyEndDateColumn).ToDateTime(), Date)
+            Return Me.GetValue(TableUtils.WarrantyEndDateColumn).ToDateTime()
         End Get
         Set(ByVal value As Date)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -703,7 +703,7 @@ Public Class BaseEquipmentRecord
     ''' </summary>
     Public Property WarrantyCost() As Double
         Get
-            Return CType(Me.GetValue(TableUtils.WarrantyCostColumn).ToDouble(), Double)
+            Return Me.GetValue(TableUtils.WarrantyCostColumn).ToDouble()
         End Get
         Set(ByVal value As Double)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -737,7 +737,7 @@ Public Class BaseEquipmentRecord
     ''' </summary>
     Public Property ModelYear() As Short
         Get
-            Return CType(Me.GetValue(TableUtils.ModelYearColumn).ToInt16(), Short)
+            Return Me.GetValue(TableUtils.ModelYearColumn).ToInt16()
         End Get
         Set(ByVal value As Short)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -757,7 +757,7 @@ Public Class BaseEquipmentRecord
 
     Public Property PurchaseDate() As Date
         Get
-            Return CType(Me.GetValue(TableUtils.PurchaseDateColumn).ToDateTime(), Date)
+            Return Me.GetValue(TableUtils.PurchaseDateColumn).ToDateTime()
         End Get
         Set(ByVal value As Date)
             Dim c As New BaseClasses.Data.ColumnValue(value)
@@ -771,7 +771,7 @@ Public Class BaseEquipmentRecord
     ''' </summary>
     Public Property PurchaseAmount() As Double
         Get
-            Return CType(Me.GetValue(TableUtils.PurchaseAmountColumn).ToDouble(), Double)
+            Return Me.GetValue(TableUtils.PurchaseAmountColumn).ToDouble()
         End Get
         Set(ByVal value As Double)
             Dim c As New BaseClasses.Data.ColumnValue(value)

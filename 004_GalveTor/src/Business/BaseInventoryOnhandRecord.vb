@@ -145,7 +145,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetOnHandFieldValue() As Double
-        Return CType(Me.GetValue(TableUtils.OnHandColumn).ToDouble, Double)
+        Return Me.GetValue(TableUtils.OnHandColumn).ToDouble
     End Function
 
     Public Sub SetOnHandFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -208,7 +208,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetMinimumFieldValue() As Double
-        Return CType(Me.GetValue(TableUtils.MinimumColumn).ToDouble, Double)
+        Return Me.GetValue(TableUtils.MinimumColumn).ToDouble
     End Function
 
     Public Sub SetMinimumFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -239,7 +239,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetMaximumFieldValue() As Double
-        Return CType(Me.GetValue(TableUtils.MaximumColumn).ToDouble, Double)
+        Return Me.GetValue(TableUtils.MaximumColumn).ToDouble
     End Function
 
     Public Sub SetMaximumFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -270,7 +270,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetOrderPointFieldValue() As Double
-        Return CType(Me.GetValue(TableUtils.OrderPointColumn).ToDouble, Double)
+        Return Me.GetValue(TableUtils.OrderPointColumn).ToDouble
     End Function
 
     Public Sub SetOrderPointFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -305,7 +305,7 @@ Public Class BaseInventoryOnhandRecord
     ''' through SetString.
     ''' </summary>
     Public Function GetFinishedProductFieldValue() As Boolean
-        Return CType(Me.GetValue(TableUtils.FinishedProductColumn).ToBoolean, Boolean)
+        Return Me.GetValue(TableUtils.FinishedProductColumn).ToBoolean
     End Function
 
     Public Sub SetFinishedProductFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -330,7 +330,7 @@ Public Class BaseInventoryOnhandRecord
     End Function
 
     Public Function GetPurchasedMaterialFieldValue() As Boolean
-        Return CType(Me.GetValue(TableUtils.PurchasedMaterialColumn).ToBoolean, Boolean)
+        Return Me.GetValue(TableUtils.PurchasedMaterialColumn).ToBoolean
     End Function
 
     Public Sub SetPurchasedMaterialFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -390,7 +390,7 @@ Public Class BaseInventoryOnhandRecord
     ''' the VariantNo property.
     ''' </summary>
     Public Function GetVariantNoFieldValue() As Int16
-        Return CType(Me.GetValue(TableUtils.VariantNoColumn).ToInt16, Int16)
+        Return Me.GetValue(TableUtils.VariantNoColumn).ToInt16
     End Function
 
     Public Sub SetVariantNoFieldValue(ByVal val As BaseClasses.Data.ColumnValue)
@@ -484,7 +484,7 @@ Public Class BaseInventoryOnhandRecord
     ''' </summary>
     Public Property OnHand() As Double
         Get
-            Return CType(Me.GetValue(TableUtils.OnHandColumn).ToDouble(), Double)
+            Return Me.GetValue(TableUtils.OnHandColumn).ToDouble()
         End Get
         Set(ByVal val As Double)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -504,7 +504,7 @@ Public Class BaseInventoryOnhandRecord
 
     Public Property Minimum() As Double
         Get
-            Return CType(Me.GetValue(TableUtils.MinimumColumn).ToDouble(), Double)
+            Return Me.GetValue(TableUtils.MinimumColumn).ToDouble()
         End Get
         Set(ByVal val As Double)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -514,7 +514,7 @@ Public Class BaseInventoryOnhandRecord
 
     Public Property Maximum() As Double
         Get
-            Return CType(Me.GetValue(TableUtils.MaximumColumn).ToDouble(), Double)
+            Return Me.GetValue(TableUtils.MaximumColumn).ToDouble()
         End Get
         Set(ByVal val As Double)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -524,7 +524,7 @@ Public Class BaseInventoryOnhandRecord
 
     Public Property OrderPoint() As Double
         Get
-            Return CType(Me.GetValue(TableUtils.OrderPointColumn).ToDouble(), Double)
+            Return Me.GetValue(TableUtils.OrderPointColumn).ToDouble()
         End Get
         Set(ByVal val As Double)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -538,7 +538,7 @@ Public Class BaseInventoryOnhandRecord
     ''' </summary>
     Public Property FinishedProduct() As Boolean
         Get
-            Return CType(Me.GetValue(TableUtils.FinishedProductColumn).ToBoolean(), Boolean)
+            Return Me.GetValue(TableUtils.FinishedProductColumn).ToBoolean()
         End Get
         Set(ByVal val As Boolean)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -548,7 +548,7 @@ Public Class BaseInventoryOnhandRecord
 
     Public Property PurchasedMaterial() As Boolean
         Get
-            Return CType(Me.GetValue(TableUtils.PurchasedMaterialColumn).ToBoolean(), Boolean)
+            Return Me.GetValue(TableUtils.PurchasedMaterialColumn).ToBoolean()
         End Get
         Set(ByVal val As Boolean)
             Dim colValue As ColumnValue = New ColumnValue(val)
@@ -582,7 +582,7 @@ Public Class BaseInventoryOnhandRecord
     ''' </summary>
     Public Property VariantNo() As Int16
         Get
-            Return CType(Me.GetValue(TableUtils.VariantNoColumn).ToInt16(), Int16)
+            Return Me.GetValue(TableUtils.VariantNoColumn).ToInt16()
         End Get
         Set(ByVal val As Int16)
             Dim colValue As ColumnValue = New ColumnValue(val)

@@ -92,7 +92,7 @@ Namespace Business
             Dim col As BaseClasses.Data.BaseColumn = ProductRevisionTable.Instance.DateOfChangeColumn
             ' The stored value is converted through ToDateTime, so what a missing date yields
             ' depends on that conversion.
-            Return CType(Me.GetValue(col).ToDateTime(), DateTime)
+            Return Me.GetValue(col).ToDateTime()
         End Function
 	
         Public Sub SetDateOfChangeFieldValue(ByVal val As ColumnValue)
@@ -185,7 +185,7 @@ Namespace Business
         Public Property DateOfChange() As DateTime
             Get
                 ' This matches GetDateOfChangeFieldValue, so both routes give the same conversion.
-                Return CType(Me.GetValue(ProductRevisionTable.Instance.DateOfChangeColumn).ToDateTime(), DateTime)
+                Return Me.GetValue(ProductRevisionTable.Instance.DateOfChangeColumn).ToDateTime()
             End Get
             Set(ByVal Value As DateTime)
                 ' The DateTime setter wraps the value directly, unlike the String overload above,

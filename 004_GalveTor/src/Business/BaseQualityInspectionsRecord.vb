@@ -116,7 +116,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetArrivingDateFieldValue() As DateTime
-			Return CType(Me.GetValue(TableUtils.ArrivingDateColumn).ToDateTime(), DateTime)
+			Return Me.GetValue(TableUtils.ArrivingDateColumn).ToDateTime()
 		End Function
 
 		''' <summary>
@@ -195,7 +195,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetDocumentDateFieldValue() As DateTime
-			Return CType(Me.GetValue(TableUtils.DocumentDateColumn).ToDateTime(), DateTime)
+			Return Me.GetValue(TableUtils.DocumentDateColumn).ToDateTime()
 		End Function
 
 		''' <summary>
@@ -344,7 +344,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetAmountFieldValue() As Double
-			Return CType(Me.GetValue(TableUtils.AmountColumn).ToDouble(), Double)
+			Return Me.GetValue(TableUtils.AmountColumn).ToDouble()
 		End Function
 
 		''' <summary>
@@ -511,7 +511,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetK1FieldValue() As Short
-			Return CType(Me.GetValue(TableUtils.K1Column).ToInt16(), Short)
+			Return Me.GetValue(TableUtils.K1Column).ToInt16()
 		End Function
 
 		''' <summary>
@@ -573,7 +573,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetK2FieldValue() As Short
-			Return CType(Me.GetValue(TableUtils.K2Column).ToInt16(), Short)
+			Return Me.GetValue(TableUtils.K2Column).ToInt16()
 		End Function
 
 		''' <summary>
@@ -635,7 +635,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetK3FieldValue() As Short
-			Return CType(Me.GetValue(TableUtils.K3Column).ToInt16(), Short)
+			Return Me.GetValue(TableUtils.K3Column).ToInt16()
 		End Function
 
 		''' <summary>
@@ -732,7 +732,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetInspectedFieldValue() As Boolean
-			Return CType(Me.GetValue(TableUtils.InspectedColumn).ToBoolean(), Boolean)
+			Return Me.GetValue(TableUtils.InspectedColumn).ToBoolean()
 		End Function
 
 		''' <summary>
@@ -846,7 +846,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetStartingDateFieldValue() As DateTime
-			Return CType(Me.GetValue(TableUtils.StartingDateColumn).ToDateTime(), DateTime)
+			Return Me.GetValue(TableUtils.StartingDateColumn).ToDateTime()
 		End Function
 
 		''' <summary>
@@ -890,7 +890,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetEndingDateFieldValue() As DateTime
-			Return CType(Me.GetValue(TableUtils.EndingDateColumn).ToDateTime(), DateTime)
+			Return Me.GetValue(TableUtils.EndingDateColumn).ToDateTime()
 		End Function
 
 		''' <summary>
@@ -934,7 +934,7 @@ Public Class BaseQualityInspectionsRecord
 		''' </summary>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Function GetRejectedAmountFieldValue() As Double
-			Return CType(Me.GetValue(TableUtils.RejectedAmountColumn).ToDouble(), Double)
+			Return Me.GetValue(TableUtils.RejectedAmountColumn).ToDouble()
 		End Function
 
 		''' <summary>
@@ -1337,7 +1337,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property ArrivingDate() As DateTime
 			Get
-				Return CType(Me.GetValue(TableUtils.ArrivingDateColumn).ToDateTime(), DateTime)
+				Return Me.GetValue(TableUtils.ArrivingDateColumn).ToDateTime()
 			End Get
 			Set(ByVal val As DateTime)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1365,7 +1365,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property DocumentDate() As DateTime
 			Get
-				Return CType(Me.GetValue(TableUtils.DocumentDateColumn).ToDateTime(), DateTime)
+				Return Me.GetValue(TableUtils.DocumentDateColumn).ToDateTime()
 			End Get
 			Set(ByVal val As DateTime)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1421,7 +1421,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property Amount() As Double
 			Get
-				Return CType(Me.GetValue(TableUtils.AmountColumn).ToDouble(), Double)
+				Return Me.GetValue(TableUtils.AmountColumn).ToDouble()
 			End Get
 			Set(ByVal val As Double)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1477,7 +1477,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property K1() As Short
 			Get
-				Return CType(Me.GetValue(TableUtils.K1Column).ToInt16(), Short)
+				Return Me.GetValue(TableUtils.K1Column).ToInt16()
 			End Get
 			Set(ByVal val As Short)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1491,7 +1491,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property K2() As Short
 			Get
-				Return CType(Me.GetValue(TableUtils.K2Column).ToInt16(), Short)
+				Return Me.GetValue(TableUtils.K2Column).ToInt16()
 			End Get
 			Set(ByVal val As Short)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1506,7 +1506,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property K3() As Short
 			Get
-				Return CType(Me.GetValue(TableUtils.K3Column).ToInt16(), Short)
+				Return Me.GetValue(TableUtils.K3Column).ToInt16()
 			End Get
 			Set(ByVal val As Short)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1535,7 +1535,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write.</remarks>
 		Public Property Inspected() As Boolean
 			Get
-				Return CType(Me.GetValue(TableUtils.InspectedColumn).ToBoolean(), Boolean)
+				Return Me.GetValue(TableUtils.InspectedColumn).ToBoolean()
 			End Get
 			Set(ByVal val As Boolean)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1577,7 +1577,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property StartingDate() As DateTime
 			Get
-				Return CType(Me.GetValue(TableUtils.StartingDateColumn).ToDateTime(), DateTime)
+				Return Me.GetValue(TableUtils.StartingDateColumn).ToDateTime()
 			End Get
 			Set(ByVal val As DateTime)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1591,7 +1591,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property EndingDate() As DateTime
 			Get
-				Return CType(Me.GetValue(TableUtils.EndingDateColumn).ToDateTime(), DateTime)
+				Return Me.GetValue(TableUtils.EndingDateColumn).ToDateTime()
 			End Get
 			Set(ByVal val As DateTime)
 				Dim c As ColumnValue = New ColumnValue(val)
@@ -1605,7 +1605,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Property RejectedAmount() As Double
 			Get
-				Return CType(Me.GetValue(TableUtils.RejectedAmountColumn).ToDouble(), Double)
+				Return Me.GetValue(TableUtils.RejectedAmountColumn).ToDouble()
 			End Get
 			Set(ByVal val As Double)
 				Dim c As ColumnValue = New ColumnValue(val)

@@ -101,7 +101,7 @@ Public Class BaseRevisionRecord
     ''' ColumnValue itself is needed.
     ''' </summary>
     Public Function GetCreatedFieldValue() As DateTime
-       Return CType(MyBase.GetValue(TableUtils.CreatedColumn).ToDateTime(), DateTime)
+       Return MyBase.GetValue(TableUtils.CreatedColumn).ToDateTime()
     End Function
 
     Public Sub SetCreatedFieldValue(ByVal val As ColumnValue)
@@ -131,7 +131,7 @@ Public Class BaseRevisionRecord
     ''' stored ColumnValue.
     ''' </summary>
     Public Function GetDateOfChangeFieldValue() As DateTime
-       Return CType(MyBase.GetValue(TableUtils.DateOfChangeColumn).ToDateTime(), DateTime)
+       Return MyBase.GetValue(TableUtils.DateOfChangeColumn).ToDateTime()
     End Function
 
     Public Sub SetDateOfChangeFieldValue(ByVal val As ColumnValue)
@@ -196,7 +196,7 @@ Public Class BaseRevisionRecord
     ''' stored ColumnValue.
     ''' </summary>
     Public Function GetTrainingNeededFieldValue() As Boolean
-       Return CType(MyBase.GetValue(TableUtils.TrainingNeededColumn).ToBoolean(), Boolean)
+       Return MyBase.GetValue(TableUtils.TrainingNeededColumn).ToBoolean()
     End Function
 
     Public Sub SetTrainingNeededFieldValue(ByVal val As ColumnValue)
@@ -221,7 +221,7 @@ Public Class BaseRevisionRecord
     
     
     Public Function GetTrainingDurationFieldValue() As Double
-       Return CType(MyBase.GetValue(TableUtils.TrainingDurationColumn).ToDouble(), Double)
+       Return MyBase.GetValue(TableUtils.TrainingDurationColumn).ToDouble()
     End Function
 
     Public Sub SetTrainingDurationFieldValue(ByVal val As ColumnValue)
@@ -353,7 +353,7 @@ Public Class BaseRevisionRecord
     ''' ColumnValue.
     ''' </summary>
     Public Function GetDraftFieldValue() As Boolean
-       Return CType(MyBase.GetValue(TableUtils.DraftColumn).ToBoolean(), Boolean)
+       Return MyBase.GetValue(TableUtils.DraftColumn).ToBoolean()
     End Function
 
     Public Sub SetDraftFieldValue(ByVal val As ColumnValue)
@@ -381,7 +381,7 @@ Public Class BaseRevisionRecord
     ''' ColumnValue.
     ''' </summary>
     Public Function GetExpiredFieldValue() As Boolean
-       Return CType(MyBase.GetValue(TableUtils.ExpiredColumn).ToBoolean(), Boolean)
+       Return MyBase.GetValue(TableUtils.ExpiredColumn).ToBoolean()
     End Function
 
     Public Sub SetExpiredFieldValue(ByVal val As ColumnValue)
@@ -438,7 +438,7 @@ Public Class BaseRevisionRecord
     ''' </summary>
     Public Property Created As DateTime
         Get
-                Return CType(MyBase.GetValue(TableUtils.CreatedColumn).ToDateTime(), DateTime)
+                Return MyBase.GetValue(TableUtils.CreatedColumn).ToDateTime()
             End Get
             Set(ByVal val As DateTime)
                 Dim cv As New ColumnValue(val)
@@ -453,7 +453,7 @@ Public Class BaseRevisionRecord
     ''' </summary>
     Public Property DateOfChange As DateTime
         Get
-                Return CType(MyBase.GetValue(TableUtils.DateOfChangeColumn).ToDateTime(), DateTime)
+                Return MyBase.GetValue(TableUtils.DateOfChangeColumn).ToDateTime()
             End Get
             Set(ByVal val As DateTime)
                 Dim cv As New ColumnValue(val)
@@ -492,7 +492,7 @@ Public Class BaseRevisionRecord
     ''' </summary>
     Public Property TrainingNeeded As Boolean
         Get
-                Return CType(MyBase.GetValue(TableUtils.TrainingNeededColumn).ToBoolean(), Boolean)
+                Return MyBase.GetValue(TableUtils.TrainingNeededColumn).ToBoolean()
             End Get
             Set(ByVal val As Boolean)
                 Dim cv As New ColumnValue(val)
@@ -508,7 +508,7 @@ Public Class BaseRevisionRecord
     ''' </summary>
     Public Property TrainingDuration As Double
         Get
-                Return CType(MyBase.GetValue(TableUtils.TrainingDurationColumn).ToDouble(), Double)
+                Return MyBase.GetValue(TableUtils.TrainingDurationColumn).ToDouble()
             End Get
             Set(ByVal val As Double)
                 Dim cv As New ColumnValue(val)
@@ -583,7 +583,7 @@ Public Class BaseRevisionRecord
     ''' </summary>
     Public Property Draft As Boolean
         Get
-                Return CType(MyBase.GetValue(TableUtils.DraftColumn).ToBoolean(), Boolean)
+                Return MyBase.GetValue(TableUtils.DraftColumn).ToBoolean()
             End Get
             Set(ByVal val As Boolean)
                 Dim cv As New ColumnValue(val)
@@ -598,7 +598,7 @@ Public Class BaseRevisionRecord
     ''' </summary>
     Public Property Expired As Boolean
         Get
-                Return CType(MyBase.GetValue(TableUtils.ExpiredColumn).ToBoolean(), Boolean)
+                Return MyBase.GetValue(TableUtils.ExpiredColumn).ToBoolean()
             End Get
             Set(ByVal val As Boolean)
                 Dim cv As New ColumnValue(val)

@@ -216,7 +216,7 @@ Namespace Business
             ' The Int32 return type cannot carry Nothing. An empty CategoryID comes back as
             ' whatever number ToInt32 yields, which looks the same here as a stored ID with that
             ' number.
-            Return CType(Me.GetValue(TableUtils.CategoryIDColumn).ToInt32(), Int32)
+            Return Me.GetValue(TableUtils.CategoryIDColumn).ToInt32()
         End Function
 
 
@@ -536,7 +536,7 @@ Namespace Business
             ' DateTime is a value type, so this method can never return Nothing. Whatever
             ' ToDateTime yields for an empty column comes back looking like a real date. Use
             ' GetCustomerSinceValue to see the stored value before conversion.
-            Return CType(Me.GetValue(TableUtils.CustomerSinceColumn).ToDateTime(), DateTime)
+            Return Me.GetValue(TableUtils.CustomerSinceColumn).ToDateTime()
         End Function
 
 
@@ -663,7 +663,7 @@ Namespace Business
         Public Function GetPictureFieldValue() As Byte()
             ' The bytes come from ToBinary() of the stored value. Callers should check for Nothing
             ' and for a zero-length array before treating the result as an image.
-            Return CType(Me.GetValue(TableUtils.PictureColumn).ToBinary(), Byte())
+            Return Me.GetValue(TableUtils.PictureColumn).ToBinary()
         End Function
 
 
@@ -847,7 +847,7 @@ Namespace Business
             ' A missing account ID comes back as the number ToInt32 produces, which cannot be told
             ' apart here from a real ID. Use GetGLExpenseAccountIDValue to inspect the stored
             ' value.
-            Return CType(Me.GetValue(TableUtils.GLExpenseAccountIDColumn).ToInt32(), Int32)
+            Return Me.GetValue(TableUtils.GLExpenseAccountIDColumn).ToInt32()
         End Function
 
 
@@ -944,7 +944,7 @@ Namespace Business
         Public Function GetTermsIDFieldValue() As Int32
             ' Because Int32 is a value type, an empty TermsID yields a number rather than Nothing.
             ' Check GetTermsIDValue when absence matters.
-            Return CType(Me.GetValue(TableUtils.TermsIDColumn).ToInt32(), Int32)
+            Return Me.GetValue(TableUtils.TermsIDColumn).ToInt32()
         End Function
 
 
@@ -1039,7 +1039,7 @@ Namespace Business
         Public Function GetBankAccountIDFieldValue() As Int32
             ' An empty column cannot be reported as Nothing through this Int32 return.
             ' GetBankAccountIDValue keeps the unconverted value.
-            Return CType(Me.GetValue(TableUtils.BankAccountIDColumn).ToInt32(), Int32)
+            Return Me.GetValue(TableUtils.BankAccountIDColumn).ToInt32()
         End Function
 
 
@@ -1189,7 +1189,7 @@ Namespace Business
         Public Function GetUseCustomerTaxCodeFieldValue() As Boolean
             ' The return type is a plain Boolean, so an empty column cannot be told apart here
             ' from a stored True or False. GetUseCustomerTaxCodeValue gives the unconverted value.
-            Return CType(Me.GetValue(TableUtils.UseCustomerTaxCodeColumn).ToBoolean(), Boolean)
+            Return Me.GetValue(TableUtils.UseCustomerTaxCodeColumn).ToBoolean()
         End Function
 
 
@@ -1259,7 +1259,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetCreditLimitFieldValue() As Double
-            Return CType(Me.GetValue(TableUtils.CreditLimitColumn).ToDouble(), Double)
+            Return Me.GetValue(TableUtils.CreditLimitColumn).ToDouble()
         End Function
 
 
@@ -1356,7 +1356,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetCurrentBalanceFieldValue() As Double
-            Return CType(Me.GetValue(TableUtils.CurrentBalanceColumn).ToDouble(), Double)
+            Return Me.GetValue(TableUtils.CurrentBalanceColumn).ToDouble()
         End Function
 
 
@@ -1449,7 +1449,7 @@ Namespace Business
         ''' occurs in this method as well.
         ''' </remarks>
         Public Function GetTotalDepositsFieldValue() As Double
-            Return CType(Me.GetValue(TableUtils.TotalDepositsColumn).ToDouble(), Double)
+            Return Me.GetValue(TableUtils.TotalDepositsColumn).ToDouble()
         End Function
 
 
@@ -1547,7 +1547,7 @@ Namespace Business
             ' The return type cannot be Nothing. An empty column comes back as whatever DateTime
             ' ToDateTime produces, so read GetLastSaleDateValue when a missing date must be told
             ' apart.
-            Return CType(Me.GetValue(TableUtils.LastSaleDateColumn).ToDateTime(), DateTime)
+            Return Me.GetValue(TableUtils.LastSaleDateColumn).ToDateTime()
         End Function
 
 
@@ -1619,7 +1619,7 @@ Namespace Business
         Public Function GetLastPaymentDateFieldValue() As DateTime
             ' Because the result is a plain DateTime, a missing payment date cannot be told apart
             ' here from a stored one. GetLastPaymentDateValue gives the unconverted value.
-            Return CType(Me.GetValue(TableUtils.LastPaymentDateColumn).ToDateTime(), DateTime)
+            Return Me.GetValue(TableUtils.LastPaymentDateColumn).ToDateTime()
         End Function
 
 
@@ -1690,7 +1690,7 @@ Namespace Business
         Public Function GetHighestInvoiceAmountFieldValue() As Double
             ' The return is a plain Double, so an empty column and a stored amount look alike
             ' here. GetHighestInvoiceAmountValue gives the raw value.
-            Return CType(Me.GetValue(TableUtils.HighestInvoiceAmountColumn).ToDouble(), Double)
+            Return Me.GetValue(TableUtils.HighestInvoiceAmountColumn).ToDouble()
         End Function
 
 

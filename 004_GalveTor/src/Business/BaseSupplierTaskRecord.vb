@@ -75,7 +75,7 @@ Namespace Business
     
         Public Function GetTaskIDFieldValue() As Int32
 
-            Return CType(GetValue(TableUtils.TaskIDColumn).ToInt32, Int32)
+            Return GetValue(TableUtils.TaskIDColumn).ToInt32
         End Function
     
         Public Function GetTaskDescriptionValue() As ColumnValue
@@ -109,7 +109,7 @@ Namespace Business
 
             ' Date is a value type and cannot be Nothing, so an empty column cannot be signalled
             ' through this return. Use GetTaskDateValue to inspect the raw ColumnValue.
-            Return CType(GetValue(TableUtils.TaskDateColumn).ToDateTime, Date)
+            Return GetValue(TableUtils.TaskDateColumn).ToDateTime
         End Function
     
         Public Sub SetTaskDateFieldValue(ByVal val As ColumnValue)
@@ -220,7 +220,7 @@ Namespace Business
         ''' </summary>
         Public ReadOnly Property TaskID() As Int32
             Get
-                Return CType(GetValue(TableUtils.TaskIDColumn).ToInt32,Int32)
+                Return GetValue(TableUtils.TaskIDColumn).ToInt32
             End Get
              
         End Property
@@ -241,7 +241,7 @@ Namespace Business
         ''' </summary>
         Public Property TaskDate() As Date
             Get
-                Return CType(GetValue(TableUtils.TaskDateColumn).ToDateTime,Date)
+                Return GetValue(TableUtils.TaskDateColumn).ToDateTime
             End Get
         
             Set (ByVal value As Date)

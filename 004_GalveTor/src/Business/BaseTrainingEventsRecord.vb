@@ -1419,7 +1419,7 @@ Public Class BaseTrainingEventsRecord
 	Public Property ScheduledStartDate() As Date
 		Get
 			' Reads through ToDateTime, the same as GetScheduledStartDateFieldValue.
-			Return CType(GetValue(TableUtils.ScheduledStartDateColumn).ToDateTime(), Date)
+			Return GetValue(TableUtils.ScheduledStartDateColumn).ToDateTime()
 		End Get
 
 		Set(ByVal val As Date)
@@ -1443,7 +1443,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property ScheduledEndDate() As Date
 		Get
-			Return CType(GetValue(TableUtils.ScheduledEndDateColumn).ToDateTime(), Date)
+			Return GetValue(TableUtils.ScheduledEndDateColumn).ToDateTime()
 		End Get
 
 		Set(ByVal val As Date)
@@ -1465,7 +1465,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property ActualStartDate() As Date
 		Get
-			Return CType(GetValue(TableUtils.ActualStartDateColumn).ToDateTime(), Date)
+			Return GetValue(TableUtils.ActualStartDateColumn).ToDateTime()
 		End Get
 
 		Set(ByVal val As Date)
@@ -1487,7 +1487,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property ActualEndDate() As Date
 		Get
-			Return CType(GetValue(TableUtils.ActualEndDateColumn).ToDateTime(), Date)
+			Return GetValue(TableUtils.ActualEndDateColumn).ToDateTime()
 		End Get
 
 		Set(ByVal val As Date)
@@ -1509,7 +1509,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Property BudgetCost() As Double
 		Get
-			Return CType(GetValue(TableUtils.BudgetCostColumn).ToDouble(), Double)
+			Return GetValue(TableUtils.BudgetCostColumn).ToDouble()
 		End Get
 
 		Set(ByVal val As Double)
@@ -1535,7 +1535,7 @@ Public Class BaseTrainingEventsRecord
 		Get
 			' Same as BudgetCost: the amount is returned as a Double, and GetActualCostValue gives
 			' the unconverted ColumnValue.
-			Return CType(GetValue(TableUtils.ActualCostColumn).ToDouble(), Double)
+			Return GetValue(TableUtils.ActualCostColumn).ToDouble()
 		End Get
 
 		Set(ByVal val As Double)

@@ -78,7 +78,7 @@ Public Class BaseIssuesRecord
     ''' conversion.
     ''' </summary>
     Public Function GetIssueIDFieldValue() As Int32
-        Return CType(GetValue(TableUtils.IssueIDColumn).ToInt32(), Int32)
+        Return GetValue(TableUtils.IssueIDColumn).ToInt32()
     End Function
 
     Public Sub SetIssueIDFieldValue(ByVal val As ColumnValue)
@@ -257,7 +257,7 @@ Public Class BaseIssuesRecord
     End Function
 
     Public Function GetIssueDateFieldValue() As DateTime
-        Return CType(GetValue(TableUtils.IssueDateColumn).ToDateTime(), DateTime)
+        Return GetValue(TableUtils.IssueDateColumn).ToDateTime()
     End Function
 
     Public Sub SetIssueDateFieldValue(ByVal val As ColumnValue)
@@ -291,7 +291,7 @@ Public Class BaseIssuesRecord
     ''' GetCloseDateValue instead.
     ''' </summary>
     Public Function GetCloseDateFieldValue() As DateTime
-        Return CType(GetValue(TableUtils.CloseDateColumn).ToDateTime(), DateTime)
+        Return GetValue(TableUtils.CloseDateColumn).ToDateTime()
     End Function
 
     Public Sub SetCloseDateFieldValue(ByVal val As ColumnValue)
@@ -373,7 +373,7 @@ Public Class BaseIssuesRecord
     ''' </summary>
     Public Property IssueID() As Int32
         Get
-            Return CType(GetValue(TableUtils.IssueIDColumn).ToInt32(), Int32)
+            Return GetValue(TableUtils.IssueIDColumn).ToInt32()
         End Get
         Set
             Dim cVal As ColumnValue = New ColumnValue(value)
@@ -481,7 +481,7 @@ Public Class BaseIssuesRecord
     ''' </summary>
     Public Property IssueDate() As DateTime
         Get
-            Return CType(GetValue(TableUtils.IssueDateColumn).ToDateTime(), DateTime)
+            Return GetValue(TableUtils.IssueDateColumn).ToDateTime()
         End Get
         Set
             Dim cVal As ColumnValue = New ColumnValue(value)
@@ -500,7 +500,7 @@ Public Class BaseIssuesRecord
     ''' </summary>
     Public Property CloseDate() As DateTime
         Get
-            Return CType(GetValue(TableUtils.CloseDateColumn).ToDateTime(), DateTime)
+            Return GetValue(TableUtils.CloseDateColumn).ToDateTime()
         End Get
         Set
             Dim cVal As ColumnValue = New ColumnValue(value)
