@@ -54,7 +54,7 @@ Namespace Business
 			' Any PrimaryKeyRecord is accepted as the template, and nothing here checks that it
 			' came from the corrective action table. The new record is still bound to TableUtils,
 			' whatever table the template belongs to.
-			MyBase.New(CType(record, PrimaryKeyRecord), CType(TableUtils, PrimaryKeyTable))
+			MyBase.New(record, CType(TableUtils, PrimaryKeyTable))
 		
 		End Sub
 		

@@ -189,7 +189,7 @@ Public class BaseEquipmentTypeTable
 		If recList.Count > 0 Then
 			rec = CType(recList(0), EquipmentTypeRecord)
 		End If
-		Return CType(rec, EquipmentTypeRecord)
+		Return rec
 	End Function
 	
 	' Retrieves an array of records from dataset that satisfy the CriteriaClause and sorted per the OrderBy	
