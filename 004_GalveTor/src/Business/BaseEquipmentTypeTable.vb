@@ -165,8 +165,7 @@ Public class BaseEquipmentTypeTable
 		End If
 
 		' Takes no paging arguments, so the count covers every matching row, not a single page.
-		Dim count As Long = GalveTor.Business.EquipmentTypeTable.Instance.GetRecordListCount(criteriaFilter, Nothing)
-		Return count
+		Return GalveTor.Business.EquipmentTypeTable.Instance.GetRecordListCount(criteriaFilter, Nothing)
 	End Function
 	
 	' Retrieves a single record that satisfies the CriteriaClause.		

@@ -626,20 +626,17 @@ Public Class BaseInventoryTable
 		''' </summary>
 		Public Shared Function GetDataTable(ByVal where As String) As DataTable
 			Dim recList() As InventoryRecord = InventoryTable.GetRecords(where)
-			Dim table As DataTable = InventoryTable.Instance.CreateDataTable(recList, Nothing)
-			Return table
+			Return InventoryTable.Instance.CreateDataTable(recList, Nothing)
 		End Function
 
 		Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
 			Dim recList() As InventoryRecord = InventoryTable.GetRecords(where, orderBy)
-			Dim table As DataTable = InventoryTable.Instance.CreateDataTable(recList, Nothing)
-			Return table
+			Return InventoryTable.Instance.CreateDataTable(recList, Nothing)
 		End Function
 
 		Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 			Dim recList() As InventoryRecord = InventoryTable.GetRecords(where, orderBy, pageIndex, pageSize)
-			Dim table As DataTable = InventoryTable.Instance.CreateDataTable(recList, Nothing)
-			Return table
+			Return InventoryTable.Instance.CreateDataTable(recList, Nothing)
 		End Function
 
 	#End Region

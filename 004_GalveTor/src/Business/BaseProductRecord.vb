@@ -49,8 +49,7 @@ Namespace Business
         Public Function GetProductCodeFieldValue() As String
             ' Uses the same column and ToString conversion as the ProductCode property. Change
             ' both together, or the two read paths will disagree.
-            Dim aString As String = GetValue(TableUtils.ProductCodeColumn).ToString()
-            Return aString
+            Return GetValue(TableUtils.ProductCodeColumn).ToString()
         End Function
 
         ''' <summary>
@@ -85,8 +84,7 @@ Namespace Business
         Public Function GetProductNameFieldValue() As String
             ' Same column and ToString conversion as the ProductName property; keep the two in
             ' step.
-            Dim aString As String = GetValue(TableUtils.ProductNameColumn).ToString()
-            Return aString
+            Return GetValue(TableUtils.ProductNameColumn).ToString()
         End Function
 
         ''' <summary>
@@ -119,8 +117,7 @@ Namespace Business
         Public Function GetCategoryIDFieldValue() As Integer
             ' Whichever overload stored the value, it is read back only through ToInt32, so
             ' callers always receive an Integer.
-            Dim aInt As Integer = GetValue(TableUtils.CategoryIDColumn).ToInt32()
-            Return aInt
+            Return GetValue(TableUtils.CategoryIDColumn).ToInt32()
         End Function
 
         ''' <summary>
@@ -182,8 +179,7 @@ Namespace Business
         ''' </summary>
         Public Function GetStockCodeFieldValue() As String
             ' Same column and ToString conversion as the StockCode property; keep the two in step.
-            Dim aString As String = GetValue(TableUtils.StockCodeColumn).ToString()
-            Return aString
+            Return GetValue(TableUtils.StockCodeColumn).ToString()
         End Function
 
         ''' <summary>
@@ -213,8 +209,7 @@ Namespace Business
         ''' </summary>
         Public Function GetUnitCodeFieldValue() As String
             ' Same column and ToString conversion as the UnitCode property; keep the two in step.
-            Dim aString As String = GetValue(TableUtils.UnitCodeColumn).ToString()
-            Return aString
+            Return GetValue(TableUtils.UnitCodeColumn).ToString()
         End Function
 
         ''' <summary>
@@ -245,8 +240,7 @@ Namespace Business
         Public Function GetCustomersPartCodeFieldValue() As String
             ' Same column and ToString conversion as the CustomersPartCode property; keep the two
             ' in step.
-            Dim aString As String = GetValue(TableUtils.CustomersPartCodeColumn).ToString()
-            Return aString
+            Return GetValue(TableUtils.CustomersPartCodeColumn).ToString()
         End Function
 
         ''' <summary>
@@ -277,8 +271,7 @@ Namespace Business
         Public Function GetProductTypeFieldValue() As String
             ' Same column and ToString conversion as the ProductType property; keep the two in
             ' step.
-            Dim aString As String = GetValue(TableUtils.ProductTypeColumn).ToString()
-            Return aString
+            Return GetValue(TableUtils.ProductTypeColumn).ToString()
         End Function
 
         ''' <summary>
@@ -309,8 +302,7 @@ Namespace Business
         Public Function GetDepartmentNoFieldValue() As String
             ' DepartmentNo is read and written only as a String here, so callers comparing it as a
             ' number must convert it themselves.
-            Dim aString As String = GetValue(TableUtils.DepartmentNoColumn).ToString()
-            Return aString
+            Return GetValue(TableUtils.DepartmentNoColumn).ToString()
         End Function
 
         ''' <summary>
@@ -341,8 +333,7 @@ Namespace Business
         Public Function GetShortDescriptionFieldValue() As String
             ' Same column and ToString conversion as the ShortDescription property; keep the two
             ' in step.
-            Dim aString As String = GetValue(TableUtils.ShortDescriptionColumn).ToString()
-            Return aString
+            Return GetValue(TableUtils.ShortDescriptionColumn).ToString()
         End Function
 
         ''' <summary>
@@ -373,8 +364,7 @@ Namespace Business
         Public Function GetExplanationsFieldValue() As String
             ' Same column and ToString conversion as the Explanations property; keep the two in
             ' step.
-            Dim aString As String = GetValue(TableUtils.ExplanationsColumn).ToString()
-            Return aString
+            Return GetValue(TableUtils.ExplanationsColumn).ToString()
         End Function
 
         ''' <summary>
@@ -404,8 +394,7 @@ Namespace Business
         ''' </summary>
         Public Function GetSmallImageFieldValue() As Byte()
             ' Reads the column through ToBinary, the same conversion the SmallImage property uses.
-            Dim aBinary As Byte() = GetValue(TableUtils.SmallImageColumn).ToBinary()
-            Return aBinary
+            Return GetValue(TableUtils.SmallImageColumn).ToBinary()
         End Function
 
         ''' <summary>
@@ -444,8 +433,7 @@ Namespace Business
         ''' </summary>
         Public Function GetActiveFieldValue() As Boolean
             ' Reads through ToBoolean, matching the Active property getter.
-            Dim aBoolean As Boolean = GetValue(TableUtils.ActiveColumn).ToBoolean()
-            Return aBoolean
+            Return GetValue(TableUtils.ActiveColumn).ToBoolean()
         End Function
 
         ''' <summary>
