@@ -82,17 +82,14 @@ Namespace Business
     ''' Int32 first.
     ''' </summary>
     Public Sub SetRequestIDFieldValue(ByVal val As Double)
-      Dim colValue As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.RequestIDColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.RequestIDColumn)
     End Sub
 
     Public Sub SetRequestIDFieldValue(ByVal val As Decimal)
-      Dim colValue As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.RequestIDColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.RequestIDColumn)
     End Sub
     Public Sub SetRequestIDFieldValue(ByVal val As Long)
-      Dim colValue As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.RequestIDColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.RequestIDColumn)
     End Sub
 
      ' BreakdownCode
@@ -131,8 +128,7 @@ Namespace Business
     End Sub
 
     Public Sub SetBreakdownCodeFieldValue(ByVal val As String)
-      Dim colValue As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.BreakdownCodeColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.BreakdownCodeColumn)
     End Sub
 
      ' Explanation
@@ -171,8 +167,7 @@ Namespace Business
     End Sub
 
     Public Sub SetExplanationFieldValue(ByVal val As String)
-      Dim colValue As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.ExplanationColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.ExplanationColumn)
     End Sub
 
 #End Region
@@ -186,8 +181,7 @@ Namespace Business
       End Get
       Set(ByVal val As Int32)
         ' The property setter takes an Int32, so it cannot receive values outside the Int32 range.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.RequestIDColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.RequestIDColumn)
       End Set
     End Property
  ' BreakdownCode
@@ -197,8 +191,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.BreakdownCodeColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.BreakdownCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.BreakdownCodeColumn)
       End Set
     End Property
  ' Explanation
@@ -208,8 +201,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.ExplanationColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.ExplanationColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.ExplanationColumn)
       End Set
     End Property
 

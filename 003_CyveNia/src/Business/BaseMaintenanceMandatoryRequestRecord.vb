@@ -122,8 +122,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     Public Sub SetRequestTitleFieldValue(ByVal val As String)
         ' The String overload wraps the text in a new ColumnValue, so both overloads end in the
         ' same SetValue call on the same column.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.RequestTitleColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.RequestTitleColumn)
     End Sub
 
     ''' <summary>
@@ -160,8 +159,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     Public Sub SetTypeCodeFieldValue(ByVal val As String)
         ' The TypeCode property setter further down does the same wrap. A change to how TypeCode
         ' is stored must be made in both places.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.TypeCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.TypeCodeColumn)
     End Sub
 
     ''' <summary>
@@ -196,8 +194,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetGroupCodeFieldValue(ByVal val As String)
         ' The GroupCode property setter repeats this wrap, so the two must stay identical.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.GroupCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.GroupCodeColumn)
     End Sub
 
     ''' <summary>
@@ -232,8 +229,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetEquipmentCodeFieldValue(ByVal val As String)
         ' The EquipmentCode property setter repeats this wrap, so the two must stay identical.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.EquipmentCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.EquipmentCodeColumn)
     End Sub
 
     ''' <summary>
@@ -268,8 +264,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetSerialNoFieldValue(ByVal val As String)
         ' The SerialNo property setter repeats this wrap, so the two must stay identical.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.SerialNoColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.SerialNoColumn)
     End Sub
 
     ''' <summary>
@@ -304,8 +299,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetCustomerCodeFieldValue(ByVal val As String)
         ' The CustomerCode property setter repeats this wrap, so the two must stay identical.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.CustomerCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
     End Sub
 
     ''' <summary>
@@ -340,8 +334,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetProductCodeFieldValue(ByVal val As String)
         ' The ProductCode property setter repeats this wrap, so the two must stay identical.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.ProductCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
     End Sub
 
     ''' <summary>
@@ -376,8 +369,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetDepartmentCodeFieldValue(ByVal val As String)
         ' The DepartmentCode property setter repeats this wrap, so the two must stay identical.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.DepartmentCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.DepartmentCodeColumn)
     End Sub
 
     ''' <summary>
@@ -412,8 +404,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetLocationCodeFieldValue(ByVal val As String)
         ' The LocationCode property setter repeats this wrap, so the two must stay identical.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.LocationCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.LocationCodeColumn)
     End Sub
 
     ''' <summary>
@@ -461,8 +452,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetRequestDateFieldValue(ByVal val As DateTime)
         ' The DateTime overload wraps the value directly, so no text interpretation is involved.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.RequestDateColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.RequestDateColumn)
     End Sub
 
     ''' <summary>
@@ -497,8 +487,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetRequestByFieldValue(ByVal val As String)
         ' The RequestBy property setter repeats this wrap, so the two must stay identical.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.RequestByColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.RequestByColumn)
     End Sub
 
     ''' <summary>
@@ -535,8 +524,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetPriorityFieldValue(ByVal val As String)
         ' The Priority property setter repeats this wrap, so the two must stay identical.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.PriorityColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.PriorityColumn)
     End Sub
 
     ''' <summary>
@@ -571,8 +559,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetRequestDetailFieldValue(ByVal val As String)
         ' The RequestDetail property setter repeats this wrap, so the two must stay identical.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.RequestDetailColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.RequestDetailColumn)
     End Sub
 
     ''' <summary>
@@ -608,8 +595,7 @@ Public Class BaseMaintenanceMandatoryRequestRecord
     ''' <param name="val">New value for the field</param>
     Public Sub SetStatusFieldValue(ByVal val As String)
         ' The Status property setter repeats this wrap, so the two must stay identical.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(colValue, TableUtils.StatusColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.StatusColumn)
     End Sub
 
 #End Region
