@@ -105,8 +105,7 @@ Namespace Business
 		Public Sub SetCARNoFieldValue(ByVal val As String)
 			' The text is wrapped exactly as given. No trimming, length or format check happens
 			' here for CARNo.
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.CARNoColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.CARNoColumn)
 		End Sub
 		
 		''' <summary>
@@ -161,8 +160,7 @@ Namespace Business
 			' the CategoryID property return. No range or fraction check happens here, so a Double
 			' such as 2.5 reaches the base class unchanged. What reading it back yields depends on
 			' ToInt32.
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.CategoryIDColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 		End Sub
 		
 		''' <summary>
@@ -173,8 +171,7 @@ Namespace Business
 		Public Sub SetCategoryIDFieldValue(ByVal val As Decimal)
 			' Like the Double overload, a Decimal such as 7.9 is wrapped as it is, with no
 			' rounding or range check here. It is read back only through ToInt32.
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.CategoryIDColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 		End Sub
 		
 		''' <summary>
@@ -186,8 +183,7 @@ Namespace Business
 			' A Long above Int32.MaxValue (2147483647), such as 3000000000, is passed on
 			' unchecked. The Int32 getters cannot represent it, so range limits have to be
 			' enforced by the caller.
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.CategoryIDColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 		End Sub
 		
 		''' <summary>
@@ -223,8 +219,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetTypeFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.TypeColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.TypeColumn)
 		End Sub
 		
 		''' <summary>
@@ -260,8 +255,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetActionTypeFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.ActionTypeColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.ActionTypeColumn)
 		End Sub
 		
 		''' <summary>
@@ -297,8 +291,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetSubjectOfCARFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.SubjectOfCARColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.SubjectOfCARColumn)
 		End Sub
 		
 		''' <summary>
@@ -334,8 +327,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetPriorityFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.PriorityColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.PriorityColumn)
 		End Sub
 		
 		''' <summary>
@@ -371,8 +363,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetDepartmentNoFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.DepartmentNoColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
 		End Sub
 		
 		''' <summary>
@@ -423,8 +414,7 @@ Namespace Business
 		Public Sub SetActivatingDateFieldValue(ByVal val As DateTime)
 			' A DateTime argument always carries a date, so this overload always writes one. Use
 			' the ColumnValue overload to write anything else.
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.ActivatingDateColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.ActivatingDateColumn)
 		End Sub
 		
 		''' <summary>
@@ -473,8 +463,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetResponseRequiredDateFieldValue(ByVal val As DateTime)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.ResponseRequiredDateColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.ResponseRequiredDateColumn)
 		End Sub
 		
 		''' <summary>
@@ -522,8 +511,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetResponseDateFieldValue(ByVal val As DateTime)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.ResponseDateColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.ResponseDateColumn)
 		End Sub
 		
 		''' <summary>
@@ -571,8 +559,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetClosingDateFieldValue(ByVal val As DateTime)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.ClosingDateColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.ClosingDateColumn)
 		End Sub
 		
 		''' <summary>
@@ -608,8 +595,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetPartNoFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.PartNoColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.PartNoColumn)
 		End Sub
 		
 		''' <summary>
@@ -645,8 +631,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetOriginatorFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.OriginatorColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.OriginatorColumn)
 		End Sub
 		
 		''' <summary>
@@ -682,8 +667,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetOriginatorsCompanyFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.OriginatorsCompanyColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.OriginatorsCompanyColumn)
 		End Sub
 		
 		''' <summary>
@@ -719,8 +703,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetAssignedToFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.AssignedToColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.AssignedToColumn)
 		End Sub
 		
 		''' <summary>
@@ -756,8 +739,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetConcernDetailsFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.ConcernDetailsColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.ConcernDetailsColumn)
 		End Sub
 		
 		''' <summary>
@@ -793,8 +775,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetInspectionReportNoFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.InspectionReportNoColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.InspectionReportNoColumn)
 		End Sub
 		
 		''' <summary>
@@ -830,8 +811,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetRecipientNameFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.RecipientNameColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.RecipientNameColumn)
 		End Sub
 		
 		''' <summary>
@@ -867,8 +847,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetRootCauseFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.RootCauseColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.RootCauseColumn)
 		End Sub
 		
 		''' <summary>
@@ -904,8 +883,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetCorrectiveActionFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.CorrectiveActionColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.CorrectiveActionColumn)
 		End Sub
 		
 		''' <summary>
@@ -941,8 +919,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetReviewFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.ReviewColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.ReviewColumn)
 		End Sub
 		
 		''' <summary>
@@ -978,8 +955,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetResponsibleManagerFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.ResponsibleManagerColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.ResponsibleManagerColumn)
 		End Sub
 		
 		''' <summary>
@@ -1015,8 +991,7 @@ Namespace Business
 		''' <remarks>This method will not immediately update the underlying data store, this record must be added to 
 		''' a database transaction to achieve a permanent result.</remarks>
 		Public Sub SetStatusFieldValue(ByVal val As String)
-			Dim valCol As ColumnValue = New ColumnValue(val)
-			MyBase.SetValue(valCol, TableUtils.StatusColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.StatusColumn)
 		End Sub
 		
 		''' <summary>

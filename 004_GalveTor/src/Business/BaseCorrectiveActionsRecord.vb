@@ -70,8 +70,7 @@ Public Class BaseCorrectiveActionsRecord
     ''' pair of setter overloads.
     ''' </summary>
     Public Sub SetCARNoFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.CARNoColumn)
+        SetValue(New ColumnValue(val), TableUtils.CARNoColumn)
     End Sub
 
 #End Region ' CARNo
@@ -91,8 +90,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetTypeFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.TypeColumn)
+        SetValue(New ColumnValue(val), TableUtils.TypeColumn)
     End Sub
 
 #End Region ' Type
@@ -112,8 +110,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetCategoryFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.CategoryColumn)
+        SetValue(New ColumnValue(val), TableUtils.CategoryColumn)
     End Sub
 
 #End Region ' Category
@@ -133,8 +130,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetSubjectOfCARFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.SubjectOfCARColumn)
+        SetValue(New ColumnValue(val), TableUtils.SubjectOfCARColumn)
     End Sub
 
 #End Region ' SubjectOfCAR
@@ -154,8 +150,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetPriorityFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.PriorityColumn)
+        SetValue(New ColumnValue(val), TableUtils.PriorityColumn)
     End Sub
 
 #End Region ' Priority
@@ -175,8 +170,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetDepartmentNoFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.DepartmentNoColumn)
+        SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
     End Sub
 
 #End Region ' DepartmentNo
@@ -216,8 +210,7 @@ Public Class BaseCorrectiveActionsRecord
     ''' The DateTime overload wraps the value directly, so no text is parsed on this path.
     ''' </summary>
     Public Sub SetActivatingDateFieldValue(ByVal val As DateTime)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.ActivatingDateColumn)
+        SetValue(New ColumnValue(val), TableUtils.ActivatingDateColumn)
     End Sub
 
 #End Region ' ActivatingDate
@@ -248,8 +241,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetResponseRequiredDateFieldValue(ByVal val As DateTime)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.ResponseRequiredDateColumn)
+        SetValue(New ColumnValue(val), TableUtils.ResponseRequiredDateColumn)
     End Sub
 
 #End Region ' ResponseRequiredDate
@@ -279,8 +271,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetResponseDateFieldValue(ByVal val As DateTime)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.ResponseDateColumn)
+        SetValue(New ColumnValue(val), TableUtils.ResponseDateColumn)
     End Sub
 
 #End Region ' ResponseDate
@@ -310,8 +301,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetClosingDateFieldValue(ByVal val As DateTime)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.ClosingDateColumn)
+        SetValue(New ColumnValue(val), TableUtils.ClosingDateColumn)
     End Sub
 
 #End Region ' ClosingDate
@@ -331,8 +321,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetOriginatorFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.OriginatorColumn)
+        SetValue(New ColumnValue(val), TableUtils.OriginatorColumn)
     End Sub
 
 #End Region ' Originator
@@ -352,8 +341,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetPartNoFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.PartNoColumn)
+        SetValue(New ColumnValue(val), TableUtils.PartNoColumn)
     End Sub
 
 #End Region ' PartNo
@@ -373,8 +361,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetAssignedToFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.AssignedToColumn)
+        SetValue(New ColumnValue(val), TableUtils.AssignedToColumn)
     End Sub
 
 #End Region ' AssignedTo
@@ -394,8 +381,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetOriginatorsCompanyFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.OriginatorsCompanyColumn)
+        SetValue(New ColumnValue(val), TableUtils.OriginatorsCompanyColumn)
     End Sub
 
 #End Region ' OriginatorsCompany
@@ -415,8 +401,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetInspectionReportNoFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.InspectionReportNoColumn)
+        SetValue(New ColumnValue(val), TableUtils.InspectionReportNoColumn)
     End Sub
 
 #End Region ' InspectionReportNo
@@ -436,8 +421,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetRecipientNameFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.RecipientNameColumn)
+        SetValue(New ColumnValue(val), TableUtils.RecipientNameColumn)
     End Sub
 
 #End Region ' RecipientName
@@ -457,8 +441,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetResponsibleManagerFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.ResponsibleManagerColumn)
+        SetValue(New ColumnValue(val), TableUtils.ResponsibleManagerColumn)
     End Sub
 
 #End Region ' ResponsibleManager
@@ -478,8 +461,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetStatusFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.StatusColumn)
+        SetValue(New ColumnValue(val), TableUtils.StatusColumn)
     End Sub
 
 #End Region ' Status
@@ -499,8 +481,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetDepartmentNameFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.DepartmentNameColumn)
+        SetValue(New ColumnValue(val), TableUtils.DepartmentNameColumn)
     End Sub
 
 #End Region ' DepartmentName
@@ -520,8 +501,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetConcernDetailsFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.ConcernDetailsColumn)
+        SetValue(New ColumnValue(val), TableUtils.ConcernDetailsColumn)
     End Sub
 
 #End Region ' ConcernDetails
@@ -541,8 +521,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetRootCauseFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.RootCauseColumn)
+        SetValue(New ColumnValue(val), TableUtils.RootCauseColumn)
     End Sub
 
 #End Region ' RootCause
@@ -562,8 +541,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetCorrectiveActionFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.CorrectiveActionColumn)
+        SetValue(New ColumnValue(val), TableUtils.CorrectiveActionColumn)
     End Sub
 
 #End Region ' CorrectiveAction
@@ -583,8 +561,7 @@ Public Class BaseCorrectiveActionsRecord
     End Sub
 
     Public Sub SetReviewFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        SetValue(colValue, TableUtils.ReviewColumn)
+        SetValue(New ColumnValue(val), TableUtils.ReviewColumn)
     End Sub
 
 #End Region ' Review

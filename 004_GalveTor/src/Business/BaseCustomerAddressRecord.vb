@@ -69,8 +69,7 @@ Public Class BaseCustomerAddressRecord
 	
 		' A plain string is first wrapped in a new ColumnValue, so both setter overloads end in
 		' the same SetValue call on the same column.
-		Dim colValue As New ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.CustomerCodeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
 	End Sub
 	
 	
@@ -89,8 +88,7 @@ Public Class BaseCustomerAddressRecord
 
 	Public Sub SetAddressTitleFieldValue(ByVal val As String)
 	
-		Dim colValue As New ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.AddressTitleColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.AddressTitleColumn)
 	End Sub
 	
 	
@@ -109,8 +107,7 @@ Public Class BaseCustomerAddressRecord
 
 	Public Sub SetStreetFieldValue(ByVal val As String)
 	
-		Dim colValue As New ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.StreetColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.StreetColumn)
 	End Sub
 	
 	
@@ -129,8 +126,7 @@ Public Class BaseCustomerAddressRecord
 
 	Public Sub SetStreet2FieldValue(ByVal val As String)
 	
-		Dim colValue As New ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.Street2Column)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.Street2Column)
 	End Sub
 	
 	
@@ -149,8 +145,7 @@ Public Class BaseCustomerAddressRecord
 
 	Public Sub SetStateFieldValue(ByVal val As String)
 	
-		Dim colValue As New ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.StateColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.StateColumn)
 	End Sub
 	
 	
@@ -169,8 +164,7 @@ Public Class BaseCustomerAddressRecord
 
 	Public Sub SetCityFieldValue(ByVal val As String)
 	
-		Dim colValue As New ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.CityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.CityColumn)
 	End Sub
 	
 	
@@ -189,8 +183,7 @@ Public Class BaseCustomerAddressRecord
 
 	Public Sub SetTelephoneFieldValue(ByVal val As String)
 	
-		Dim colValue As New ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.TelephoneColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.TelephoneColumn)
 	End Sub
 	
 	
@@ -209,8 +202,7 @@ Public Class BaseCustomerAddressRecord
 
 	Public Sub SetTelephone2FieldValue(ByVal val As String)
 	
-		Dim colValue As New ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.Telephone2Column)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.Telephone2Column)
 	End Sub
 	
 	
@@ -229,8 +221,7 @@ Public Class BaseCustomerAddressRecord
 
 	Public Sub SetFaxFieldValue(ByVal val As String)
 	
-		Dim colValue As New ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.FaxColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.FaxColumn)
 	End Sub
 	
 	
@@ -249,8 +240,7 @@ Public Class BaseCustomerAddressRecord
 
 	Public Sub SetZipCodeFieldValue(ByVal val As String)
 	
-		Dim colValue As New ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.ZipCodeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ZipCodeColumn)
 	End Sub
 	
 	
@@ -269,8 +259,7 @@ Public Class BaseCustomerAddressRecord
 
 	Public Sub SetCountryFieldValue(ByVal val As String)
 	
-		Dim colValue As New ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.CountryColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.CountryColumn)
 	End Sub
 	
 #End Region
@@ -287,8 +276,7 @@ Public Class BaseCustomerAddressRecord
 			Return MyBase.GetValue(TableUtils.CustomerCodeColumn).ToString()
 		End Get
 		Set( ByVal val As String)
-			Dim colValue As New ColumnValue(val)
-			MyBase.SetValue(colValue, TableUtils.CustomerCodeColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
 
 		End Set
 	End Property
@@ -298,8 +286,7 @@ Public Class BaseCustomerAddressRecord
 			Return MyBase.GetValue(TableUtils.AddressTitleColumn).ToString()
 		End Get
 		Set( ByVal val As String)
-			Dim colValue As New ColumnValue(val)
-			MyBase.SetValue(colValue, TableUtils.AddressTitleColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.AddressTitleColumn)
 
 		End Set
 	End Property
@@ -309,8 +296,7 @@ Public Class BaseCustomerAddressRecord
 			Return MyBase.GetValue(TableUtils.StreetColumn).ToString()
 		End Get
 		Set( ByVal val As String)
-			Dim colValue As New ColumnValue(val)
-			MyBase.SetValue(colValue, TableUtils.StreetColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.StreetColumn)
 
 		End Set
 	End Property
@@ -320,8 +306,7 @@ Public Class BaseCustomerAddressRecord
 			Return MyBase.GetValue(TableUtils.Street2Column).ToString()
 		End Get
 		Set( ByVal val As String)
-			Dim colValue As New ColumnValue(val)
-			MyBase.SetValue(colValue, TableUtils.Street2Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Street2Column)
 
 		End Set
 	End Property
@@ -331,8 +316,7 @@ Public Class BaseCustomerAddressRecord
 			Return MyBase.GetValue(TableUtils.StateColumn).ToString()
 		End Get
 		Set( ByVal val As String)
-			Dim colValue As New ColumnValue(val)
-			MyBase.SetValue(colValue, TableUtils.StateColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.StateColumn)
 
 		End Set
 	End Property
@@ -342,8 +326,7 @@ Public Class BaseCustomerAddressRecord
 			Return MyBase.GetValue(TableUtils.CityColumn).ToString()
 		End Get
 		Set( ByVal val As String)
-			Dim colValue As New ColumnValue(val)
-			MyBase.SetValue(colValue, TableUtils.CityColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.CityColumn)
 
 		End Set
 	End Property
@@ -353,8 +336,7 @@ Public Class BaseCustomerAddressRecord
 			Return MyBase.GetValue(TableUtils.TelephoneColumn).ToString()
 		End Get
 		Set( ByVal val As String)
-			Dim colValue As New ColumnValue(val)
-			MyBase.SetValue(colValue, TableUtils.TelephoneColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.TelephoneColumn)
 
 		End Set
 	End Property
@@ -364,8 +346,7 @@ Public Class BaseCustomerAddressRecord
 			Return MyBase.GetValue(TableUtils.Telephone2Column).ToString()
 		End Get
 		Set( ByVal val As String)
-			Dim colValue As New ColumnValue(val)
-			MyBase.SetValue(colValue, TableUtils.Telephone2Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Telephone2Column)
 
 		End Set
 	End Property
@@ -375,8 +356,7 @@ Public Class BaseCustomerAddressRecord
 			Return MyBase.GetValue(TableUtils.FaxColumn).ToString()
 		End Get
 		Set( ByVal val As String)
-			Dim colValue As New ColumnValue(val)
-			MyBase.SetValue(colValue, TableUtils.FaxColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.FaxColumn)
 
 		End Set
 	End Property
@@ -386,8 +366,7 @@ Public Class BaseCustomerAddressRecord
 			Return MyBase.GetValue(TableUtils.ZipCodeColumn).ToString()
 		End Get
 		Set( ByVal val As String)
-			Dim colValue As New ColumnValue(val)
-			MyBase.SetValue(colValue, TableUtils.ZipCodeColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.ZipCodeColumn)
 
 		End Set
 	End Property
@@ -397,8 +376,7 @@ Public Class BaseCustomerAddressRecord
 			Return MyBase.GetValue(TableUtils.CountryColumn).ToString()
 		End Get
 		Set( ByVal val As String)
-			Dim colValue As New ColumnValue(val)
-			MyBase.SetValue(colValue, TableUtils.CountryColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.CountryColumn)
 
 		End Set
 	End Property

@@ -73,10 +73,9 @@ Public Class BaseCustomerContactRecord
         ' A Nothing or empty string is still wrapped in a ColumnValue rather than being rejected
         ' here. What that stores in the field is decided by the ColumnValue constructor and
         ' SetValue.
-        Dim colValue As ColumnValue = New ColumnValue(val)	
         ' The value comes first and the column second in SetValue, the same order the ColumnValue
         ' overload uses.
-        Me.SetValue(colValue, TableUtils.CustomerCodeColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
 
     End Sub
 
@@ -120,8 +119,7 @@ Public Class BaseCustomerContactRecord
     ' <param name="val">Specify the value of type String to set to</param>
     Public Sub SetContactNameFieldValue(ByVal val As String)
 
-        Dim colValue As ColumnValue = New ColumnValue(val)	
-        Me.SetValue(colValue, TableUtils.ContactNameColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.ContactNameColumn)
 
     End Sub
 
@@ -162,8 +160,7 @@ Public Class BaseCustomerContactRecord
     ' <param name="val">Specify the value of type String to set to</param>
     Public Sub SetPositionFieldValue(ByVal val As String)
 
-        Dim colValue As ColumnValue = New ColumnValue(val)	
-        Me.SetValue(colValue, TableUtils.PositionColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.PositionColumn)
 
     End Sub
 
@@ -204,8 +201,7 @@ Public Class BaseCustomerContactRecord
     ' <param name="val">Specify the value of type String to set to</param>
     Public Sub SetDepartmentFieldValue(ByVal val As String)
 
-        Dim colValue As ColumnValue = New ColumnValue(val)	
-        Me.SetValue(colValue, TableUtils.DepartmentColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.DepartmentColumn)
 
     End Sub
 
@@ -246,8 +242,7 @@ Public Class BaseCustomerContactRecord
     ' <param name="val">Specify the value of type String to set to</param>
     Public Sub SetTelephoneFieldValue(ByVal val As String)
 
-        Dim colValue As ColumnValue = New ColumnValue(val)	
-        Me.SetValue(colValue, TableUtils.TelephoneColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.TelephoneColumn)
 
     End Sub
 
@@ -288,8 +283,7 @@ Public Class BaseCustomerContactRecord
     ' <param name="val">Specify the value of type String to set to</param>
     Public Sub SetFaxFieldValue(ByVal val As String)
 
-        Dim colValue As ColumnValue = New ColumnValue(val)	
-        Me.SetValue(colValue, TableUtils.FaxColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.FaxColumn)
 
     End Sub
 
@@ -330,8 +324,7 @@ Public Class BaseCustomerContactRecord
     ' <param name="val">Specify the value of type String to set to</param>
     Public Sub SetEmailFieldValue(ByVal val As String)
 
-        Dim colValue As ColumnValue = New ColumnValue(val)	
-        Me.SetValue(colValue, TableUtils.EmailColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.EmailColumn)
 
     End Sub
 
@@ -372,8 +365,7 @@ Public Class BaseCustomerContactRecord
     ' <param name="val">Specify the value of type String to set to</param>
     Public Sub SetNotesFieldValue(ByVal val As String)
 
-        Dim colValue As ColumnValue = New ColumnValue(val)	
-        Me.SetValue(colValue, TableUtils.NotesColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.NotesColumn)
 
     End Sub
 
@@ -396,8 +388,7 @@ Public Class BaseCustomerContactRecord
         Set(ByVal val As String)
             ' A new ColumnValue is made on every assignment, so setting the property never reuses
             ' an earlier ColumnValue object.
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.CustomerCodeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
         End Set
     End Property
 	
@@ -409,8 +400,7 @@ Public Class BaseCustomerContactRecord
             Return Me.GetValue(TableUtils.ContactNameColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.ContactNameColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.ContactNameColumn)
         End Set
     End Property
 	
@@ -422,8 +412,7 @@ Public Class BaseCustomerContactRecord
             Return Me.GetValue(TableUtils.PositionColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.PositionColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.PositionColumn)
         End Set
     End Property
 	
@@ -435,8 +424,7 @@ Public Class BaseCustomerContactRecord
             Return Me.GetValue(TableUtils.DepartmentColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.DepartmentColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.DepartmentColumn)
         End Set
     End Property
 	
@@ -448,8 +436,7 @@ Public Class BaseCustomerContactRecord
             Return Me.GetValue(TableUtils.TelephoneColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.TelephoneColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.TelephoneColumn)
         End Set
     End Property
 	
@@ -461,8 +448,7 @@ Public Class BaseCustomerContactRecord
             Return Me.GetValue(TableUtils.FaxColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.FaxColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.FaxColumn)
         End Set
     End Property
 	
@@ -474,8 +460,7 @@ Public Class BaseCustomerContactRecord
             Return Me.GetValue(TableUtils.EmailColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.EmailColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.EmailColumn)
         End Set
     End Property
 	
@@ -489,8 +474,7 @@ Public Class BaseCustomerContactRecord
             Return Me.GetValue(TableUtils.NotesColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.NotesColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.NotesColumn)
         End Set
     End Property
 	

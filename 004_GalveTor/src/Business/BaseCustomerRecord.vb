@@ -105,10 +105,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CustomerCode"></seealso>
 	Public Sub SetCustomerCodeFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' For a text column the string is wrapped directly in a ColumnValue, so no parsing takes
 		' place. Nothing is also passed straight to the ColumnValue constructor.
-		Me.SetValue(c, TableUtils.CustomerCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
 	End Sub
 	
 	''' <summary>
@@ -157,10 +156,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CustomerTitle"></seealso>
 	Public Sub SetCustomerTitleFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The title is wrapped as text without any trimming or length check. Any limit on the
 		' column is applied outside this class.
-		Me.SetValue(c, TableUtils.CustomerTitleColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CustomerTitleColumn)
 	End Sub
 	
 	''' <summary>
@@ -227,11 +225,10 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CategoryID"></seealso>
 	Public Sub SetCategoryIDFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The Double is wrapped exactly as given. A fraction such as 3.7 is neither rounded nor
 		' truncated here. The field is later read back as Integer through ToInt32, so the
 		' conversion happens at read time and not in this setter.
-		Me.SetValue(c, TableUtils.CategoryIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -243,10 +240,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CategoryID"></seealso>
 	Public Sub SetCategoryIDFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The Decimal goes into the ColumnValue unchanged. Nothing here narrows it to the Integer
 		' that GetCategoryIDFieldValue returns.
-		Me.SetValue(c, TableUtils.CategoryIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -258,11 +254,10 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CategoryID"></seealso>
 	Public Sub SetCategoryIDFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' A Long can exceed Integer range, which is -2,147,483,648 to 2,147,483,647. This overload
 		' stores it without a range check. The CategoryID property setter only accepts Integer, so
 		' it can never pass such a value.
-		Me.SetValue(c, TableUtils.CategoryIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -312,10 +307,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.SalesRepresantative"></seealso>
 	Public Sub SetSalesRepresantativeFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The string is wrapped and stored as text. Nothing here checks that it matches an
 		' existing representative.
-		Me.SetValue(c, TableUtils.SalesRepresantativeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.SalesRepresantativeColumn)
 	End Sub
 	
 	''' <summary>
@@ -363,9 +357,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.SupportRepresantative"></seealso>
 	Public Sub SetSupportRepresantativeFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The text is stored as given, in the same way as SalesRepresantative.
-		Me.SetValue(c, TableUtils.SupportRepresantativeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.SupportRepresantativeColumn)
 	End Sub
 	
 	''' <summary>
@@ -413,10 +406,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CustomerType"></seealso>
 	Public Sub SetCustomerTypeFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' Any string is accepted and wrapped as given, since this class has no list of valid
 		' types.
-		Me.SetValue(c, TableUtils.CustomerTypeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CustomerTypeColumn)
 	End Sub
 	
 	''' <summary>
@@ -464,10 +456,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.WebPassword"></seealso>
 	Public Sub SetWebPasswordFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The string is wrapped and stored as given. This class applies no transformation on the
 		' way in or out.
-		Me.SetValue(c, TableUtils.WebPasswordColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.WebPasswordColumn)
 	End Sub
 	
 	''' <summary>
@@ -514,9 +505,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.Explanations"></seealso>
 	Public Sub SetExplanationsFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' Explanations are stored as given, with no length check in this class.
-		Me.SetValue(c, TableUtils.ExplanationsColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ExplanationsColumn)
 	End Sub
 	
 	''' <summary>
@@ -583,8 +573,7 @@ Public Class BaseCustomerRecord
 	Public Sub SetCustomerSinceFieldValue(ByVal val As System.DateTime)
 		' System.DateTime here is the same type as the Date returned by
 		' GetCustomerSinceFieldValue, so a value read there can be passed back here unchanged.
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.CustomerSinceColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CustomerSinceColumn)
 	End Sub
 	
 	''' <summary>
@@ -632,10 +621,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.Currency"></seealso>
 	Public Sub SetCurrencyFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The currency string is wrapped as given. Amount fields such as CreditLimit are stored
 		' separately and are not converted when this changes.
-		Me.SetValue(c, TableUtils.CurrencyColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CurrencyColumn)
 	End Sub
 	
 	''' <summary>
@@ -698,10 +686,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.Picture"></seealso>
 	Public Sub SetPictureFieldValue(ByVal val As Byte())
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The byte array is wrapped in a ColumnValue as given. An empty array is not turned into
 		' Nothing here.
-		Me.SetValue(c, TableUtils.PictureColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.PictureColumn)
 	End Sub
 	
 	''' <summary>
@@ -749,9 +736,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.ABN"></seealso>
 	Public Sub SetABNFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The ABN is wrapped as text without any format or checksum check in this class.
-		Me.SetValue(c, TableUtils.ABNColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ABNColumn)
 	End Sub
 	
 	''' <summary>
@@ -798,10 +784,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.ABNBranch"></seealso>
 	Public Sub SetABNBranchFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' ABNBranch is stored as text, separately from ABN. Changing one leaves the other as it
 		' was.
-		Me.SetValue(c, TableUtils.ABNBranchColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ABNBranchColumn)
 	End Sub
 	
 	''' <summary>
@@ -863,10 +848,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.GLIncomeAccountID"></seealso>
 	Public Sub SetGLIncomeAccountIDFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The Double is wrapped unchanged, and any fraction stays in the stored value until it is
 		' read as Integer.
-		Me.SetValue(c, TableUtils.GLIncomeAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLIncomeAccountIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -878,8 +862,7 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.GLIncomeAccountID"></seealso>
 	Public Sub SetGLIncomeAccountIDFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.GLIncomeAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLIncomeAccountIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -891,10 +874,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.GLIncomeAccountID"></seealso>
 	Public Sub SetGLIncomeAccountIDFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' A Long is stored without a range check. The GLIncomeAccountID property only accepts
 		' Integer.
-		Me.SetValue(c, TableUtils.GLIncomeAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLIncomeAccountIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -957,10 +939,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.TermsID"></seealso>
 	Public Sub SetTermsIDFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The Double is wrapped exactly as passed. Conversion to Integer happens only when the
 		' field is read.
-		Me.SetValue(c, TableUtils.TermsIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.TermsIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -972,8 +953,7 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.TermsID"></seealso>
 	Public Sub SetTermsIDFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.TermsIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.TermsIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -985,9 +965,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.TermsID"></seealso>
 	Public Sub SetTermsIDFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The Long goes in as given. Values outside Integer range are not rejected here.
-		Me.SetValue(c, TableUtils.TermsIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.TermsIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -1049,9 +1028,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.BankAccountID"></seealso>
 	Public Sub SetBankAccountIDFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The Double is stored unchanged, without rounding.
-		Me.SetValue(c, TableUtils.BankAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.BankAccountIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -1063,8 +1041,7 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.BankAccountID"></seealso>
 	Public Sub SetBankAccountIDFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.BankAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.BankAccountIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -1076,9 +1053,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.BankAccountID"></seealso>
 	Public Sub SetBankAccountIDFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The Long is stored without narrowing to Integer.
-		Me.SetValue(c, TableUtils.BankAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.BankAccountIDColumn)
 	End Sub
 	
 	''' <summary>
@@ -1125,10 +1101,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.TaxCode"></seealso>
 	Public Sub SetTaxCodeFieldValue(ByVal val As String)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' TaxCode is stored as text. Whether it is applied depends on UseCustomerTaxCode, a
 		' separate field that this setter does not change.
-		Me.SetValue(c, TableUtils.TaxCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.TaxCodeColumn)
 	End Sub
 	
 	''' <summary>
@@ -1191,10 +1166,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.UseCustomerTaxCode"></seealso>
 	Public Sub SetUseCustomerTaxCodeFieldValue(ByVal val As Boolean)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' A real Boolean is wrapped directly, so no text parsing takes place, unlike the String
 		' overload above.
-		Me.SetValue(c, TableUtils.UseCustomerTaxCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.UseCustomerTaxCodeColumn)
 	End Sub
 	
 	''' <summary>
@@ -1256,9 +1230,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CreditLimit"></seealso>
 	Public Sub SetCreditLimitFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The Double is stored as given. Negative limits are not rejected in this class.
-		Me.SetValue(c, TableUtils.CreditLimitColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CreditLimitColumn)
 	End Sub
 	
 	''' <summary>
@@ -1270,10 +1243,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CreditLimit"></seealso>
 	Public Sub SetCreditLimitFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The Decimal keeps its exact digits when it is wrapped, but every reader of CreditLimit
 		' in this class converts to Double. Exactness is lost on the way out, not on the way in.
-		Me.SetValue(c, TableUtils.CreditLimitColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CreditLimitColumn)
 	End Sub
 	
 	''' <summary>
@@ -1285,8 +1257,7 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CreditLimit"></seealso>
 	Public Sub SetCreditLimitFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.CreditLimitColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CreditLimitColumn)
 	End Sub
 	
 	''' <summary>
@@ -1345,9 +1316,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CurrentBalance"></seealso>
 	Public Sub SetCurrentBalanceFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The balance is stored as given. This class does not recompute it from sales or payments.
-		Me.SetValue(c, TableUtils.CurrentBalanceColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CurrentBalanceColumn)
 	End Sub
 	
 	''' <summary>
@@ -1359,8 +1329,7 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CurrentBalance"></seealso>
 	Public Sub SetCurrentBalanceFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.CurrentBalanceColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CurrentBalanceColumn)
 	End Sub
 	
 	''' <summary>
@@ -1372,9 +1341,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.CurrentBalance"></seealso>
 	Public Sub SetCurrentBalanceFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The Long is wrapped and is read back as Double.
-		Me.SetValue(c, TableUtils.CurrentBalanceColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CurrentBalanceColumn)
 	End Sub
 	
 	''' <summary>
@@ -1435,9 +1403,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.TotalDeposits"></seealso>
 	Public Sub SetTotalDepositsFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The value is stored as given, and nothing here updates CurrentBalance to match.
-		Me.SetValue(c, TableUtils.TotalDepositsColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.TotalDepositsColumn)
 	End Sub
 	
 	''' <summary>
@@ -1449,8 +1416,7 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.TotalDeposits"></seealso>
 	Public Sub SetTotalDepositsFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.TotalDepositsColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.TotalDepositsColumn)
 	End Sub
 	
 	''' <summary>
@@ -1462,8 +1428,7 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.TotalDeposits"></seealso>
 	Public Sub SetTotalDepositsFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.TotalDepositsColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.TotalDepositsColumn)
 	End Sub
 	
 	''' <summary>
@@ -1523,9 +1488,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.LastSaleDate"></seealso>
 	Public Sub SetLastSaleDateFieldValue(ByVal val As System.DateTime)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The date is stored as given. This class never sets it when a sale is recorded.
-		Me.SetValue(c, TableUtils.LastSaleDateColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.LastSaleDateColumn)
 	End Sub
 	
 	''' <summary>
@@ -1584,9 +1548,8 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.LastPaymentDate"></seealso>
 	Public Sub SetLastPaymentDateFieldValue(ByVal val As System.DateTime)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The date is stored as passed, and nothing here compares it with LastSaleDate.
-		Me.SetValue(c, TableUtils.LastPaymentDateColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.LastPaymentDateColumn)
 	End Sub
 	
 	''' <summary>
@@ -1647,10 +1610,9 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.HighestInvoiceAmount"></seealso>
 	Public Sub SetHighestInvoiceAmountFieldValue(ByVal val As Double)
-		Dim c As ColumnValue = New ColumnValue(val)
 		' The Double is stored as given. This setter does not check that it is higher than the
 		' stored amount.
-		Me.SetValue(c, TableUtils.HighestInvoiceAmountColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.HighestInvoiceAmountColumn)
 	End Sub
 	
 	''' <summary>
@@ -1662,8 +1624,7 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.HighestInvoiceAmount"></seealso>
 	Public Sub SetHighestInvoiceAmountFieldValue(ByVal val As Decimal)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.HighestInvoiceAmountColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.HighestInvoiceAmountColumn)
 	End Sub
 	
 	''' <summary>
@@ -1675,8 +1636,7 @@ Public Class BaseCustomerRecord
 	''' <seealso cref="ColumnValue"></seealso>
 	''' <seealso cref="CustomerTable.HighestInvoiceAmount"></seealso>
 	Public Sub SetHighestInvoiceAmountFieldValue(ByVal val As Long)
-		Dim c As ColumnValue = New ColumnValue(val)
-		Me.SetValue(c, TableUtils.HighestInvoiceAmountColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.HighestInvoiceAmountColumn)
 	End Sub
 	
 #End Region

@@ -55,8 +55,7 @@ Namespace Business
         End Sub
         
         Public Sub SetCustomerCodeFieldValue(ByVal val As String)
-            Dim colValue as ColumnValue = New ColumnValue(val)
-            MyBase.SetValue(colValue,TableUtils.CustomerCodeColumn)
+            MyBase.SetValue(New ColumnValue(val),TableUtils.CustomerCodeColumn)
         End Sub
 
         Public Function GetTaskIDValue() As ColumnValue
@@ -84,8 +83,7 @@ Namespace Business
         End Sub
         
         Public Sub SetTaskDescriptionFieldValue(ByVal val As String)
-            Dim colValue as ColumnValue = New ColumnValue(val)
-            MyBase.SetValue(colValue,TableUtils.TaskDescriptionColumn)
+            MyBase.SetValue(New ColumnValue(val),TableUtils.TaskDescriptionColumn)
         End Sub
 
         Public Function GetTaskDateValue() As ColumnValue
@@ -113,8 +111,7 @@ Namespace Business
         ''' fields have two.
         ''' </summary>
         Public Sub SetTaskDateFieldValue(ByVal val As DateTime)
-            Dim colValue as ColumnValue = New ColumnValue(val)
-            MyBase.SetValue(colValue,TableUtils.TaskDateColumn)
+            MyBase.SetValue(New ColumnValue(val),TableUtils.TaskDateColumn)
         End Sub
 
         Public Function GetCustomerContactValue() As ColumnValue
@@ -130,8 +127,7 @@ Namespace Business
         End Sub
         
         Public Sub SetCustomerContactFieldValue(ByVal val As String)
-            Dim colValue as ColumnValue = New ColumnValue(val)
-            MyBase.SetValue(colValue,TableUtils.CustomerContactColumn)
+            MyBase.SetValue(New ColumnValue(val),TableUtils.CustomerContactColumn)
         End Sub
 
         Public Function GetSalesRepresentativeValue() As ColumnValue
@@ -147,8 +143,7 @@ Namespace Business
         End Sub
         
         Public Sub SetSalesRepresentativeFieldValue(ByVal val As String)
-            Dim colValue as ColumnValue = New ColumnValue(val)
-            MyBase.SetValue(colValue,TableUtils.SalesRepresentativeColumn)
+            MyBase.SetValue(New ColumnValue(val),TableUtils.SalesRepresentativeColumn)
         End Sub
 
         Public Function GetExplanationsValue() As ColumnValue
@@ -164,8 +159,7 @@ Namespace Business
         End Sub
         
         Public Sub SetExplanationsFieldValue(ByVal val As String)
-            Dim colValue as ColumnValue = New ColumnValue(val)
-            MyBase.SetValue(colValue,TableUtils.ExplanationsColumn)
+            MyBase.SetValue(New ColumnValue(val),TableUtils.ExplanationsColumn)
         End Sub
 
 #End Region
@@ -177,8 +171,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.CustomerCodeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue as ColumnValue = New ColumnValue(val)
-                MyBase.SetValue(colValue,TableUtils.CustomerCodeColumn)
+                MyBase.SetValue(New ColumnValue(val),TableUtils.CustomerCodeColumn)
             End Set
         End Property
 
@@ -197,8 +190,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.TaskDescriptionColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue as ColumnValue = New ColumnValue(val)
-                MyBase.SetValue(colValue,TableUtils.TaskDescriptionColumn)
+                MyBase.SetValue(New ColumnValue(val),TableUtils.TaskDescriptionColumn)
             End Set
         End Property
 
@@ -211,8 +203,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.TaskDateColumn).ToDateTime()
             End Get
             Set(ByVal val As DateTime)
-                Dim colValue as ColumnValue = New ColumnValue(val)
-                MyBase.SetValue(colValue,TableUtils.TaskDateColumn)
+                MyBase.SetValue(New ColumnValue(val),TableUtils.TaskDateColumn)
             End Set
         End Property
 
@@ -222,8 +213,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.CustomerContactColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue as ColumnValue = New ColumnValue(val)
-                MyBase.SetValue(colValue,TableUtils.CustomerContactColumn)
+                MyBase.SetValue(New ColumnValue(val),TableUtils.CustomerContactColumn)
             End Set
         End Property
 
@@ -232,8 +222,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.SalesRepresentativeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue as ColumnValue = New ColumnValue(val)
-                MyBase.SetValue(colValue,TableUtils.SalesRepresentativeColumn)
+                MyBase.SetValue(New ColumnValue(val),TableUtils.SalesRepresentativeColumn)
             End Set
         End Property
 
@@ -242,8 +231,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.ExplanationsColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue as ColumnValue = New ColumnValue(val)
-                MyBase.SetValue(colValue,TableUtils.ExplanationsColumn)
+                MyBase.SetValue(New ColumnValue(val),TableUtils.ExplanationsColumn)
             End Set
         End Property
 

@@ -53,8 +53,7 @@ Public Class BaseDistributionRecord
 	End Sub
 	
 	Public Sub SetDocumentNoFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.DocumentNoColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.DocumentNoColumn)
 	End Sub
 
 	
@@ -71,8 +70,7 @@ Public Class BaseDistributionRecord
 	End Sub
 	
 	Public Sub SetRevisionNoFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.RevisionNoColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.RevisionNoColumn)
 	End Sub
 
 	
@@ -89,8 +87,7 @@ Public Class BaseDistributionRecord
 	End Sub
 	
 	Public Sub SetRecipientFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.RecipientColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.RecipientColumn)
 	End Sub
 
 	
@@ -119,8 +116,7 @@ Public Class BaseDistributionRecord
 	''' The typed overload wraps the Date directly, so no text conversion takes place.
 	''' </summary>
 	Public Sub SetReadDateFieldValue(ByVal val As Date)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.ReadDateColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ReadDateColumn)
 	End Sub
 
 	
@@ -137,8 +133,7 @@ Public Class BaseDistributionRecord
 	End Sub
 	
 	Public Sub SetNoteFieldValue(ByVal val As String)
-		Dim colValue As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(colValue, TableUtils.NoteColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.NoteColumn)
 	End Sub
 
 
@@ -152,8 +147,7 @@ Public Class BaseDistributionRecord
             Return MyBase.GetValue(TableUtils.DocumentNoColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As New BaseClasses.Data.ColumnValue(val)
-            MyBase.SetValue(colValue, TableUtils.DocumentNoColumn)
+            MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.DocumentNoColumn)
         End Set
     End Property
 
@@ -163,8 +157,7 @@ Public Class BaseDistributionRecord
             Return MyBase.GetValue(TableUtils.RevisionNoColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As New BaseClasses.Data.ColumnValue(val)
-            MyBase.SetValue(colValue, TableUtils.RevisionNoColumn)
+            MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.RevisionNoColumn)
         End Set
     End Property
 
@@ -174,8 +167,7 @@ Public Class BaseDistributionRecord
             Return MyBase.GetValue(TableUtils.RecipientColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As New BaseClasses.Data.ColumnValue(val)
-            MyBase.SetValue(colValue, TableUtils.RecipientColumn)
+            MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.RecipientColumn)
         End Set
     End Property
 
@@ -189,8 +181,7 @@ Public Class BaseDistributionRecord
             Return MyBase.GetValue(TableUtils.ReadDateColumn).ToDateTime()
         End Get
         Set(ByVal val As Date)
-            Dim colValue As New BaseClasses.Data.ColumnValue(val)
-            MyBase.SetValue(colValue, TableUtils.ReadDateColumn)
+            MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ReadDateColumn)
         End Set
     End Property
 
@@ -200,8 +191,7 @@ Public Class BaseDistributionRecord
             Return MyBase.GetValue(TableUtils.NoteColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As New BaseClasses.Data.ColumnValue(val)
-            MyBase.SetValue(colValue, TableUtils.NoteColumn)
+            MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.NoteColumn)
         End Set
     End Property
 

@@ -80,8 +80,7 @@ Public Class BaseDocumentRecord
 	''' parsing.
 	''' </summary>
 	Public Overloads Sub SetDocumentNoFieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.DocumentNoColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.DocumentNoColumn)
 	End Sub
 
 	Public Function GetDocumentTitleValue() As ColumnValue
@@ -97,8 +96,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetDocumentTitleFieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.DocumentTitleColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.DocumentTitleColumn)
 	End Sub
 
 	Public Function GetCategoryIDValue() As ColumnValue
@@ -127,13 +125,11 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetCategoryIDFieldValue(ByVal val As Double)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.CategoryIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 
 	Public Overloads Sub SetCategoryIDFieldValue(ByVal val As Decimal)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.CategoryIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 
 	''' <summary>
@@ -142,8 +138,7 @@ Public Class BaseDocumentRecord
 	''' through the Long, Double or Decimal forms are still read back through ToInt32.
 	''' </summary>
 	Public Overloads Sub SetCategoryIDFieldValue(ByVal val As Long)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.CategoryIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
 	End Sub
 
 	Public Function GetDocumentTypeValue() As ColumnValue
@@ -159,8 +154,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetDocumentTypeFieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.DocumentTypeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.DocumentTypeColumn)
 	End Sub
 
 	Public Function GetProjectNumberValue() As ColumnValue
@@ -176,8 +170,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetProjectNumberFieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.ProjectNumberColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ProjectNumberColumn)
 	End Sub
 
 	Public Function GetCode1Value() As ColumnValue
@@ -193,8 +186,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetCode1FieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.Code1Column)
+		Me.SetValue(New ColumnValue(val), TableUtils.Code1Column)
 	End Sub
 
 	Public Function GetCode2Value() As ColumnValue
@@ -210,8 +202,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetCode2FieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.Code2Column)
+		Me.SetValue(New ColumnValue(val), TableUtils.Code2Column)
 	End Sub
 
 	Public Function GetReleaseDateValue() As ColumnValue
@@ -239,8 +230,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetReleaseDateFieldValue(ByVal val As DateTime)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.ReleaseDateColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ReleaseDateColumn)
 	End Sub
 
 	Public Function GetLastUpdateValue() As ColumnValue
@@ -267,8 +257,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetLastUpdateFieldValue(ByVal val As DateTime)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.LastUpdateColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.LastUpdateColumn)
 	End Sub
 
 	Public Function GetFrequencyValue() As ColumnValue
@@ -284,8 +273,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetFrequencyFieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.FrequencyColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.FrequencyColumn)
 	End Sub
 
 	Public Function GetRetainValue() As ColumnValue
@@ -301,8 +289,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetRetainFieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.RetainColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.RetainColumn)
 	End Sub
 
 	Public Function GetAuthorNameValue() As ColumnValue
@@ -318,8 +305,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetAuthorNameFieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.AuthorNameColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.AuthorNameColumn)
 	End Sub
 
 	Public Function GetDepartmentNoValue() As ColumnValue
@@ -335,8 +321,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetDepartmentNoFieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.DepartmentNoColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
 	End Sub
 
 	Public Function GetDocumentNoteValue() As ColumnValue
@@ -352,8 +337,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetDocumentNoteFieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.DocumentNoteColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.DocumentNoteColumn)
 	End Sub
 
 	''' <summary>
@@ -372,8 +356,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetSearchKeywordsFieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.SearchKeywordsColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.SearchKeywordsColumn)
 	End Sub
 
 	''' <summary>
@@ -393,8 +376,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetCopyLocationsFieldValue(ByVal val As String)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.CopyLocationsColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CopyLocationsColumn)
 	End Sub
 
 	''' <summary>
@@ -423,8 +405,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetDraftFieldValue(ByVal val As Boolean)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.DraftColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.DraftColumn)
 	End Sub
 
 	Public Function GetLinkValue() As ColumnValue
@@ -444,8 +425,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetLinkFieldValue(ByVal val As Boolean)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.LinkColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.LinkColumn)
 	End Sub
 
 	Public Function GetScannedValue() As ColumnValue
@@ -465,8 +445,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetScannedFieldValue(ByVal val As Boolean)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.ScannedColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ScannedColumn)
 	End Sub
 
 	Public Function GetReportValue() As ColumnValue
@@ -486,8 +465,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetReportFieldValue(ByVal val As Boolean)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.ReportColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ReportColumn)
 	End Sub
 
 	Public Function GetDiagramValue() As ColumnValue
@@ -507,8 +485,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetDiagramFieldValue(ByVal val As Boolean)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.DiagramColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.DiagramColumn)
 	End Sub
 
 	Public Function GetFolderValue() As ColumnValue
@@ -528,8 +505,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetFolderFieldValue(ByVal val As Boolean)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.FolderColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.FolderColumn)
 	End Sub
 
 	Public Function GetWebValue() As ColumnValue
@@ -549,8 +525,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetWebFieldValue(ByVal val As Boolean)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.WebColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.WebColumn)
 	End Sub
 
 	Public Function GetProjectValue() As ColumnValue
@@ -570,8 +545,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetProjectFieldValue(ByVal val As Boolean)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.ProjectColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ProjectColumn)
 	End Sub
 
 	Public Function GetExpiredValue() As ColumnValue
@@ -591,8 +565,7 @@ Public Class BaseDocumentRecord
 	End Sub
 
 	Public Overloads Sub SetExpiredFieldValue(ByVal val As Boolean)
-		Dim setTo As New ColumnValue(val)
-		Me.SetValue(setTo, TableUtils.ExpiredColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ExpiredColumn)
 	End Sub
 
 #End Region

@@ -46,8 +46,7 @@ Public Class BaseEmployeeEducationRecord
 
 
     Public Sub SetEmployeeNoFieldValue(ByVal val As String)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.EmployeeNoColumn)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EmployeeNoColumn)
     End Sub
 
     ' GETDate1Value
@@ -78,8 +77,7 @@ Public Class BaseEmployeeEducationRecord
     End Sub
 
     Public Sub SetDate1FieldValue(ByVal val As Date)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.Date1Column)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.Date1Column)
     End Sub
 
     ' GETDate2Value
@@ -106,8 +104,7 @@ Public Class BaseEmployeeEducationRecord
     End Sub
 
     Public Sub SetDate2FieldValue(ByVal val As Date)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.Date2Column)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.Date2Column)
     End Sub
 
     ' GETEducationValue
@@ -131,8 +128,7 @@ Public Class BaseEmployeeEducationRecord
 
 
     Public Sub SetEducationFieldValue(ByVal val As String)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.EducationColumn)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EducationColumn)
     End Sub
 
     ' GETExplanationValue
@@ -156,8 +152,7 @@ Public Class BaseEmployeeEducationRecord
 
 
     Public Sub SetExplanationFieldValue(ByVal val As String)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.ExplanationColumn)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ExplanationColumn)
     End Sub
 
 

@@ -76,8 +76,7 @@ Public Class BaseEmployeeExperianceRecord
 	Public Sub SetEmployeeNoFieldValue (ByVal val As String)
 		' Wraps the string directly in a ColumnValue. The EmployeeNo property setter writes the
 		' same column the same way, so both paths must change together.
-		Dim cv As ColumnValue = New ColumnValue(val)
-		SetValue(cv, TableUtils.EmployeeNoColumn)
+		SetValue(New ColumnValue(val), TableUtils.EmployeeNoColumn)
 	End Sub
 
 #End Region
@@ -123,8 +122,7 @@ Public Class BaseEmployeeExperianceRecord
 	''' </summary>
 	''' <param name="val">new value</param>
 	Public Sub SetDate1FieldValue (ByVal val As System.DateTime)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		SetValue(cv, TableUtils.Date1Column)
+		SetValue(New ColumnValue(val), TableUtils.Date1Column)
 	End Sub
 
 #End Region
@@ -168,8 +166,7 @@ Public Class BaseEmployeeExperianceRecord
 	''' </summary>
 	''' <param name="val">new value</param>
 	Public Sub SetDate2FieldValue (ByVal val As System.DateTime)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		SetValue(cv, TableUtils.Date2Column)
+		SetValue(New ColumnValue(val), TableUtils.Date2Column)
 	End Sub
 
 #End Region
@@ -204,8 +201,7 @@ Public Class BaseEmployeeExperianceRecord
 	''' </summary>
 	''' <param name="val">new value</param>
 	Public Sub SetExperianceFieldValue (ByVal val As String)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		SetValue(cv, TableUtils.ExperianceColumn)
+		SetValue(New ColumnValue(val), TableUtils.ExperianceColumn)
 	End Sub
 
 #End Region
@@ -240,8 +236,7 @@ Public Class BaseEmployeeExperianceRecord
 	''' </summary>
 	''' <param name="val">new value</param>
 	Public Sub SetExplanationFieldValue (ByVal val As String)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		SetValue(cv, TableUtils.ExplanationColumn)
+		SetValue(New ColumnValue(val), TableUtils.ExplanationColumn)
 	End Sub
 
 #End Region

@@ -65,8 +65,7 @@ Namespace Business
         ''' type happens here, unlike the date and picture setters that take text.
         ''' </summary>
         Public Sub SetEmployeeNoFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.EmployeeNoColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EmployeeNoColumn)
         End Sub
 
         Public Function GetFullNameValue() As BaseClasses.Data.ColumnValue
@@ -82,8 +81,7 @@ Namespace Business
         End Sub
 
         Public Sub SetFullNameFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.FullNameColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.FullNameColumn)
         End Sub
 
         ''' <summary>
@@ -120,8 +118,7 @@ Namespace Business
         ''' date should prefer it over the text overload.
         ''' </summary>
         Public Sub SetHireStartDateFieldValue(ByVal val As System.DateTime)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.HireStartDateColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.HireStartDateColumn)
         End Sub
 
         ''' <summary>
@@ -156,8 +153,7 @@ Namespace Business
         ''' Writes only the end date. Setting it never touches HireStartDate.
         ''' </summary>
         Public Sub SetHireEndDateFieldValue(ByVal val As System.DateTime)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.HireEndDateColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.HireEndDateColumn)
         End Sub
 
         ''' <summary>
@@ -194,8 +190,7 @@ Namespace Business
         ''' decided here.
         ''' </summary>
         Public Sub SetPictureFieldValue(ByVal val As Byte())
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.PictureColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PictureColumn)
         End Sub
 
         ''' <summary>
@@ -215,8 +210,7 @@ Namespace Business
         End Sub
 
         Public Sub SetSocialSecurityNoFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.SocialSecurityNoColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.SocialSecurityNoColumn)
         End Sub
 
         Public Function GetDriverLicenseNoValue() As BaseClasses.Data.ColumnValue
@@ -232,8 +226,7 @@ Namespace Business
         End Sub
 
         Public Sub SetDriverLicenseNoFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.DriverLicenseNoColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.DriverLicenseNoColumn)
         End Sub
 
         Public Function GetHealthCareNoValue() As BaseClasses.Data.ColumnValue
@@ -249,8 +242,7 @@ Namespace Business
         End Sub
 
         Public Sub SetHealthCareNoFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.HealthCareNoColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.HealthCareNoColumn)
         End Sub
 
         Public Function GetPositionNameValue() As BaseClasses.Data.ColumnValue
@@ -266,8 +258,7 @@ Namespace Business
         End Sub
 
         Public Sub SetPositionNameFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.PositionNameColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PositionNameColumn)
         End Sub
 
         Public Function GetDepartmentNameValue() As BaseClasses.Data.ColumnValue
@@ -283,8 +274,7 @@ Namespace Business
         End Sub
 
         Public Sub SetDepartmentNameFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.DepartmentNameColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.DepartmentNameColumn)
         End Sub
 
         ''' <summary>
@@ -304,8 +294,7 @@ Namespace Business
         End Sub
 
         Public Sub SetWageTypeFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.WageTypeColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.WageTypeColumn)
         End Sub
 
         Public Function GetNotesValue() As BaseClasses.Data.ColumnValue
@@ -321,8 +310,7 @@ Namespace Business
         End Sub
 
         Public Sub SetNotesFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.NotesColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.NotesColumn)
         End Sub
 
         Public Function GetMaritalStatusValue() As BaseClasses.Data.ColumnValue
@@ -338,8 +326,7 @@ Namespace Business
         End Sub
 
         Public Sub SetMaritalStatusFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.MaritalStatusColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.MaritalStatusColumn)
         End Sub
 
         Public Function GetGenderValue() As BaseClasses.Data.ColumnValue
@@ -355,8 +342,7 @@ Namespace Business
         End Sub
 
         Public Sub SetGenderFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.GenderColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.GenderColumn)
         End Sub
 
         Public Function GetBloodTypeValue() As BaseClasses.Data.ColumnValue
@@ -372,8 +358,7 @@ Namespace Business
         End Sub
 
         Public Sub SetBloodTypeFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.BloodTypeColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.BloodTypeColumn)
         End Sub
 
         ''' <summary>
@@ -409,8 +394,7 @@ Namespace Business
         ''' path.
         ''' </summary>
         Public Sub SetBirthDateFieldValue(ByVal val As System.DateTime)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.BirthDateColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.BirthDateColumn)
         End Sub
 
         Public Function GetStreetValue() As BaseClasses.Data.ColumnValue
@@ -426,8 +410,7 @@ Namespace Business
         End Sub
 
         Public Sub SetStreetFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.StreetColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.StreetColumn)
         End Sub
 
         Public Function GetApartmentValue() As BaseClasses.Data.ColumnValue
@@ -443,8 +426,7 @@ Namespace Business
         End Sub
 
         Public Sub SetApartmentFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.ApartmentColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ApartmentColumn)
         End Sub
 
         Public Function GetCityValue() As BaseClasses.Data.ColumnValue
@@ -460,8 +442,7 @@ Namespace Business
         End Sub
 
         Public Sub SetCityFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.CityColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.CityColumn)
         End Sub
 
         Public Function GetStateValue() As BaseClasses.Data.ColumnValue
@@ -477,8 +458,7 @@ Namespace Business
         End Sub
 
         Public Sub SetStateFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.StateColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.StateColumn)
         End Sub
 
         Public Function GetZipValue() As BaseClasses.Data.ColumnValue
@@ -494,8 +474,7 @@ Namespace Business
         End Sub
 
         Public Sub SetZipFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.ZipColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ZipColumn)
         End Sub
 
         ''' <summary>
@@ -515,8 +494,7 @@ Namespace Business
         End Sub
 
         Public Sub SetOfficePhoneFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.OfficePhoneColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.OfficePhoneColumn)
         End Sub
 
         Public Function GetPhoneExtValue() As BaseClasses.Data.ColumnValue
@@ -532,8 +510,7 @@ Namespace Business
         End Sub
 
         Public Sub SetPhoneExtFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.PhoneExtColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PhoneExtColumn)
         End Sub
 
         Public Function GetHomePhoneValue() As BaseClasses.Data.ColumnValue
@@ -549,8 +526,7 @@ Namespace Business
         End Sub
 
         Public Sub SetHomePhoneFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.HomePhoneColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.HomePhoneColumn)
         End Sub
 
         Public Function GetCellPhoneValue() As BaseClasses.Data.ColumnValue
@@ -566,8 +542,7 @@ Namespace Business
         End Sub
 
         Public Sub SetCellPhoneFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.CellPhoneColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.CellPhoneColumn)
         End Sub
 
         ''' <summary>
@@ -586,8 +561,7 @@ Namespace Business
         End Sub
 
         Public Sub SetEMailFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.EMailColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EMailColumn)
         End Sub
 
         Public Function GetEmergencyContactNameValue() As BaseClasses.Data.ColumnValue
@@ -603,8 +577,7 @@ Namespace Business
         End Sub
 
         Public Sub SetEmergencyContactNameFieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.EmergencyContactNameColumn)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EmergencyContactNameColumn)
         End Sub
 
         ''' <summary>
@@ -623,8 +596,7 @@ Namespace Business
         End Sub
 
         Public Sub SetEmergencyPhone1FieldValue(ByVal val As String)
-            Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            Me.SetValue(colVal, TableUtils.EmergencyPhone1Column)
+            Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EmergencyPhone1Column)
         End Sub
 
 #End Region
@@ -641,10 +613,9 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.EmployeeNoColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
                 ' MyBase makes this a non-virtual call to KeylessRecord's SetValue. Switching it
                 ' to Me would change behaviour for derived classes that override SetValue.
-                MyBase.SetValue(colVal, TableUtils.EmployeeNoColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EmployeeNoColumn)
             End Set
         End Property
 
@@ -653,8 +624,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.FullNameColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.FullNameColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.FullNameColumn)
             End Set
         End Property
 
@@ -668,8 +638,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.HireStartDateColumn).ToDateTime()
             End Get
             Set(ByVal val As System.DateTime)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.HireStartDateColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.HireStartDateColumn)
             End Set
         End Property
 
@@ -682,8 +651,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.HireEndDateColumn).ToDateTime()
             End Get
             Set(ByVal val As System.DateTime)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.HireEndDateColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.HireEndDateColumn)
             End Set
         End Property
 
@@ -696,8 +664,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.PictureColumn).ToBinary()
             End Get
             Set(ByVal val As Byte())
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.PictureColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PictureColumn)
             End Set
         End Property
 
@@ -710,8 +677,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.SocialSecurityNoColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.SocialSecurityNoColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.SocialSecurityNoColumn)
             End Set
         End Property
 
@@ -720,8 +686,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.DriverLicenseNoColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.DriverLicenseNoColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.DriverLicenseNoColumn)
             End Set
         End Property
 
@@ -730,8 +695,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.HealthCareNoColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.HealthCareNoColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.HealthCareNoColumn)
             End Set
         End Property
 
@@ -740,8 +704,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.PositionNameColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.PositionNameColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PositionNameColumn)
             End Set
         End Property
 
@@ -750,8 +713,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.DepartmentNameColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.DepartmentNameColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.DepartmentNameColumn)
             End Set
         End Property
 
@@ -760,8 +722,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.WageTypeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.WageTypeColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.WageTypeColumn)
             End Set
         End Property
 
@@ -770,8 +731,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.NotesColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.NotesColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.NotesColumn)
             End Set
         End Property
 
@@ -780,8 +740,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.MaritalStatusColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.MaritalStatusColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.MaritalStatusColumn)
             End Set
         End Property
 
@@ -790,8 +749,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.GenderColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.GenderColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.GenderColumn)
             End Set
         End Property
 
@@ -800,8 +758,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.BloodTypeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.BloodTypeColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.BloodTypeColumn)
             End Set
         End Property
 
@@ -814,10 +771,9 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.BirthDateColumn).ToDateTime()
             End Get
             Set(ByVal val As System.DateTime)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
                 ' Writes through MyBase, so this assignment skips any SetValue override, while
                 ' SetBirthDateFieldValue goes through it.
-                MyBase.SetValue(colVal, TableUtils.BirthDateColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.BirthDateColumn)
             End Set
         End Property
 
@@ -830,8 +786,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.StreetColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.StreetColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.StreetColumn)
             End Set
         End Property
 
@@ -840,8 +795,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.ApartmentColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.ApartmentColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ApartmentColumn)
             End Set
         End Property
 
@@ -850,8 +804,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.CityColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.CityColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.CityColumn)
             End Set
         End Property
 
@@ -860,8 +813,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.StateColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.StateColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.StateColumn)
             End Set
         End Property
 
@@ -873,8 +825,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.ZipColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.ZipColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ZipColumn)
             End Set
         End Property
 
@@ -883,8 +834,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.OfficePhoneColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.OfficePhoneColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.OfficePhoneColumn)
             End Set
         End Property
 
@@ -893,8 +843,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.PhoneExtColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.PhoneExtColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PhoneExtColumn)
             End Set
         End Property
 
@@ -903,8 +852,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.HomePhoneColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.HomePhoneColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.HomePhoneColumn)
             End Set
         End Property
 
@@ -913,8 +861,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.CellPhoneColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.CellPhoneColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.CellPhoneColumn)
             End Set
         End Property
 
@@ -923,8 +870,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.EMailColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.EMailColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EMailColumn)
             End Set
         End Property
 
@@ -933,8 +879,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.EmergencyContactNameColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.EmergencyContactNameColumn)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EmergencyContactNameColumn)
             End Set
         End Property
 
@@ -947,8 +892,7 @@ Namespace Business
                 Return MyBase.GetValue(TableUtils.EmergencyPhone1Column).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colVal As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-                MyBase.SetValue(colVal, TableUtils.EmergencyPhone1Column)
+                MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EmergencyPhone1Column)
             End Set
         End Property
 

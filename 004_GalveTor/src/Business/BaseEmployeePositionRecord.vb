@@ -49,8 +49,7 @@ Namespace Business
 	
 		Public Sub SetEmployeeNoFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.EmployeeNoColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EmployeeNoColumn)
 	
 		End Sub
 	
@@ -93,24 +92,21 @@ Namespace Business
 	
 		Public Sub SetPositionIDFieldValue(ByVal val As Double)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.PositionIDColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PositionIDColumn)
 	
 		End Sub
 	
 	
 		Public Sub SetPositionIDFieldValue(ByVal val As Decimal)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.PositionIDColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PositionIDColumn)
 	
 		End Sub
 	
 	
 		Public Sub SetPositionIDFieldValue(ByVal val As Long)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.PositionIDColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PositionIDColumn)
 	
 		End Sub
 	
@@ -156,8 +152,7 @@ Namespace Business
 	
 		Public Sub SetStartDateFieldValue(ByVal val As DateTime)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.StartDateColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.StartDateColumn)
 	
 		End Sub
 	
@@ -200,8 +195,7 @@ Namespace Business
 	
 		Public Sub SetEndDateFieldValue(ByVal val As DateTime)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.EndDateColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EndDateColumn)
 	
 		End Sub
 	
@@ -233,8 +227,7 @@ Namespace Business
 	
 		Public Sub SetNoteFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.NoteColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.NoteColumn)
 	
 		End Sub
 	

@@ -84,20 +84,17 @@ Namespace Business
 
             ' The Double, Decimal and Long overloads wrap the value unchanged, with no rounding or
             ' range check here. For example, 3.7 or 70000 reach SetValue as given.
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.UpperIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.UpperIDColumn)
         End Sub
         
         Public Sub SetUpperIDFieldValue(ByVal val As Decimal)
 
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.UpperIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.UpperIDColumn)
         End Sub
         
         Public Sub SetUpperIDFieldValue(ByVal val As Long)
 
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.UpperIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.UpperIDColumn)
         End Sub
 
         Public Function GetPositionCodeValue() As ColumnValue
@@ -118,8 +115,7 @@ Namespace Business
         
         Public Sub SetPositionCodeFieldValue(ByVal val As String)
 
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.PositionCodeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.PositionCodeColumn)
         End Sub
         
         Public Function GetPositionNameValue() As ColumnValue
@@ -140,8 +136,7 @@ Namespace Business
         
         Public Sub SetPositionNameFieldValue(ByVal val As String)
 
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.PositionNameColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.PositionNameColumn)
         End Sub
         
         Public Function GetNotesValue() As ColumnValue
@@ -162,8 +157,7 @@ Namespace Business
         
         Public Sub SetNotesFieldValue(ByVal val As String)
 
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.NotesColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.NotesColumn)
         End Sub
         
 

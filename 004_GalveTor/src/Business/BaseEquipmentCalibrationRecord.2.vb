@@ -63,8 +63,7 @@ Public Class BaseEquipmentCalibrationRecord
 	End Sub
 
 	Public Sub SetEquipmentCodeFieldValue(ByVal val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.EquipmentCodeColumn)
+		SetValue(New ColumnValue(val), TableUtils.EquipmentCodeColumn)
 	End Sub
 
 	' GetDataMethods
@@ -92,8 +91,7 @@ Public Class BaseEquipmentCalibrationRecord
 	End Sub
 
 	Public Sub SetCalibrationDateFieldValue(ByVal val As DateTime)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.CalibrationDateColumn)
+		SetValue(New ColumnValue(val), TableUtils.CalibrationDateColumn)
 	End Sub
 
 	' GetDataMethods
@@ -113,8 +111,7 @@ Public Class BaseEquipmentCalibrationRecord
 	End Sub
 
 	Public Sub SetCalibrationTitleFieldValue(ByVal val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.CalibrationTitleColumn)
+		SetValue(New ColumnValue(val), TableUtils.CalibrationTitleColumn)
 	End Sub
 
 	' GetDataMethods
@@ -134,8 +131,7 @@ Public Class BaseEquipmentCalibrationRecord
 	End Sub
 
 	Public Sub SetCalibrationNoFieldValue(ByVal val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.CalibrationNoColumn)
+		SetValue(New ColumnValue(val), TableUtils.CalibrationNoColumn)
 	End Sub
 
 	' GetDataMethods
@@ -155,8 +151,7 @@ Public Class BaseEquipmentCalibrationRecord
 	End Sub
 
 	Public Sub SetCalibrationByFieldValue(ByVal val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.CalibrationByColumn)
+		SetValue(New ColumnValue(val), TableUtils.CalibrationByColumn)
 	End Sub
 
 	' GetDataMethods
@@ -176,8 +171,7 @@ Public Class BaseEquipmentCalibrationRecord
 	End Sub
 
 	Public Sub SetNotesFieldValue(ByVal val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		SetValue(colValue, TableUtils.NotesColumn)
+		SetValue(New ColumnValue(val), TableUtils.NotesColumn)
 	End Sub
 
 #End Region
@@ -191,8 +185,7 @@ Public Class BaseEquipmentCalibrationRecord
       Return GetValue(TableUtils.EquipmentCodeColumn).ToString()
     End Get
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.EquipmentCodeColumn)
+			SetValue(New ColumnValue(val), TableUtils.EquipmentCodeColumn)
 		End Set
   End Property
 
@@ -203,8 +196,7 @@ Public Class BaseEquipmentCalibrationRecord
       Return GetValue(TableUtils.CalibrationDateColumn).ToDateTime()
     End Get
 		Set(ByVal val As DateTime)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.CalibrationDateColumn)
+			SetValue(New ColumnValue(val), TableUtils.CalibrationDateColumn)
 		End Set
   End Property
 
@@ -213,8 +205,7 @@ Public Class BaseEquipmentCalibrationRecord
       Return GetValue(TableUtils.CalibrationTitleColumn).ToString()
     End Get
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.CalibrationTitleColumn)
+			SetValue(New ColumnValue(val), TableUtils.CalibrationTitleColumn)
 		End Set
   End Property
 
@@ -223,8 +214,7 @@ Public Class BaseEquipmentCalibrationRecord
       Return GetValue(TableUtils.CalibrationNoColumn).ToString()
     End Get
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.CalibrationNoColumn)
+			SetValue(New ColumnValue(val), TableUtils.CalibrationNoColumn)
 		End Set
   End Property
 
@@ -233,8 +223,7 @@ Public Class BaseEquipmentCalibrationRecord
       Return GetValue(TableUtils.CalibrationByColumn).ToString()
     End Get
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.CalibrationByColumn)
+			SetValue(New ColumnValue(val), TableUtils.CalibrationByColumn)
 		End Set
   End Property
 
@@ -243,8 +232,7 @@ Public Class BaseEquipmentCalibrationRecord
       Return GetValue(TableUtils.NotesColumn).ToString()
     End Get
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.NotesColumn)
+			SetValue(New ColumnValue(val), TableUtils.NotesColumn)
 		End Set
   End Property
 

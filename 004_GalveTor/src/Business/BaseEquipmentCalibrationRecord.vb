@@ -76,8 +76,7 @@ Public MustInherit Class BaseEquipmentCalibrationRecord
 	Public Sub SetEquipmentCodeFieldValue (ByVal val As String)
 		' Stores the string wrapped in a ColumnValue. The EquipmentCode property setter writes the
 		' same column in the same way.
-		Dim cv As ColumnValue = New ColumnValue(val)
-		SetValue(cv, TableUtils.EquipmentCodeColumn)
+		SetValue(New ColumnValue(val), TableUtils.EquipmentCodeColumn)
 	End Sub
 
 #End Region
@@ -122,8 +121,7 @@ Public MustInherit Class BaseEquipmentCalibrationRecord
 	''' </summary>
 	''' <param name="val">new value</param>
 	Public Sub SetCalibrationDateFieldValue (ByVal val As System.DateTime)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		SetValue(cv, TableUtils.CalibrationDateColumn)
+		SetValue(New ColumnValue(val), TableUtils.CalibrationDateColumn)
 	End Sub
 
 #End Region
@@ -158,8 +156,7 @@ Public MustInherit Class BaseEquipmentCalibrationRecord
 	''' </summary>
 	''' <param name="val">new value</param>
 	Public Sub SetCalibrationTitleFieldValue (ByVal val As String)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		SetValue(cv, TableUtils.CalibrationTitleColumn)
+		SetValue(New ColumnValue(val), TableUtils.CalibrationTitleColumn)
 	End Sub
 
 #End Region
@@ -194,8 +191,7 @@ Public MustInherit Class BaseEquipmentCalibrationRecord
 	''' </summary>
 	''' <param name="val">new value</param>
 	Public Sub SetCalibrationNoFieldValue (ByVal val As String)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		SetValue(cv, TableUtils.CalibrationNoColumn)
+		SetValue(New ColumnValue(val), TableUtils.CalibrationNoColumn)
 	End Sub
 
 #End Region
@@ -230,8 +226,7 @@ Public MustInherit Class BaseEquipmentCalibrationRecord
 	''' </summary>
 	''' <param name="val">new value</param>
 	Public Sub SetCalibrationByFieldValue (ByVal val As String)
-		Dim cv As ColumnValue = New ColumnValue(val)
-		SetValue(cv, TableUtils.CalibrationByColumn)
+		SetValue(New ColumnValue(val), TableUtils.CalibrationByColumn)
 	End Sub
 
 #End Region
@@ -287,8 +282,7 @@ Public MustInherit Class BaseEquipmentCalibrationRecord
 	Public Sub SetNotesFieldValue (ByVal val As String)
 		' Notes has two write paths to one column. This one uses SetValue; SetNotesTextFieldValue
 		' and the NotesText property use SetText.
-		Dim cv As ColumnValue = New ColumnValue(val)
-		SetValue(cv, TableUtils.NotesColumn)
+		SetValue(New ColumnValue(val), TableUtils.NotesColumn)
 	End Sub
 
 	''' <summary>

@@ -68,8 +68,7 @@ Public Class BaseEquipmentRecord
 	''' happens here.
 	''' </summary>
 	Public Sub SetEquipmentCodeFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.EquipmentCodeColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EquipmentCodeColumn)
 	End Sub
 
 	Public Function GetDescriptionValue() As BaseClasses.Data.ColumnValue
@@ -85,8 +84,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetDescriptionFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.DescriptionColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.DescriptionColumn)
 	End Sub
 
 	Public Function GetEquipmentTypeCodeValue() As BaseClasses.Data.ColumnValue
@@ -102,8 +100,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetEquipmentTypeCodeFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.EquipmentTypeCodeColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.EquipmentTypeCodeColumn)
 	End Sub
 
 	Public Function GetResourceGroupCodeValue() As BaseClasses.Data.ColumnValue
@@ -119,8 +116,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetResourceGroupCodeFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.ResourceGroupCodeColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ResourceGroupCodeColumn)
 	End Sub
 
 	Public Function GetGroupCodeValue() As BaseClasses.Data.ColumnValue
@@ -136,8 +132,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetGroupCodeFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.GroupCodeColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.GroupCodeColumn)
 	End Sub
 
 	Public Function GetStatusValue() As BaseClasses.Data.ColumnValue
@@ -153,8 +148,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetStatusFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.StatusColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.StatusColumn)
 	End Sub
 
 	Public Function GetCustomerCodeValue() As BaseClasses.Data.ColumnValue
@@ -170,8 +164,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetCustomerCodeFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.CustomerCodeColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.CustomerCodeColumn)
 	End Sub
 
 	Public Function GetManufaturerCodeValue() As BaseClasses.Data.ColumnValue
@@ -187,8 +180,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetManufaturerCodeFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.ManufaturerCodeColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ManufaturerCodeColumn)
 	End Sub
 
 	Public Function GetDepartmentCodeValue() As BaseClasses.Data.ColumnValue
@@ -204,8 +196,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetDepartmentCodeFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.DepartmentCodeColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.DepartmentCodeColumn)
 	End Sub
 
 	Public Function GetLocationCodeValue() As BaseClasses.Data.ColumnValue
@@ -221,8 +212,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetLocationCodeFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.LocationCodeColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.LocationCodeColumn)
 	End Sub
 
 	Public Function GetWorkCenterCodeValue() As BaseClasses.Data.ColumnValue
@@ -238,8 +228,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetWorkCenterCodeFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.WorkCenterCodeColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.WorkCenterCodeColumn)
 	End Sub
 
 	Public Function GetWarrantyStartDateValue() As BaseClasses.Data.ColumnValue
@@ -272,8 +261,7 @@ Public Class BaseEquipmentRecord
 	''' overload above.
 	''' </summary>
 	Public Sub SetWarrantyStartDateFieldValue(ByVal val As System.DateTime) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.WarrantyStartDateColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.WarrantyStartDateColumn)
 	End Sub
 
 	Public Function GetWarrantyEndDateValue() As BaseClasses.Data.ColumnValue
@@ -297,8 +285,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetWarrantyEndDateFieldValue(ByVal val As System.DateTime) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.WarrantyEndDateColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.WarrantyEndDateColumn)
 	End Sub
 
 	Public Function GetWarrantyCostValue() As BaseClasses.Data.ColumnValue
@@ -322,21 +309,18 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetWarrantyCostFieldValue(ByVal val As Double) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.WarrantyCostColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.WarrantyCostColumn)
 	End Sub
 
 	Public Sub SetWarrantyCostFieldValue(ByVal val As Decimal) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.WarrantyCostColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.WarrantyCostColumn)
 	End Sub
 
 	''' <summary>
 	''' A Long is stored as given in the ColumnValue. It only becomes a Double when read back.
 	''' </summary>
 	Public Sub SetWarrantyCostFieldValue(ByVal val As Long) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.WarrantyCostColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.WarrantyCostColumn)
 	End Sub
 
 	Public Function GetWarrantyCoverageValue() As BaseClasses.Data.ColumnValue
@@ -352,8 +336,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetWarrantyCoverageFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.WarrantyCoverageColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.WarrantyCoverageColumn)
 	End Sub
 
 	Public Function GetModelValue() As BaseClasses.Data.ColumnValue
@@ -369,8 +352,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetModelFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.ModelColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ModelColumn)
 	End Sub
 
 	Public Function GetModelYearValue() As BaseClasses.Data.ColumnValue
@@ -402,13 +384,11 @@ Public Class BaseEquipmentRecord
 	''' returns. Nothing here checks that the value fits before it is stored.
 	''' </summary>
 	Public Sub SetModelYearFieldValue(ByVal val As Double) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.ModelYearColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ModelYearColumn)
 	End Sub
 
 	Public Sub SetModelYearFieldValue(ByVal val As Decimal) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.ModelYearColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ModelYearColumn)
 	End Sub
 
 	''' <summary>
@@ -416,8 +396,7 @@ Public Class BaseEquipmentRecord
 	''' property.
 	''' </summary>
 	Public Sub SetModelYearFieldValue(ByVal val As Long) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.ModelYearColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ModelYearColumn)
 	End Sub
 
 	Public Function GetSerialNoValue() As BaseClasses.Data.ColumnValue
@@ -433,8 +412,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetSerialNoFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.SerialNoColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.SerialNoColumn)
 	End Sub
 
 	Public Function GetPurchaseDateValue() As BaseClasses.Data.ColumnValue
@@ -457,8 +435,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetPurchaseDateFieldValue(ByVal val As System.DateTime) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.PurchaseDateColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PurchaseDateColumn)
 	End Sub
 
 	Public Function GetPurchaseAmountValue() As BaseClasses.Data.ColumnValue
@@ -485,8 +462,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetPurchaseAmountFieldValue(ByVal val As Double) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.PurchaseAmountColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PurchaseAmountColumn)
 	End Sub
 
 	''' <summary>
@@ -494,13 +470,11 @@ Public Class BaseEquipmentRecord
 	''' amounts are approximated on the way out.
 	''' </summary>
 	Public Sub SetPurchaseAmountFieldValue(ByVal val As Decimal) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.PurchaseAmountColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PurchaseAmountColumn)
 	End Sub
 
 	Public Sub SetPurchaseAmountFieldValue(ByVal val As Long) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.PurchaseAmountColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PurchaseAmountColumn)
 	End Sub
 
 	Public Function GetVendorValue() As BaseClasses.Data.ColumnValue
@@ -516,8 +490,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetVendorFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.VendorColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.VendorColumn)
 	End Sub
 
 	Public Function GetModelNotesValue() As BaseClasses.Data.ColumnValue
@@ -533,8 +506,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetModelNotesFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.ModelNotesColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ModelNotesColumn)
 	End Sub
 
 	Public Function GetGeneralNotesValue() As BaseClasses.Data.ColumnValue
@@ -550,8 +522,7 @@ Public Class BaseEquipmentRecord
 	End Sub
 
 	Public Sub SetGeneralNotesFieldValue(ByVal val As String) 
-		Dim c As New BaseClasses.Data.ColumnValue(val)
-		MyBase.SetValue(c, TableUtils.GeneralNotesColumn)
+		MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.GeneralNotesColumn)
 	End Sub
 
 #End Region

@@ -48,8 +48,7 @@ Public Class BaseEquipmentTypeRecord
 	End Sub
 
 	Public Sub SetTypeCodeFieldValue(ByVal val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		Me.SetValue(colValue, TableUtils.TypeCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.TypeCodeColumn)
 	End Sub
 	
 	' Field TypeName
@@ -67,8 +66,7 @@ Public Class BaseEquipmentTypeRecord
 	End Sub
 
 	Public Sub SetTypeNameFieldValue(ByVal val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		Me.SetValue(colValue, TableUtils.TypeNameColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.TypeNameColumn)
 	End Sub
 	
 	' Field Notes
@@ -86,8 +84,7 @@ Public Class BaseEquipmentTypeRecord
 	End Sub
 
 	Public Sub SetNotesFieldValue(ByVal val As String)
-		Dim colValue As ColumnValue = New ColumnValue(val)
-		Me.SetValue(colValue, TableUtils.NotesColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.NotesColumn)
 	End Sub
 	
 
@@ -99,8 +96,7 @@ Public Class BaseEquipmentTypeRecord
 			Return Me.GetValue(TableUtils.TypeCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim v As New ColumnValue(val)
-			Me.SetValue(v, TableUtils.TypeCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.TypeCodeColumn)
 		End Set
 	End Property
 	
@@ -110,8 +106,7 @@ Public Class BaseEquipmentTypeRecord
 			Return Me.GetValue(TableUtils.TypeNameColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim v As New ColumnValue(val)
-			Me.SetValue(v, TableUtils.TypeNameColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.TypeNameColumn)
 		End Set
 	End Property
 	
@@ -121,8 +116,7 @@ Public Class BaseEquipmentTypeRecord
 			Return Me.GetValue(TableUtils.NotesColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim v As New ColumnValue(val)
-			Me.SetValue(v, TableUtils.NotesColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.NotesColumn)
 		End Set
 	End Property
 	

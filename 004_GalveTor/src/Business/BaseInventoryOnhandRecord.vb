@@ -68,8 +68,7 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetStockCodeFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.StockCodeColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
     End Sub
 
     Public Function GetInventoryNameValue() As BaseClasses.Data.ColumnValue
@@ -85,8 +84,7 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetInventoryNameFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.InventoryNameColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.InventoryNameColumn)
     End Sub
 
     Public Function GetWarehouseNameValue() As BaseClasses.Data.ColumnValue
@@ -102,8 +100,7 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetWarehouseNameFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.WarehouseNameColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.WarehouseNameColumn)
     End Sub
 
     Public Function GetLocationValue() As BaseClasses.Data.ColumnValue
@@ -119,8 +116,7 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetLocationFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.LocationColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.LocationColumn)
     End Sub
 
     Public Function GetPackageCodeValue() As BaseClasses.Data.ColumnValue
@@ -136,8 +132,7 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetPackageCodeFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.PackageCodeColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.PackageCodeColumn)
     End Sub
 
     Public Function GetOnHandValue() As BaseClasses.Data.ColumnValue
@@ -162,8 +157,7 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetOnHandFieldValue(ByVal val As Double)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.OnHandColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.OnHandColumn)
     End Sub
 
     ''' <summary>
@@ -172,8 +166,7 @@ Public Class BaseInventoryOnhandRecord
     ''' same holds for the Minimum, Maximum, OrderPoint and VariantNo Decimal setters.
     ''' </summary>
     Public Sub SetOnHandFieldValue(ByVal val As Decimal)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.OnHandColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.OnHandColumn)
     End Sub
 
     ''' <summary>
@@ -182,8 +175,7 @@ Public Class BaseInventoryOnhandRecord
     ''' in this class.
     ''' </summary>
     Public Sub SetOnHandFieldValue(ByVal val As Long)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.OnHandColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.OnHandColumn)
     End Sub
 
     Public Function GetUnitCodeValue() As BaseClasses.Data.ColumnValue
@@ -199,8 +191,7 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetUnitCodeFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.UnitCodeColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.UnitCodeColumn)
     End Sub
 
     Public Function GetMinimumValue() As BaseClasses.Data.ColumnValue
@@ -220,18 +211,15 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetMinimumFieldValue(ByVal val As Double)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.MinimumColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.MinimumColumn)
     End Sub
 
     Public Sub SetMinimumFieldValue(ByVal val As Decimal)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.MinimumColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.MinimumColumn)
     End Sub
 
     Public Sub SetMinimumFieldValue(ByVal val As Long)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.MinimumColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.MinimumColumn)
     End Sub
 
     Public Function GetMaximumValue() As BaseClasses.Data.ColumnValue
@@ -251,18 +239,15 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetMaximumFieldValue(ByVal val As Double)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.MaximumColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.MaximumColumn)
     End Sub
 
     Public Sub SetMaximumFieldValue(ByVal val As Decimal)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.MaximumColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.MaximumColumn)
     End Sub
 
     Public Sub SetMaximumFieldValue(ByVal val As Long)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.MaximumColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.MaximumColumn)
     End Sub
 
     Public Function GetOrderPointValue() As BaseClasses.Data.ColumnValue
@@ -282,18 +267,15 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetOrderPointFieldValue(ByVal val As Double)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.OrderPointColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.OrderPointColumn)
     End Sub
 
     Public Sub SetOrderPointFieldValue(ByVal val As Decimal)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.OrderPointColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.OrderPointColumn)
     End Sub
 
     Public Sub SetOrderPointFieldValue(ByVal val As Long)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.OrderPointColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.OrderPointColumn)
     End Sub
 
     Public Function GetFinishedProductValue() As BaseClasses.Data.ColumnValue
@@ -321,8 +303,7 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetFinishedProductFieldValue(ByVal val As Boolean)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.FinishedProductColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.FinishedProductColumn)
     End Sub
 
     Public Function GetPurchasedMaterialValue() As BaseClasses.Data.ColumnValue
@@ -342,8 +323,7 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetPurchasedMaterialFieldValue(ByVal val As Boolean)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.PurchasedMaterialColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.PurchasedMaterialColumn)
     End Sub
 
     Public Function GetNotesValue() As BaseClasses.Data.ColumnValue
@@ -359,8 +339,7 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetNotesFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.NotesColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.NotesColumn)
     End Sub
 
     Public Function GetPackageNameValue() As BaseClasses.Data.ColumnValue
@@ -376,8 +355,7 @@ Public Class BaseInventoryOnhandRecord
     End Sub
 
     Public Sub SetPackageNameFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.PackageNameColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.PackageNameColumn)
     End Sub
 
     Public Function GetVariantNoValue() As BaseClasses.Data.ColumnValue
@@ -406,18 +384,15 @@ Public Class BaseInventoryOnhandRecord
     ''' -32768 to 32767 if they must round-trip.
     ''' </summary>
     Public Sub SetVariantNoFieldValue(ByVal val As Double)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.VariantNoColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.VariantNoColumn)
     End Sub
 
     Public Sub SetVariantNoFieldValue(ByVal val As Decimal)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.VariantNoColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.VariantNoColumn)
     End Sub
 
     Public Sub SetVariantNoFieldValue(ByVal val As Long)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.VariantNoColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.VariantNoColumn)
     End Sub
 #End Region
 
@@ -433,8 +408,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.StockCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.StockCodeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
         End Set
     End Property
 
@@ -443,8 +417,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.InventoryNameColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.InventoryNameColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.InventoryNameColumn)
         End Set
     End Property
 
@@ -453,8 +426,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.WarehouseNameColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.WarehouseNameColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.WarehouseNameColumn)
         End Set
     End Property
 
@@ -463,8 +435,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.LocationColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.LocationColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.LocationColumn)
         End Set
     End Property
 
@@ -473,8 +444,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.PackageCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.PackageCodeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.PackageCodeColumn)
         End Set
     End Property
 
@@ -487,8 +457,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.OnHandColumn).ToDouble()
         End Get
         Set(ByVal val As Double)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.OnHandColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.OnHandColumn)
         End Set
     End Property
 
@@ -497,8 +466,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.UnitCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.UnitCodeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.UnitCodeColumn)
         End Set
     End Property
 
@@ -507,8 +475,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.MinimumColumn).ToDouble()
         End Get
         Set(ByVal val As Double)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.MinimumColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.MinimumColumn)
         End Set
     End Property
 
@@ -517,8 +484,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.MaximumColumn).ToDouble()
         End Get
         Set(ByVal val As Double)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.MaximumColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.MaximumColumn)
         End Set
     End Property
 
@@ -527,8 +493,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.OrderPointColumn).ToDouble()
         End Get
         Set(ByVal val As Double)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.OrderPointColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.OrderPointColumn)
         End Set
     End Property
 
@@ -541,8 +506,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.FinishedProductColumn).ToBoolean()
         End Get
         Set(ByVal val As Boolean)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.FinishedProductColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.FinishedProductColumn)
         End Set
     End Property
 
@@ -551,8 +515,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.PurchasedMaterialColumn).ToBoolean()
         End Get
         Set(ByVal val As Boolean)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.PurchasedMaterialColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.PurchasedMaterialColumn)
         End Set
     End Property
 
@@ -561,8 +524,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.NotesColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.NotesColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.NotesColumn)
         End Set
     End Property
 
@@ -571,8 +533,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.PackageNameColumn).ToString()
         End Get
         Set(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.PackageNameColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.PackageNameColumn)
         End Set
     End Property
 
@@ -585,8 +546,7 @@ Public Class BaseInventoryOnhandRecord
             Return Me.GetValue(TableUtils.VariantNoColumn).ToInt16()
         End Get
         Set(ByVal val As Int16)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(colValue, TableUtils.VariantNoColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.VariantNoColumn)
         End Set
     End Property
 #End Region

@@ -97,8 +97,7 @@ Public class BaseInventoryRecord
 	Public Sub SetStockCodeFieldValue(ByVal val As String)
 		' Text columns wrap the string in a new ColumnValue directly. The String overloads of the
 		' numeric, Boolean and ID columns in this class go through SetString instead.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.StockCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
 	End Sub
 
 	''' <summary>
@@ -153,8 +152,7 @@ Public class BaseInventoryRecord
 	Public Sub SetInventoryNameFieldValue(ByVal val As String)
 		' As with the other text columns, the string goes into a new ColumnValue rather than
 		' through SetString.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.InventoryNameColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.InventoryNameColumn)
 	End Sub
 
 	''' <summary>
@@ -221,8 +219,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.Onhand</c> field.</param>
 	Public Sub SetOnhandFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the Onhand property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.OnhandColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.OnhandColumn)
 	End Sub
 
 	''' <summary>
@@ -233,8 +230,7 @@ Public class BaseInventoryRecord
 		' The Decimal goes into the ColumnValue as a Decimal. The Onhand property takes only
 		' Double, so a Decimal passed there is widened to Double first and can lose digits that
 		' this overload keeps.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.OnhandColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.OnhandColumn)
 	End Sub
 
 	''' <summary>
@@ -245,8 +241,7 @@ Public class BaseInventoryRecord
 		' A Long above 9,007,199,254,740,992 (2^53) may have no exact Double. For example,
 		' 9,007,199,254,740,993 has none; its nearest Double is 9,007,199,254,740,992, so the
 		' Double getter cannot return it unchanged.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.OnhandColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.OnhandColumn)
 	End Sub
 
 	''' <summary>
@@ -302,8 +297,7 @@ Public class BaseInventoryRecord
 	Public Sub SetUnitCodeFieldValue(ByVal val As String)
 		' The string is wrapped directly, without SetString, as for every text column in this
 		' class.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.UnitCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.UnitCodeColumn)
 	End Sub
 
 	''' <summary>
@@ -368,8 +362,7 @@ Public class BaseInventoryRecord
 	Public Sub SetInventoryTypeIDFieldValue(ByVal val As Double)
 		' Callers pass whole numbers within -32,768 to 32,767. Values such as 2.5 and 40000 have
 		' no Short equivalent for GetInventoryTypeIDFieldValue to return.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.InventoryTypeIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.InventoryTypeIDColumn)
 	End Sub
 
 	''' <summary>
@@ -378,8 +371,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.InventoryTypeID</c> field.</param>
 	Public Sub SetInventoryTypeIDFieldValue(ByVal val As Decimal)
 		' The same precondition holds for Decimal: 12.0 fits a Short, but 12.5 and 32,768 do not.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.InventoryTypeIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.InventoryTypeIDColumn)
 	End Sub
 
 	''' <summary>
@@ -389,8 +381,7 @@ Public class BaseInventoryRecord
 	Public Sub SetInventoryTypeIDFieldValue(ByVal val As Long)
 		' A Long such as 70,000 lies outside the Short range, so callers keep it within -32,768 to
 		' 32,767.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.InventoryTypeIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.InventoryTypeIDColumn)
 	End Sub
 
 	''' <summary>
@@ -442,8 +433,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">The new value. This corresponds to the <c>Inventory.PartCode</c> field.</param>
 	Public Sub SetPartCodeFieldValue(ByVal val As String)
 		' Wrapped directly in a ColumnValue, as for the other text columns.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.PartCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.PartCodeColumn)
 	End Sub
 
 	''' <summary>
@@ -496,8 +486,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">The new value. This corresponds to the <c>Inventory.UPCCode</c> field.</param>
 	Public Sub SetUPCCodeFieldValue(ByVal val As String)
 		' Any string reaches SetValue here; no length or digit check is made in this class first.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.UPCCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.UPCCodeColumn)
 	End Sub
 
 	''' <summary>
@@ -549,8 +538,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">The new value. This corresponds to the <c>Inventory.EANCode</c> field.</param>
 	Public Sub SetEANCodeFieldValue(ByVal val As String)
 		' The string is wrapped as given, with no length or digit check in this class.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.EANCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.EANCodeColumn)
 	End Sub
 
 	''' <summary>
@@ -602,8 +590,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">The new value. This corresponds to the <c>Inventory.PrimaryLocation</c> field.</param>
 	Public Sub SetPrimaryLocationFieldValue(ByVal val As String)
 		' Wrapped directly in a ColumnValue, without SetString.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.PrimaryLocationColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.PrimaryLocationColumn)
 	End Sub
 
 	''' <summary>
@@ -655,8 +642,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">The new value. This corresponds to the <c>Inventory.ManufacturerCode</c> field.</param>
 	Public Sub SetManufacturerCodeFieldValue(ByVal val As String)
 		' Wrapped directly in a ColumnValue, without SetString.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.ManufacturerCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ManufacturerCodeColumn)
 	End Sub
 
 	''' <summary>
@@ -708,8 +694,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">The new value. This corresponds to the <c>Inventory.DepartmentCode</c> field.</param>
 	Public Sub SetDepartmentCodeFieldValue(ByVal val As String)
 		' Wrapped directly in a ColumnValue, without SetString.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.DepartmentCodeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.DepartmentCodeColumn)
 	End Sub
 
 	''' <summary>
@@ -772,8 +757,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.EconomicOrderQuantity</c> field.</param>
 	Public Sub SetEconomicOrderQuantityFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the EconomicOrderQuantity property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.EconomicOrderQuantityColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.EconomicOrderQuantityColumn)
 	End Sub
 
 	''' <summary>
@@ -783,8 +767,7 @@ Public class BaseInventoryRecord
 	Public Sub SetEconomicOrderQuantityFieldValue(ByVal val As Decimal)
 		' Keeps the Decimal as a Decimal in the ColumnValue. The property would first widen it to
 		' Double.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.EconomicOrderQuantityColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.EconomicOrderQuantityColumn)
 	End Sub
 
 	''' <summary>
@@ -794,8 +777,7 @@ Public class BaseInventoryRecord
 	Public Sub SetEconomicOrderQuantityFieldValue(ByVal val As Long)
 		' Longs above 2^53 (9,007,199,254,740,992) may have no exact Double, so the Double getter
 		' may not return them unchanged.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.EconomicOrderQuantityColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.EconomicOrderQuantityColumn)
 	End Sub
 
 	''' <summary>
@@ -857,8 +839,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.LeadTime</c> field.</param>
 	Public Sub SetLeadTimeFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the LeadTime property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.LeadTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.LeadTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -867,8 +848,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.LeadTime</c> field.</param>
 	Public Sub SetLeadTimeFieldValue(ByVal val As Decimal)
 		' Keeps the Decimal as a Decimal. The LeadTime property would first widen it to Double.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.LeadTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.LeadTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -877,8 +857,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.LeadTime</c> field.</param>
 	Public Sub SetLeadTimeFieldValue(ByVal val As Long)
 		' Longs above 2^53 may not come back exactly through the Double getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.LeadTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.LeadTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -939,8 +918,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.WeightPerUnit</c> field.</param>
 	Public Sub SetWeightPerUnitFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the WeightPerUnit property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.WeightPerUnitColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.WeightPerUnitColumn)
 	End Sub
 
 	''' <summary>
@@ -950,8 +928,7 @@ Public class BaseInventoryRecord
 	Public Sub SetWeightPerUnitFieldValue(ByVal val As Decimal)
 		' Keeps the Decimal as a Decimal. The WeightPerUnit property would first widen it to
 		' Double.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.WeightPerUnitColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.WeightPerUnitColumn)
 	End Sub
 
 	''' <summary>
@@ -960,8 +937,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.WeightPerUnit</c> field.</param>
 	Public Sub SetWeightPerUnitFieldValue(ByVal val As Long)
 		' Longs above 2^53 may not come back exactly through the Double getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.WeightPerUnitColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.WeightPerUnitColumn)
 	End Sub
 
 	''' <summary>
@@ -1013,8 +989,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">The new value. This corresponds to the <c>Inventory.Dimentions</c> field.</param>
 	Public Sub SetDimentionsFieldValue(ByVal val As String)
 		' Wrapped directly in a ColumnValue, without SetString.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.DimentionsColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.DimentionsColumn)
 	End Sub
 
 	''' <summary>
@@ -1077,8 +1052,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.AverageCost</c> field.</param>
 	Public Sub SetAverageCostFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the AverageCost property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.AverageCostColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.AverageCostColumn)
 	End Sub
 
 	''' <summary>
@@ -1088,8 +1062,7 @@ Public class BaseInventoryRecord
 	Public Sub SetAverageCostFieldValue(ByVal val As Decimal)
 		' For an exact figure such as 19.99, pass a Decimal here. The AverageCost property accepts
 		' only Double and would widen the Decimal first.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.AverageCostColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.AverageCostColumn)
 	End Sub
 
 	''' <summary>
@@ -1098,8 +1071,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.AverageCost</c> field.</param>
 	Public Sub SetAverageCostFieldValue(ByVal val As Long)
 		' Longs above 2^53 may not come back exactly through the Double getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.AverageCostColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.AverageCostColumn)
 	End Sub
 
 	''' <summary>
@@ -1161,8 +1133,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.FIFOCost</c> field.</param>
 	Public Sub SetFIFOCostFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the FIFOCost property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.FIFOCostColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.FIFOCostColumn)
 	End Sub
 
 	''' <summary>
@@ -1171,8 +1142,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.FIFOCost</c> field.</param>
 	Public Sub SetFIFOCostFieldValue(ByVal val As Decimal)
 		' Use this overload to keep an exact Decimal cost. The property widens to Double.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.FIFOCostColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.FIFOCostColumn)
 	End Sub
 
 	''' <summary>
@@ -1181,8 +1151,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.FIFOCost</c> field.</param>
 	Public Sub SetFIFOCostFieldValue(ByVal val As Long)
 		' Longs above 2^53 may not come back exactly through the Double getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.FIFOCostColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.FIFOCostColumn)
 	End Sub
 
 	''' <summary>
@@ -1244,8 +1213,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.LIFOCost</c> field.</param>
 	Public Sub SetLIFOCostFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the LIFOCost property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.LIFOCostColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.LIFOCostColumn)
 	End Sub
 
 	''' <summary>
@@ -1254,8 +1222,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.LIFOCost</c> field.</param>
 	Public Sub SetLIFOCostFieldValue(ByVal val As Decimal)
 		' Use this overload to keep an exact Decimal cost. The property widens to Double.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.LIFOCostColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.LIFOCostColumn)
 	End Sub
 
 	''' <summary>
@@ -1264,8 +1231,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.LIFOCost</c> field.</param>
 	Public Sub SetLIFOCostFieldValue(ByVal val As Long)
 		' Longs above 2^53 may not come back exactly through the Double getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.LIFOCostColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.LIFOCostColumn)
 	End Sub
 
 	''' <summary>
@@ -1326,8 +1292,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.SetupTime</c> field.</param>
 	Public Sub SetSetupTimeFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the SetupTime property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.SetupTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.SetupTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -1336,8 +1301,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.SetupTime</c> field.</param>
 	Public Sub SetSetupTimeFieldValue(ByVal val As Decimal)
 		' Keeps the Decimal as a Decimal. The property would widen it to Double.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.SetupTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.SetupTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -1346,8 +1310,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.SetupTime</c> field.</param>
 	Public Sub SetSetupTimeFieldValue(ByVal val As Long)
 		' Longs above 2^53 may not come back exactly through the Double getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.SetupTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.SetupTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -1408,8 +1371,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.StandardTime</c> field.</param>
 	Public Sub SetStandardTimeFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the StandardTime property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.StandardTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.StandardTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -1418,8 +1380,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.StandardTime</c> field.</param>
 	Public Sub SetStandardTimeFieldValue(ByVal val As Decimal)
 		' Keeps the Decimal as a Decimal. The property would widen it to Double.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.StandardTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.StandardTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -1428,8 +1389,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.StandardTime</c> field.</param>
 	Public Sub SetStandardTimeFieldValue(ByVal val As Long)
 		' Longs above 2^53 may not come back exactly through the Double getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.StandardTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.StandardTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -1490,8 +1450,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.CycleTime</c> field.</param>
 	Public Sub SetCycleTimeFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the CycleTime property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.CycleTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CycleTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -1500,8 +1459,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.CycleTime</c> field.</param>
 	Public Sub SetCycleTimeFieldValue(ByVal val As Decimal)
 		' Keeps the Decimal as a Decimal. The property would widen it to Double.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.CycleTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CycleTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -1510,8 +1468,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.CycleTime</c> field.</param>
 	Public Sub SetCycleTimeFieldValue(ByVal val As Long)
 		' Longs above 2^53 may not come back exactly through the Double getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.CycleTimeColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.CycleTimeColumn)
 	End Sub
 
 	''' <summary>
@@ -1574,8 +1531,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.SafetyStock</c> field.</param>
 	Public Sub SetSafetyStockFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the SafetyStock property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.SafetyStockColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.SafetyStockColumn)
 	End Sub
 
 	''' <summary>
@@ -1584,8 +1540,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.SafetyStock</c> field.</param>
 	Public Sub SetSafetyStockFieldValue(ByVal val As Decimal)
 		' Keeps the Decimal as a Decimal. The property would widen it to Double.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.SafetyStockColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.SafetyStockColumn)
 	End Sub
 
 	''' <summary>
@@ -1594,8 +1549,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.SafetyStock</c> field.</param>
 	Public Sub SetSafetyStockFieldValue(ByVal val As Long)
 		' Longs above 2^53 may not come back exactly through the Double getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.SafetyStockColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.SafetyStockColumn)
 	End Sub
 
 	''' <summary>
@@ -1657,8 +1611,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.ManufacturingCapacity</c> field.</param>
 	Public Sub SetManufacturingCapacityFieldValue(ByVal val As Double)
 		' Has the same effect as assigning the ManufacturingCapacity property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.ManufacturingCapacityColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ManufacturingCapacityColumn)
 	End Sub
 
 	''' <summary>
@@ -1667,8 +1620,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.ManufacturingCapacity</c> field.</param>
 	Public Sub SetManufacturingCapacityFieldValue(ByVal val As Decimal)
 		' Keeps the Decimal as a Decimal. The property would widen it to Double.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.ManufacturingCapacityColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ManufacturingCapacityColumn)
 	End Sub
 
 	''' <summary>
@@ -1677,8 +1629,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.ManufacturingCapacity</c> field.</param>
 	Public Sub SetManufacturingCapacityFieldValue(ByVal val As Long)
 		' Longs above 2^53 may not come back exactly through the Double getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.ManufacturingCapacityColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ManufacturingCapacityColumn)
 	End Sub
 
 	''' <summary>
@@ -1731,8 +1682,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">The new value. This corresponds to the <c>Inventory.Status</c> field.</param>
 	Public Sub SetStatusFieldValue(ByVal val As String)
 		' Any string is wrapped and stored; no allowed-value check is made here.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.StatusColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.StatusColumn)
 	End Sub
 
 	''' <summary>
@@ -1783,8 +1733,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">The new value. This corresponds to the <c>Inventory.ABC</c> field.</param>
 	Public Sub SetABCFieldValue(ByVal val As String)
 		' Wrapped directly in a ColumnValue, without SetString.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.ABCColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ABCColumn)
 	End Sub
 
 	''' <summary>
@@ -1848,8 +1797,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.FinishedProduct</c> field.</param>
 	Public Sub SetFinishedProductFieldValue(ByVal val As Boolean)
 		' Has the same effect as assigning the FinishedProduct property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.FinishedProductColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.FinishedProductColumn)
 	End Sub
 
 	''' <summary>
@@ -1912,8 +1860,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.PurchasedMaterial</c> field.</param>
 	Public Sub SetPurchasedMaterialFieldValue(ByVal val As Boolean)
 		' Has the same effect as assigning the PurchasedMaterial property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.PurchasedMaterialColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.PurchasedMaterialColumn)
 	End Sub
 
 	''' <summary>
@@ -1964,8 +1911,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">The new value. This corresponds to the <c>Inventory.Notes</c> field.</param>
 	Public Sub SetNotesFieldValue(ByVal val As String)
 		' Wrapped directly in a ColumnValue, without SetString.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.NotesColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.NotesColumn)
 	End Sub
 
 	''' <summary>
@@ -2028,8 +1974,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.Active</c> field.</param>
 	Public Sub SetActiveFieldValue(ByVal val As Boolean)
 		' Has the same effect as assigning the Active property.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.ActiveColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.ActiveColumn)
 	End Sub
 
 	''' <summary>
@@ -2093,8 +2038,7 @@ Public class BaseInventoryRecord
 	Public Sub SetBOMTypeIDFieldValue(ByVal val As Double)
 		' Callers pass whole numbers within the Short range. For example, 3.5 and 40000 have no
 		' Short equivalent.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.BOMTypeIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.BOMTypeIDColumn)
 	End Sub
 
 	''' <summary>
@@ -2103,8 +2047,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.BOMTypeID</c> field.</param>
 	Public Sub SetBOMTypeIDFieldValue(ByVal val As Decimal)
 		' Decimal values must also be whole and within -32,768 to 32,767 to fit a Short.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.BOMTypeIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.BOMTypeIDColumn)
 	End Sub
 
 	''' <summary>
@@ -2113,8 +2056,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.BOMTypeID</c> field.</param>
 	Public Sub SetBOMTypeIDFieldValue(ByVal val As Long)
 		' A Long such as 70,000 is outside the Short range.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.BOMTypeIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.BOMTypeIDColumn)
 	End Sub
 
 	''' <summary>
@@ -2165,8 +2107,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">The new value. This corresponds to the <c>Inventory.BOMNotes</c> field.</param>
 	Public Sub SetBOMNotesFieldValue(ByVal val As String)
 		' Wrapped directly in a ColumnValue, without SetString.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.BOMNotesColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.BOMNotesColumn)
 	End Sub
 
 	''' <summary>
@@ -2230,8 +2171,7 @@ Public class BaseInventoryRecord
 	Public Sub SetGLIncomeAccountIDFieldValue(ByVal val As Double)
 		' Callers pass whole numbers. A value such as 101.5 has no Integer equivalent for the
 		' getter to return.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.GLIncomeAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLIncomeAccountIDColumn)
 	End Sub
 
 	''' <summary>
@@ -2240,8 +2180,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.GLIncomeAccountID</c> field.</param>
 	Public Sub SetGLIncomeAccountIDFieldValue(ByVal val As Decimal)
 		' Decimal values must be whole and within the Integer range.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.GLIncomeAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLIncomeAccountIDColumn)
 	End Sub
 
 	''' <summary>
@@ -2250,8 +2189,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.GLIncomeAccountID</c> field.</param>
 	Public Sub SetGLIncomeAccountIDFieldValue(ByVal val As Long)
 		' A Long such as 3,000,000,000 exceeds the Integer maximum of 2,147,483,647.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.GLIncomeAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLIncomeAccountIDColumn)
 	End Sub
 
 	''' <summary>
@@ -2314,8 +2252,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.GLCostOfSoldAccountID</c> field.</param>
 	Public Sub SetGLCostOfSoldAccountIDFieldValue(ByVal val As Double)
 		' Callers pass whole numbers. A fractional value has no Integer equivalent.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.GLCostOfSoldAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLCostOfSoldAccountIDColumn)
 	End Sub
 
 	''' <summary>
@@ -2324,8 +2261,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.GLCostOfSoldAccountID</c> field.</param>
 	Public Sub SetGLCostOfSoldAccountIDFieldValue(ByVal val As Decimal)
 		' Decimal values must be whole and within the Integer range.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.GLCostOfSoldAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLCostOfSoldAccountIDColumn)
 	End Sub
 
 	''' <summary>
@@ -2334,8 +2270,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.GLCostOfSoldAccountID</c> field.</param>
 	Public Sub SetGLCostOfSoldAccountIDFieldValue(ByVal val As Long)
 		' A Long above 2,147,483,647 does not fit the Integer getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.GLCostOfSoldAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLCostOfSoldAccountIDColumn)
 	End Sub
 
 	''' <summary>
@@ -2398,8 +2333,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.GLInventoryAccountID</c> field.</param>
 	Public Sub SetGLInventoryAccountIDFieldValue(ByVal val As Double)
 		' Callers pass whole numbers. A fractional value has no Integer equivalent.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.GLInventoryAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLInventoryAccountIDColumn)
 	End Sub
 
 	''' <summary>
@@ -2408,8 +2342,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.GLInventoryAccountID</c> field.</param>
 	Public Sub SetGLInventoryAccountIDFieldValue(ByVal val As Decimal)
 		' Decimal values must be whole and within the Integer range.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.GLInventoryAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLInventoryAccountIDColumn)
 	End Sub
 
 	''' <summary>
@@ -2418,8 +2351,7 @@ Public class BaseInventoryRecord
 	''' <param name="val">the new value. This corresponds to the <c>Inventory.GLInventoryAccountID</c> field.</param>
 	Public Sub SetGLInventoryAccountIDFieldValue(ByVal val As Long)
 		' A Long above 2,147,483,647 does not fit the Integer getter.
-		Dim c As ColumnValue = new ColumnValue(val)
-		Me.SetValue(c, TableUtils.GLInventoryAccountIDColumn)
+		Me.SetValue(New ColumnValue(val), TableUtils.GLInventoryAccountIDColumn)
 	End Sub
 
 
@@ -2433,8 +2365,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.StockCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.StockCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
 		End Set
 	End Property
 
@@ -2446,8 +2377,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.InventoryNameColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.InventoryNameColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.InventoryNameColumn)
 		End Set
 	End Property
 
@@ -2460,8 +2390,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.OnhandColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.OnhandColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.OnhandColumn)
 		End Set
 	End Property
 
@@ -2473,8 +2402,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.UnitCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.UnitCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.UnitCodeColumn)
 		End Set
 	End Property
 
@@ -2488,8 +2416,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.InventoryTypeIDColumn).ToInt16()
 		End Get
 		Set(ByVal val As short)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.InventoryTypeIDColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.InventoryTypeIDColumn)
 		End Set
 	End Property
 
@@ -2501,8 +2428,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.PartCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.PartCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.PartCodeColumn)
 		End Set
 	End Property
 
@@ -2514,8 +2440,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.UPCCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.UPCCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.UPCCodeColumn)
 		End Set
 	End Property
 
@@ -2527,8 +2452,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.EANCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.EANCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.EANCodeColumn)
 		End Set
 	End Property
 
@@ -2540,8 +2464,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.PrimaryLocationColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.PrimaryLocationColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.PrimaryLocationColumn)
 		End Set
 	End Property
 
@@ -2553,8 +2476,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.ManufacturerCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.ManufacturerCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ManufacturerCodeColumn)
 		End Set
 	End Property
 
@@ -2566,8 +2488,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.DepartmentCodeColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.DepartmentCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.DepartmentCodeColumn)
 		End Set
 	End Property
 
@@ -2579,8 +2500,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.EconomicOrderQuantityColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.EconomicOrderQuantityColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.EconomicOrderQuantityColumn)
 		End Set
 	End Property
 
@@ -2592,8 +2512,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.LeadTimeColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.LeadTimeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.LeadTimeColumn)
 		End Set
 	End Property
 
@@ -2605,8 +2524,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.WeightPerUnitColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.WeightPerUnitColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.WeightPerUnitColumn)
 		End Set
 	End Property
 
@@ -2618,8 +2536,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.DimentionsColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.DimentionsColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.DimentionsColumn)
 		End Set
 	End Property
 
@@ -2632,8 +2549,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.AverageCostColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.AverageCostColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.AverageCostColumn)
 		End Set
 	End Property
 
@@ -2645,8 +2561,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.FIFOCostColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.FIFOCostColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.FIFOCostColumn)
 		End Set
 	End Property
 
@@ -2658,8 +2573,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.LIFOCostColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.LIFOCostColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.LIFOCostColumn)
 		End Set
 	End Property
 
@@ -2671,8 +2585,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.SetupTimeColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.SetupTimeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.SetupTimeColumn)
 		End Set
 	End Property
 
@@ -2684,8 +2597,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.StandardTimeColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.StandardTimeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.StandardTimeColumn)
 		End Set
 	End Property
 
@@ -2697,8 +2609,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.CycleTimeColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.CycleTimeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.CycleTimeColumn)
 		End Set
 	End Property
 
@@ -2710,8 +2621,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.SafetyStockColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.SafetyStockColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.SafetyStockColumn)
 		End Set
 	End Property
 
@@ -2723,8 +2633,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.ManufacturingCapacityColumn).ToDouble()
 		End Get
 		Set(ByVal val As Double)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.ManufacturingCapacityColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ManufacturingCapacityColumn)
 		End Set
 	End Property
 
@@ -2736,8 +2645,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.StatusColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.StatusColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.StatusColumn)
 		End Set
 	End Property
 
@@ -2749,8 +2657,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.ABCColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.ABCColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ABCColumn)
 		End Set
 	End Property
 
@@ -2763,8 +2670,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.FinishedProductColumn).ToBoolean()
 		End Get
 		Set(ByVal val As Boolean)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.FinishedProductColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.FinishedProductColumn)
 		End Set
 	End Property
 
@@ -2777,8 +2683,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.PurchasedMaterialColumn).ToBoolean()
 		End Get
 		Set(ByVal val As Boolean)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.PurchasedMaterialColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.PurchasedMaterialColumn)
 		End Set
 	End Property
 
@@ -2790,8 +2695,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.NotesColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.NotesColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.NotesColumn)
 		End Set
 	End Property
 
@@ -2804,8 +2708,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.ActiveColumn).ToBoolean()
 		End Get
 		Set(ByVal val As Boolean)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.ActiveColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ActiveColumn)
 		End Set
 	End Property
 
@@ -2818,8 +2721,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.BOMTypeIDColumn).ToInt16()
 		End Get
 		Set(ByVal val As short)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.BOMTypeIDColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.BOMTypeIDColumn)
 		End Set
 	End Property
 
@@ -2831,8 +2733,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.BOMNotesColumn).ToString()
 		End Get
 		Set(ByVal val As String)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.BOMNotesColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.BOMNotesColumn)
 		End Set
 	End Property
 
@@ -2845,8 +2746,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.GLIncomeAccountIDColumn).ToInt32()
 		End Get
 		Set(ByVal val As Integer)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.GLIncomeAccountIDColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.GLIncomeAccountIDColumn)
 		End Set
 	End Property
 
@@ -2859,8 +2759,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.GLCostOfSoldAccountIDColumn).ToInt32()
 		End Get
 		Set(ByVal val As Integer)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.GLCostOfSoldAccountIDColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.GLCostOfSoldAccountIDColumn)
 		End Set
 	End Property
 
@@ -2873,8 +2772,7 @@ Public class BaseInventoryRecord
 			Return Me.GetValue(TableUtils.GLInventoryAccountIDColumn).ToInt32()
 		End Get
 		Set(ByVal val As Integer)
-			Dim c As ColumnValue = new ColumnValue(val)
-			Me.SetValue(c, TableUtils.GLInventoryAccountIDColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.GLInventoryAccountIDColumn)
 		End Set
 	End Property
 

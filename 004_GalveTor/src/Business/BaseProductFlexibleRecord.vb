@@ -99,8 +99,7 @@ Public Class BaseProductFlexibleRecord
 	''' </summary>
 	Public Sub SetProductCodeFieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.ProductCodeColumn)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
 		
 	End Sub
 			
@@ -126,8 +125,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField1FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field1Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field1Column)
 		
 	End Sub
 			
@@ -147,8 +145,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField2FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field2Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field2Column)
 		
 	End Sub
 			
@@ -168,8 +165,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField3FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field3Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field3Column)
 		
 	End Sub
 			
@@ -189,8 +185,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField4FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field4Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field4Column)
 		
 	End Sub
 			
@@ -210,8 +205,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField5FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field5Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field5Column)
 		
 	End Sub
 			
@@ -231,8 +225,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField6FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field6Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field6Column)
 		
 	End Sub
 			
@@ -252,8 +245,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField7FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field7Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field7Column)
 		
 	End Sub
 			
@@ -273,8 +265,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField8FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field8Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field8Column)
 		
 	End Sub
 			
@@ -294,8 +285,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField9FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field9Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field9Column)
 		
 	End Sub
 			
@@ -315,8 +305,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField10FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field10Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field10Column)
 		
 	End Sub
 			
@@ -336,8 +325,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField11FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field11Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field11Column)
 		
 	End Sub
 			
@@ -357,8 +345,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField12FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field12Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field12Column)
 		
 	End Sub
 			
@@ -378,8 +365,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField13FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field13Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field13Column)
 		
 	End Sub
 			
@@ -399,8 +385,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField14FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field14Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field14Column)
 		
 	End Sub
 			
@@ -420,8 +405,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField15FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field15Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field15Column)
 		
 	End Sub
 			
@@ -441,8 +425,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField16FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field16Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field16Column)
 		
 	End Sub
 			
@@ -462,8 +445,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField17FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field17Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field17Column)
 		
 	End Sub
 			
@@ -483,8 +465,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField18FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field18Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field18Column)
 		
 	End Sub
 			
@@ -504,8 +485,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField19FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field19Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field19Column)
 		
 	End Sub
 			
@@ -525,8 +505,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField20FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field20Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field20Column)
 		
 	End Sub
 			
@@ -546,8 +525,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField21FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field21Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field21Column)
 		
 	End Sub
 			
@@ -567,8 +545,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField22FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field22Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field22Column)
 		
 	End Sub
 			
@@ -588,8 +565,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField23FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field23Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field23Column)
 		
 	End Sub
 			
@@ -609,8 +585,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField24FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field24Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field24Column)
 		
 	End Sub
 			
@@ -630,8 +605,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField25FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field25Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field25Column)
 		
 	End Sub
 			
@@ -651,8 +625,7 @@ Public Class BaseProductFlexibleRecord
   
 	Public Sub SetField26FieldValue(ByVal val As String)
 	
-			Dim cv As ColumnValue = new ColumnValue(val)
-			MyBase.SetValue(cv, TableUtils.Field26Column)
+			MyBase.SetValue(New ColumnValue(val), TableUtils.Field26Column)
 		
 	End Sub
 			

@@ -40,8 +40,7 @@ Public Class BaseProductPictureRecord
     End Sub
 
     Public Sub SetProductCodeFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.ProductCodeColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
     End Sub
 
     Public Function GetPictureValue() As ColumnValue
@@ -65,8 +64,7 @@ Public Class BaseProductPictureRecord
     End Sub
 
     Public Sub SetPictureFieldValue(ByVal val As Byte())
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Me.SetValue(colValue, TableUtils.PictureColumn)
+        Me.SetValue(New ColumnValue(val), TableUtils.PictureColumn)
     End Sub
 
     Public Property ProductCode() As String

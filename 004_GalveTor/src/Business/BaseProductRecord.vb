@@ -67,8 +67,7 @@ Namespace Business
         Public Sub SetProductCodeFieldValue(ByVal val As String)
             ' Has the same effect as the ProductCode property setter: it wraps the string in a
             ' ColumnValue and stores it on the ProductCode column.
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.ProductCodeColumn)
+            SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
         End Sub
 
         ''' <summary>
@@ -98,8 +97,7 @@ Namespace Business
         ''' Sets the underlying value of the ProductName field.
         ''' </summary>
         Public Sub SetProductNameFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.ProductNameColumn)
+            SetValue(New ColumnValue(val), TableUtils.ProductNameColumn)
         End Sub
 
         ''' <summary>
@@ -143,16 +141,14 @@ Namespace Business
         Public Sub SetCategoryIDFieldValue(ByVal val As Double)
             ' Double and Decimal arguments are wrapped as given. Both getters still read this
             ' column through ToInt32.
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.CategoryIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
         End Sub
 
         ''' <summary>
         ''' Sets the underlying value of the CategoryID field.
         ''' </summary>
         Public Sub SetCategoryIDFieldValue(ByVal val As Decimal)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.CategoryIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
         End Sub
 
         ''' <summary>
@@ -162,8 +158,7 @@ Namespace Business
             ' An Integer argument binds to this Long overload, because Long is the narrowest
             ' widening conversion from Integer. For example, SetCategoryIDFieldValue(5) lands
             ' here, not on Double or Decimal.
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.CategoryIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
         End Sub
 
 
@@ -193,8 +188,7 @@ Namespace Business
         ''' Sets the underlying value of the StockCode field.
         ''' </summary>
         Public Sub SetStockCodeFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.StockCodeColumn)
+            SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
         End Sub
 
         ''' <summary>
@@ -223,8 +217,7 @@ Namespace Business
         ''' Sets the underlying value of the UnitCode field.
         ''' </summary>
         Public Sub SetUnitCodeFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.UnitCodeColumn)
+            SetValue(New ColumnValue(val), TableUtils.UnitCodeColumn)
         End Sub
 
         ''' <summary>
@@ -254,8 +247,7 @@ Namespace Business
         ''' Sets the underlying value of the CustomersPartCode field.
         ''' </summary>
         Public Sub SetCustomersPartCodeFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.CustomersPartCodeColumn)
+            SetValue(New ColumnValue(val), TableUtils.CustomersPartCodeColumn)
         End Sub
 
         ''' <summary>
@@ -285,8 +277,7 @@ Namespace Business
         ''' Sets the underlying value of the ProductType field.
         ''' </summary>
         Public Sub SetProductTypeFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.ProductTypeColumn)
+            SetValue(New ColumnValue(val), TableUtils.ProductTypeColumn)
         End Sub
 
         ''' <summary>
@@ -316,8 +307,7 @@ Namespace Business
         ''' Sets the underlying value of the DepartmentNo field.
         ''' </summary>
         Public Sub SetDepartmentNoFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.DepartmentNoColumn)
+            SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
         End Sub
 
         ''' <summary>
@@ -347,8 +337,7 @@ Namespace Business
         ''' Sets the underlying value of the ShortDescription field.
         ''' </summary>
         Public Sub SetShortDescriptionFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.ShortDescriptionColumn)
+            SetValue(New ColumnValue(val), TableUtils.ShortDescriptionColumn)
         End Sub
 
         ''' <summary>
@@ -378,8 +367,7 @@ Namespace Business
         ''' Sets the underlying value of the Explanations field.
         ''' </summary>
         Public Sub SetExplanationsFieldValue(ByVal val As String)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.ExplanationsColumn)
+            SetValue(New ColumnValue(val), TableUtils.ExplanationsColumn)
         End Sub
 
         ''' <summary>
@@ -417,8 +405,7 @@ Namespace Business
         ''' Sets the underlying value of the SmallImage field.
         ''' </summary>
         Public Sub SetSmallImageFieldValue(ByVal val As Byte())
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.SmallImageColumn)
+            SetValue(New ColumnValue(val), TableUtils.SmallImageColumn)
         End Sub
 
         ''' <summary>
@@ -457,8 +444,7 @@ Namespace Business
         ''' Sets the underlying value of the Active field.
         ''' </summary>
         Public Sub SetActiveFieldValue(ByVal val As Boolean)
-            Dim colValue As ColumnValue = New ColumnValue(val)
-            SetValue(colValue, TableUtils.ActiveColumn)
+            SetValue(New ColumnValue(val), TableUtils.ActiveColumn)
         End Sub
 
 
@@ -478,8 +464,7 @@ Namespace Business
                         Return GetValue(TableUtils.ProductCodeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.ProductCodeColumn)
+                SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
             End Set
         End Property
 
@@ -493,8 +478,7 @@ Namespace Business
                         Return GetValue(TableUtils.ProductNameColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.ProductNameColumn)
+                SetValue(New ColumnValue(val), TableUtils.ProductNameColumn)
             End Set
         End Property
 
@@ -513,8 +497,7 @@ Namespace Business
                 ' The property setter takes Integer, while the method overloads take Double,
                 ' Decimal, Long, String or ColumnValue. All of them write the same CategoryID
                 ' column.
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.CategoryIDColumn)
+                SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
             End Set
         End Property
 
@@ -528,8 +511,7 @@ Namespace Business
                         Return GetValue(TableUtils.StockCodeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.StockCodeColumn)
+                SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
             End Set
         End Property
 
@@ -543,8 +525,7 @@ Namespace Business
                         Return GetValue(TableUtils.UnitCodeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.UnitCodeColumn)
+                SetValue(New ColumnValue(val), TableUtils.UnitCodeColumn)
             End Set
         End Property
 
@@ -558,8 +539,7 @@ Namespace Business
                         Return GetValue(TableUtils.CustomersPartCodeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.CustomersPartCodeColumn)
+                SetValue(New ColumnValue(val), TableUtils.CustomersPartCodeColumn)
             End Set
         End Property
 
@@ -573,8 +553,7 @@ Namespace Business
                         Return GetValue(TableUtils.ProductTypeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.ProductTypeColumn)
+                SetValue(New ColumnValue(val), TableUtils.ProductTypeColumn)
             End Set
         End Property
 
@@ -589,8 +568,7 @@ Namespace Business
                         Return GetValue(TableUtils.DepartmentNoColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.DepartmentNoColumn)
+                SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
             End Set
         End Property
 
@@ -604,8 +582,7 @@ Namespace Business
                         Return GetValue(TableUtils.ShortDescriptionColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.ShortDescriptionColumn)
+                SetValue(New ColumnValue(val), TableUtils.ShortDescriptionColumn)
             End Set
         End Property
 
@@ -619,8 +596,7 @@ Namespace Business
                         Return GetValue(TableUtils.ExplanationsColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.ExplanationsColumn)
+                SetValue(New ColumnValue(val), TableUtils.ExplanationsColumn)
             End Set
         End Property
 
@@ -636,8 +612,7 @@ Namespace Business
             End Get
             Set(ByVal val As Byte())
                 ' Wraps the array the same way as the Byte() overload of SetSmallImageFieldValue.
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.SmallImageColumn)
+                SetValue(New ColumnValue(val), TableUtils.SmallImageColumn)
             End Set
         End Property
 
@@ -653,8 +628,7 @@ Namespace Business
             Set(ByVal val As Boolean)
                 ' Wraps the Boolean the same way as the Boolean overload of SetActiveFieldValue,
                 ' not through SetString.
-                Dim colValue As ColumnValue = New ColumnValue(val)
-                SetValue(colValue, TableUtils.ActiveColumn)
+                SetValue(New ColumnValue(val), TableUtils.ActiveColumn)
             End Set
         End Property
 

@@ -58,8 +58,7 @@ Namespace Business
         End Sub
 
         Public Sub SetProductCodeFieldValue(ByVal val As String)
-            Dim colValue As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            MyBase.SetValue(colValue, GalveTor.Business.ProductRevisionTable.Instance.ProductCodeColumn)
+            MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), GalveTor.Business.ProductRevisionTable.Instance.ProductCodeColumn)
         End Sub
  
 
@@ -78,8 +77,7 @@ Namespace Business
         End Sub
 
         Public Sub SetRevisionNoFieldValue(ByVal val As String)
-            Dim colValue As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            MyBase.SetValue(colValue, GalveTor.Business.ProductRevisionTable.Instance.RevisionNoColumn)
+            MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), GalveTor.Business.ProductRevisionTable.Instance.RevisionNoColumn)
         End Sub
  
 
@@ -108,8 +106,7 @@ Namespace Business
 
         Public Sub SetDateOfChangeFieldValue(ByVal val As DateTime)
             ' The DateTime is wrapped directly, so no text parsing takes place.
-            Dim colValue As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            MyBase.SetValue(colValue, GalveTor.Business.ProductRevisionTable.Instance.DateOfChangeColumn)
+            MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), GalveTor.Business.ProductRevisionTable.Instance.DateOfChangeColumn)
         End Sub
  
 
@@ -128,8 +125,7 @@ Namespace Business
         End Sub
 
         Public Sub SetSummaryOfChangeFieldValue(ByVal val As String)
-            Dim colValue As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            MyBase.SetValue(colValue, GalveTor.Business.ProductRevisionTable.Instance.SummaryOfChangeColumn)
+            MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), GalveTor.Business.ProductRevisionTable.Instance.SummaryOfChangeColumn)
         End Sub
  
 
@@ -148,8 +144,7 @@ Namespace Business
         End Sub
 
         Public Sub SetRevisionDetailFieldValue(ByVal val As String)
-            Dim colValue As BaseClasses.Data.ColumnValue = New BaseClasses.Data.ColumnValue(val)
-            MyBase.SetValue(colValue, GalveTor.Business.ProductRevisionTable.Instance.RevisionDetailColumn)
+            MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), GalveTor.Business.ProductRevisionTable.Instance.RevisionDetailColumn)
         End Sub
  
 

@@ -83,18 +83,15 @@ Public Class BaseProductTreeRecord
     ''' in an Integer, yet the getter and the PARENT_ID property read it back with ToInt32.
     ''' </summary>
     Public Sub SetPARENT_IDFieldValue(ByVal val As Double)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.PARENT_IDColumn)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PARENT_IDColumn)
     End Sub
 
     Public Sub SetPARENT_IDFieldValue(ByVal val As Decimal)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.PARENT_IDColumn)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PARENT_IDColumn)
     End Sub
 
     Public Sub SetPARENT_IDFieldValue(ByVal val As Long)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.PARENT_IDColumn)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.PARENT_IDColumn)
     End Sub
 
     ''' <summary>
@@ -114,8 +111,7 @@ Public Class BaseProductTreeRecord
     End Sub
 
     Public Sub SetCategoryFieldValue(ByVal val As String)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.CategoryColumn)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.CategoryColumn)
     End Sub
 
     ''' <summary>
@@ -135,8 +131,7 @@ Public Class BaseProductTreeRecord
     End Sub
 
     Public Sub SetOwnerFieldValue(ByVal val As String)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.OwnerColumn)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.OwnerColumn)
     End Sub
 
     ''' <summary>
@@ -160,8 +155,7 @@ Public Class BaseProductTreeRecord
     End Sub
 
     Public Sub SetCreatedFieldValue(ByVal val As DateTime)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.CreatedColumn)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.CreatedColumn)
     End Sub
 
     ''' <summary>
@@ -181,8 +175,7 @@ Public Class BaseProductTreeRecord
     End Sub
 
     Public Sub SetNoteFieldValue(ByVal val As String)
-        Dim cv As New BaseClasses.Data.ColumnValue(val)
-        Me.SetValue(cv, TableUtils.NoteColumn)
+        Me.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.NoteColumn)
     End Sub
 
 #End Region

@@ -93,8 +93,7 @@ Namespace Business
 
             ' The Double is wrapped directly in a ColumnValue, but the column is read back through
             ' ToInt32.
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.RecordIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.RecordIDColumn)
 
         End Sub
 
@@ -104,8 +103,7 @@ Namespace Business
         Public Sub SetRecordIDFieldValue(ByVal val As Decimal)
 
             ' Same pattern as the Double overload; the read side is still Integer.
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.RecordIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.RecordIDColumn)
 
         End Sub
 
@@ -115,8 +113,7 @@ Namespace Business
         Public Sub SetRecordIDFieldValue(ByVal val As Long)
 
             ' A Long is accepted here, while the RecordID property below takes only an Integer.
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.RecordIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.RecordIDColumn)
 
         End Sub
 
@@ -166,8 +163,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetWorkOrderNoFieldValue(ByVal val As Double)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.WorkOrderNoColumn)
+            SetValue(New ColumnValue(val), TableUtils.WorkOrderNoColumn)
 
         End Sub
 
@@ -176,8 +172,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetWorkOrderNoFieldValue(ByVal val As Decimal)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.WorkOrderNoColumn)
+            SetValue(New ColumnValue(val), TableUtils.WorkOrderNoColumn)
 
         End Sub
 
@@ -186,8 +181,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetWorkOrderNoFieldValue(ByVal val As Long)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.WorkOrderNoColumn)
+            SetValue(New ColumnValue(val), TableUtils.WorkOrderNoColumn)
 
         End Sub
 
@@ -227,8 +221,7 @@ Namespace Business
 
             ' Text columns wrap the string in a ColumnValue directly instead of calling SetString,
             ' which the numeric and date columns use for their string overloads.
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.StockCodeColumn)
+            SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
 
         End Sub
 
@@ -265,8 +258,7 @@ Namespace Business
         Public Sub SetInventoryNameFieldValue(ByVal val As String)
 
             ' Same direct wrapping as the other text columns; there is no SetString path here.
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.InventoryNameColumn)
+            SetValue(New ColumnValue(val), TableUtils.InventoryNameColumn)
 
         End Sub
 
@@ -302,8 +294,7 @@ Namespace Business
 
         Public Sub SetPartCodeFieldValue(ByVal val As String)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.PartCodeColumn)
+            SetValue(New ColumnValue(val), TableUtils.PartCodeColumn)
 
         End Sub
 
@@ -340,8 +331,7 @@ Namespace Business
 
         Public Sub SetUnitNameFieldValue(ByVal val As String)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.UnitNameColumn)
+            SetValue(New ColumnValue(val), TableUtils.UnitNameColumn)
 
         End Sub
 
@@ -379,8 +369,7 @@ Namespace Business
 
         Public Sub SetRoutingCodeFieldValue(ByVal val As String)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.RoutingCodeColumn)
+            SetValue(New ColumnValue(val), TableUtils.RoutingCodeColumn)
 
         End Sub
 
@@ -417,8 +406,7 @@ Namespace Business
 
         Public Sub SetRoutingDescriptionFieldValue(ByVal val As String)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.RoutingDescriptionColumn)
+            SetValue(New ColumnValue(val), TableUtils.RoutingDescriptionColumn)
 
         End Sub
 
@@ -465,8 +453,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetSalesOrderIDFieldValue(ByVal val As Double)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.SalesOrderIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.SalesOrderIDColumn)
 
         End Sub
 
@@ -475,8 +462,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetSalesOrderIDFieldValue(ByVal val As Decimal)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.SalesOrderIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.SalesOrderIDColumn)
 
         End Sub
 
@@ -485,8 +471,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetSalesOrderIDFieldValue(ByVal val As Long)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.SalesOrderIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.SalesOrderIDColumn)
 
         End Sub
 
@@ -524,8 +509,7 @@ Namespace Business
 
         Public Sub SetLotNoFieldValue(ByVal val As String)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.LotNoColumn)
+            SetValue(New ColumnValue(val), TableUtils.LotNoColumn)
 
         End Sub
 
@@ -572,8 +556,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetWorkOrderTypeIDFieldValue(ByVal val As Double)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.WorkOrderTypeIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.WorkOrderTypeIDColumn)
 
         End Sub
 
@@ -582,8 +565,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetWorkOrderTypeIDFieldValue(ByVal val As Decimal)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.WorkOrderTypeIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.WorkOrderTypeIDColumn)
 
         End Sub
 
@@ -592,8 +574,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetWorkOrderTypeIDFieldValue(ByVal val As Long)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.WorkOrderTypeIDColumn)
+            SetValue(New ColumnValue(val), TableUtils.WorkOrderTypeIDColumn)
 
         End Sub
 
@@ -641,8 +622,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetQuantityFieldValue(ByVal val As Double)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.QuantityColumn)
+            SetValue(New ColumnValue(val), TableUtils.QuantityColumn)
 
         End Sub
 
@@ -651,8 +631,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetQuantityFieldValue(ByVal val As Decimal)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.QuantityColumn)
+            SetValue(New ColumnValue(val), TableUtils.QuantityColumn)
 
         End Sub
 
@@ -661,8 +640,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetQuantityFieldValue(ByVal val As Long)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.QuantityColumn)
+            SetValue(New ColumnValue(val), TableUtils.QuantityColumn)
 
         End Sub
 
@@ -699,8 +677,7 @@ Namespace Business
 
         Public Sub SetBOMCodeFieldValue(ByVal val As String)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.BOMCodeColumn)
+            SetValue(New ColumnValue(val), TableUtils.BOMCodeColumn)
 
         End Sub
 
@@ -740,8 +717,7 @@ Namespace Business
 
             ' Wrapped directly like the other text columns; nothing checks it against a set of
             ' priority values here.
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.PriorityColumn)
+            SetValue(New ColumnValue(val), TableUtils.PriorityColumn)
 
         End Sub
 
@@ -779,8 +755,7 @@ Namespace Business
 
         Public Sub SetStatusFieldValue(ByVal val As String)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.StatusColumn)
+            SetValue(New ColumnValue(val), TableUtils.StatusColumn)
 
         End Sub
 
@@ -830,8 +805,7 @@ Namespace Business
 
             ' DateTime values are wrapped directly. The ScheduledDate property setter uses the
             ' same path.
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.ScheduledDateColumn)
+            SetValue(New ColumnValue(val), TableUtils.ScheduledDateColumn)
 
         End Sub
 
@@ -868,8 +842,7 @@ Namespace Business
 
         Public Sub SetDepartmentNoFieldValue(ByVal val As String)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.DepartmentNoColumn)
+            SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
 
         End Sub
 
@@ -906,8 +879,7 @@ Namespace Business
 
         Public Sub SetDepartmentNameFieldValue(ByVal val As String)
 
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.DepartmentNameColumn)
+            SetValue(New ColumnValue(val), TableUtils.DepartmentNameColumn)
 
         End Sub
 
@@ -955,8 +927,7 @@ Namespace Business
 
             ' DateTime values are wrapped directly. The StartDate property setter uses the same
             ' path.
-            Dim cVal As New ColumnValue(val)
-            SetValue(cVal, TableUtils.StartDateColumn)
+            SetValue(New ColumnValue(val), TableUtils.StartDateColumn)
 
         End Sub
 
@@ -977,8 +948,7 @@ Namespace Business
             Set(ByVal val As Integer)
                 ' The property takes only an Integer. For Long, Double, Decimal or String input,
                 ' use the SetRecordIDFieldValue overloads.
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.RecordIDColumn)
+                SetValue(New ColumnValue(val), TableUtils.RecordIDColumn)
             End Set
         End Property
 
@@ -994,8 +964,7 @@ Namespace Business
             Set(ByVal val As Integer)
                 ' Integer only here; the SetWorkOrderNoFieldValue overloads cover the other input
                 ' types.
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.WorkOrderNoColumn)
+                SetValue(New ColumnValue(val), TableUtils.WorkOrderNoColumn)
             End Set
         End Property
 
@@ -1010,8 +979,7 @@ Namespace Business
             Set(ByVal val As String)
                 ' Property setters for text columns wrap the string directly, matching the
                 ' SetStockCodeFieldValue(String) overload.
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.StockCodeColumn)
+                SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
             End Set
         End Property
 
@@ -1024,8 +992,7 @@ Namespace Business
                 Return GetValue(TableUtils.InventoryNameColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.InventoryNameColumn)
+                SetValue(New ColumnValue(val), TableUtils.InventoryNameColumn)
             End Set
         End Property
 
@@ -1038,8 +1005,7 @@ Namespace Business
                 Return GetValue(TableUtils.PartCodeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.PartCodeColumn)
+                SetValue(New ColumnValue(val), TableUtils.PartCodeColumn)
             End Set
         End Property
 
@@ -1052,8 +1018,7 @@ Namespace Business
                 Return GetValue(TableUtils.UnitNameColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.UnitNameColumn)
+                SetValue(New ColumnValue(val), TableUtils.UnitNameColumn)
             End Set
         End Property
 
@@ -1066,8 +1031,7 @@ Namespace Business
                 Return GetValue(TableUtils.RoutingCodeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.RoutingCodeColumn)
+                SetValue(New ColumnValue(val), TableUtils.RoutingCodeColumn)
             End Set
         End Property
 
@@ -1080,8 +1044,7 @@ Namespace Business
                 Return GetValue(TableUtils.RoutingDescriptionColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.RoutingDescriptionColumn)
+                SetValue(New ColumnValue(val), TableUtils.RoutingDescriptionColumn)
             End Set
         End Property
 
@@ -1097,8 +1060,7 @@ Namespace Business
             Set(ByVal val As Integer)
                 ' The Integer is wrapped directly. String input must go through
                 ' SetSalesOrderIDFieldValue to reach SetString.
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.SalesOrderIDColumn)
+                SetValue(New ColumnValue(val), TableUtils.SalesOrderIDColumn)
             End Set
         End Property
 
@@ -1112,8 +1074,7 @@ Namespace Business
             End Get
             Set(ByVal val As String)
                 ' LotNo stays text on both the read and write sides of the property.
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.LotNoColumn)
+                SetValue(New ColumnValue(val), TableUtils.LotNoColumn)
             End Set
         End Property
 
@@ -1127,8 +1088,7 @@ Namespace Business
                 Return GetValue(TableUtils.WorkOrderTypeIDColumn).ToInt32()
             End Get
             Set(ByVal val As Integer)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.WorkOrderTypeIDColumn)
+                SetValue(New ColumnValue(val), TableUtils.WorkOrderTypeIDColumn)
             End Set
         End Property
 
@@ -1143,8 +1103,7 @@ Namespace Business
                 Return GetValue(TableUtils.QuantityColumn).ToDouble()
             End Get
             Set(ByVal val As Double)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.QuantityColumn)
+                SetValue(New ColumnValue(val), TableUtils.QuantityColumn)
             End Set
         End Property
 
@@ -1157,8 +1116,7 @@ Namespace Business
                 Return GetValue(TableUtils.BOMCodeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.BOMCodeColumn)
+                SetValue(New ColumnValue(val), TableUtils.BOMCodeColumn)
             End Set
         End Property
 
@@ -1173,8 +1131,7 @@ Namespace Business
                 Return GetValue(TableUtils.PriorityColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.PriorityColumn)
+                SetValue(New ColumnValue(val), TableUtils.PriorityColumn)
             End Set
         End Property
 
@@ -1188,8 +1145,7 @@ Namespace Business
                 Return GetValue(TableUtils.StatusColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.StatusColumn)
+                SetValue(New ColumnValue(val), TableUtils.StatusColumn)
             End Set
         End Property
 
@@ -1205,8 +1161,7 @@ Namespace Business
             Set(ByVal val As Date)
                 ' Date values are wrapped directly. Text dates must go through
                 ' SetScheduledDateFieldValue(String) to reach SetString.
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.ScheduledDateColumn)
+                SetValue(New ColumnValue(val), TableUtils.ScheduledDateColumn)
             End Set
         End Property
 
@@ -1220,8 +1175,7 @@ Namespace Business
                 Return GetValue(TableUtils.DepartmentNoColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.DepartmentNoColumn)
+                SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
             End Set
         End Property
 
@@ -1234,8 +1188,7 @@ Namespace Business
                 Return GetValue(TableUtils.DepartmentNameColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.DepartmentNameColumn)
+                SetValue(New ColumnValue(val), TableUtils.DepartmentNameColumn)
             End Set
         End Property
 
@@ -1251,8 +1204,7 @@ Namespace Business
             Set(ByVal val As Date)
                 ' Date values are wrapped directly. Text dates must go through
                 ' SetStartDateFieldValue(String).
-                Dim cVal As New ColumnValue(val)
-                SetValue(cVal, TableUtils.StartDateColumn)
+                SetValue(New ColumnValue(val), TableUtils.StartDateColumn)
             End Set
         End Property
 

@@ -64,8 +64,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetTypeValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetTypeFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.TypeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.TypeColumn)
 		End Sub
 	
 		''' <summary>
@@ -99,8 +98,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetOrderNoValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetOrderNoFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.OrderNoColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.OrderNoColumn)
 		End Sub
 	
 		''' <summary>
@@ -143,8 +141,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetArrivingDateValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetArrivingDateFieldValue(ByVal val As DateTime)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.ArrivingDateColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ArrivingDateColumn)
 		End Sub
 	
 		''' <summary>
@@ -178,8 +175,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetPartNoValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetPartNoFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.PartNoColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.PartNoColumn)
 		End Sub
 	
 		''' <summary>
@@ -222,8 +218,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetDocumentDateValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetDocumentDateFieldValue(ByVal val As DateTime)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.DocumentDateColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.DocumentDateColumn)
 		End Sub
 	
 		''' <summary>
@@ -257,8 +252,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetCustomerSupplierCodeValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetCustomerSupplierCodeFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.CustomerSupplierCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.CustomerSupplierCodeColumn)
 		End Sub
 	
 		''' <summary>
@@ -292,8 +286,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetLotNumberValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetLotNumberFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.LotNumberColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.LotNumberColumn)
 		End Sub
 	
 		''' <summary>
@@ -327,8 +320,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetInspectionAreaValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetInspectionAreaFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.InspectionAreaColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.InspectionAreaColumn)
 		End Sub
 	
 		''' <summary>
@@ -371,8 +363,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetAmountValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetAmountFieldValue(ByVal val As Double)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.AmountColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.AmountColumn)
 		End Sub
 		''' <summary>
 		''' This is a convenience method that allows direct modification of the value of the <see cref="AmountColumn"/> column.
@@ -380,8 +371,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetAmountValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetAmountFieldValue(ByVal val As Decimal)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.AmountColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.AmountColumn)
 		End Sub
 		''' <summary>
 		''' This is a convenience method that allows direct modification of the value of the <see cref="AmountColumn"/> column.
@@ -389,8 +379,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetAmountValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetAmountFieldValue(ByVal val As Long)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.AmountColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.AmountColumn)
 		End Sub
 	
 		''' <summary>
@@ -424,8 +413,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetDepartmentNoValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetDepartmentNoFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.DepartmentNoColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
 		End Sub
 	
 		''' <summary>
@@ -459,8 +447,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetRecordedByValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetRecordedByFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.RecordedByColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.RecordedByColumn)
 		End Sub
 	
 		''' <summary>
@@ -494,8 +481,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetInspectionPlanValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetInspectionPlanFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.InspectionPlanColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.InspectionPlanColumn)
 		End Sub
 	
 		''' <summary>
@@ -538,8 +524,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetK1Value"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetK1FieldValue(ByVal val As Double)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.K1Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.K1Column)
 		End Sub
 		''' <summary>
 		''' This is a convenience method that allows direct modification of the value of the <see cref="K1Column"/> column.
@@ -547,8 +532,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetK1Value"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetK1FieldValue(ByVal val As Decimal)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.K1Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.K1Column)
 		End Sub
 		''' <summary>
 		''' This is a convenience method that allows direct modification of the value of the <see cref="K1Column"/> column.
@@ -556,8 +540,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetK1Value"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetK1FieldValue(ByVal val As Long)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.K1Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.K1Column)
 		End Sub
 	
 		''' <summary>
@@ -600,8 +583,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetK2Value"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetK2FieldValue(ByVal val As Double)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.K2Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.K2Column)
 		End Sub
 		''' <summary>
 		''' This is a convenience method that allows direct modification of the value of the <see cref="K2Column"/> column.
@@ -609,8 +591,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetK2Value"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetK2FieldValue(ByVal val As Decimal)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.K2Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.K2Column)
 		End Sub
 		''' <summary>
 		''' This is a convenience method that allows direct modification of the value of the <see cref="K2Column"/> column.
@@ -618,8 +599,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetK2Value"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetK2FieldValue(ByVal val As Long)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.K2Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.K2Column)
 		End Sub
 	
 		''' <summary>
@@ -662,8 +642,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetK3Value"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetK3FieldValue(ByVal val As Double)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.K3Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.K3Column)
 		End Sub
 		''' <summary>
 		''' This is a convenience method that allows direct modification of the value of the <see cref="K3Column"/> column.
@@ -671,8 +650,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetK3Value"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetK3FieldValue(ByVal val As Decimal)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.K3Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.K3Column)
 		End Sub
 		''' <summary>
 		''' This is a convenience method that allows direct modification of the value of the <see cref="K3Column"/> column.
@@ -680,8 +658,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetK3Value"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetK3FieldValue(ByVal val As Long)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.K3Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.K3Column)
 		End Sub
 	
 		''' <summary>
@@ -715,8 +692,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetPriorityValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetPriorityFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.PriorityColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.PriorityColumn)
 		End Sub
 	
 		''' <summary>
@@ -759,8 +735,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetInspectedValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetInspectedFieldValue(ByVal val As Boolean)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.InspectedColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.InspectedColumn)
 		End Sub
 	
 		''' <summary>
@@ -794,8 +769,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetEntryNoValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetEntryNoFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.EntryNoColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.EntryNoColumn)
 		End Sub
 	
 		''' <summary>
@@ -829,8 +803,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetReportNoValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetReportNoFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.ReportNoColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ReportNoColumn)
 		End Sub
 	
 		''' <summary>
@@ -873,8 +846,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetStartingDateValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetStartingDateFieldValue(ByVal val As DateTime)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.StartingDateColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.StartingDateColumn)
 		End Sub
 	
 		''' <summary>
@@ -917,8 +889,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetEndingDateValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetEndingDateFieldValue(ByVal val As DateTime)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.EndingDateColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.EndingDateColumn)
 		End Sub
 	
 		''' <summary>
@@ -961,8 +932,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetRejectedAmountValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetRejectedAmountFieldValue(ByVal val As Double)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.RejectedAmountColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.RejectedAmountColumn)
 		End Sub
 		''' <summary>
 		''' This is a convenience method that allows direct modification of the value of the <see cref="RejectedAmountColumn"/> column.
@@ -970,8 +940,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetRejectedAmountValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetRejectedAmountFieldValue(ByVal val As Decimal)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.RejectedAmountColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.RejectedAmountColumn)
 		End Sub
 		''' <summary>
 		''' This is a convenience method that allows direct modification of the value of the <see cref="RejectedAmountColumn"/> column.
@@ -979,8 +948,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetRejectedAmountValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetRejectedAmountFieldValue(ByVal val As Long)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.RejectedAmountColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.RejectedAmountColumn)
 		End Sub
 	
 		''' <summary>
@@ -1014,8 +982,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetResultValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetResultFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.ResultColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ResultColumn)
 		End Sub
 	
 		''' <summary>
@@ -1049,8 +1016,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetInspectedByValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetInspectedByFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.InspectedByColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.InspectedByColumn)
 		End Sub
 	
 		''' <summary>
@@ -1084,8 +1050,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetResponsibilityValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetResponsibilityFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.ResponsibilityColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.ResponsibilityColumn)
 		End Sub
 	
 		''' <summary>
@@ -1119,8 +1084,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetCustomersPartCodeValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetCustomersPartCodeFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.CustomersPartCodeColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.CustomersPartCodeColumn)
 		End Sub
 	
 		''' <summary>
@@ -1154,8 +1118,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetPartNameValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetPartNameFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.PartNameColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.PartNameColumn)
 		End Sub
 	
 		''' <summary>
@@ -1189,8 +1152,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetUnitValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetUnitFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.UnitColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.UnitColumn)
 		End Sub
 	
 		''' <summary>
@@ -1224,8 +1186,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetBusinessTitleValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetBusinessTitleFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.BusinessTitleColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.BusinessTitleColumn)
 		End Sub
 	
 		''' <summary>
@@ -1259,8 +1220,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetExpr1Value"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetExpr1FieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.Expr1Column)
+			Me.SetValue(New ColumnValue(val), TableUtils.Expr1Column)
 		End Sub
 	
 		''' <summary>
@@ -1294,8 +1254,7 @@ Public Class BaseQualityInspectionsRecord
 		''' <seealso cref="GetDepartmentNameValue"></seealso>
 		''' <remarks>This column's access level is Read Write</remarks>
 		Public Sub SetDepartmentNameFieldValue(ByVal val As String)
-			Dim colVal As ColumnValue = New ColumnValue(val)
-			Me.SetValue(colVal, TableUtils.DepartmentNameColumn)
+			Me.SetValue(New ColumnValue(val), TableUtils.DepartmentNameColumn)
 		End Sub
 	
 
@@ -1312,8 +1271,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.TypeColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.TypeColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.TypeColumn)
 			End Set
 		End Property
 
@@ -1326,8 +1284,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.OrderNoColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.OrderNoColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.OrderNoColumn)
 			End Set
 		End Property
 
@@ -1340,8 +1297,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.ArrivingDateColumn).ToDateTime()
 			End Get
 			Set(ByVal val As DateTime)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.ArrivingDateColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.ArrivingDateColumn)
 			End Set
 		End Property
 
@@ -1354,8 +1310,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.PartNoColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.PartNoColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.PartNoColumn)
 			End Set
 		End Property
 
@@ -1368,8 +1323,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.DocumentDateColumn).ToDateTime()
 			End Get
 			Set(ByVal val As DateTime)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.DocumentDateColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.DocumentDateColumn)
 			End Set
 		End Property
 
@@ -1382,8 +1336,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.CustomerSupplierCodeColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.CustomerSupplierCodeColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.CustomerSupplierCodeColumn)
 			End Set
 		End Property
 
@@ -1396,8 +1349,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.LotNumberColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.LotNumberColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.LotNumberColumn)
 			End Set
 		End Property
 
@@ -1410,8 +1362,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.InspectionAreaColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.InspectionAreaColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.InspectionAreaColumn)
 			End Set
 		End Property
 
@@ -1424,8 +1375,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.AmountColumn).ToDouble()
 			End Get
 			Set(ByVal val As Double)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.AmountColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.AmountColumn)
 			End Set
 		End Property
 
@@ -1438,8 +1388,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.DepartmentNoColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.DepartmentNoColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.DepartmentNoColumn)
 			End Set
 		End Property
 
@@ -1452,8 +1401,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.RecordedByColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.RecordedByColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.RecordedByColumn)
 			End Set
 		End Property
 
@@ -1466,8 +1414,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.InspectionPlanColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.InspectionPlanColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.InspectionPlanColumn)
 			End Set
 		End Property
 
@@ -1480,8 +1427,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.K1Column).ToInt16()
 			End Get
 			Set(ByVal val As Short)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.K1Column)
+				Me.SetValue(New ColumnValue(val), TableUtils.K1Column)
 			End Set
 		End Property
 
@@ -1494,8 +1440,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.K2Column).ToInt16()
 			End Get
 			Set(ByVal val As Short)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.K2Column)
+				Me.SetValue(New ColumnValue(val), TableUtils.K2Column)
 			End Set
 		End Property
 
@@ -1509,8 +1454,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.K3Column).ToInt16()
 			End Get
 			Set(ByVal val As Short)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.K3Column)
+				Me.SetValue(New ColumnValue(val), TableUtils.K3Column)
 			End Set
 		End Property
 
@@ -1523,8 +1467,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.PriorityColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.PriorityColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.PriorityColumn)
 			End Set
 		End Property
 
@@ -1538,8 +1481,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.InspectedColumn).ToBoolean()
 			End Get
 			Set(ByVal val As Boolean)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.InspectedColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.InspectedColumn)
 			End Set
 		End Property
 
@@ -1552,8 +1494,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.EntryNoColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.EntryNoColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.EntryNoColumn)
 			End Set
 		End Property
 
@@ -1566,8 +1507,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.ReportNoColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.ReportNoColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.ReportNoColumn)
 			End Set
 		End Property
 
@@ -1580,8 +1520,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.StartingDateColumn).ToDateTime()
 			End Get
 			Set(ByVal val As DateTime)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.StartingDateColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.StartingDateColumn)
 			End Set
 		End Property
 
@@ -1594,8 +1533,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.EndingDateColumn).ToDateTime()
 			End Get
 			Set(ByVal val As DateTime)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.EndingDateColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.EndingDateColumn)
 			End Set
 		End Property
 
@@ -1608,8 +1546,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.RejectedAmountColumn).ToDouble()
 			End Get
 			Set(ByVal val As Double)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.RejectedAmountColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.RejectedAmountColumn)
 			End Set
 		End Property
 
@@ -1622,8 +1559,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.ResultColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.ResultColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.ResultColumn)
 			End Set
 		End Property
 
@@ -1636,8 +1572,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.InspectedByColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.InspectedByColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.InspectedByColumn)
 			End Set
 		End Property
 
@@ -1650,8 +1585,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.ResponsibilityColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.ResponsibilityColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.ResponsibilityColumn)
 			End Set
 		End Property
 
@@ -1664,8 +1598,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.CustomersPartCodeColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.CustomersPartCodeColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.CustomersPartCodeColumn)
 			End Set
 		End Property
 
@@ -1678,8 +1611,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.PartNameColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.PartNameColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.PartNameColumn)
 			End Set
 		End Property
 
@@ -1692,8 +1624,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.UnitColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.UnitColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.UnitColumn)
 			End Set
 		End Property
 
@@ -1706,8 +1637,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.BusinessTitleColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.BusinessTitleColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.BusinessTitleColumn)
 			End Set
 		End Property
 
@@ -1720,8 +1650,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.Expr1Column).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.Expr1Column)
+				Me.SetValue(New ColumnValue(val), TableUtils.Expr1Column)
 			End Set
 		End Property
 
@@ -1734,8 +1663,7 @@ Public Class BaseQualityInspectionsRecord
 				Return Me.GetValue(TableUtils.DepartmentNameColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				Me.SetValue(c, TableUtils.DepartmentNameColumn)
+				Me.SetValue(New ColumnValue(val), TableUtils.DepartmentNameColumn)
 			End Set
 		End Property
 

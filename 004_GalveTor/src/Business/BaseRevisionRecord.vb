@@ -68,8 +68,7 @@ Public Class BaseRevisionRecord
     ''' other text columns use the same form.
     ''' </summary>
     Public Sub SetDocumentNoFieldValue(ByVal val As String)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.DocumentNoColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.DocumentNoColumn)
         End Sub
 
     
@@ -86,8 +85,7 @@ Public Class BaseRevisionRecord
             MyBase.SetValue(val, TableUtils.RevisionNoColumn)
         End Sub
     Public Sub SetRevisionNoFieldValue(ByVal val As String)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.RevisionNoColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.RevisionNoColumn)
         End Sub
 
     
@@ -116,8 +114,7 @@ Public Class BaseRevisionRecord
             MyBase.SetString(val, TableUtils.CreatedColumn)
         End Sub
     Public Sub SetCreatedFieldValue(ByVal val As DateTime)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.CreatedColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.CreatedColumn)
         End Sub
 
     
@@ -145,8 +142,7 @@ Public Class BaseRevisionRecord
             MyBase.SetString(val, TableUtils.DateOfChangeColumn)
         End Sub
     Public Sub SetDateOfChangeFieldValue(ByVal val As DateTime)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.DateOfChangeColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.DateOfChangeColumn)
         End Sub
 
     
@@ -163,8 +159,7 @@ Public Class BaseRevisionRecord
             MyBase.SetValue(val, TableUtils.SummaryOfChangeColumn)
         End Sub
     Public Sub SetSummaryOfChangeFieldValue(ByVal val As String)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.SummaryOfChangeColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.SummaryOfChangeColumn)
         End Sub
 
     
@@ -181,8 +176,7 @@ Public Class BaseRevisionRecord
             MyBase.SetValue(val, TableUtils.RevisionDetailColumn)
         End Sub
     Public Sub SetRevisionDetailFieldValue(ByVal val As String)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.RevisionDetailColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.RevisionDetailColumn)
         End Sub
 
     
@@ -210,8 +204,7 @@ Public Class BaseRevisionRecord
             MyBase.SetString(val, TableUtils.TrainingNeededColumn)
         End Sub
     Public Sub SetTrainingNeededFieldValue(ByVal val As Boolean)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.TrainingNeededColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.TrainingNeededColumn)
         End Sub
 
     
@@ -235,12 +228,10 @@ Public Class BaseRevisionRecord
             MyBase.SetString(val, TableUtils.TrainingDurationColumn)
         End Sub
     Public Sub SetTrainingDurationFieldValue(ByVal val As Double)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.TrainingDurationColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.TrainingDurationColumn)
         End Sub
     Public Sub SetTrainingDurationFieldValue(ByVal val As Decimal)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.TrainingDurationColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.TrainingDurationColumn)
         End Sub
     ''' <summary>
     ''' An Integer argument binds to this Long overload, because Long is the narrowest widening
@@ -248,8 +239,7 @@ Public Class BaseRevisionRecord
     ''' Double one.
     ''' </summary>
     Public Sub SetTrainingDurationFieldValue(ByVal val As Long)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.TrainingDurationColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.TrainingDurationColumn)
         End Sub
 
     
@@ -266,8 +256,7 @@ Public Class BaseRevisionRecord
             MyBase.SetValue(val, TableUtils.EmailListToColumn)
         End Sub
     Public Sub SetEmailListToFieldValue(ByVal val As String)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.EmailListToColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.EmailListToColumn)
         End Sub
 
     
@@ -284,8 +273,7 @@ Public Class BaseRevisionRecord
             MyBase.SetValue(val, TableUtils.EmailListCCColumn)
         End Sub
     Public Sub SetEmailListCCFieldValue(ByVal val As String)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.EmailListCCColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.EmailListCCColumn)
         End Sub
 
     
@@ -302,8 +290,7 @@ Public Class BaseRevisionRecord
             MyBase.SetValue(val, TableUtils.EmailSubjectColumn)
         End Sub
     Public Sub SetEmailSubjectFieldValue(ByVal val As String)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.EmailSubjectColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.EmailSubjectColumn)
         End Sub
 
     
@@ -320,8 +307,7 @@ Public Class BaseRevisionRecord
             MyBase.SetValue(val, TableUtils.EmailMessageColumn)
         End Sub
     Public Sub SetEmailMessageFieldValue(ByVal val As String)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.EmailMessageColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.EmailMessageColumn)
         End Sub
 
     
@@ -338,8 +324,7 @@ Public Class BaseRevisionRecord
             MyBase.SetValue(val, TableUtils.FilePathColumn)
         End Sub
     Public Sub SetFilePathFieldValue(ByVal val As String)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.FilePathColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.FilePathColumn)
         End Sub
 
     
@@ -366,8 +351,7 @@ Public Class BaseRevisionRecord
             MyBase.SetString(val, TableUtils.DraftColumn)
         End Sub
     Public Sub SetDraftFieldValue(ByVal val As Boolean)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.DraftColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.DraftColumn)
         End Sub
 
     
@@ -394,8 +378,7 @@ Public Class BaseRevisionRecord
             MyBase.SetString(val, TableUtils.ExpiredColumn)
         End Sub
     Public Sub SetExpiredFieldValue(ByVal val As Boolean)
-            Dim cv As New ColumnValue(val)
-            MyBase.SetValue(cv, TableUtils.ExpiredColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.ExpiredColumn)
         End Sub
 
 #End Region
@@ -413,8 +396,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.DocumentNoColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.DocumentNoColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.DocumentNoColumn)
             End Set
     End Property
 
@@ -425,8 +407,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.RevisionNoColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.RevisionNoColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.RevisionNoColumn)
             End Set
     End Property
 
@@ -441,8 +422,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.CreatedColumn).ToDateTime()
             End Get
             Set(ByVal val As DateTime)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.CreatedColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.CreatedColumn)
             End Set
     End Property
 
@@ -456,8 +436,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.DateOfChangeColumn).ToDateTime()
             End Get
             Set(ByVal val As DateTime)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.DateOfChangeColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.DateOfChangeColumn)
             End Set
     End Property
 
@@ -468,8 +447,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.SummaryOfChangeColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.SummaryOfChangeColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.SummaryOfChangeColumn)
             End Set
     End Property
 
@@ -480,8 +458,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.RevisionDetailColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.RevisionDetailColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.RevisionDetailColumn)
             End Set
     End Property
 
@@ -495,8 +472,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.TrainingNeededColumn).ToBoolean()
             End Get
             Set(ByVal val As Boolean)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.TrainingNeededColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.TrainingNeededColumn)
             End Set
     End Property
 
@@ -511,8 +487,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.TrainingDurationColumn).ToDouble()
             End Get
             Set(ByVal val As Double)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.TrainingDurationColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.TrainingDurationColumn)
             End Set
     End Property
 
@@ -523,8 +498,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.EmailListToColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.EmailListToColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.EmailListToColumn)
             End Set
     End Property
 
@@ -535,8 +509,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.EmailListCCColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.EmailListCCColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.EmailListCCColumn)
             End Set
     End Property
 
@@ -547,8 +520,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.EmailSubjectColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.EmailSubjectColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.EmailSubjectColumn)
             End Set
     End Property
 
@@ -559,8 +531,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.EmailMessageColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.EmailMessageColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.EmailMessageColumn)
             End Set
     End Property
 
@@ -571,8 +542,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.FilePathColumn).ToString()
             End Get
             Set(ByVal val As String)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.FilePathColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.FilePathColumn)
             End Set
     End Property
 
@@ -586,8 +556,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.DraftColumn).ToBoolean()
             End Get
             Set(ByVal val As Boolean)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.DraftColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.DraftColumn)
             End Set
     End Property
 
@@ -601,8 +570,7 @@ Public Class BaseRevisionRecord
                 Return MyBase.GetValue(TableUtils.ExpiredColumn).ToBoolean()
             End Get
             Set(ByVal val As Boolean)
-                Dim cv As New ColumnValue(val)
-                MyBase.SetValue(cv, TableUtils.ExpiredColumn)
+                MyBase.SetValue(New ColumnValue(val), TableUtils.ExpiredColumn)
             End Set
     End Property
 

@@ -100,13 +100,11 @@ Namespace Business
     ''' through GetID0FieldValue or ID0, because both return Integer.
     ''' </summary>
     Public Sub SetID0FieldValue(ByVal val As Double)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.ID0Column)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.ID0Column)
     End Sub
 
     Public Sub SetID0FieldValue(ByVal val As Decimal)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.ID0Column)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.ID0Column)
     End Sub
 
     ''' <summary>
@@ -114,8 +112,7 @@ Namespace Business
     ''' but the Integer getter cannot return it as the same number.
     ''' </summary>
     Public Sub SetID0FieldValue(ByVal val As Long)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.ID0Column)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.ID0Column)
     End Sub
 
     ''' <summary>
@@ -135,8 +132,7 @@ Namespace Business
     End Sub
 
     Public Sub SetOrderNoFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.OrderNoColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.OrderNoColumn)
     End Sub
 
     Public Function GetSalesOfferNoValue() as ColumnValue
@@ -152,8 +148,7 @@ Namespace Business
     End Sub
 
     Public Sub SetSalesOfferNoFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.SalesOfferNoColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.SalesOfferNoColumn)
     End Sub
 
     Public Function GetCustomerTitleValue() as ColumnValue
@@ -169,8 +164,7 @@ Namespace Business
     End Sub
 
     Public Sub SetCustomerTitleFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.CustomerTitleColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.CustomerTitleColumn)
     End Sub
 
     Public Function GetCustomerCodeValue() as ColumnValue
@@ -186,8 +180,7 @@ Namespace Business
     End Sub
 
     Public Sub SetCustomerCodeFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.CustomerCodeColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
     End Sub
 
     Public Function GetSalesRepresentativeValue() as ColumnValue
@@ -203,8 +196,7 @@ Namespace Business
     End Sub
 
     Public Sub SetSalesRepresentativeFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.SalesRepresentativeColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.SalesRepresentativeColumn)
     End Sub
 
     Public Function GetCustomerContactValue() as ColumnValue
@@ -220,8 +212,7 @@ Namespace Business
     End Sub
 
     Public Sub SetCustomerContactFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.CustomerContactColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.CustomerContactColumn)
     End Sub
 
     Public Function GetShipDateValue() as ColumnValue
@@ -248,8 +239,7 @@ Namespace Business
     ''' A DateTime is wrapped directly in a ColumnValue and never passes through string parsing.
     ''' </summary>
     Public Sub SetShipDateFieldValue(ByVal val As System.DateTime)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.ShipDateColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.ShipDateColumn)
     End Sub
 
     Public Function GetFOBValue() as ColumnValue
@@ -265,8 +255,7 @@ Namespace Business
     End Sub
 
     Public Sub SetFOBFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.FOBColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.FOBColumn)
     End Sub
 
     ''' <summary>
@@ -286,8 +275,7 @@ Namespace Business
     End Sub
 
     Public Sub SetCurrencyFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.CurrencyColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.CurrencyColumn)
     End Sub
 
     Public Function GetCurrencyDateValue() as ColumnValue
@@ -307,8 +295,7 @@ Namespace Business
     End Sub
 
     Public Sub SetCurrencyDateFieldValue(ByVal val As System.DateTime)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.CurrencyDateColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.CurrencyDateColumn)
     End Sub
 
     ''' <summary>
@@ -340,8 +327,7 @@ Namespace Business
     End Sub
 
     Public Sub SetSubTotalFieldValue(ByVal val As Double)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.SubTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.SubTotalColumn)
     End Sub
 
     ''' <summary>
@@ -349,13 +335,11 @@ Namespace Business
     ''' Double, so a Decimal passed there is converted first.
     ''' </summary>
     Public Sub SetSubTotalFieldValue(ByVal val As Decimal)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.SubTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.SubTotalColumn)
     End Sub
 
     Public Sub SetSubTotalFieldValue(ByVal val As Long)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.SubTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.SubTotalColumn)
     End Sub
 
     Public Function GetFreightTotalValue() as ColumnValue
@@ -375,18 +359,15 @@ Namespace Business
     End Sub
 
     Public Sub SetFreightTotalFieldValue(ByVal val As Double)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.FreightTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.FreightTotalColumn)
     End Sub
 
     Public Sub SetFreightTotalFieldValue(ByVal val As Decimal)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.FreightTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.FreightTotalColumn)
     End Sub
 
     Public Sub SetFreightTotalFieldValue(ByVal val As Long)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.FreightTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.FreightTotalColumn)
     End Sub
 
     Public Function GetOtherTotalValue() as ColumnValue
@@ -406,18 +387,15 @@ Namespace Business
     End Sub
 
     Public Sub SetOtherTotalFieldValue(ByVal val As Double)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.OtherTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.OtherTotalColumn)
     End Sub
 
     Public Sub SetOtherTotalFieldValue(ByVal val As Decimal)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.OtherTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.OtherTotalColumn)
     End Sub
 
     Public Sub SetOtherTotalFieldValue(ByVal val As Long)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.OtherTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.OtherTotalColumn)
     End Sub
 
     ''' <summary>
@@ -442,18 +420,15 @@ Namespace Business
     End Sub
 
     Public Sub SetGrandTotalFieldValue(ByVal val As Double)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.GrandTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.GrandTotalColumn)
     End Sub
 
     Public Sub SetGrandTotalFieldValue(ByVal val As Decimal)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.GrandTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.GrandTotalColumn)
     End Sub
 
     Public Sub SetGrandTotalFieldValue(ByVal val As Long)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.GrandTotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.GrandTotalColumn)
     End Sub
 
     Public Function GetStatusValue() as ColumnValue
@@ -469,8 +444,7 @@ Namespace Business
     End Sub
 
     Public Sub SetStatusFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.StatusColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.StatusColumn)
     End Sub
 
     ''' <summary>
@@ -494,8 +468,7 @@ Namespace Business
     End Sub
 
     Public Sub SetDeliveryDateFieldValue(ByVal val As System.DateTime)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.DeliveryDateColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.DeliveryDateColumn)
     End Sub
 
     Public Function GetProductCodeValue() as ColumnValue
@@ -511,8 +484,7 @@ Namespace Business
     End Sub
 
     Public Sub SetProductCodeFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.ProductCodeColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
     End Sub
 
     ''' <summary>
@@ -536,18 +508,15 @@ Namespace Business
     End Sub
 
     Public Sub SetQuantityFieldValue(ByVal val As Double)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.QuantityColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.QuantityColumn)
     End Sub
 
     Public Sub SetQuantityFieldValue(ByVal val As Decimal)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.QuantityColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.QuantityColumn)
     End Sub
 
     Public Sub SetQuantityFieldValue(ByVal val As Long)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.QuantityColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.QuantityColumn)
     End Sub
 
     Public Function GetUnitCodeValue() as ColumnValue
@@ -563,8 +532,7 @@ Namespace Business
     End Sub
 
     Public Sub SetUnitCodeFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.UnitCodeColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.UnitCodeColumn)
     End Sub
 
     ''' <summary>
@@ -583,8 +551,7 @@ Namespace Business
     End Sub
 
     Public Sub SetItemCurrencyFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.ItemCurrencyColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.ItemCurrencyColumn)
     End Sub
 
     ''' <summary>
@@ -609,18 +576,15 @@ Namespace Business
     End Sub
 
     Public Sub SetUnitPriceFieldValue(ByVal val As Double)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.UnitPriceColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.UnitPriceColumn)
     End Sub
 
     Public Sub SetUnitPriceFieldValue(ByVal val As Decimal)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.UnitPriceColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.UnitPriceColumn)
     End Sub
 
     Public Sub SetUnitPriceFieldValue(ByVal val As Long)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.UnitPriceColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.UnitPriceColumn)
     End Sub
 
     ''' <summary>
@@ -643,18 +607,15 @@ Namespace Business
     End Sub
 
     Public Sub SetTotalFieldValue(ByVal val As Double)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.TotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.TotalColumn)
     End Sub
 
     Public Sub SetTotalFieldValue(ByVal val As Decimal)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.TotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.TotalColumn)
     End Sub
 
     Public Sub SetTotalFieldValue(ByVal val As Long)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.TotalColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.TotalColumn)
     End Sub
 
     Public Function GetProductNameValue() as ColumnValue
@@ -670,8 +631,7 @@ Namespace Business
     End Sub
 
     Public Sub SetProductNameFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.ProductNameColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.ProductNameColumn)
     End Sub
 
     Public Function GetStockCodeValue() as ColumnValue
@@ -687,8 +647,7 @@ Namespace Business
     End Sub
 
     Public Sub SetStockCodeFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.StockCodeColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
     End Sub
 
     Public Function GetPackageNameValue() as ColumnValue
@@ -704,8 +663,7 @@ Namespace Business
     End Sub
 
     Public Sub SetPackageNameFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.PackageNameColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.PackageNameColumn)
     End Sub
 
     Public Function GetVariantNameValue() as ColumnValue
@@ -721,8 +679,7 @@ Namespace Business
     End Sub
 
     Public Sub SetVariantNameFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.VariantNameColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.VariantNameColumn)
     End Sub
 
     Public Function GetPaymentMethodValue() as ColumnValue
@@ -738,8 +695,7 @@ Namespace Business
     End Sub
 
     Public Sub SetPaymentMethodFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.PaymentMethodColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.PaymentMethodColumn)
     End Sub
 
     Public Function GetTermsDescriptionValue() as ColumnValue
@@ -755,8 +711,7 @@ Namespace Business
     End Sub
 
     Public Sub SetTermsDescriptionFieldValue(ByVal val As String)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.TermsDescriptionColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.TermsDescriptionColumn)
     End Sub
 
     Public Function GetOrderDateValue() as ColumnValue
@@ -776,8 +731,7 @@ Namespace Business
     End Sub
 
     Public Sub SetOrderDateFieldValue(ByVal val As System.DateTime)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.OrderDateColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.OrderDateColumn)
     End Sub
 
     ''' <summary>
@@ -802,18 +756,15 @@ Namespace Business
     End Sub
 
     Public Sub SetDiscountRateFieldValue(ByVal val As Double)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.DiscountRateColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.DiscountRateColumn)
     End Sub
 
     Public Sub SetDiscountRateFieldValue(ByVal val As Decimal)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.DiscountRateColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.DiscountRateColumn)
     End Sub
 
     Public Sub SetDiscountRateFieldValue(ByVal val As Long)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.DiscountRateColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.DiscountRateColumn)
     End Sub
 
     ''' <summary>
@@ -837,18 +788,15 @@ Namespace Business
     End Sub
 
     Public Sub SetTaxRateFieldValue(ByVal val As Double)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.TaxRateColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.TaxRateColumn)
     End Sub
 
     Public Sub SetTaxRateFieldValue(ByVal val As Decimal)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.TaxRateColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.TaxRateColumn)
     End Sub
 
     Public Sub SetTaxRateFieldValue(ByVal val As Long)
-      Dim c As ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(c, TableUtils.TaxRateColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.TaxRateColumn)
     End Sub
 
 #End Region
@@ -867,8 +815,7 @@ Namespace Business
       Set(ByVal val As Integer)
         ' The property setter takes only Integer. A Long, Double or Decimal must go through the
         ' matching SetID0FieldValue overload.
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.ID0Column)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.ID0Column)
       End Set
   
     End Property
@@ -883,8 +830,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.OrderNoColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.OrderNoColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.OrderNoColumn)
       End Set
   
     End Property
@@ -894,8 +840,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.SalesOfferNoColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.SalesOfferNoColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.SalesOfferNoColumn)
       End Set
   
     End Property
@@ -905,8 +850,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.CustomerTitleColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.CustomerTitleColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.CustomerTitleColumn)
       End Set
   
     End Property
@@ -916,8 +860,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.CustomerCodeColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.CustomerCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
       End Set
   
     End Property
@@ -927,8 +870,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.SalesRepresentativeColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.SalesRepresentativeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.SalesRepresentativeColumn)
       End Set
   
     End Property
@@ -938,8 +880,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.CustomerContactColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.CustomerContactColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.CustomerContactColumn)
       End Set
   
     End Property
@@ -953,8 +894,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.ShipDateColumn).ToDateTime()
       End Get
       Set(ByVal val As System.DateTime)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.ShipDateColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.ShipDateColumn)
       End Set
   
     End Property
@@ -964,8 +904,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.FOBColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.FOBColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.FOBColumn)
       End Set
   
     End Property
@@ -975,8 +914,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.CurrencyColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.CurrencyColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.CurrencyColumn)
       End Set
   
     End Property
@@ -986,8 +924,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.CurrencyDateColumn).ToDateTime()
       End Get
       Set(ByVal val As System.DateTime)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.CurrencyDateColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.CurrencyDateColumn)
       End Set
   
     End Property
@@ -1002,8 +939,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.SubTotalColumn).ToDouble()
       End Get
       Set(ByVal val As Double)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.SubTotalColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.SubTotalColumn)
       End Set
   
     End Property
@@ -1013,8 +949,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.FreightTotalColumn).ToDouble()
       End Get
       Set(ByVal val As Double)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.FreightTotalColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.FreightTotalColumn)
       End Set
   
     End Property
@@ -1024,8 +959,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.OtherTotalColumn).ToDouble()
       End Get
       Set(ByVal val As Double)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.OtherTotalColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.OtherTotalColumn)
       End Set
   
     End Property
@@ -1039,8 +973,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.GrandTotalColumn).ToDouble()
       End Get
       Set(ByVal val As Double)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.GrandTotalColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.GrandTotalColumn)
       End Set
   
     End Property
@@ -1050,8 +983,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.StatusColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.StatusColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.StatusColumn)
       End Set
   
     End Property
@@ -1061,8 +993,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.DeliveryDateColumn).ToDateTime()
       End Get
       Set(ByVal val As System.DateTime)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.DeliveryDateColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.DeliveryDateColumn)
       End Set
   
     End Property
@@ -1072,8 +1003,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.ProductCodeColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.ProductCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
       End Set
   
     End Property
@@ -1083,8 +1013,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.QuantityColumn).ToDouble()
       End Get
       Set(ByVal val As Double)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.QuantityColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.QuantityColumn)
       End Set
   
     End Property
@@ -1094,8 +1023,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.UnitCodeColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.UnitCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.UnitCodeColumn)
       End Set
   
     End Property
@@ -1105,8 +1033,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.ItemCurrencyColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.ItemCurrencyColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.ItemCurrencyColumn)
       End Set
   
     End Property
@@ -1116,8 +1043,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.UnitPriceColumn).ToDouble()
       End Get
       Set(ByVal val As Double)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.UnitPriceColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.UnitPriceColumn)
       End Set
   
     End Property
@@ -1130,8 +1056,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.TotalColumn).ToDouble()
       End Get
       Set(ByVal val As Double)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.TotalColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.TotalColumn)
       End Set
   
     End Property
@@ -1141,8 +1066,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.ProductNameColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.ProductNameColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.ProductNameColumn)
       End Set
   
     End Property
@@ -1152,8 +1076,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.StockCodeColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.StockCodeColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
       End Set
   
     End Property
@@ -1163,8 +1086,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.PackageNameColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.PackageNameColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.PackageNameColumn)
       End Set
   
     End Property
@@ -1174,8 +1096,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.VariantNameColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.VariantNameColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.VariantNameColumn)
       End Set
   
     End Property
@@ -1185,8 +1106,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.PaymentMethodColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.PaymentMethodColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.PaymentMethodColumn)
       End Set
   
     End Property
@@ -1196,8 +1116,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.TermsDescriptionColumn).ToString()
       End Get
       Set(ByVal val As String)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.TermsDescriptionColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.TermsDescriptionColumn)
       End Set
   
     End Property
@@ -1207,8 +1126,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.OrderDateColumn).ToDateTime()
       End Get
       Set(ByVal val As System.DateTime)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.OrderDateColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.OrderDateColumn)
       End Set
   
     End Property
@@ -1221,8 +1139,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.DiscountRateColumn).ToDouble()
       End Get
       Set(ByVal val As Double)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.DiscountRateColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.DiscountRateColumn)
       End Set
   
     End Property
@@ -1232,8 +1149,7 @@ Namespace Business
         Return MyBase.GetValue(TableUtils.TaxRateColumn).ToDouble()
       End Get
       Set(ByVal val As Double)
-        Dim c As ColumnValue = New ColumnValue(val)
-        MyBase.SetValue(c, TableUtils.TaxRateColumn)
+        MyBase.SetValue(New ColumnValue(val), TableUtils.TaxRateColumn)
       End Set
   
     End Property

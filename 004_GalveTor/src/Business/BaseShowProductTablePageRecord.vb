@@ -56,8 +56,7 @@ Namespace Business
 	
 		Public Sub SetProductName_ProductFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.ProductName_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ProductName_ProductColumn)
 	
 		End Sub
 	
@@ -109,24 +108,21 @@ Namespace Business
 		''' </summary>
 		Public Sub SetCategoryID_ProductFieldValue(ByVal val As Double)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.CategoryID_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.CategoryID_ProductColumn)
 	
 		End Sub
 	
 	
 		Public Sub SetCategoryID_ProductFieldValue(ByVal val As Decimal)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.CategoryID_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.CategoryID_ProductColumn)
 	
 		End Sub
 	
 	
 		Public Sub SetCategoryID_ProductFieldValue(ByVal val As Long)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.CategoryID_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.CategoryID_ProductColumn)
 	
 		End Sub
 	
@@ -158,8 +154,7 @@ Namespace Business
 	
 		Public Sub SetStockCode_ProductFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.StockCode_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.StockCode_ProductColumn)
 	
 		End Sub
 	
@@ -191,8 +186,7 @@ Namespace Business
 	
 		Public Sub SetUnitCode_ProductFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.UnitCode_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.UnitCode_ProductColumn)
 	
 		End Sub
 	
@@ -224,8 +218,7 @@ Namespace Business
 	
 		Public Sub SetCustomersPartCode_ProductFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.CustomersPartCode_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.CustomersPartCode_ProductColumn)
 	
 		End Sub
 	
@@ -257,8 +250,7 @@ Namespace Business
 	
 		Public Sub SetProductType_ProductFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.ProductType_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ProductType_ProductColumn)
 	
 		End Sub
 	
@@ -290,8 +282,7 @@ Namespace Business
 	
 		Public Sub SetDepartmentNo_ProductFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.DepartmentNo_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.DepartmentNo_ProductColumn)
 	
 		End Sub
 	
@@ -336,8 +327,7 @@ Namespace Business
 	
 		Public Sub SetActive_ProductFieldValue(ByVal val As Boolean)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.Active_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.Active_ProductColumn)
 	
 		End Sub
 	
@@ -369,8 +359,7 @@ Namespace Business
 	
 		Public Sub SetExplanations_ProductFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.Explanations_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.Explanations_ProductColumn)
 	
 		End Sub
 	
@@ -407,8 +396,7 @@ Namespace Business
 	
 		Public Sub SetProductCode_ProductFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.ProductCode_ProductColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ProductCode_ProductColumn)
 	
 		End Sub
 	
@@ -440,8 +428,7 @@ Namespace Business
 	
 		Public Sub SetProductCode_ProductRevisionFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.ProductCode_ProductRevisionColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ProductCode_ProductRevisionColumn)
 	
 		End Sub
 	
@@ -477,8 +464,7 @@ Namespace Business
 	
 		Public Sub SetRevisionNo_ProductRevisionFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.RevisionNo_ProductRevisionColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.RevisionNo_ProductRevisionColumn)
 	
 		End Sub
 	
@@ -510,8 +496,7 @@ Namespace Business
 	
 		Public Sub SetProductCode_ProductPictureFieldValue(ByVal val As String)
 	
-			Dim colVal As New BaseClasses.Data.ColumnValue(val)
-			MyBase.SetValue(colVal, TableUtils.ProductCode_ProductPictureColumn)
+			MyBase.SetValue(New BaseClasses.Data.ColumnValue(val), TableUtils.ProductCode_ProductPictureColumn)
 	
 		End Sub
 	

@@ -96,8 +96,7 @@ Public Class BaseSupplierContactRecord
 			' The text is wrapped in a new ColumnValue before it is stored, the same two steps the
 			' SupplierCode property setter takes. Change both together or they will start to
 			' disagree.
-			Dim c As ColumnValue = New ColumnValue(val)
-			SetValue(c, TableUtils.SupplierCodeColumn)
+			SetValue(New ColumnValue(val), TableUtils.SupplierCodeColumn)
 		End Sub
 
 		''' <summary>
@@ -143,8 +142,7 @@ Public Class BaseSupplierContactRecord
 		''' <seealso cref="GetContactNameValue"></seealso>
 		Public Sub SetContactNameFieldValue(ByVal val As String)
 			' The same wrapping as the ContactName property setter; keep the two in step.
-			Dim c As ColumnValue = New ColumnValue(val)
-			SetValue(c, TableUtils.ContactNameColumn)
+			SetValue(New ColumnValue(val), TableUtils.ContactNameColumn)
 		End Sub
 
 		''' <summary>
@@ -189,8 +187,7 @@ Public Class BaseSupplierContactRecord
 		Public Sub SetPositionFieldValue(ByVal val As String)
 			' The new ColumnValue is built from the caller's string exactly as the Position
 			' property setter does it.
-			Dim c As ColumnValue = New ColumnValue(val)
-			SetValue(c, TableUtils.PositionColumn)
+			SetValue(New ColumnValue(val), TableUtils.PositionColumn)
 		End Sub
 
 		''' <summary>
@@ -235,8 +232,7 @@ Public Class BaseSupplierContactRecord
 		''' <seealso cref="GetDepartmentValue"></seealso>
 		Public Sub SetDepartmentFieldValue(ByVal val As String)
 			' The wrapping matches the Department property setter; change them together.
-			Dim c As ColumnValue = New ColumnValue(val)
-			SetValue(c, TableUtils.DepartmentColumn)
+			SetValue(New ColumnValue(val), TableUtils.DepartmentColumn)
 		End Sub
 
 		''' <summary>
@@ -280,9 +276,8 @@ Public Class BaseSupplierContactRecord
 		''' <seealso cref="SetTelephoneFieldValue(String)"></seealso>
 		''' <seealso cref="GetTelephoneValue"></seealso>
 		Public Sub SetTelephoneFieldValue(ByVal val As String)
-			Dim c As ColumnValue = New ColumnValue(val)
 			' The wrapping matches the Telephone property setter.
-			SetValue(c, TableUtils.TelephoneColumn)
+			SetValue(New ColumnValue(val), TableUtils.TelephoneColumn)
 		End Sub
 
 		''' <summary>
@@ -325,9 +320,8 @@ Public Class BaseSupplierContactRecord
 		''' <seealso cref="SetFaxFieldValue(String)"></seealso>
 		''' <seealso cref="GetFaxValue"></seealso>
 		Public Sub SetFaxFieldValue(ByVal val As String)
-			Dim c As ColumnValue = New ColumnValue(val)
 			' The wrapping matches the Fax property setter.
-			SetValue(c, TableUtils.FaxColumn)
+			SetValue(New ColumnValue(val), TableUtils.FaxColumn)
 		End Sub
 
 		''' <summary>
@@ -370,10 +364,9 @@ Public Class BaseSupplierContactRecord
 		''' <seealso cref="SetEmailFieldValue(String)"></seealso>
 		''' <seealso cref="GetEmailValue"></seealso>
 		Public Sub SetEmailFieldValue(ByVal val As String)
-			Dim c As ColumnValue = New ColumnValue(val)
 			' The wrapping matches the Email property setter; no check is made on the string
 			' first.
-			SetValue(c, TableUtils.EmailColumn)
+			SetValue(New ColumnValue(val), TableUtils.EmailColumn)
 		End Sub
 
 		''' <summary>
@@ -415,9 +408,8 @@ Public Class BaseSupplierContactRecord
 		''' <seealso cref="SetNotesFieldValue(String)"></seealso>
 		''' <seealso cref="GetNotesValue"></seealso>
 		Public Sub SetNotesFieldValue(ByVal val As String)
-			Dim c As ColumnValue = New ColumnValue(val)
 			' The wrapping matches the Notes property setter.
-			SetValue(c, TableUtils.NotesColumn)
+			SetValue(New ColumnValue(val), TableUtils.NotesColumn)
 		End Sub
 
 #Region "Convenience properties to get/set field values"
@@ -436,8 +428,7 @@ Public Class BaseSupplierContactRecord
 			Set(ByVal val As String)
 				' This setter repeats SetSupplierCodeFieldValue(String) instead of calling it;
 				' keep the two in step.
-				Dim c As ColumnValue = New ColumnValue(val)
-				SetValue(c, TableUtils.SupplierCodeColumn)
+				SetValue(New ColumnValue(val), TableUtils.SupplierCodeColumn)
 			End Set
 		End Property
 
@@ -452,8 +443,7 @@ Public Class BaseSupplierContactRecord
 				Return GetValue(TableUtils.ContactNameColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				SetValue(c, TableUtils.ContactNameColumn)
+				SetValue(New ColumnValue(val), TableUtils.ContactNameColumn)
 			End Set
 		End Property
 
@@ -468,8 +458,7 @@ Public Class BaseSupplierContactRecord
 				Return GetValue(TableUtils.PositionColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				SetValue(c, TableUtils.PositionColumn)
+				SetValue(New ColumnValue(val), TableUtils.PositionColumn)
 			End Set
 		End Property
 
@@ -484,8 +473,7 @@ Public Class BaseSupplierContactRecord
 				Return GetValue(TableUtils.DepartmentColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				SetValue(c, TableUtils.DepartmentColumn)
+				SetValue(New ColumnValue(val), TableUtils.DepartmentColumn)
 			End Set
 		End Property
 
@@ -500,8 +488,7 @@ Public Class BaseSupplierContactRecord
 				Return GetValue(TableUtils.TelephoneColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				SetValue(c, TableUtils.TelephoneColumn)
+				SetValue(New ColumnValue(val), TableUtils.TelephoneColumn)
 			End Set
 		End Property
 
@@ -516,8 +503,7 @@ Public Class BaseSupplierContactRecord
 				Return GetValue(TableUtils.FaxColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				SetValue(c, TableUtils.FaxColumn)
+				SetValue(New ColumnValue(val), TableUtils.FaxColumn)
 			End Set
 		End Property
 
@@ -532,8 +518,7 @@ Public Class BaseSupplierContactRecord
 				Return GetValue(TableUtils.EmailColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				SetValue(c, TableUtils.EmailColumn)
+				SetValue(New ColumnValue(val), TableUtils.EmailColumn)
 			End Set
 		End Property
 
@@ -548,8 +533,7 @@ Public Class BaseSupplierContactRecord
 				Return GetValue(TableUtils.NotesColumn).ToString()
 			End Get
 			Set(ByVal val As String)
-				Dim c As ColumnValue = New ColumnValue(val)
-				SetValue(c, TableUtils.NotesColumn)
+				SetValue(New ColumnValue(val), TableUtils.NotesColumn)
 			End Set
 		End Property
 

@@ -124,8 +124,7 @@ Namespace Business
             ' The text is wrapped as given, with no trimming or length check here. A code with
             ' trailing spaces reaches SetValue with them, so "A1 " and "A1" are passed on as
             ' different values.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.SupplierCodeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.SupplierCodeColumn)
         End Sub
 
 #End Region
@@ -179,8 +178,7 @@ Namespace Business
         Public Sub SetSupplierTitleFieldValue(ByVal val As String)
             ' The title goes into the ColumnValue unchanged. Length limits, if any, are not
             ' enforced in this method.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.SupplierTitleColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.SupplierTitleColumn)
         End Sub
 
 #End Region
@@ -258,8 +256,7 @@ Namespace Business
             ' The Double is wrapped as it is. A value such as 12.5 is neither rounded nor rejected
             ' before SetValue, although the column holds Int32 values. A Single argument also
             ' binds here, since Single widens to Double.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.CategoryIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
         End Sub
 
         ''' <summary>
@@ -269,8 +266,7 @@ Namespace Business
         Public Sub SetCategoryIDFieldValue(ByVal val As Decimal)
             ' The ColumnValue is built from the Decimal itself, and this method does not convert
             ' it to Int32. A fractional Decimal such as 7.25 reaches SetValue unchanged.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.CategoryIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
         End Sub
 
 
@@ -283,8 +279,7 @@ Namespace Business
             ' Byte argument binds to this Long overload, because Long is the narrowest widening
             ' target among them. No range check is done here, so a Long above 2147483647 reaches
             ' SetValue as it is, although the column holds Int32 values.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.CategoryIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CategoryIDColumn)
         End Sub
 
 #End Region
@@ -337,8 +332,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetPurchaseRepresantativeFieldValue(ByVal val As String)
             ' The name is stored as given. This method does no trimming or case change.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.PurchaseRepresantativeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.PurchaseRepresantativeColumn)
         End Sub
 
 #End Region
@@ -391,8 +385,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetSupportRepresantativeFieldValue(ByVal val As String)
             ' The text reaches SetValue exactly as passed, including surrounding spaces.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.SupportRepresantativeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.SupportRepresantativeColumn)
         End Sub
 
 #End Region
@@ -446,8 +439,7 @@ Namespace Business
         Public Sub SetSupplierTypeFieldValue(ByVal val As String)
             ' The type text is wrapped as given. Nothing here restricts it to a fixed set of
             ' values.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.SupplierTypeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.SupplierTypeColumn)
         End Sub
 
 #End Region
@@ -501,8 +493,7 @@ Namespace Business
         Public Sub SetExplanationsFieldValue(ByVal val As String)
             ' The notes are passed on unchanged. No length check is made here, however long the
             ' text is.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.ExplanationsColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.ExplanationsColumn)
         End Sub
 
 #End Region
@@ -574,8 +565,7 @@ Namespace Business
         Public Sub SetCustomerSinceFieldValue(ByVal val As DateTime)
             ' The DateTime is wrapped as given. Nothing here strips the time of day, so a value
             ' carrying a time keeps it up to SetValue.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.CustomerSinceColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CustomerSinceColumn)
         End Sub
 
 #End Region
@@ -629,8 +619,7 @@ Namespace Business
         Public Sub SetCurrencyFieldValue(ByVal val As String)
             ' The currency text is wrapped as is. Case is not normalised here, so "aud" and "AUD"
             ' are passed on as different values.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.CurrencyColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CurrencyColumn)
         End Sub
 
 #End Region
@@ -703,8 +692,7 @@ Namespace Business
         Public Sub SetPictureFieldValue(ByVal val As Byte())
             ' The array reference is passed to ColumnValue, and whether it is copied is decided
             ' there. Avoid changing the array after this call until the record has been saved.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.PictureColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.PictureColumn)
         End Sub
 
 #End Region
@@ -758,8 +746,7 @@ Namespace Business
         Public Sub SetABNFieldValue(ByVal val As String)
             ' The ABN is wrapped exactly as typed. Spaces inside it are neither removed nor
             ' checked here.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.ABNColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.ABNColumn)
         End Sub
 
 #End Region
@@ -812,8 +799,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetABNBranchFieldValue(ByVal val As String)
             ' The branch text goes to SetValue unchanged, with no format check in this method.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.ABNBranchColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.ABNBranchColumn)
         End Sub
 
 #End Region
@@ -886,8 +872,7 @@ Namespace Business
             ' The Double is not rounded or range-checked before SetValue, so an account ID like
             ' 4010.6 reaches the Int32 column as 4010.6. A Single argument also resolves to this
             ' overload.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.GLExpenseAccountIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.GLExpenseAccountIDColumn)
         End Sub
 
         ''' <summary>
@@ -897,8 +882,7 @@ Namespace Business
         Public Sub SetGLExpenseAccountIDFieldValue(ByVal val As Decimal)
             ' The ColumnValue is built from the Decimal as passed. No conversion to Int32 is made
             ' in this method.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.GLExpenseAccountIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.GLExpenseAccountIDColumn)
         End Sub
 
 
@@ -910,8 +894,7 @@ Namespace Business
             ' An Int32 argument binds to this Long overload, because Long is more specific than
             ' Double and Decimal. There is no range check here, so a Long past the Int32 limit of
             ' 2147483647 is passed on unchanged.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.GLExpenseAccountIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.GLExpenseAccountIDColumn)
         End Sub
 
 #End Region
@@ -982,8 +965,7 @@ Namespace Business
         Public Sub SetTermsIDFieldValue(ByVal val As Double)
             ' A Double such as 30.5 is not rounded or rejected here before it goes to the Int32
             ' column.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.TermsIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.TermsIDColumn)
         End Sub
 
         ''' <summary>
@@ -992,8 +974,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetTermsIDFieldValue(ByVal val As Decimal)
             ' The Decimal is wrapped directly, with no conversion to Int32 in this method.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.TermsIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.TermsIDColumn)
         End Sub
 
 
@@ -1005,8 +986,7 @@ Namespace Business
             ' An Int32 or Short argument binds to this Long overload, since Long is the narrowest
             ' type among Double, Decimal and Long that it widens to. Values outside the Int32
             ' range are not checked here.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.TermsIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.TermsIDColumn)
         End Sub
 
 #End Region
@@ -1077,8 +1057,7 @@ Namespace Business
         Public Sub SetBankAccountIDFieldValue(ByVal val As Double)
             ' No rounding or range check is done on the Double before SetValue, although the
             ' column holds Int32 values.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.BankAccountIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.BankAccountIDColumn)
         End Sub
 
         ''' <summary>
@@ -1088,8 +1067,7 @@ Namespace Business
         Public Sub SetBankAccountIDFieldValue(ByVal val As Decimal)
             ' The Decimal is passed to ColumnValue unchanged. No conversion to Int32 happens in
             ' this method.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.BankAccountIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.BankAccountIDColumn)
         End Sub
 
 
@@ -1100,8 +1078,7 @@ Namespace Business
         Public Sub SetBankAccountIDFieldValue(ByVal val As Long)
             ' An Int32 argument binds to this Long overload, because Long is more specific than
             ' Decimal and Double. A Long beyond 2147483647 is not rejected here.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.BankAccountIDColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.BankAccountIDColumn)
         End Sub
 
 #End Region
@@ -1155,8 +1132,7 @@ Namespace Business
         Public Sub SetTaxCodeFieldValue(ByVal val As String)
             ' The tax code is stored as given. This method does not check it against any list of
             ' codes.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.TaxCodeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.TaxCodeColumn)
         End Sub
 
 #End Region
@@ -1227,8 +1203,7 @@ Namespace Business
         Public Sub SetUseCustomerTaxCodeFieldValue(ByVal val As Boolean)
             ' The Boolean is wrapped directly, so only True or False can be set through this
             ' overload.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.UseCustomerTaxCodeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.UseCustomerTaxCodeColumn)
         End Sub
 
 #End Region
@@ -1300,8 +1275,7 @@ Namespace Business
             ' The column holds a binary Double, so decimal amounts are approximate. For example,
             ' 0.1 + 0.2 gives 0.30000000000000004, not 0.3. Compare limits against balances with a
             ' tolerance, or round them, instead of testing for exact equality.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.CreditLimitColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CreditLimitColumn)
         End Sub
 
         ''' <summary>
@@ -1311,8 +1285,7 @@ Namespace Business
         Public Sub SetCreditLimitFieldValue(ByVal val As Decimal)
             ' The ColumnValue is built from the Decimal as passed. This method does not turn it
             ' into a Double, so an amount such as 1234.56 keeps its Decimal value up to SetValue.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.CreditLimitColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CreditLimitColumn)
         End Sub
 
 
@@ -1324,8 +1297,7 @@ Namespace Business
             ' An Int32 argument such as 5000 binds here, because Long is the narrowest widening
             ' target among Double, Decimal and Long. A Single argument binds to the Double
             ' overload instead.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.CreditLimitColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CreditLimitColumn)
         End Sub
 
 #End Region
@@ -1395,8 +1367,7 @@ Namespace Business
             ' Balances are binary Doubles. Repeatedly adding amounts like 0.10 drifts: ten
             ' additions of 0.1 give 0.9999999999999999, not 1. Round before comparing or
             ' displaying a balance.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.CurrentBalanceColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CurrentBalanceColumn)
         End Sub
 
         ''' <summary>
@@ -1405,8 +1376,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetCurrentBalanceFieldValue(ByVal val As Decimal)
             ' The Decimal is wrapped as it is. No conversion to Double is done in this method.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.CurrentBalanceColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CurrentBalanceColumn)
         End Sub
 
 
@@ -1417,8 +1387,7 @@ Namespace Business
         Public Sub SetCurrentBalanceFieldValue(ByVal val As Long)
             ' Int32, Short and Byte arguments resolve to this Long overload. Single arguments
             ' resolve to the Double overload.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.CurrentBalanceColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.CurrentBalanceColumn)
         End Sub
 
 #End Region
@@ -1487,8 +1456,7 @@ Namespace Business
             ' Totals are kept as binary Doubles, so a sum of many deposits can be off in the last
             ' digits. For example, 0.1 + 0.2 is 0.30000000000000004. Round before comparing
             ' totals.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.TotalDepositsColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.TotalDepositsColumn)
         End Sub
 
         ''' <summary>
@@ -1498,8 +1466,7 @@ Namespace Business
         Public Sub SetTotalDepositsFieldValue(ByVal val As Decimal)
             ' The ColumnValue is built from the Decimal itself. It is not converted to Double
             ' here.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.TotalDepositsColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.TotalDepositsColumn)
         End Sub
 
 
@@ -1510,8 +1477,7 @@ Namespace Business
         Public Sub SetTotalDepositsFieldValue(ByVal val As Long)
             ' An Int32 argument binds here rather than to the Double or Decimal overload, because
             ' Long is the most specific of the three.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.TotalDepositsColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.TotalDepositsColumn)
         End Sub
 
 #End Region
@@ -1585,8 +1551,7 @@ Namespace Business
         Public Sub SetLastSaleDateFieldValue(ByVal val As DateTime)
             ' The full DateTime, time of day included, is passed on. No truncation to a date is
             ' done here.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.LastSaleDateColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.LastSaleDateColumn)
         End Sub
 
 #End Region
@@ -1656,8 +1621,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetLastPaymentDateFieldValue(ByVal val As DateTime)
             ' The DateTime goes into the ColumnValue as given, with its time part.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.LastPaymentDateColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.LastPaymentDateColumn)
         End Sub
 
 #End Region
@@ -1729,8 +1693,7 @@ Namespace Business
             ' The amount is stored as a binary Double, so an invoice of 19.99 is held as the
             ' nearest Double, not exactly 19.99. Keep this in mind when the value is compared with
             ' another invoice amount.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.HighestInvoiceAmountColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.HighestInvoiceAmountColumn)
         End Sub
 
         ''' <summary>
@@ -1739,8 +1702,7 @@ Namespace Business
         ''' </summary>
         Public Sub SetHighestInvoiceAmountFieldValue(ByVal val As Decimal)
             ' The Decimal is wrapped directly. No conversion to Double happens in this method.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.HighestInvoiceAmountColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.HighestInvoiceAmountColumn)
         End Sub
 
 
@@ -1751,8 +1713,7 @@ Namespace Business
         Public Sub SetHighestInvoiceAmountFieldValue(ByVal val As Long)
             ' Int32 arguments resolve to this Long overload. Single arguments resolve to the
             ' Double one.
-            Dim columnValue As ColumnValue = New ColumnValue(val)
-            Me.SetValue(columnValue, TableUtils.HighestInvoiceAmountColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.HighestInvoiceAmountColumn)
         End Sub
 
 #End Region

@@ -60,8 +60,7 @@ Namespace Business
         
         Public Sub SetSupplierCodeFieldValue(ByVal val As String)
 
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.SupplierCodeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.SupplierCodeColumn)
         End Sub
         
         ''' <summary>
@@ -96,8 +95,7 @@ Namespace Business
         
         Public Sub SetTaskDescriptionFieldValue(ByVal val As String)
 
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.TaskDescriptionColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.TaskDescriptionColumn)
         End Sub
         
         Public Function GetTaskDateValue() As ColumnValue
@@ -129,8 +127,7 @@ Namespace Business
         Public Sub SetTaskDateFieldValue(ByVal val As Date)
             ' A Date is wrapped directly, so no text parsing is involved, unlike the String
             ' overload.
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.TaskDateColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.TaskDateColumn)
         End Sub
         
         Public Function GetSupplierContactValue() As ColumnValue
@@ -151,8 +148,7 @@ Namespace Business
         
         Public Sub SetSupplierContactFieldValue(ByVal val As String)
 
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.SupplierContactColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.SupplierContactColumn)
         End Sub
         
         Public Function GetPurchasingRepresentativeValue() As ColumnValue
@@ -173,8 +169,7 @@ Namespace Business
         
         Public Sub SetPurchasingRepresentativeFieldValue(ByVal val As String)
 
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.PurchasingRepresentativeColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.PurchasingRepresentativeColumn)
         End Sub
         
         Public Function GetExplanationsValue() As ColumnValue
@@ -195,8 +190,7 @@ Namespace Business
         
         Public Sub SetExplanationsFieldValue(ByVal val As String)
 
-            Dim cv As ColumnValue = New ColumnValue(val)
-            Me.SetValue(cv, TableUtils.ExplanationsColumn)
+            Me.SetValue(New ColumnValue(val), TableUtils.ExplanationsColumn)
         End Sub
         
 

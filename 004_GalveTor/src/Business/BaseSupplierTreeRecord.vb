@@ -84,8 +84,7 @@ namespace Business
     Public Sub SetPARENT_IDFieldValue(ByVal val As Double)
       ' The Double, Decimal and Long overloads accept wider types than the Int32 that PARENT_ID
       ' returns. Whatever is stored here is read back through ToInt32.
-      Dim colValue as ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.PARENT_IDColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
     End Sub 
 
     ''' <summary>
@@ -94,8 +93,7 @@ namespace Business
     ''' <param name="val">The new value of the field.</param>
     ''' </summary>    
     Public Sub SetPARENT_IDFieldValue(ByVal val As Decimal)
-      Dim colValue as ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.PARENT_IDColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
     End Sub 
 
     ''' <summary>
@@ -104,8 +102,7 @@ namespace Business
     ''' <param name="val">The new value of the field.</param>
     ''' </summary>    
     Public Sub SetPARENT_IDFieldValue(ByVal val As Long)
-      Dim colValue as ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.PARENT_IDColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
     End Sub 
 
     ''' <summary>
@@ -139,8 +136,7 @@ namespace Business
     ''' </summary>    
     Public Sub SetCategoryFieldValue(ByVal val As String)
       ' The text is wrapped as given, with no conversion step.
-      Dim colValue as ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.CategoryColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.CategoryColumn)
     End Sub 
 
 
@@ -174,8 +170,7 @@ namespace Business
     ''' <param name="val">The new value of the field.</param>
     ''' </summary>    
     Public Sub SetOwnerFieldValue(ByVal val As String)
-      Dim colValue as ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.OwnerColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.OwnerColumn)
     End Sub 
 
 
@@ -221,8 +216,7 @@ namespace Business
     ''' <param name="val">The new value of the field.</param>
     ''' </summary>
     Public Sub SetCreatedFieldValue(ByVal val As DateTime)
-      Dim colValue as ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.CreatedColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.CreatedColumn)
     End Sub 
 
     ''' <summary>
@@ -255,8 +249,7 @@ namespace Business
     ''' <param name="val">The new value of the field.</param>
     ''' </summary>    
     Public Sub SetNoteFieldValue(ByVal val As String)
-      Dim colValue as ColumnValue = New ColumnValue(val)
-      MyBase.SetValue(colValue, TableUtils.NoteColumn)
+      MyBase.SetValue(New ColumnValue(val), TableUtils.NoteColumn)
     End Sub 
 
 
@@ -278,8 +271,7 @@ namespace Business
             Return MyBase.GetValue(TableUtils.PARENT_IDColumn).ToInt32()
           End Get
           Set (ByVal val As Int32)
-            Dim colVal As ColumnValue = New ColumnValue(val)
-            MyBase.SetValue(colVal, TableUtils.PARENT_IDColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.PARENT_IDColumn)
           End Set
     End Property
 
@@ -288,8 +280,7 @@ namespace Business
             Return MyBase.GetValue(TableUtils.CategoryColumn).ToString()
           End Get
           Set (ByVal val As String)
-            Dim colVal As ColumnValue = New ColumnValue(val)
-            MyBase.SetValue(colVal, TableUtils.CategoryColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.CategoryColumn)
           End Set
     End Property
 
@@ -298,8 +289,7 @@ namespace Business
             Return MyBase.GetValue(TableUtils.OwnerColumn).ToString()
           End Get
           Set (ByVal val As String)
-            Dim colVal As ColumnValue = New ColumnValue(val)
-            MyBase.SetValue(colVal, TableUtils.OwnerColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.OwnerColumn)
           End Set
     End Property
 
@@ -308,8 +298,7 @@ namespace Business
             Return MyBase.GetValue(TableUtils.CreatedColumn).ToDateTime()
           End Get
           Set (ByVal val As DateTime)
-            Dim colVal As ColumnValue = New ColumnValue(val)
-            MyBase.SetValue(colVal, TableUtils.CreatedColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.CreatedColumn)
           End Set
     End Property
 
@@ -318,8 +307,7 @@ namespace Business
             Return MyBase.GetValue(TableUtils.NoteColumn).ToString()
           End Get
           Set (ByVal val As String)
-            Dim colVal As ColumnValue = New ColumnValue(val)
-            MyBase.SetValue(colVal, TableUtils.NoteColumn)
+            MyBase.SetValue(New ColumnValue(val), TableUtils.NoteColumn)
           End Set
     End Property
 

@@ -113,8 +113,7 @@ Public Class BaseTrainingEventsRecord
         ' For text columns the String overload wraps the argument directly, with no SetString
         ' step; the date and cost columns differ on this point. The EventNo property setter does
         ' the same as this overload.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-        Setvalue(colValue, TableUtils.EventNoColumn)	
+        Setvalue(New ColumnValue(val), TableUtils.EventNoColumn)	
 	End Sub
 
 
@@ -168,8 +167,7 @@ Public Class BaseTrainingEventsRecord
 	''' Use this method to change the field.
 	''' </remarks>
 	Public Sub SetEventTitleFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.EventTitleColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.EventTitleColumn)	
 	End Sub
 
 
@@ -223,8 +221,7 @@ Public Class BaseTrainingEventsRecord
 	''' Use this method to change the field.
 	''' </remarks>
 	Public Sub SetEventTypeCodeFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.EventTypeCodeColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.EventTypeCodeColumn)	
 	End Sub
 
 
@@ -278,8 +275,7 @@ Public Class BaseTrainingEventsRecord
 	''' Use this method to change the field.
 	''' </remarks>
 	Public Sub SetTypeDescriptionFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.TypeDescriptionColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.TypeDescriptionColumn)	
 	End Sub
 
 
@@ -333,8 +329,7 @@ Public Class BaseTrainingEventsRecord
 	''' Use this method to change the field.
 	''' </remarks>
 	Public Sub SetCategoryFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.CategoryColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.CategoryColumn)	
 	End Sub
 
 
@@ -388,8 +383,7 @@ Public Class BaseTrainingEventsRecord
 	''' Use this method to change the field.
 	''' </remarks>
 	Public Sub SetCourseCodeFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.CourseCodeColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.CourseCodeColumn)	
 	End Sub
 
 
@@ -443,8 +437,7 @@ Public Class BaseTrainingEventsRecord
 	''' Use this method to change the field.
 	''' </remarks>
 	Public Sub SetInstructorCodeFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.InstructorCodeColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.InstructorCodeColumn)	
 	End Sub
 
 
@@ -498,8 +491,7 @@ Public Class BaseTrainingEventsRecord
 	''' Use this method to change the field.
 	''' </remarks>
 	Public Sub SetRefStandardFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.RefStandardColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.RefStandardColumn)	
 	End Sub
 
 
@@ -553,8 +545,7 @@ Public Class BaseTrainingEventsRecord
 	''' Use this method to change the field.
 	''' </remarks>
 	Public Sub SetRefAuditFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.RefAuditColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.RefAuditColumn)	
 	End Sub
 
 
@@ -608,8 +599,7 @@ Public Class BaseTrainingEventsRecord
 	''' Use this method to change the field.
 	''' </remarks>
 	Public Sub SetStatusFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.StatusColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.StatusColumn)	
 	End Sub
 
 
@@ -681,8 +671,7 @@ Public Class BaseTrainingEventsRecord
 	Public Sub SetScheduledStartDateFieldValue(ByVal val As Date)
         ' A Date argument resolves to this overload and is wrapped unchanged. A string that looks
         ' like a date goes to the SetString overload instead.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.ScheduledStartDateColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.ScheduledStartDateColumn)	
 	End Sub
 
 
@@ -750,8 +739,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Sub SetScheduledEndDateFieldValue(ByVal val As Date)
         ' A Date argument is wrapped as-is here, while text goes to the SetString overload.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.ScheduledEndDateColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.ScheduledEndDateColumn)	
 	End Sub
 
 
@@ -819,8 +807,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Sub SetActualStartDateFieldValue(ByVal val As Date)
         ' A Date argument is wrapped as-is here, while text goes to the SetString overload.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.ActualStartDateColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.ActualStartDateColumn)	
 	End Sub
 
 
@@ -888,8 +875,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Sub SetActualEndDateFieldValue(ByVal val As Date)
         ' A Date argument is wrapped as-is here, while text goes to the SetString overload.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.ActualEndDateColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.ActualEndDateColumn)	
 	End Sub
 
 
@@ -960,8 +946,7 @@ Public Class BaseTrainingEventsRecord
         ' Integer such as 250 resolves to the Long overload, a literal such as 19.99D to the
         ' Decimal one, and a plain 19.99 to this one. Changing or removing an overload can
         ' silently reroute existing callers to a different conversion.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.BudgetCostColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.BudgetCostColumn)	
 	End Sub
 
 	''' <summary>
@@ -975,8 +960,7 @@ Public Class BaseTrainingEventsRecord
         ' A Decimal argument lands here and is wrapped as a Decimal, so no binary rounding happens
         ' before the ColumnValue is built. Callers that pass BudgetCost as a Decimal depend on
         ' this overload staying.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.BudgetCostColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.BudgetCostColumn)	
 	End Sub
 
 	''' <summary>
@@ -989,8 +973,7 @@ Public Class BaseTrainingEventsRecord
 	Public Sub SetBudgetCostFieldValue(ByVal val As long)
         ' Integer, Short and Byte arguments widen to Long and land here rather than on the Double
         ' or Decimal overload. The whole number is wrapped as given, for example 1200 stays 1200.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.BudgetCostColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.BudgetCostColumn)	
 	End Sub
 
 
@@ -1058,8 +1041,7 @@ Public Class BaseTrainingEventsRecord
 	Public Sub SetActualCostFieldValue(ByVal val As Double)
         ' Same overload rule as BudgetCost. A plain 19.99 resolves here, 19.99D goes to the
         ' Decimal overload, and 250 goes to the Long overload.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.ActualCostColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.ActualCostColumn)	
 	End Sub
 
 	''' <summary>
@@ -1071,8 +1053,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Sub SetActualCostFieldValue(ByVal val As decimal)
         ' Decimal arguments are wrapped as Decimal here, with no widening to Double on the way in.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.ActualCostColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.ActualCostColumn)	
 	End Sub
 
 	''' <summary>
@@ -1084,8 +1065,7 @@ Public Class BaseTrainingEventsRecord
 	''' </remarks>
 	Public Sub SetActualCostFieldValue(ByVal val As long)
         ' Whole-number arguments of Integer width or narrower resolve to this Long overload.
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.ActualCostColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.ActualCostColumn)	
 	End Sub
 
 
@@ -1139,8 +1119,7 @@ Public Class BaseTrainingEventsRecord
 	''' Use this method to change the field.
 	''' </remarks>
 	Public Sub SetInstructorNameFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.InstructorNameColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.InstructorNameColumn)	
 	End Sub
 
 
@@ -1194,8 +1173,7 @@ Public Class BaseTrainingEventsRecord
 	''' Use this method to change the field.
 	''' </remarks>
 	Public Sub SetCourseNameFieldValue(ByVal val As String)
-        Dim colValue As ColumnValue = New ColumnValue(val)
-		Setvalue(colValue, TableUtils.CourseNameColumn)	
+		Setvalue(New ColumnValue(val), TableUtils.CourseNameColumn)	
 	End Sub
 
 
@@ -1220,10 +1198,9 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
 			' Same effect as calling SetEventNoFieldValue with a String. The value is wrapped
 			' unchanged, without a SetString step.
-			SetValue(colValue, TableUtils.EventNoColumn)
+			SetValue(New ColumnValue(val), TableUtils.EventNoColumn)
 		End Set
 	End Property
 
@@ -1242,8 +1219,7 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.EventTitleColumn)
+			SetValue(New ColumnValue(val), TableUtils.EventTitleColumn)
 		End Set
 	End Property
 
@@ -1262,8 +1238,7 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.EventTypeCodeColumn)
+			SetValue(New ColumnValue(val), TableUtils.EventTypeCodeColumn)
 		End Set
 	End Property
 
@@ -1282,8 +1257,7 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.TypeDescriptionColumn)
+			SetValue(New ColumnValue(val), TableUtils.TypeDescriptionColumn)
 		End Set
 	End Property
 
@@ -1302,8 +1276,7 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.CategoryColumn)
+			SetValue(New ColumnValue(val), TableUtils.CategoryColumn)
 		End Set
 	End Property
 
@@ -1322,8 +1295,7 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.CourseCodeColumn)
+			SetValue(New ColumnValue(val), TableUtils.CourseCodeColumn)
 		End Set
 	End Property
 
@@ -1342,8 +1314,7 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.InstructorCodeColumn)
+			SetValue(New ColumnValue(val), TableUtils.InstructorCodeColumn)
 		End Set
 	End Property
 
@@ -1362,8 +1333,7 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.RefStandardColumn)
+			SetValue(New ColumnValue(val), TableUtils.RefStandardColumn)
 		End Set
 	End Property
 
@@ -1382,8 +1352,7 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.RefAuditColumn)
+			SetValue(New ColumnValue(val), TableUtils.RefAuditColumn)
 		End Set
 	End Property
 
@@ -1402,8 +1371,7 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.StatusColumn)
+			SetValue(New ColumnValue(val), TableUtils.StatusColumn)
 		End Set
 	End Property
 
@@ -1427,8 +1395,7 @@ Public Class BaseTrainingEventsRecord
 			' Date.MinValue, 1 January 0001, which is then wrapped like any other date. This
 			' property cannot express an empty field by itself; the ColumnValue overload of
 			' SetScheduledStartDateFieldValue accepts a wrapper built some other way.
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.ScheduledStartDateColumn)
+			SetValue(New ColumnValue(val), TableUtils.ScheduledStartDateColumn)
 		End Set
 	End Property
 
@@ -1449,8 +1416,7 @@ Public Class BaseTrainingEventsRecord
 		Set(ByVal val As Date)
 			' Assigning Nothing here gives Date.MinValue, for the same value-type reason as
 			' ScheduledStartDate.
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.ScheduledEndDateColumn)
+			SetValue(New ColumnValue(val), TableUtils.ScheduledEndDateColumn)
 		End Set
 	End Property
 
@@ -1471,8 +1437,7 @@ Public Class BaseTrainingEventsRecord
 		Set(ByVal val As Date)
 			' Nothing assigned to this property arrives as Date.MinValue, as for the other date
 			' properties.
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.ActualStartDateColumn)
+			SetValue(New ColumnValue(val), TableUtils.ActualStartDateColumn)
 		End Set
 	End Property
 
@@ -1493,8 +1458,7 @@ Public Class BaseTrainingEventsRecord
 		Set(ByVal val As Date)
 			' Nothing assigned to this property arrives as Date.MinValue, as for the other date
 			' properties.
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.ActualEndDateColumn)
+			SetValue(New ColumnValue(val), TableUtils.ActualEndDateColumn)
 		End Set
 	End Property
 
@@ -1517,8 +1481,7 @@ Public Class BaseTrainingEventsRecord
 			' Double before it is wrapped. For example, 19.99D becomes the nearest binary double.
 			' To hand the column the Decimal itself, call SetBudgetCostFieldValue(Decimal)
 			' instead.
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.BudgetCostColumn)
+			SetValue(New ColumnValue(val), TableUtils.BudgetCostColumn)
 		End Set
 	End Property
 
@@ -1541,8 +1504,7 @@ Public Class BaseTrainingEventsRecord
 		Set(ByVal val As Double)
 			' As with BudgetCost, a Decimal assigned through this property is widened to Double
 			' first. SetActualCostFieldValue(Decimal) wraps the Decimal without that step.
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.ActualCostColumn)
+			SetValue(New ColumnValue(val), TableUtils.ActualCostColumn)
 		End Set
 	End Property
 
@@ -1561,8 +1523,7 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.InstructorNameColumn)
+			SetValue(New ColumnValue(val), TableUtils.InstructorNameColumn)
 		End Set
 	End Property
 
@@ -1581,8 +1542,7 @@ Public Class BaseTrainingEventsRecord
 		End Get
 
 		Set(ByVal val As String)
-			Dim colValue As ColumnValue = New ColumnValue(val)
-			SetValue(colValue, TableUtils.CourseNameColumn)
+			SetValue(New ColumnValue(val), TableUtils.CourseNameColumn)
 		End Set
 	End Property
 

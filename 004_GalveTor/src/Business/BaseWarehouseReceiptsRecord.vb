@@ -96,33 +96,30 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetReceiptNoFieldValue(ByVal val As Double)
-		Dim cv As New ColumnValue(val)
 
 		' The Double is stored as given, without rounding, but GetReceiptNoFieldValue reads the
 		' column with ToInt32. For example, what 12.5 comes back as is decided by
 		' ColumnValue.ToInt32, not here.
-		MyBase.SetValue(cv, TableUtils.ReceiptNoColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ReceiptNoColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetReceiptNoFieldValue(ByVal val As Decimal)
-		Dim cv As New ColumnValue(val)
 
 		' A Decimal such as 7.9 is stored as given. Only the ToInt32 read turns it into an Int32.
-		MyBase.SetValue(cv, TableUtils.ReceiptNoColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ReceiptNoColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetReceiptNoFieldValue(ByVal val As Int64)
-		Dim cv As New ColumnValue(val)
 
 		' An Int64 can exceed Int32.MaxValue (2147483647), for example 3000000000. It is stored
 		' unchanged, and the later ToInt32 read decides what happens to it.
-		MyBase.SetValue(cv, TableUtils.ReceiptNoColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ReceiptNoColumn)
 	End Sub
 	
 		
@@ -161,9 +158,8 @@ Public Class BaseWarehouseReceiptsRecord
 	Public Sub SetWaybillNoFieldValue(ByVal val As String)
 		' Text columns wrap the string in a ColumnValue, unlike the numeric and date columns,
 		' whose String overloads call SetString. Keep that split if a column's type changes.
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.WaybillNoColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.WaybillNoColumn)
 	End Sub
 	
 		
@@ -198,9 +194,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetWarehouseCodeFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.WarehouseCodeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.WarehouseCodeColumn)
 	End Sub
 	
 		
@@ -235,9 +230,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetTransactionTypeFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.TransactionTypeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.TransactionTypeColumn)
 	End Sub
 	
 		
@@ -284,9 +278,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetReceiptDateFieldValue(ByVal val As DateTime)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.ReceiptDateColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ReceiptDateColumn)
 	End Sub
 	
 		
@@ -321,9 +314,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetReceiptDescriptionFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.ReceiptDescriptionColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ReceiptDescriptionColumn)
 	End Sub
 	
 		
@@ -369,9 +361,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetShipDateFieldValue(ByVal val As DateTime)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.ShipDateColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ShipDateColumn)
 	End Sub
 	
 		
@@ -406,9 +397,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetShipToFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.ShipToColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ShipToColumn)
 	End Sub
 	
 		
@@ -454,9 +444,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetDeliveryDateFieldValue(ByVal val As DateTime)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.DeliveryDateColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.DeliveryDateColumn)
 	End Sub
 	
 		
@@ -502,31 +491,28 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetDelayFieldValue(ByVal val As Double)
-		Dim cv As New ColumnValue(val)
 
 		' Delay is read with ToInt16. A Double such as 2.5, or anything outside -32768 to 32767,
 		' is stored unchanged and left to that conversion.
-		MyBase.SetValue(cv, TableUtils.DelayColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.DelayColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetDelayFieldValue(ByVal val As Decimal)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.DelayColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.DelayColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetDelayFieldValue(ByVal val As Int64)
-		Dim cv As New ColumnValue(val)
 
 		' An Int64 like 70000 is far beyond Int16.MaxValue (32767). It is stored unchanged, and
 		' GetDelayFieldValue's ToInt16 decides the result.
-		MyBase.SetValue(cv, TableUtils.DelayColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.DelayColumn)
 	End Sub
 	
 		
@@ -561,9 +547,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetLotNoFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.LotNoColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.LotNoColumn)
 	End Sub
 	
 		
@@ -598,9 +583,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetCompanyCodeFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.CompanyCodeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.CompanyCodeColumn)
 	End Sub
 	
 		
@@ -646,30 +630,27 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetID0FieldValue(ByVal val As Double)
-		Dim cv As New ColumnValue(val)
 
 		' The Double is stored unrounded, while ID0 is read with ToInt32.
-		MyBase.SetValue(cv, TableUtils.ID0Column)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ID0Column)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetID0FieldValue(ByVal val As Decimal)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.ID0Column)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ID0Column)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetID0FieldValue(ByVal val As Int64)
-		Dim cv As New ColumnValue(val)
 
 		' An Int64 beyond 2147483647 is stored unchanged, and the ID0 read converts it with
 		' ToInt32.
-		MyBase.SetValue(cv, TableUtils.ID0Column)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.ID0Column)
 	End Sub
 	
 		
@@ -704,9 +685,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetStockCodeFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.StockCodeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.StockCodeColumn)
 	End Sub
 	
 		
@@ -752,30 +732,27 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetVariantNoFieldValue(ByVal val As Double)
-		Dim cv As New ColumnValue(val)
 
 		' VariantNo is read with ToInt16, so a Double like 3.5 or 50000 is left to that
 		' conversion.
-		MyBase.SetValue(cv, TableUtils.VariantNoColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.VariantNoColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetVariantNoFieldValue(ByVal val As Decimal)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.VariantNoColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.VariantNoColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetVariantNoFieldValue(ByVal val As Int64)
-		Dim cv As New ColumnValue(val)
 
 		' An Int64 beyond the Int16 range (-32768 to 32767) is stored unchanged for VariantNo.
-		MyBase.SetValue(cv, TableUtils.VariantNoColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.VariantNoColumn)
 	End Sub
 	
 		
@@ -810,9 +787,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetPackageCodeFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.PackageCodeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PackageCodeColumn)
 	End Sub
 	
 		
@@ -858,30 +834,27 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetPartListIDFieldValue(ByVal val As Double)
-		Dim cv As New ColumnValue(val)
 
 		' The Double is stored unrounded, while PartListID is read with ToInt32.
-		MyBase.SetValue(cv, TableUtils.PartListIDColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PartListIDColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetPartListIDFieldValue(ByVal val As Decimal)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.PartListIDColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PartListIDColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetPartListIDFieldValue(ByVal val As Int64)
-		Dim cv As New ColumnValue(val)
 
 		' An Int64 beyond 2147483647 is stored unchanged, and the PartListID read converts it with
 		' ToInt32.
-		MyBase.SetValue(cv, TableUtils.PartListIDColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PartListIDColumn)
 	End Sub
 	
 		
@@ -927,30 +900,27 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetQuantityFieldValue(ByVal val As Double)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.QuantityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.QuantityColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetQuantityFieldValue(ByVal val As Decimal)
-		Dim cv As New ColumnValue(val)
 
 		' Quantity is read back as Double. A Decimal such as 0.1 therefore returns as the nearest
 		' binary double, not as an exact decimal.
-		MyBase.SetValue(cv, TableUtils.QuantityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.QuantityColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetQuantityFieldValue(ByVal val As Int64)
-		Dim cv As New ColumnValue(val)
 
 		' An Int64 quantity beyond 2^53 loses exactness when read back as Double.
-		MyBase.SetValue(cv, TableUtils.QuantityColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.QuantityColumn)
 	End Sub
 	
 		
@@ -985,9 +955,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetLocationFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.LocationColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.LocationColumn)
 	End Sub
 	
 		
@@ -1022,9 +991,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetUnitCodeFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.UnitCodeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.UnitCodeColumn)
 	End Sub
 	
 		
@@ -1070,32 +1038,29 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetUnitPriceFieldValue(ByVal val As Double)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.UnitPriceColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.UnitPriceColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetUnitPriceFieldValue(ByVal val As Decimal)
-		Dim cv As New ColumnValue(val)
 
 		' UnitPrice is read back as Double. A Decimal price such as 19.99 returns as the nearest
 		' binary double, so sums of read-back prices can differ in the last digits from Decimal
 		' sums.
-		MyBase.SetValue(cv, TableUtils.UnitPriceColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.UnitPriceColumn)
 	End Sub
 	''' <summary>
 	''' This is a convenience method that provides direct access to the value of the associated field.
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetUnitPriceFieldValue(ByVal val As Int64)
-		Dim cv As New ColumnValue(val)
 
 		' An Int64 price is stored as given. Beyond 2^53 (9007199254740992), the Double read can
 		' no longer hold every whole number exactly.
-		MyBase.SetValue(cv, TableUtils.UnitPriceColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.UnitPriceColumn)
 	End Sub
 	
 		
@@ -1130,9 +1095,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetInventoryNameFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.InventoryNameColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.InventoryNameColumn)
 	End Sub
 	
 		
@@ -1167,9 +1131,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetPackageNameFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.PackageNameColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PackageNameColumn)
 	End Sub
 	
 		
@@ -1204,9 +1167,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetUnitNameFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.UnitNameColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.UnitNameColumn)
 	End Sub
 	
 		
@@ -1241,9 +1203,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetSupplierTitleFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.SupplierTitleColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.SupplierTitleColumn)
 	End Sub
 	
 		
@@ -1278,9 +1239,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetCustomerTitleFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.CustomerTitleColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.CustomerTitleColumn)
 	End Sub
 	
 		
@@ -1315,9 +1275,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetTypeNameFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.TypeNameColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.TypeNameColumn)
 	End Sub
 	
 		
@@ -1352,9 +1311,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetVariantDescriptionFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.VariantDescriptionColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.VariantDescriptionColumn)
 	End Sub
 	
 		
@@ -1389,9 +1347,8 @@ Public Class BaseWarehouseReceiptsRecord
 	''' It sets the associated column value in the record.
 	''' </summary>	
 	Public Sub SetWarehouseNameFieldValue(ByVal val As String)
-		Dim cv As New ColumnValue(val)
 
-		MyBase.SetValue(cv, TableUtils.WarehouseNameColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.WarehouseNameColumn)
 	End Sub
 	
 		

@@ -44,8 +44,7 @@ Public Class BaseEquipmentMaintenancePlanRecord
 
 	Public Overloads Sub SetEquipmentCodeFieldValue(ByVal val As String)
 	
-		Dim valAsColVal As New ColumnValue(val)
-		MyBase.SetValue(valAsColVal, TableUtils.EquipmentCodeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.EquipmentCodeColumn)
 	
 	End Sub
 
@@ -69,8 +68,7 @@ Public Class BaseEquipmentMaintenancePlanRecord
 
 	Public Overloads Sub SetPlanCodeFieldValue(ByVal val As String)
 	
-		Dim valAsColVal As New ColumnValue(val)
-		MyBase.SetValue(valAsColVal, TableUtils.PlanCodeColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PlanCodeColumn)
 	
 	End Sub
 
@@ -106,22 +104,19 @@ Public Class BaseEquipmentMaintenancePlanRecord
 	''' </summary>
 	Public Overloads Sub SetPeriodFieldValue(ByVal val As Double)
 	
-		Dim valAsColVal As New ColumnValue(val)
-		MyBase.SetValue(valAsColVal, TableUtils.PeriodColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PeriodColumn)
 	
 	End Sub
 
 	Public Overloads Sub SetPeriodFieldValue(ByVal val As Decimal)
 	
-		Dim valAsColVal As New ColumnValue(val)
-		MyBase.SetValue(valAsColVal, TableUtils.PeriodColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PeriodColumn)
 	
 	End Sub
 
 	Public Overloads Sub SetPeriodFieldValue(ByVal val As Long)
 	
-		Dim valAsColVal As New ColumnValue(val)
-		MyBase.SetValue(valAsColVal, TableUtils.PeriodColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.PeriodColumn)
 	
 	End Sub
 
@@ -153,8 +148,7 @@ Public Class BaseEquipmentMaintenancePlanRecord
 
 	Public Overloads Sub SetLastMaintenanceDateFieldValue(ByVal val As DateTime)
 	
-		Dim valAsColVal As New ColumnValue(val)
-		MyBase.SetValue(valAsColVal, TableUtils.LastMaintenanceDateColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.LastMaintenanceDateColumn)
 	
 	End Sub
 
@@ -184,8 +178,7 @@ Public Class BaseEquipmentMaintenancePlanRecord
 
 	Public Overloads Sub SetNextMaintenanceDateFieldValue(ByVal val As DateTime)
 	
-		Dim valAsColVal As New ColumnValue(val)
-		MyBase.SetValue(valAsColVal, TableUtils.NextMaintenanceDateColumn)
+		MyBase.SetValue(New ColumnValue(val), TableUtils.NextMaintenanceDateColumn)
 	
 	End Sub
 

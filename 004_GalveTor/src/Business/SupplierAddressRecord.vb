@@ -76,8 +76,7 @@ Namespace Business
     Public Sub SetSupplierCodeFieldValue(ByVal val As String)
       ' Wraps the string in a new ColumnValue, the same path the SupplierCode property setter
       ' takes.
-      Dim fieldValue As ColumnValue = new ColumnValue(val)
-      Me.SetValue(fieldValue, TableUtils.SupplierCodeColumn)
+      Me.SetValue(New ColumnValue(val), TableUtils.SupplierCodeColumn)
     End Sub
 
     ''' <summary>
@@ -117,8 +116,7 @@ Namespace Business
     Public Sub SetAddressTitleFieldValue(ByVal val As String)
       ' Builds a fresh ColumnValue from the string on every call, the same as the AddressTitle
       ' property setter.
-      Dim fieldValue As ColumnValue = new ColumnValue(val)
-      Me.SetValue(fieldValue, TableUtils.AddressTitleColumn)
+      Me.SetValue(New ColumnValue(val), TableUtils.AddressTitleColumn)
     End Sub
 
     ''' <summary>
@@ -157,8 +155,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.StreetColumn"></seealso>
     Public Sub SetStreetFieldValue(ByVal val As String)
       ' Same effect as assigning the Street property.
-      Dim fieldValue As ColumnValue = new ColumnValue(val)
-      Me.SetValue(fieldValue, TableUtils.StreetColumn)
+      Me.SetValue(New ColumnValue(val), TableUtils.StreetColumn)
     End Sub
 
     ''' <summary>
@@ -196,8 +193,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.Street2Column"></seealso>
     Public Sub SetStreet2FieldValue(ByVal val As String)
       ' Wraps the string in a new ColumnValue, like the Street2 property setter.
-      Dim fieldValue As ColumnValue = new ColumnValue(val)
-      Me.SetValue(fieldValue, TableUtils.Street2Column)
+      Me.SetValue(New ColumnValue(val), TableUtils.Street2Column)
     End Sub
 
     ''' <summary>
@@ -235,8 +231,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.StateColumn"></seealso>
     Public Sub SetStateFieldValue(ByVal val As String)
       ' Same path as assigning the State property.
-      Dim fieldValue As ColumnValue = new ColumnValue(val)
-      Me.SetValue(fieldValue, TableUtils.StateColumn)
+      Me.SetValue(New ColumnValue(val), TableUtils.StateColumn)
     End Sub
 
     ''' <summary>
@@ -274,8 +269,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.CityColumn"></seealso>
     Public Sub SetCityFieldValue(ByVal val As String)
       ' Same path as assigning the City property.
-      Dim fieldValue As ColumnValue = new ColumnValue(val)
-      Me.SetValue(fieldValue, TableUtils.CityColumn)
+      Me.SetValue(New ColumnValue(val), TableUtils.CityColumn)
     End Sub
 
     ''' <summary>
@@ -313,8 +307,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.TelephoneColumn"></seealso>
     Public Sub SetTelephoneFieldValue(ByVal val As String)
       ' Same path as assigning the Telephone property.
-      Dim fieldValue As ColumnValue = new ColumnValue(val)
-      Me.SetValue(fieldValue, TableUtils.TelephoneColumn)
+      Me.SetValue(New ColumnValue(val), TableUtils.TelephoneColumn)
     End Sub
 
     ''' <summary>
@@ -352,8 +345,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.Telephone2Column"></seealso>
     Public Sub SetTelephone2FieldValue(ByVal val As String)
       ' Same path as assigning the Telephone2 property.
-      Dim fieldValue As ColumnValue = new ColumnValue(val)
-      Me.SetValue(fieldValue, TableUtils.Telephone2Column)
+      Me.SetValue(New ColumnValue(val), TableUtils.Telephone2Column)
     End Sub
 
     ''' <summary>
@@ -391,8 +383,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.FaxColumn"></seealso>
     Public Sub SetFaxFieldValue(ByVal val As String)
       ' Same path as assigning the Fax property.
-      Dim fieldValue As ColumnValue = new ColumnValue(val)
-      Me.SetValue(fieldValue, TableUtils.FaxColumn)
+      Me.SetValue(New ColumnValue(val), TableUtils.FaxColumn)
     End Sub
 
     ''' <summary>
@@ -431,8 +422,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.ZipCodeColumn"></seealso>
     Public Sub SetZipCodeFieldValue(ByVal val As String)
       ' Same path as assigning the ZipCode property.
-      Dim fieldValue As ColumnValue = new ColumnValue(val)
-      Me.SetValue(fieldValue, TableUtils.ZipCodeColumn)
+      Me.SetValue(New ColumnValue(val), TableUtils.ZipCodeColumn)
     End Sub
 
     ''' <summary>
@@ -470,8 +460,7 @@ Namespace Business
     ''' <seealso cref="SupplierAddressTable.CountryColumn"></seealso>
     Public Sub SetCountryFieldValue(ByVal val As String)
       ' Same path as assigning the Country property.
-      Dim fieldValue As ColumnValue = new ColumnValue(val)
-      Me.SetValue(fieldValue, TableUtils.CountryColumn)
+      Me.SetValue(New ColumnValue(val), TableUtils.CountryColumn)
     End Sub
 
 #End Region
@@ -491,8 +480,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.SupplierCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim fieldValue As ColumnValue = new ColumnValue(val)
-          Me.SetValue(fieldValue, TableUtils.SupplierCodeColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.SupplierCodeColumn)
         End Set
     End Property
     
@@ -506,8 +494,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.AddressTitleColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim fieldValue As ColumnValue = new ColumnValue(val)
-          Me.SetValue(fieldValue, TableUtils.AddressTitleColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.AddressTitleColumn)
         End Set
     End Property
     
@@ -521,8 +508,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.StreetColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim fieldValue As ColumnValue = new ColumnValue(val)
-          Me.SetValue(fieldValue, TableUtils.StreetColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.StreetColumn)
         End Set
     End Property
     
@@ -536,8 +522,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.Street2Column).ToString()
         End Get
         Set(ByVal val As String)
-          Dim fieldValue As ColumnValue = new ColumnValue(val)
-          Me.SetValue(fieldValue, TableUtils.Street2Column)
+          Me.SetValue(New ColumnValue(val), TableUtils.Street2Column)
         End Set
     End Property
     
@@ -551,8 +536,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.StateColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim fieldValue As ColumnValue = new ColumnValue(val)
-          Me.SetValue(fieldValue, TableUtils.StateColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.StateColumn)
         End Set
     End Property
     
@@ -566,8 +550,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.CityColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim fieldValue As ColumnValue = new ColumnValue(val)
-          Me.SetValue(fieldValue, TableUtils.CityColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.CityColumn)
         End Set
     End Property
     
@@ -581,8 +564,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.TelephoneColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim fieldValue As ColumnValue = new ColumnValue(val)
-          Me.SetValue(fieldValue, TableUtils.TelephoneColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.TelephoneColumn)
         End Set
     End Property
     
@@ -596,8 +578,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.Telephone2Column).ToString()
         End Get
         Set(ByVal val As String)
-          Dim fieldValue As ColumnValue = new ColumnValue(val)
-          Me.SetValue(fieldValue, TableUtils.Telephone2Column)
+          Me.SetValue(New ColumnValue(val), TableUtils.Telephone2Column)
         End Set
     End Property
     
@@ -611,8 +592,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.FaxColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim fieldValue As ColumnValue = new ColumnValue(val)
-          Me.SetValue(fieldValue, TableUtils.FaxColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.FaxColumn)
         End Set
     End Property
     
@@ -626,8 +606,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.ZipCodeColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim fieldValue As ColumnValue = new ColumnValue(val)
-          Me.SetValue(fieldValue, TableUtils.ZipCodeColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.ZipCodeColumn)
         End Set
     End Property
     
@@ -641,8 +620,7 @@ Namespace Business
           Return Me.GetValue(TableUtils.CountryColumn).ToString()
         End Get
         Set(ByVal val As String)
-          Dim fieldValue As ColumnValue = new ColumnValue(val)
-          Me.SetValue(fieldValue, TableUtils.CountryColumn)
+          Me.SetValue(New ColumnValue(val), TableUtils.CountryColumn)
         End Set
     End Property
     

@@ -99,21 +99,18 @@ Public Class BaseIssuesRecord
     ''' Int64 of 3,000,000,000 cannot be returned as an Int32.
     ''' </summary>
     Public Sub SetIssueIDFieldValue(ByVal val As Double)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.IssueIDColumn)
+        SetValue(New ColumnValue(val), TableUtils.IssueIDColumn)
     End Sub
 
     Public Sub SetIssueIDFieldValue(ByVal val As Decimal)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.IssueIDColumn)
+        SetValue(New ColumnValue(val), TableUtils.IssueIDColumn)
     End Sub
 
     Public Sub SetIssueIDFieldValue(ByVal val As Int64)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.IssueIDColumn)
+        SetValue(New ColumnValue(val), TableUtils.IssueIDColumn)
     End Sub
 
 #End Region
@@ -133,9 +130,8 @@ Public Class BaseIssuesRecord
     End Sub
 	
 	Public Sub SetCategoryFieldValue(ByVal val As String)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.CategoryColumn)
+        SetValue(New ColumnValue(val), TableUtils.CategoryColumn)
     End Sub
 
 #End Region
@@ -155,9 +151,8 @@ Public Class BaseIssuesRecord
     End Sub
 	
 	Public Sub SetCustomerCodeFieldValue(ByVal val As String)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.CustomerCodeColumn)
+        SetValue(New ColumnValue(val), TableUtils.CustomerCodeColumn)
     End Sub
 
 #End Region
@@ -177,9 +172,8 @@ Public Class BaseIssuesRecord
     End Sub
 	
 	Public Sub SetCustomerTitleFieldValue(ByVal val As String)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.CustomerTitleColumn)
+        SetValue(New ColumnValue(val), TableUtils.CustomerTitleColumn)
     End Sub
 
 #End Region
@@ -199,9 +193,8 @@ Public Class BaseIssuesRecord
     End Sub
 	
 	Public Sub SetProductCodeFieldValue(ByVal val As String)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.ProductCodeColumn)
+        SetValue(New ColumnValue(val), TableUtils.ProductCodeColumn)
     End Sub
 
 #End Region
@@ -221,9 +214,8 @@ Public Class BaseIssuesRecord
     End Sub
 	
 	Public Sub SetProductNameFieldValue(ByVal val As String)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.ProductNameColumn)
+        SetValue(New ColumnValue(val), TableUtils.ProductNameColumn)
     End Sub
 
 #End Region
@@ -243,9 +235,8 @@ Public Class BaseIssuesRecord
     End Sub
 	
 	Public Sub SetIssueTitleFieldValue(ByVal val As String)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.IssueTitleColumn)
+        SetValue(New ColumnValue(val), TableUtils.IssueTitleColumn)
     End Sub
 
 #End Region
@@ -273,9 +264,8 @@ Public Class BaseIssuesRecord
     End Sub
 
     Public Sub SetIssueDateFieldValue(ByVal val As DateTime)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.IssueDateColumn)
+        SetValue(New ColumnValue(val), TableUtils.IssueDateColumn)
     End Sub
 
 #End Region
@@ -303,9 +293,8 @@ Public Class BaseIssuesRecord
     End Sub
 
     Public Sub SetCloseDateFieldValue(ByVal val As DateTime)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.CloseDateColumn)
+        SetValue(New ColumnValue(val), TableUtils.CloseDateColumn)
     End Sub
 
 #End Region
@@ -325,9 +314,8 @@ Public Class BaseIssuesRecord
     End Sub
 	
 	Public Sub SetSeverityFieldValue(ByVal val As String)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.SeverityColumn)
+        SetValue(New ColumnValue(val), TableUtils.SeverityColumn)
     End Sub
 
 #End Region
@@ -347,9 +335,8 @@ Public Class BaseIssuesRecord
     End Sub
 	
 	Public Sub SetStatusFieldValue(ByVal val As String)
-        Dim cVal As ColumnValue = New ColumnValue(val)
 
-        SetValue(cVal, TableUtils.StatusColumn)
+        SetValue(New ColumnValue(val), TableUtils.StatusColumn)
     End Sub
 
 #End Region
