@@ -262,24 +262,21 @@ Public Class BaseApplicantExperianceTable
     ''' </summary>
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
         ' The DataTable holds only what GetRecords returned, so it has the same page limit.
-        Dim recordArray() As ApplicantExperianceRecord = GetRecords(where)
-        Return ApplicantExperianceTable.Instance.CreateDataTable(recordArray, Nothing)
+        Return ApplicantExperianceTable.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
     ''' <summary>
     ''' Returns a DataTable of ApplicantExperianceRecord records that match the given where clause, sort expressions, starting point and maximum number of records returned.
     ''' </summary>
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-        Dim recordArray() As ApplicantExperianceRecord = GetRecords(where, orderBy)
-        Return ApplicantExperianceTable.Instance.CreateDataTable(recordArray, Nothing)
+        Return ApplicantExperianceTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
     
     ''' <summary>
     ''' Returns a DataTable of ApplicantExperianceRecord records that match the given where clause, sort expressions, starting point and maximum number of records returned.
     ''' </summary>
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize as Integer) As DataTable
-        Dim recordArray() As ApplicantExperianceRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return ApplicantExperianceTable.Instance.CreateDataTable(recordArray, Nothing)
+        Return ApplicantExperianceTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
     ''' <summary>

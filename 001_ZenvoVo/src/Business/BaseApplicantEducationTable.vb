@@ -307,8 +307,7 @@ Namespace Business
 	
 		Public Shared Function GetDataTable(byVal where As String) As DataTable
 			' Limited to the first MAX_BATCH_SIZE rows, the same as GetRecords(where).
-			Dim recordsArray As ApplicantEducationRecord() = GetRecords(where)
-			Return ApplicantEducationTable.Instance.CreateDataTable(recordsArray,Nothing)
+			Return ApplicantEducationTable.Instance.CreateDataTable(GetRecords(where),Nothing)
 		End Function
 	
 		''' <summary>
@@ -317,8 +316,7 @@ Namespace Business
 		''' </summary>
 	
 		Public Shared Function GetDataTable(byVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-			Dim recordsArray As ApplicantEducationRecord() = GetRecords(where, orderBy)
-			Return ApplicantEducationTable.Instance.CreateDataTable(recordsArray,Nothing)
+			Return ApplicantEducationTable.Instance.CreateDataTable(GetRecords(where, orderBy),Nothing)
 		End Function
 	
 		''' <summary>
@@ -327,8 +325,7 @@ Namespace Business
 		''' </summary>
 	
 		Public Shared Function GetDataTable(byVal where As String, ByVal orderBy As SqlBuilderSortOrder, byVal pageIndex As Integer, Byval pageSize As Integer) As DataTable
-			Dim recordsArray As ApplicantEducationRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-			Return ApplicantEducationTable.Instance.CreateDataTable(recordsArray,Nothing)
+			Return ApplicantEducationTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize),Nothing)
 		End Function
 	
 		''' <summary>
@@ -343,8 +340,7 @@ Namespace Business
 				return
 			end if
 			
-			Dim whereClauseAsSqlFilter As SqlFilter = New SqlFilter(where)
-			ApplicantEducationTable.Instance.DeleteRecordList(whereClauseAsSqlFilter)
+			ApplicantEducationTable.Instance.DeleteRecordList(New SqlFilter(where))
 		End Sub
 	
 		''' <summary>

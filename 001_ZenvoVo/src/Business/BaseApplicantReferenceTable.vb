@@ -391,8 +391,7 @@ Public class BaseApplicantReferenceTable
 		' The DataTable is built from the record array that GetRecords returns. The same filter,
 		' sort and batch-size rules apply, and the one-argument form is limited to MAX_BATCH_SIZE
 		' rows.
-		Dim recList() As ApplicantReferenceRecord = GetRecords([where])
-		Return ApplicantReferenceTable.Instance.CreateDataTable(recList, Nothing)
+		Return ApplicantReferenceTable.Instance.CreateDataTable(GetRecords([where]), Nothing)
 	End Function
     
     '''<summary>
@@ -412,8 +411,7 @@ Public class BaseApplicantReferenceTable
 	'''</code>	   
 	''' </example>
 	Public Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-		Dim recList() As ApplicantReferenceRecord = GetRecords([where], orderBy)
-		Return ApplicantReferenceTable.Instance.CreateDataTable(recList, Nothing)
+		Return ApplicantReferenceTable.Instance.CreateDataTable(GetRecords([where], orderBy), Nothing)
 	End Function
     
     '''<summary>
@@ -436,8 +434,7 @@ Public class BaseApplicantReferenceTable
 	Public Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 		' pageIndex and pageSize are passed straight to GetRecords. For example, 0 and 50 ask for
 		' the first 50 matching rows.
-		Dim recList() As ApplicantReferenceRecord = GetRecords([where], orderBy, pageIndex, pageSize)
-		Return ApplicantReferenceTable.Instance.CreateDataTable(recList, Nothing)
+		Return ApplicantReferenceTable.Instance.CreateDataTable(GetRecords([where], orderBy, pageIndex, pageSize), Nothing)
 	End Function
     
 	
@@ -466,9 +463,8 @@ Public class BaseApplicantReferenceTable
 			Return 
 		End If
 
-		Dim filter as SqlFilter = New SqlFilter([where])
 
-		ApplicantReferenceTable.Instance.DeleteRecordList(filter)
+		ApplicantReferenceTable.Instance.DeleteRecordList(New SqlFilter([where]))
 	End Sub
 
 	#End Region

@@ -681,20 +681,17 @@ Public Class BaseApplicantTable
 		Public Shared Function GetDataTable(ByVal [where] As String) As DataTable
 			' Uses the same paging defaults as GetRecords, so the table holds at most
 			' MAX_BATCH_SIZE rows.
-			Dim recList As ApplicantRecord() = GetRecords([where])
 			' The ApplicantRecord array is passed through array covariance as a BaseRecord array
 			' without copying the elements.
-			Return ApplicantTable.Instance.CreateDataTable(recList, Nothing)
+			Return ApplicantTable.Instance.CreateDataTable(GetRecords([where]), Nothing)
 		End Function
 
 		Public Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-			Dim recList As ApplicantRecord() = GetRecords([where], orderBy)
-			Return ApplicantTable.Instance.CreateDataTable(recList, Nothing)
+			Return ApplicantTable.Instance.CreateDataTable(GetRecords([where], orderBy), Nothing)
 		End Function
 		
 		Public Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-			Dim recList As ApplicantRecord() = GetRecords([where], orderBy, pageIndex, pageSize)
-			Return ApplicantTable.Instance.CreateDataTable(recList, Nothing)
+			Return ApplicantTable.Instance.CreateDataTable(GetRecords([where], orderBy, pageIndex, pageSize), Nothing)
 		End Function
 
 		Public Shared Sub DeleteRecords(ByVal [where] As String)

@@ -279,20 +279,17 @@ Public Class BaseRecruitingCurrentOpeningsDetailTable
     ''' Built from GetRecords, so the table holds at most MAX_BATCH_SIZE rows.
     ''' </summary>
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
-        Dim recs As RecruitingCurrentOpeningsDetailRecord() = GetRecords(where)
-        Return RecruitingCurrentOpeningsDetailTable.Instance.CreateDataTable(recs, Nothing)
+        Return RecruitingCurrentOpeningsDetailTable.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
 	
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-        Dim recs As RecruitingCurrentOpeningsDetailRecord() = GetRecords(where, orderBy)
-        Return RecruitingCurrentOpeningsDetailTable.Instance.CreateDataTable(recs, Nothing)
+        Return RecruitingCurrentOpeningsDetailTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
 	
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-        Dim recs As RecruitingCurrentOpeningsDetailRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return RecruitingCurrentOpeningsDetailTable.Instance.CreateDataTable(recs, Nothing)
+        Return RecruitingCurrentOpeningsDetailTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
 	#End Region	
@@ -307,8 +304,7 @@ Public Class BaseRecruitingCurrentOpeningsDetailTable
             Return
         End If     
 
-        Dim whereClause As SqlFilter = New SqlFilter(where)
-        RecruitingCurrentOpeningsDetailTable.Instance.DeleteRecordList(whereClause)
+        RecruitingCurrentOpeningsDetailTable.Instance.DeleteRecordList(New SqlFilter(where))
 
     End Sub
 

@@ -374,10 +374,9 @@ Public Class BaseRecruitingCurrentOpeningsTable
     Public Shared Function GetDataTable( _
                                 ByVal where As String) as DataTable
     
-        Dim recList As RecruitingCurrentOpeningsRecord() = GetRecords(where)
         ' The array is passed as BaseRecord() through array covariance; its elements are not copied
         ' or converted.
-        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(recList, Nothing)
+        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(GetRecords(where), Nothing)
         
     End Function 'GetDataTable
 
@@ -404,8 +403,7 @@ Public Class BaseRecruitingCurrentOpeningsTable
                                 ByVal where As String, _
                                 ByVal orderBy As SqlBuilderSortOrder) as DataTable
     
-        Dim recList As RecruitingCurrentOpeningsRecord() = GetRecords(where, orderBy)
-        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(recList, Nothing)
+        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
         
     End Function 'GetDataTable
 
@@ -436,8 +434,7 @@ Public Class BaseRecruitingCurrentOpeningsTable
                                 ByVal pageIndex As Integer, _
                                 ByVal pageSize As Integer) as DataTable
     
-        Dim recList As RecruitingCurrentOpeningsRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(recList, Nothing)
+        Return RecruitingCurrentOpeningsTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
         
     End Function 'GetDataTable
 
@@ -458,9 +455,8 @@ Public Class BaseRecruitingCurrentOpeningsTable
             Return
         End If
         
-        Dim whereFilter As SqlFilter = New SqlFilter(where)
         
-        RecruitingCurrentOpeningsTable.Instance.DeleteRecordList(whereFilter)
+        RecruitingCurrentOpeningsTable.Instance.DeleteRecordList(New SqlFilter(where))
             
     End Sub 'DeleteRecords
 

@@ -230,20 +230,17 @@ Public Class BaseRecruitingJobQualificationTable
     ''' Built from GetRecords, so the table holds at most MAX_BATCH_SIZE rows.
     ''' </summary>
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
-        Dim recs As RecruitingJobQualificationRecord() = GetRecords(where)
-        Return RecruitingJobQualificationTable.Instance.CreateDataTable(recs, Nothing)
+        Return RecruitingJobQualificationTable.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
 	
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-        Dim recs As RecruitingJobQualificationRecord() = GetRecords(where, orderBy)
-        Return RecruitingJobQualificationTable.Instance.CreateDataTable(recs, Nothing)
+        Return RecruitingJobQualificationTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
 	
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-        Dim recs As RecruitingJobQualificationRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return RecruitingJobQualificationTable.Instance.CreateDataTable(recs, Nothing)
+        Return RecruitingJobQualificationTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
 	#End Region	
@@ -258,8 +255,7 @@ Public Class BaseRecruitingJobQualificationTable
             Return
         End If     
 
-        Dim whereClause As SqlFilter = New SqlFilter(where)
-        RecruitingJobQualificationTable.Instance.DeleteRecordList(whereClause)
+        RecruitingJobQualificationTable.Instance.DeleteRecordList(New SqlFilter(where))
 
     End Sub
 

@@ -405,9 +405,8 @@ Namespace Business
 		     
 			' All matching records are loaded into an array before the table is built, with no
 			' paging.
-			Dim records As RecruitingJobRecord() = GetRecords(where)
 
-			Return RecruitingJobTable.Instance.CreateDataTable(records, Nothing)
+			Return RecruitingJobTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 		
 		End Function
 
@@ -433,9 +432,8 @@ Namespace Business
                     ByVal orderBy As SqlBuilderSortOrder) As DataTable
         
             ' Same as the single-argument form, but sorted by orderBy before conversion.
-            Dim records As RecruitingJobRecord() = GetRecords(where, orderBy)
         
-            Return RecruitingJobTable.Instance.CreateDataTable(records, Nothing)
+            Return RecruitingJobTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
                 
         End Function
 
@@ -462,9 +460,8 @@ Namespace Business
                 ByVal pageSize As Integer) As DataTable
         
             ' Only the requested page is converted into the DataTable.
-            Dim records As RecruitingJobRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
         
-            Return RecruitingJobTable.Instance.CreateDataTable(records, Nothing)
+            Return RecruitingJobTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
                     
         End Function
 		
@@ -487,8 +484,7 @@ Namespace Business
 			End If
 				
 			' Every row that matches the condition is removed in this one call.
-			Dim sqlFilter As SqlFilter = New SqlFilter(where)
-			RecruitingJobTable.Instance.DeleteRecordList(sqlFilter)
+			RecruitingJobTable.Instance.DeleteRecordList(New SqlFilter(where))
 		
 		End Sub
 		

@@ -292,8 +292,7 @@ Namespace Business
             
             ' Uses GetRecords, so the table is limited to the same first batch of MAX_BATCH_SIZE
             ' records.
-            Dim recList As RecruitingQualificationRecord() = GetRecords(where)
-            Return RecruitingQualificationTable.Instance.CreateDataTable(recList, Nothing)
+            Return RecruitingQualificationTable.Instance.CreateDataTable(GetRecords(where), Nothing)
         End Function
 
         ''' <summary>
@@ -301,8 +300,7 @@ Namespace Business
         ''' </summary>
         Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
             
-            Dim recList As RecruitingQualificationRecord() = GetRecords(where, orderBy)
-            Return RecruitingQualificationTable.Instance.CreateDataTable(recList, Nothing)
+            Return RecruitingQualificationTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
         End Function
 
         ''' <summary>
@@ -310,8 +308,7 @@ Namespace Business
         ''' </summary>
         Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
            
-            Dim recList As RecruitingQualificationRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-            Return RecruitingQualificationTable.Instance.CreateDataTable(recList, Nothing)
+            Return RecruitingQualificationTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
         End Function
 
         ''' <summary>

@@ -347,9 +347,8 @@ Namespace Business
 		Public Shared Function GetDataTable(ByVal [where] As String) As DataTable
 		     
 			' All matching records are read into an array before the DataTable is built.
-			Dim records As RecruitingRecruiterRecord() = GetRecords(where)
 
-			Return RecruitingRecruiterTable.Instance.CreateDataTable(records, Nothing)
+			Return RecruitingRecruiterTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 		
 		End Function
 
@@ -375,9 +374,8 @@ Namespace Business
                     ByVal orderBy As SqlBuilderSortOrder) As DataTable
         
             ' Rows keep the order given by orderBy when copied into the table.
-            Dim records As RecruitingRecruiterRecord() = GetRecords(where, orderBy)
         
-            Return RecruitingRecruiterTable.Instance.CreateDataTable(records, Nothing)
+            Return RecruitingRecruiterTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
                 
         End Function
 
@@ -404,9 +402,8 @@ Namespace Business
                 ByVal pageSize As Integer) As DataTable
         
             ' Only the requested page ends up in the DataTable.
-            Dim records As RecruitingRecruiterRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
         
-            Return RecruitingRecruiterTable.Instance.CreateDataTable(records, Nothing)
+            Return RecruitingRecruiterTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
                     
         End Function
 		
@@ -428,9 +425,8 @@ Namespace Business
 				Return
 			End If
 				
-			Dim sqlFilter As SqlFilter = New SqlFilter(where)
 			' Every row matching the condition is deleted in one call.
-			RecruitingRecruiterTable.Instance.DeleteRecordList(sqlFilter)
+			RecruitingRecruiterTable.Instance.DeleteRecordList(New SqlFilter(where))
 		
 		End Sub
 		

@@ -279,16 +279,14 @@ Namespace Business
 		''' </summary>
 		Public Shared Function GetDataTable(ByVal where As String) As DataTable
 			' This goes through GetRecords, so the same MAX_BATCH_SIZE cap applies.
-			Dim recs() As RecruitingWebSecurityRecord = GetRecords(where)
-			Return RecruitingWebSecurityTable.Instance.CreateDataTable(recs, Nothing)
+			Return RecruitingWebSecurityTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 		End Function
 
 		''' <summary>
 		''' Returns all the records that match the where search condition ordered by the columns in the SqlBuilderSortOrder Collection and returns that data in a DataTable object.
 		''' </summary>
 		Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-			Dim recs() As RecruitingWebSecurityRecord = GetRecords(where, orderBy)
-			Return RecruitingWebSecurityTable.Instance.CreateDataTable(recs, Nothing)
+			Return RecruitingWebSecurityTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 		End Function
 
 		''' <summary>
@@ -297,8 +295,7 @@ Namespace Business
 		''' worth of data but also know the total number of records that match.
 		''' </summary>
 		Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-			Dim recs() As RecruitingWebSecurityRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-			Return RecruitingWebSecurityTable.Instance.CreateDataTable(recs, Nothing)
+			Return RecruitingWebSecurityTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 		End Function
 
 		''' <summary>
@@ -311,9 +308,8 @@ Namespace Business
 				Return
 			End If
 
-			Dim whereFilter As SqlFilter = New SqlFilter(where)
 
-			RecruitingWebSecurityTable.Instance.DeleteRecordList(whereFilter)
+			RecruitingWebSecurityTable.Instance.DeleteRecordList(New SqlFilter(where))
 		End Sub
 
 		''' <summary>
