@@ -363,9 +363,8 @@ Public Class BaseCustomerTreeTable
     ''' </returns>
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
 
-        Dim records As CustomerTreeRecord() = GetRecords(where)
         ' This goes through GetRecords, so the rows are capped at MAX_BATCH_SIZE.
-        Return CustomerTreeTable.Instance.CreateDataTable(records, Nothing)
+        Return CustomerTreeTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 
     End Function
 
@@ -378,8 +377,7 @@ Public Class BaseCustomerTreeTable
     ''' </returns>
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
 
-        Dim records As CustomerTreeRecord() = GetRecords(where, orderBy)
-        Return CustomerTreeTable.Instance.CreateDataTable(records, Nothing)
+        Return CustomerTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 
     End Function
 
@@ -393,8 +391,7 @@ Public Class BaseCustomerTreeTable
     ''' <returns>A <c>System.Data.DataTable</c>.	</returns>
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 
-        Dim records As CustomerTreeRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return CustomerTreeTable.Instance.CreateDataTable(records, Nothing)
+        Return CustomerTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 
     End Function
 
@@ -408,8 +405,7 @@ Public Class BaseCustomerTreeTable
         If where Is Nothing OrElse where.Trim() = "" Then
             Return
         End If
-        Dim whereFilter As SqlFilter = New SqlFilter(where)
-        CustomerTreeTable.Instance.DeleteRecordList(whereFilter)
+        CustomerTreeTable.Instance.DeleteRecordList(New SqlFilter(where))
     End Sub
 
 

@@ -235,21 +235,18 @@ Public Class BaseMaintenanceLocationTable
 #Region "GetDataTable methods to get a DataTable"
 
 	Public Shared Function GetDataTable(ByVal where As String) As DataTable
-		Dim recs As MaintenanceLocationRecord() = GetRecords(where)
 
-		Return MaintenanceLocationTable.Instance.CreateDataTable(recs, Nothing)
+		Return MaintenanceLocationTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 	End Function
 
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-        Dim recs As MaintenanceLocationRecord() = GetRecords(where, orderBy)
 
-		Return MaintenanceLocationTable.Instance.CreateDataTable(recs, Nothing)
+		Return MaintenanceLocationTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 	End Function
 	
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-		Dim recs As MaintenanceLocationRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
 
-		Return MaintenanceLocationTable.Instance.CreateDataTable(recs, Nothing)
+		Return MaintenanceLocationTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 	End Function
 	
 

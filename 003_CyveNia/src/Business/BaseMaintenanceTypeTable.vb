@@ -385,8 +385,7 @@ Namespace Business
     ''' <seealso cref="GetRecords(String)"></seealso>
     Public Overloads Shared Function GetDataTable(ByVal where As String) As System.Data.DataTable
         ' Goes through GetRecords, so a blank where again means every row, up to MAX_BATCH_SIZE.
-        Dim array As MaintenanceTypeRecord() = GetRecords(where)
-        Return MaintenanceTypeTable.Instance.CreateDataTable(array, Nothing)
+        Return MaintenanceTypeTable.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
     ''' <summary>
@@ -407,8 +406,7 @@ Namespace Business
     ''' <seealso cref="GetRecords(String, SqlBuilderSortOrder)"></seealso>
        
     Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As System.Data.DataTable
-        Dim array As MaintenanceTypeRecord() = GetRecords(where, orderBy)
-        Return MaintenanceTypeTable.Instance.CreateDataTable(array, Nothing)
+        Return MaintenanceTypeTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
     ''' <summary>
@@ -431,8 +429,7 @@ Namespace Business
     ''' <seealso cref="GetRecords(String, SqlBuilderSortOrder, Integer, Integer)"></seealso>
        
     Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As System.Data.DataTable
-        Dim array As MaintenanceTypeRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return MaintenanceTypeTable.Instance.CreateDataTable(array, Nothing)
+        Return MaintenanceTypeTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
 #End Region
@@ -452,9 +449,8 @@ Namespace Business
         If where Is Nothing OrElse where.Trim() = "" Then
             Return
         End If
-        Dim sqlFilterObj As SqlFilter = New SqlFilter(where)
 
-        MaintenanceTypeTable.Instance.DeleteRecordList(sqlFilterObj)
+        MaintenanceTypeTable.Instance.DeleteRecordList(New SqlFilter(where))
     End Sub
 
 #End Region

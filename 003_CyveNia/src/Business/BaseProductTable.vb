@@ -594,8 +594,7 @@ Public Class BaseProductTable
   ''' <returns>An array of Product records in a DataTable.</returns>
 
   Public Overloads Shared Function GetDataTable(ByVal [where] As String) As System.Data.DataTable
-    Dim recordList As ProductRecord() = GetRecords([where])
-    Return ProductTable.Instance.CreateDataTable(recordList, Nothing)
+    Return ProductTable.Instance.CreateDataTable(GetRecords([where]), Nothing)
   End Function
 
 
@@ -611,8 +610,7 @@ Public Class BaseProductTable
   ''' <returns>An array of Product records in a DataTable.</returns>
 
   Public Overloads Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As SqlBuilderSortOrder) As System.Data.DataTable
-    Dim recordList As ProductRecord() = GetRecords([where], orderBy)
-    Return ProductTable.Instance.CreateDataTable(recordList, Nothing)
+    Return ProductTable.Instance.CreateDataTable(GetRecords([where], orderBy), Nothing)
   End Function
 
   ''' <summary>
@@ -629,8 +627,7 @@ Public Class BaseProductTable
   ''' <returns>An array of Product records in a DataTable.</returns>
     
   Public Overloads Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As System.Data.DataTable
-    Dim recordList As ProductRecord() = GetRecords([where], orderBy, pageIndex, pageSize)
-    Return ProductTable.Instance.CreateDataTable(recordList, Nothing)
+    Return ProductTable.Instance.CreateDataTable(GetRecords([where], orderBy, pageIndex, pageSize), Nothing)
   End Function
 
   
@@ -650,8 +647,7 @@ Public Class BaseProductTable
        Return
     End If
 
-    Dim filter As SqlFilter = New SqlFilter([where])
-    ProductTable.Instance.DeleteRecordList(filter)
+    ProductTable.Instance.DeleteRecordList(New SqlFilter([where]))
   End Sub
 
     

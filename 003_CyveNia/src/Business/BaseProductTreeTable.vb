@@ -234,21 +234,18 @@ Namespace Business
         Public Shared Function GetDataTable(ByVal where As String) As System.Data.DataTable
 
             ' The ProductTreeRecord array is used as BaseRecord() through array covariance.
-            Dim recordsArray As BaseRecord() = GetRecords(where)
 
-            Return ProductTreeTable.Instance.CreateDataTable(recordsArray, Nothing)
+            Return ProductTreeTable.Instance.CreateDataTable(GetRecords(where), Nothing)
         End Function
         Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As System.Data.DataTable
 
-            Dim recordsArray As BaseRecord() = GetRecords(where, orderBy)
 
-            Return ProductTreeTable.Instance.CreateDataTable(recordsArray, Nothing)
+            Return ProductTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
         End Function
         Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As System.Data.DataTable
 
-            Dim recordsArray As BaseRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
 
-            Return ProductTreeTable.Instance.CreateDataTable(recordsArray, Nothing)
+            Return ProductTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
         End Function
 
         Public Shared Sub DeleteRecords(ByVal where As String)

@@ -322,23 +322,20 @@ Public Class BaseMaintenanceMandatoryRequestTable
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
 	   
         ' All matching records are loaded into memory before the DataTable is built.
-        Dim recs As MaintenanceMandatoryRequestRecord() = GetRecords(where)
-        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(recs, Nothing)
+        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(GetRecords(where), Nothing)
         
     End Function
 	
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
 	   
-        Dim recs As MaintenanceMandatoryRequestRecord() = GetRecords(where, orderBy)
-        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(recs, Nothing)
+        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
         
     End Function
 	
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 	   
   		
-        Dim recs As MaintenanceMandatoryRequestRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(recs, Nothing)
+        Return MaintenanceMandatoryRequestTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
         
     End Function
 	
@@ -351,8 +348,7 @@ Public Class BaseMaintenanceMandatoryRequestTable
             Return
         End If
 			
-        Dim whereClause As SqlFilter = New SqlFilter(where)
-        MaintenanceMandatoryRequestTable.Instance.DeleteRecordList(whereClause)
+        MaintenanceMandatoryRequestTable.Instance.DeleteRecordList(New SqlFilter(where))
 
     End Sub
 	   
