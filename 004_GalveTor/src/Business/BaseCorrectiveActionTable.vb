@@ -556,8 +556,7 @@ Public Class BaseCorrectiveActionTable
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
         ' The DataTable holds the same records GetRecords returns, so it carries the same
         ' MAX_BATCH_SIZE cap.
-        Dim recordList As CorrectiveActionRecord() = GetRecords(where)
-        Return CorrectiveActionTable.Instance.CreateDataTable(recordList, Nothing)
+        Return CorrectiveActionTable.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
     ''' <summary>
@@ -572,8 +571,7 @@ Public Class BaseCorrectiveActionTable
     ''' </remarks>
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
         ' Same as above with a sort order. The cap still applies.
-        Dim recordList As CorrectiveActionRecord() = GetRecords(where, orderBy)
-        Return CorrectiveActionTable.Instance.CreateDataTable(recordList, Nothing)
+        Return CorrectiveActionTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
     ''' <summary>
@@ -590,8 +588,7 @@ Public Class BaseCorrectiveActionTable
     ''' </remarks>
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
         ' The DataTable holds exactly one page, built from the paged GetRecords call.
-        Dim recordList As CorrectiveActionRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return CorrectiveActionTable.Instance.CreateDataTable(recordList, Nothing)
+        Return CorrectiveActionTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
 #End Region
@@ -613,9 +610,8 @@ Public Class BaseCorrectiveActionTable
             Return
         End If
         ' This point is reached only with a non-blank filter, so the filter is always built here.
-        Dim whereFilter As SqlFilter = New SqlFilter(where)
 
-        CorrectiveActionTable.Instance.DeleteRecordList(whereFilter)
+        CorrectiveActionTable.Instance.DeleteRecordList(New SqlFilter(where))
 
     End Sub
 

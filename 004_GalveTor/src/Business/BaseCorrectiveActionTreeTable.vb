@@ -219,16 +219,14 @@ namespace Business
     ' Static method to get a filtered list of records from the database.
    Public Shared Function GetDataTable(ByVal where As String) As DataTable
 
-     Dim records() As CorrectiveActionTreeRecord = GetRecords(where)
-     Return CorrectiveActionTreeTable.Instance.CreateDataTable(records, Nothing)
+     Return CorrectiveActionTreeTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 
    End Function
 
    ' Static method to get a filtered list of records from the database.
    Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
 
-     Dim records() As CorrectiveActionTreeRecord = GetRecords(where, orderBy)
-     Return CorrectiveActionTreeTable.Instance.CreateDataTable(records, Nothing)
+     Return CorrectiveActionTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 
    End Function
 
@@ -236,8 +234,7 @@ namespace Business
    Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, _
         ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 
-     Dim records() As CorrectiveActionTreeRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-     Return CorrectiveActionTreeTable.Instance.CreateDataTable(records, Nothing)
+     Return CorrectiveActionTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 
    End Function
 

@@ -300,22 +300,19 @@ Namespace Business
     ''' </summary>
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
 
-      Dim recordList As CustomerContactRecord() = GetRecords(where)
-      Return CustomerContactTable.Instance.CreateDataTable(recordList, Nothing)
+      Return CustomerContactTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 
     End Function
 
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
 
-      Dim recordList As CustomerContactRecord() = GetRecords(where, orderBy)
-      Return CustomerContactTable.Instance.CreateDataTable(recordList, Nothing)
+      Return CustomerContactTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 
     End Function
 
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 
-      Dim recordList As CustomerContactRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-      Return CustomerContactTable.Instance.CreateDataTable(recordList, Nothing)
+      Return CustomerContactTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 
     End Function
 

@@ -546,14 +546,12 @@ Namespace Business
         ''' The table is built from GetRecords, so it holds at most MAX_BATCH_SIZE rows.
         ''' </summary>
         Public Shared Function GetDataTable(where As String) As System.Data.DataTable
-            Dim recordList() As CustomerRecord = GetRecords(where)
-            Return CustomerTable.Instance.CreateDataTable(recordList, Nothing)
+            Return CustomerTable.Instance.CreateDataTable(GetRecords(where), Nothing)
         End Function
 
         Public Shared Function GetDataTable(where As String, orderBy As SqlBuilderSortOrder) As System.Data.DataTable
 
-            Dim recordList() As CustomerRecord = GetRecords(where, orderBy)
-            Return CustomerTable.Instance.CreateDataTable(recordList, Nothing)
+            Return CustomerTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
         End Function
 
         ''' <summary>
@@ -561,8 +559,7 @@ Namespace Business
         ''' </summary>
         Public Shared Function GetDataTable(where As String, orderBy As SqlBuilderSortOrder, pageIndex As Integer, pageSize As Integer) As System.Data.DataTable
 
-            Dim recordList() As CustomerRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-            Return CustomerTable.Instance.CreateDataTable(recordList, Nothing)
+            Return CustomerTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
         End Function
 
         ' Delete a group of records that match the where.

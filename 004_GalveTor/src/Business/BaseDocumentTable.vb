@@ -589,16 +589,13 @@ Public Class BaseDocumentTable
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
         ' This goes through GetRecords(where), so the DataTable holds at most one page of
         ' MAX_BATCH_SIZE rows.
-        Dim recs As DocumentRecord() = GetRecords(where)
-        Return GalveTor.Business.DocumentTable.Instance.CreateDataTable(recs, Nothing)
+        Return GalveTor.Business.DocumentTable.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-        Dim recs As DocumentRecord() = GetRecords(where, orderBy)
-        Return GalveTor.Business.DocumentTable.Instance.CreateDataTable(recs, Nothing)
+        Return GalveTor.Business.DocumentTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-        Dim recs As DocumentRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return GalveTor.Business.DocumentTable.Instance.CreateDataTable(recs, Nothing)
+        Return GalveTor.Business.DocumentTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
     Public Shared Sub DeleteRecords(ByVal where As String)
           ' Unlike the read methods, a Nothing or blank where clause deletes nothing. Removing

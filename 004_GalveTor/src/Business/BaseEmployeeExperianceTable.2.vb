@@ -244,9 +244,8 @@ Namespace Business
 	''' <param name="where">The filter criteria using SQL clauses.</param>
 	''' <returns>DataTable</returns>
 	Public Shared Function GetDataTable(ByVal where As String) As DataTable
-		Dim recList() As EmployeeExperianceRecord = GetRecords(where)
 		' Built from GetRecords, so the same MAX_BATCH_SIZE limit applies.
-		Return EmployeeExperianceTable.Instance.CreateDataTable(recList, Nothing)
+		Return EmployeeExperianceTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 	End Function
 
 	''' <summary>
@@ -256,8 +255,7 @@ Namespace Business
 	''' <param name="orderBy">The sort order in a comma-seperated list of column names appended by ASC (ascending) or DESC (descending)</param>
 	''' <returns>DataTable</returns>
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-		Dim recList() As EmployeeExperianceRecord = GetRecords(where, orderBy)
-		Return EmployeeExperianceTable.Instance.CreateDataTable(recList, Nothing)
+		Return EmployeeExperianceTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 	End Function
 
 	''' <summary>
@@ -269,8 +267,7 @@ Namespace Business
 	''' <param name="pageSize">The maximum number of records that the function will return</param>
 	''' <returns>DataTable</returns>
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-		Dim recList() As EmployeeExperianceRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-		Return EmployeeExperianceTable.Instance.CreateDataTable(recList, Nothing)
+		Return EmployeeExperianceTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 	End Function
 
 	''' <summary>

@@ -383,9 +383,8 @@ Public Class BaseEmployeePositionTreeTable
 	Public Shared Function GetDataTable(ByVal where As String) As DataTable
 		' Uses the same defaults as GetRecords(where), so the table holds the first page at the
 		' largest batch size.
-		Dim recs() As EmployeePositionTreeRecord = GetRecords(where)
 
-		Return EmployeePositionTreeTable.Instance.CreateDataTable(recs, Nothing)
+		Return EmployeePositionTreeTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 	End Function
 
     ''' <summary>
@@ -397,9 +396,8 @@ Public Class BaseEmployeePositionTreeTable
     ''' <remarks>This method is used by the DataWindow component to support RAD development.</remarks>
 
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-		Dim recs() As EmployeePositionTreeRecord = GetRecords(where, orderBy)
 
-		Return EmployeePositionTreeTable.Instance.CreateDataTable(recs, Nothing)
+		Return EmployeePositionTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 	End Function
 
     ''' <summary>
@@ -413,9 +411,8 @@ Public Class BaseEmployeePositionTreeTable
     ''' <remarks>This method is used by the DataWindow component to support RAD development.</remarks>
 
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-		Dim recs() As EmployeePositionTreeRecord = GetRecords(where, orderBy, pageIndex, pageSize)
 
-		Return EmployeePositionTreeTable.Instance.CreateDataTable(recs, Nothing)
+		Return EmployeePositionTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 	End Function
 
 #End Region
@@ -436,10 +433,9 @@ Public Class BaseEmployeePositionTreeTable
 		If where Is Nothing OrElse where.Trim() = "" Then
 			Return
 		End If
-		Dim _Filter As SqlFilter = new SqlFilter(where)
 		' Only rows matching the filter are deleted; the same clause passed to GetRecords shows
 		' which rows will go.
-		EmployeePositionTreeTable.Instance.DeleteRecordList(_Filter)
+		EmployeePositionTreeTable.Instance.DeleteRecordList(new SqlFilter(where))
 	End Sub
 #End Region
 

@@ -357,9 +357,8 @@ Public Class BaseEquipmentCalibrationTable
 	''' or for situations where <paramref name="where"></paramref> is constrained.</remarks>
 	''' <seealso cref="EquipmentCalibrationRecord"></seealso>
 	Public Shared Function GetDataTable(ByVal where As String) As DataTable
-		Dim records As EquipmentCalibrationRecord() = GetRecords(where)
 		' The DataTable holds only the capped first page returned by GetRecords.
-		return EquipmentCalibrationTable.Instance.CreateDataTable(records, Nothing)
+		return EquipmentCalibrationTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 	End Function
 
 	''' <summary>
@@ -375,8 +374,7 @@ Public Class BaseEquipmentCalibrationTable
 	''' or for situations where <paramref name="where"></paramref> is constrained.</remarks>
 	''' <seealso cref="EquipmentCalibrationRecord"></seealso>
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-		Dim records As EquipmentCalibrationRecord() = GetRecords(where, orderBy)
-		return EquipmentCalibrationTable.Instance.CreateDataTable(records, Nothing)
+		return EquipmentCalibrationTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 	End Function
 
 	''' <summary>
@@ -392,8 +390,7 @@ Public Class BaseEquipmentCalibrationTable
 	''' or for situations where <paramref name="where"></paramref> is constrained.</remarks>
 	''' <seealso cref="EquipmentCalibrationRecord"></seealso>
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-		Dim records As EquipmentCalibrationRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-		return EquipmentCalibrationTable.Instance.CreateDataTable(records, Nothing)
+		return EquipmentCalibrationTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 	End Function
 
 	''' <summary>
@@ -409,9 +406,8 @@ Public Class BaseEquipmentCalibrationTable
 		If (where Is Nothing) OrElse (where.Trim() = "")
 			return
 		End If
-		Dim whereFilter As SqlFilter = New SqlFilter(where)
 		' Deletes by filter in one call, without the MAX_BATCH_SIZE limit that bounds the readers.
-		EquipmentCalibrationTable.Instance.DeleteRecordList(whereFilter)
+		EquipmentCalibrationTable.Instance.DeleteRecordList(New SqlFilter(where))
 	End Sub
 
 #End Region

@@ -271,19 +271,16 @@ Public class BaseEquipmentMaintenancePlanTable
 #Region "Convenience methods to get data as a DataTable"
 
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
-        Dim recArray() As EquipmentMaintenancePlanRecord = GetRecords(where)
         ' Gets its rows through GetRecords(where), so it has the same batch-size limit.
-        Return EquipmentMaintenancePlanTable.Instance.CreateDataTable(recArray, Nothing)
+        Return EquipmentMaintenancePlanTable.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-        Dim recArray() As EquipmentMaintenancePlanRecord = GetRecords(where, orderBy)
-        Return EquipmentMaintenancePlanTable.Instance.CreateDataTable(recArray, Nothing)
+        Return EquipmentMaintenancePlanTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-        Dim recArray() As EquipmentMaintenancePlanRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return EquipmentMaintenancePlanTable.Instance.CreateDataTable(recArray, Nothing)
+        Return EquipmentMaintenancePlanTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
 #End Region
@@ -300,9 +297,8 @@ Public class BaseEquipmentMaintenancePlanTable
             Return
         End If
 
-        Dim whereFilter As SqlFilter = new SqlFilter(where)
 
-        EquipmentMaintenancePlanTable.Instance.DeleteRecordList(whereFilter)
+        EquipmentMaintenancePlanTable.Instance.DeleteRecordList(new SqlFilter(where))
     End Sub
 
 #End Region

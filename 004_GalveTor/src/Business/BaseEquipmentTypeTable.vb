@@ -220,8 +220,7 @@ Public class BaseEquipmentTypeTable
 			Return
 		End If
 		
-		Dim criteriaFilter As SqlFilter = new SqlFilter([where])
-        GalveTor.Business.EquipmentTypeTable.Instance.DeleteRecordList(criteriaFilter)
+        GalveTor.Business.EquipmentTypeTable.Instance.DeleteRecordList(new SqlFilter([where]))
 	End Sub
 	
 	Public Shared Function Export( _

@@ -469,8 +469,7 @@ Public Class BaseInventoryOnhandView
 	''' Returns a DataTable of records that match the specified search criteria.
 	''' </summary>
 	Public Shared Function GetDataTable(ByVal where As String) As DataTable
-		Dim recordArray As InventoryOnhandRecord() = GetRecords(where)
-		Return InventoryOnhandView.Instance.CreateDataTable(recordArray, Nothing)
+		Return InventoryOnhandView.Instance.CreateDataTable(GetRecords(where), Nothing)
 	End Function
 
 
@@ -478,8 +477,7 @@ Public Class BaseInventoryOnhandView
 	''' Returns a DataTable of records that match the specified search criteria.
 	''' </summary>
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-		Dim recordArray As InventoryOnhandRecord() = GetRecords(where, orderBy)
-		Return InventoryOnhandView.Instance.CreateDataTable(recordArray, Nothing)
+		Return InventoryOnhandView.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 	End Function
 
 
@@ -487,8 +485,7 @@ Public Class BaseInventoryOnhandView
 	''' Returns a DataTable of records that match the specified search criteria.
 	''' </summary>
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-		Dim recordArray As InventoryOnhandRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-		Return InventoryOnhandView.Instance.CreateDataTable(recordArray, Nothing) 
+		Return InventoryOnhandView.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing) 
 	End Function
 
 #End Region

@@ -319,8 +319,7 @@ Public Class BaseIssuesView
 			If where Is Nothing OrElse where.Trim = "" then
 				Return
 			End If
-			Dim filter As SqlFilter = new SqlFilter(where)
-			IssuesView.Instance.DeleteRecordList(filter)
+			IssuesView.Instance.DeleteRecordList(new SqlFilter(where))
 		End Sub
 		
 		''' <summary>

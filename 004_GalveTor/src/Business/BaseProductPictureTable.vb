@@ -220,18 +220,15 @@ Namespace Business
         End Function
 
 		Public Overloads Shared Function GetDataTable([where] As String) As DataTable
-            Dim recArr As ProductPictureRecord() = GetRecords([where])
-            Return ProductPictureTable.Instance.CreateDataTable(recArr, Nothing)
+            Return ProductPictureTable.Instance.CreateDataTable(GetRecords([where]), Nothing)
         End Function
 
         Public Overloads Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-            Dim recArr As ProductPictureRecord() = GetRecords([where], orderBy)
-            Return ProductPictureTable.Instance.CreateDataTable(recArr, Nothing)
+            Return ProductPictureTable.Instance.CreateDataTable(GetRecords([where], orderBy), Nothing)
         End Function
 
         Public Overloads Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-            Dim recArr As ProductPictureRecord() = GetRecords([where], orderBy, pageIndex, pageSize)
-            Return ProductPictureTable.Instance.CreateDataTable(recArr, Nothing)
+            Return ProductPictureTable.Instance.CreateDataTable(GetRecords([where], orderBy, pageIndex, pageSize), Nothing)
         End Function
 
         Public Shared Sub DeleteRecords([where] As String)

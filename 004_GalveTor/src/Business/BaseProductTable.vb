@@ -343,21 +343,18 @@ Namespace Business
 
         ' Static methods to get a DataTable of records based on a given filter
         Overloads Public Shared Function GetDataTable(ByVal where As String) As DataTable
-            Dim recs() As ProductRecord = GetRecords(where)
             ' The DataTable holds only the records fetched, so it shares the MAX_BATCH_SIZE limit
             ' of GetRecords.
-            Return ProductTable.Instance.CreateDataTable(recs, Nothing)
+            Return ProductTable.Instance.CreateDataTable(GetRecords(where), Nothing)
         End Function
 
         Overloads Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-            Dim recs() As ProductRecord = GetRecords(where, orderBy)
-            Return ProductTable.Instance.CreateDataTable(recs, Nothing)
+            Return ProductTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
         End Function
 
 
         Overloads Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-            Dim recs() As ProductRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-            Return ProductTable.Instance.CreateDataTable(recs, Nothing)
+            Return ProductTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
         End Function
 
         ' Static method to delete records based on a given filter

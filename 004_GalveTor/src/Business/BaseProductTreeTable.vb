@@ -331,8 +331,7 @@ Public Class BaseProductTreeTable
 
 		' The DataTable is built from records already loaded in memory, so paging and filtering
 		' follow GetRecords.
-		Dim recData As ProductTreeRecord() = GetRecords(where)
-		Return ProductTreeTable.Instance.CreateDataTable(recData, Nothing)
+		Return ProductTreeTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 	End Function
 
 	''' <summary>
@@ -345,8 +344,7 @@ Public Class BaseProductTreeTable
 	''' <returns>A <see cref="System.Data.DataTable"></see> of records.</returns>
 	Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
 
-		Dim recData As ProductTreeRecord() = GetRecords(where, orderBy)
-		Return ProductTreeTable.Instance.CreateDataTable(recData, Nothing)
+		Return ProductTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 	End Function
 
 	''' <summary>
@@ -362,8 +360,7 @@ Public Class BaseProductTreeTable
 	''' <returns>A <see cref="System.Data.DataTable"></see> of records.</returns>
 	Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 
-		Dim recData As ProductTreeRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-		Return ProductTreeTable.Instance.CreateDataTable(recData, Nothing)
+		Return ProductTreeTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 	End Function
 
 	''' <summary>
@@ -378,8 +375,7 @@ Public Class BaseProductTreeTable
 			Return
 		End If
 
-		Dim whereFilter As SqlFilter = New SqlFilter(where)
-		ProductTreeTable.Instance.DeleteRecordList(whereFilter)
+		ProductTreeTable.Instance.DeleteRecordList(New SqlFilter(where))
 	End Sub
 
 	''' <summary>

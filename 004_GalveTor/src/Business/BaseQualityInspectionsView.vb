@@ -509,18 +509,15 @@ Public Class BaseQualityInspectionsView
     ''' the same rows, with the same page size and blank-where rule.
     ''' </summary>
     Public Shared Function GetDataTable(ByVal where As String) As System.Data.DataTable
-        Dim recs As QualityInspectionsRecord() = GetRecords(where)
-        Return QualityInspectionsView.Instance.CreateDataTable(recs, Nothing)
+        Return QualityInspectionsView.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As System.Data.DataTable
-        Dim recs As QualityInspectionsRecord() = GetRecords(where, orderBy)
-        Return QualityInspectionsView.Instance.CreateDataTable(recs, Nothing)
+        Return QualityInspectionsView.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As System.Data.DataTable
-        Dim recs As QualityInspectionsRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return QualityInspectionsView.Instance.CreateDataTable(recs, Nothing)
+        Return QualityInspectionsView.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
     ''' <summary>

@@ -411,24 +411,21 @@ Public Class BaseQualityReturnsView
        
         Public Shared Function GetDataTable(ByVal [where] As String) As DataTable
         
-            Dim recordList As GalveTor.Business.QualityReturnsRecord() = GetRecords([where])
 			' Built from GetRecords, so the same page-size limit applies to the rows in the table.
-			Return QualityReturnsView.Instance.CreateDataTable(recordList, Nothing)
+			Return QualityReturnsView.Instance.CreateDataTable(GetRecords([where]), Nothing)
 
         End Function
 
         
         Public Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
         
-            Dim recordList As GalveTor.Business.QualityReturnsRecord() = GetRecords([where], orderBy)
-			Return QualityReturnsView.Instance.CreateDataTable(recordList, Nothing)
+			Return QualityReturnsView.Instance.CreateDataTable(GetRecords([where], orderBy), Nothing)
 
         End Function
 
         Public Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 
-            Dim recordList As GalveTor.Business.QualityReturnsRecord() = GetRecords([where], orderBy, pageIndex, pageSize)
-			Return QualityReturnsView.Instance.CreateDataTable(recordList, Nothing)
+			Return QualityReturnsView.Instance.CreateDataTable(GetRecords([where], orderBy, pageIndex, pageSize), Nothing)
 			 
         End Function
         

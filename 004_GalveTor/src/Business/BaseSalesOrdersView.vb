@@ -612,8 +612,7 @@ Namespace Business
 				Exit Sub
 			End If
 
-			Dim _where As SqlFilter = New SqlFilter([where])
-			SalesOrdersView.Instance.DeleteRecordList(_where)
+			SalesOrdersView.Instance.DeleteRecordList(New SqlFilter([where]))
 
 		End Sub
 

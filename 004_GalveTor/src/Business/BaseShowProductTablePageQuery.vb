@@ -432,10 +432,9 @@ Namespace Business
     ''' <seealso cref="ShowProductTablePageQuery.GetDataTable(String)"></seealso>
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
 
-        Dim _recs As ShowProductTablePageRecord() = GetRecords(where)
         ' The table is built from the records GetRecords already loaded, so it holds the same rows
         ' under the same batch limit.
-        Return ShowProductTablePageQuery.Instance.CreateDataTable(_recs, Nothing)
+        Return ShowProductTablePageQuery.Instance.CreateDataTable(GetRecords(where), Nothing)
     
     End Function
     
@@ -450,8 +449,7 @@ Namespace Business
     ''' <seealso cref="ShowProductTablePageQuery.GetDataTable(String,String)"></seealso>
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
 
-        Dim _recs As ShowProductTablePageRecord() = GetRecords(where, orderBy)
-        Return ShowProductTablePageQuery.Instance.CreateDataTable(_recs, Nothing)
+        Return ShowProductTablePageQuery.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     
     End Function
     
@@ -468,8 +466,7 @@ Namespace Business
     ''' <seealso cref="ShowProductTablePageQuery.GetDataTable(String,String,Int32,Int32)"></seealso>
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 
-        Dim _recs As ShowProductTablePageRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return ShowProductTablePageQuery.Instance.CreateDataTable(_recs, Nothing)
+        Return ShowProductTablePageQuery.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     
     End Function
     
@@ -487,8 +484,7 @@ Namespace Business
             Return
         End If
         
-        Dim whereFilter As SqlFilter = new SqlFilter(where)
-        ShowProductTablePageQuery.Instance.DeleteRecordList(whereFilter)
+        ShowProductTablePageQuery.Instance.DeleteRecordList(new SqlFilter(where))
     
     End Sub
 

@@ -416,8 +416,7 @@ Public Class BaseTrainingEventsView
 			If where Is Nothing OrElse where.Trim = "" then
 				Return
 			End If
-			Dim filter As SqlFilter = new SqlFilter(where)
-			TrainingEventsView.Instance.DeleteRecordList(filter)
+			TrainingEventsView.Instance.DeleteRecordList(new SqlFilter(where))
 		End Sub
 		
 		''' <summary>

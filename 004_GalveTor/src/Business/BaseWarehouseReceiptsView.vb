@@ -508,8 +508,7 @@ Public Class BaseWarehouseReceiptsView
 	''' <returns> Returns a data set object consisting of WarehouseReceiptsRecord objects. </returns>
 	Public Overloads Shared Function GetDataTable(ByVal [where] As String) As System.Data.DataTable
 		' Goes through GetRecords, so the same page and batch defaults limit the table's rows.
-		Dim _records() As WarehouseReceiptsRecord = GetRecords([where])
-		Return WarehouseReceiptsView.Instance.CreateDataTable(_records, Nothing)
+		Return WarehouseReceiptsView.Instance.CreateDataTable(GetRecords([where]), Nothing)
 	End Function
 	
 	''' <summary>
@@ -518,8 +517,7 @@ Public Class BaseWarehouseReceiptsView
 	''' <param name="orderBy">Specifies the sort criteria for the rows in the result set.</param>	
 	''' <returns> Returns a data set object consisting of WarehouseReceiptsRecord objects. </returns>
 	Public Overloads Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As SqlBuilderSortOrder) As System.Data.DataTable
-		Dim _records() As WarehouseReceiptsRecord = GetRecords([where], orderBy)
-		Return WarehouseReceiptsView.Instance.CreateDataTable(_records, Nothing)
+		Return WarehouseReceiptsView.Instance.CreateDataTable(GetRecords([where], orderBy), Nothing)
 	End Function
 	
 	''' <summary>
@@ -530,8 +528,7 @@ Public Class BaseWarehouseReceiptsView
 	''' <param name="pageSize">Specifies the number of rows to return in the result set.</param>
 	''' <returns> Returns a data set object consisting of WarehouseReceiptsRecord objects. </returns>
 	Public Overloads Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As System.Data.DataTable
-		Dim _records() As WarehouseReceiptsRecord = GetRecords([where], orderBy, pageIndex, pageSize)
-		Return WarehouseReceiptsView.Instance.CreateDataTable(_records, Nothing)
+		Return WarehouseReceiptsView.Instance.CreateDataTable(GetRecords([where], orderBy, pageIndex, pageSize), Nothing)
 	End Function
 	
 	''' <summary>
@@ -543,8 +540,7 @@ Public Class BaseWarehouseReceiptsView
 		If [where] Is Nothing OrElse [where].Trim() = "" Then
 			Exit Sub 'Can't delete all rows
 		End If
-		Dim wc As SqlFilter = New SqlFilter([where])
-		WarehouseReceiptsView.Instance.DeleteRecordList(wc)
+		WarehouseReceiptsView.Instance.DeleteRecordList(New SqlFilter([where]))
 	End Sub
 
 	'Shared methods Export 

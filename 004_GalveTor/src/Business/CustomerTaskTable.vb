@@ -237,19 +237,16 @@ Public Class BaseCustomerTaskTable
     End Function
 
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
-        Dim recs As CustomerTaskRecord() = GetRecords(where)
         ' A blank where clause exports every row into the DataTable.
-        Return CustomerTaskTable.Instance.CreateDataTable(recs, Nothing)
+        Return CustomerTaskTable.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-        Dim recs As CustomerTaskRecord() = GetRecords(where, orderBy)
-        Return CustomerTaskTable.Instance.CreateDataTable(recs, Nothing)
+        Return CustomerTaskTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-        Dim recs As CustomerTaskRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return CustomerTaskTable.Instance.CreateDataTable(recs, Nothing)
+        Return CustomerTaskTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
     Public Shared Sub DeleteRecords(ByVal where As String)
@@ -257,8 +254,7 @@ Public Class BaseCustomerTaskTable
         If where Is Nothing OrElse where.Trim() = "" Then
             Return
         End If
-        Dim whereFilter As SqlFilter = New SqlFilter(where)
-        CustomerTaskTable.Instance.DeleteRecordList(whereFilter)
+        CustomerTaskTable.Instance.DeleteRecordList(New SqlFilter(where))
     End Sub
 
     Public Shared Function Export(ByVal where As String) As String

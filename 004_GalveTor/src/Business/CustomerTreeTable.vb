@@ -354,9 +354,8 @@ Namespace Business
 		''' </summary>
 		Public Shared Function GetDataTable(ByVal [where] As String) As DataTable
 
-			Dim recs() As CustomerTreeRecord = GetRecords([where])
 			
-			Return CustomerTreeTable.Instance.CreateDataTable(recs, Nothing)
+			Return CustomerTreeTable.Instance.CreateDataTable(GetRecords([where]), Nothing)
 			
 		End Function
 
@@ -366,9 +365,8 @@ Namespace Business
 		''' </summary>
 		Public Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
 
-			Dim recs() As CustomerTreeRecord = GetRecords([where], orderBy)
 			
-			Return CustomerTreeTable.Instance.CreateDataTable(recs, Nothing)
+			Return CustomerTreeTable.Instance.CreateDataTable(GetRecords([where], orderBy), Nothing)
 			
 		End Function
 
@@ -378,9 +376,8 @@ Namespace Business
 		''' </summary>
 		Public Shared Function GetDataTable(ByVal [where] As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 
-			Dim recs() As CustomerTreeRecord = GetRecords([where], orderBy, pageIndex, pageSize)
 			
-			Return CustomerTreeTable.Instance.CreateDataTable(recs, Nothing)
+			Return CustomerTreeTable.Instance.CreateDataTable(GetRecords([where], orderBy, pageIndex, pageSize), Nothing)
 			
 		End Function
 

@@ -283,18 +283,15 @@ Public Class BaseDistributionTable
     End Function
 
     Public Overloads Shared Function GetDataTable(ByVal where As String) As DataTable
-        Dim recordList() As DistributionRecord = GetRecords(where)
-        Return DistributionTable.Instance.CreateDataTable(recordList, Nothing)
+        Return DistributionTable.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
     Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-        Dim recordList() As DistributionRecord = GetRecords(where, orderBy)
-        Return DistributionTable.Instance.CreateDataTable(recordList, Nothing)
+        Return DistributionTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
     Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-        Dim recordList() As DistributionRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return DistributionTable.Instance.CreateDataTable(recordList, Nothing)
+        Return DistributionTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
     ''' <summary>
@@ -307,9 +304,8 @@ Public Class BaseDistributionTable
             Return
         End If
 
-        Dim whereFilter As SqlFilter = New SqlFilter(where)
 
-        DistributionTable.Instance.DeleteRecordList(whereFilter)
+        DistributionTable.Instance.DeleteRecordList(New SqlFilter(where))
     End Sub
 
     Public Overloads Shared Function Export(ByVal where As String) As String

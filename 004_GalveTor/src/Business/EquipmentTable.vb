@@ -777,8 +777,7 @@ ByVal GeneralNotesValue As String _
 		Public Shared Function GetDataTable(Byval [where] As String) As DataTable
 			' Goes through GetRecords, so the table holds at most MAX_BATCH_SIZE rows and a blank
 			' where includes all records.
-			Dim recs As EquipmentRecord() = GetRecords([where])
-			Return EquipmentTable.Instance.CreateDataTable(recs, Nothing)
+			Return EquipmentTable.Instance.CreateDataTable(GetRecords([where]), Nothing)
 		End Function
 
 		''' <summary>
@@ -789,8 +788,7 @@ ByVal GeneralNotesValue As String _
 		Public Shared Function GetDataTable(Byval [where] As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
 			' Same limits as the overload above: at most MAX_BATCH_SIZE rows, and a blank where
 			' takes all records.
-			Dim recs As EquipmentRecord() = GetRecords([where], orderBy)
-			Return EquipmentTable.Instance.CreateDataTable(recs, Nothing)
+			Return EquipmentTable.Instance.CreateDataTable(GetRecords([where], orderBy), Nothing)
 		End Function
 
 		''' <summary>
@@ -801,8 +799,7 @@ ByVal GeneralNotesValue As String _
 		Public Shared Function GetDataTable(Byval [where] As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
 			' Paging is passed straight to GetRecords, so pageSize bounds the number of rows in
 			' the returned table.
-			Dim recs As EquipmentRecord() = GetRecords([where], orderBy, pageIndex, pageSize)
-			Return EquipmentTable.Instance.CreateDataTable(recs, Nothing)
+			Return EquipmentTable.Instance.CreateDataTable(GetRecords([where], orderBy, pageIndex, pageSize), Nothing)
 		End Function
 
 
@@ -822,8 +819,7 @@ ByVal GeneralNotesValue As String _
 				Return
 			End If
 
-			Dim filter As SqlFilter = New SqlFilter([where])
-			EquipmentTable.Instance.DeleteRecordList(filter)
+			EquipmentTable.Instance.DeleteRecordList(New SqlFilter([where]))
 		End Sub
 		#End Region
 		

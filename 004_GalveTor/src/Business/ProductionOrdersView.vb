@@ -485,18 +485,15 @@ Public Class BaseProductionOrdersView
     Public Overloads Shared Function GetDataTable(ByVal where As String) As DataTable
         ' All matching records are loaded into an array first, then the table is built from that
         ' array.
-        Dim recordList() As ProductionOrdersRecord = GetRecords(where)
-        Return ProductionOrdersView.Instance.CreateDataTable(recordList, Nothing)
+        Return ProductionOrdersView.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
     Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder) As DataTable
-        Dim recordList() As ProductionOrdersRecord = GetRecords(where, orderBy)
-        Return ProductionOrdersView.Instance.CreateDataTable(recordList, Nothing)
+        Return ProductionOrdersView.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
     Public Overloads Shared Function GetDataTable(ByVal where As String, ByVal orderBy As SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-        Dim recordList() As ProductionOrdersRecord = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return ProductionOrdersView.Instance.CreateDataTable(recordList, Nothing)
+        Return ProductionOrdersView.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
     ''' <summary>
@@ -509,9 +506,8 @@ Public Class BaseProductionOrdersView
             Return
         End If
 
-        Dim whereFilter As SqlFilter = New SqlFilter(where)
 
-        ProductionOrdersView.Instance.DeleteRecordList(whereFilter)
+        ProductionOrdersView.Instance.DeleteRecordList(New SqlFilter(where))
     End Sub
 
     ''' <summary>

@@ -729,9 +729,8 @@ Public Class BasePurchaseOrdersView
     Public Shared Function GetDataTable(ByVal where As String) As DataTable
         ' This fetches at most MAX_BATCH_SIZE records through GetRecords before building the
         ' table, so the whole batch is held in memory twice for a while.
-        Dim recordList As PurchaseOrdersRecord() = GetRecords(where)
         ' Nothing is passed as the second argument of CreateDataTable, as in every overload here.
-        Return PurchaseOrdersView.Instance.CreateDataTable(recordList, Nothing)
+        Return PurchaseOrdersView.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
     ''' <summary>
@@ -740,8 +739,7 @@ Public Class BasePurchaseOrdersView
     ''' </summary>
     ''' <returns><see cref="DataTable" /></returns>
     Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-        Dim recordList As PurchaseOrdersRecord() = GetRecords(where, orderBy)
-        Return PurchaseOrdersView.Instance.CreateDataTable(recordList, Nothing)
+        Return PurchaseOrdersView.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
     ''' <summary>
@@ -753,8 +751,7 @@ Public Class BasePurchaseOrdersView
 
         ' Paging is applied before the DataTable is built, so the table holds only the requested
         ' page.
-        Dim recordList As PurchaseOrdersRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return PurchaseOrdersView.Instance.CreateDataTable(recordList, Nothing)
+        Return PurchaseOrdersView.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
     ''' <summary>

@@ -507,8 +507,7 @@ Namespace Business
     Public Shared Function [GetDataTable](ByVal where As String) As DataTable
         ' This goes through GetRecords(where), so the table holds at most MAX_BATCH_SIZE rows from
         ' the first page.
-        Dim records As RevisionRecord() = GetRecords(where)
-        Return RevisionTable.Instance.CreateDataTable(records, Nothing)
+        Return RevisionTable.Instance.CreateDataTable(GetRecords(where), Nothing)
     End Function
 
     ''' <summary>
@@ -519,8 +518,7 @@ Namespace Business
     ''' <returns>A DataTable containing all the records meeting the filter criteria.
     ''' </returns>
     Public Shared Function [GetDataTable](ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-        Dim records As RevisionRecord() = GetRecords(where, orderBy)
-        Return RevisionTable.Instance.CreateDataTable(records, Nothing)
+        Return RevisionTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
     End Function
 
     ''' <summary>
@@ -533,8 +531,7 @@ Namespace Business
     ''' <returns>A DataTable containing the requested page of records meeting the filter criteria.
     ''' </returns>
     Public Shared Function [GetDataTable](ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-        Dim records As RevisionRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-        Return RevisionTable.Instance.CreateDataTable(records, Nothing)
+        Return RevisionTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
     Public Shared Sub [DeleteRecords](ByVal where as String)

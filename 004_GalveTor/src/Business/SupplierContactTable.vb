@@ -353,8 +353,7 @@ Public Class BaseSupplierContactTable
 	''' <param name="where">An SQL WHERE clause (without the WHERE keyword).</param>
 	Public Shared Function GetDataTable(ByVal where As String) As System.Data.DataTable
 		' Built from GetRecords(where), so the table carries the same one-batch cap.
-		Dim recs As SupplierContactRecord() = GetRecords(where)
-		Return SupplierContactTable.Instance.CreateDataTable(recs, Nothing)
+		Return SupplierContactTable.Instance.CreateDataTable(GetRecords(where), Nothing)
 	End Function
 
 	''' <summary>
@@ -363,8 +362,7 @@ Public Class BaseSupplierContactTable
 	''' <param name="where">An SQL WHERE clause (without the WHERE keyword).</param>
 	''' <param name="orderBy">An SqlBuilderSortOrder object.</param>
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As System.Data.DataTable
-		Dim recs As SupplierContactRecord() = GetRecords(where, orderBy)
-		Return SupplierContactTable.Instance.CreateDataTable(recs, Nothing)
+		Return SupplierContactTable.Instance.CreateDataTable(GetRecords(where, orderBy), Nothing)
 	End Function
 
 	''' <summary>
@@ -375,8 +373,7 @@ Public Class BaseSupplierContactTable
 	''' <param name="pageIndex">One-based index to the page of records to return.</param>
 	''' <param name="pageSize">Number of records in a page.</param>
 	Public Shared Function GetDataTable(ByVal where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As System.Data.DataTable
-		Dim recs As SupplierContactRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-		Return SupplierContactTable.Instance.CreateDataTable(recs, Nothing)
+		Return SupplierContactTable.Instance.CreateDataTable(GetRecords(where, orderBy, pageIndex, pageSize), Nothing)
 	End Function
 
 

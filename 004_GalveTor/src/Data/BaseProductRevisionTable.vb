@@ -420,8 +420,7 @@ Public Class BaseProductRevisionTable
     Public Shared Function GetDataTable(ByVal Where As String) As DataTable
         ' The record array is built in full before conversion, so this overload can hold up to
         ' MAX_BATCH_SIZE records in memory.
-        Dim recs As ProductRevisionRecord() = GetRecords(Where)
-        Return ProductRevisionTable.Instance.CreateDataTable(recs, Nothing)
+        Return ProductRevisionTable.Instance.CreateDataTable(GetRecords(Where), Nothing)
     End Function
 
 	''' <summary>
@@ -446,8 +445,7 @@ Public Class BaseProductRevisionTable
     '''  The records are sorted as specified by the <i>orderBy</i> parameter.</remarks>
     ''' <returns>A DataTable.  The table will be empty If no records match the criteria.</returns>
     Public Shared Function GetDataTable(ByVal Where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder) As DataTable
-        Dim recs As ProductRevisionRecord() = GetRecords(Where, orderBy)
-        Return ProductRevisionTable.Instance.CreateDataTable(recs, Nothing)
+        Return ProductRevisionTable.Instance.CreateDataTable(GetRecords(Where, orderBy), Nothing)
     End Function
   
     ''' <summary>
@@ -476,8 +474,7 @@ Public Class BaseProductRevisionTable
     '''  The records are sorted as specified by the <i>orderBy</i> parameter.</remarks>
     ''' <returns>A DataTable.  The table will be empty If no records match the criteria.</returns>
     Public Shared Function GetDataTable(ByVal Where As String, ByVal orderBy As BaseClasses.Data.SqlBuilderSortOrder, ByVal pageIndex As Integer, ByVal pageSize As Integer) As DataTable
-        Dim recs As ProductRevisionRecord() = GetRecords(Where, orderBy, pageIndex, pageSize)
-        Return ProductRevisionTable.Instance.CreateDataTable(recs, Nothing)
+        Return ProductRevisionTable.Instance.CreateDataTable(GetRecords(Where, orderBy, pageIndex, pageSize), Nothing)
     End Function
 
 #End Region
