@@ -79,7 +79,7 @@ Public Class BaseApplicantExperianceTable
         Get
             ' The shared name properties read through the singleton Instance, so they need no
             ' table object from the caller.
-            Return CType(ApplicantExperianceTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+            Return ApplicantExperianceTable.Instance.TableDefinition.ColumnList(0).UniqueName
         End Get
     End Property
     
@@ -93,7 +93,7 @@ Public Class BaseApplicantExperianceTable
     ' Returns the column unique name
     Public Shared ReadOnly Property Date1Name() As String
         Get
-            Return CType(ApplicantExperianceTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+            Return ApplicantExperianceTable.Instance.TableDefinition.ColumnList(1).UniqueName
         End Get
     End Property
     
@@ -107,7 +107,7 @@ Public Class BaseApplicantExperianceTable
     ' Returns the column unique name
     Public Shared ReadOnly Property Date2Name() As String
         Get
-            Return CType(ApplicantExperianceTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+            Return ApplicantExperianceTable.Instance.TableDefinition.ColumnList(2).UniqueName
         End Get
     End Property
     
@@ -121,7 +121,7 @@ Public Class BaseApplicantExperianceTable
     ' Returns the column unique name
     Public Shared ReadOnly Property ExperianceName() As String
         Get
-            Return CType(ApplicantExperianceTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+            Return ApplicantExperianceTable.Instance.TableDefinition.ColumnList(3).UniqueName
         End Get
     End Property
     
@@ -135,7 +135,7 @@ Public Class BaseApplicantExperianceTable
     ' Returns the column unique name
     Public Shared ReadOnly Property ExplanationName() As String
         Get
-            Return CType(ApplicantExperianceTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+            Return ApplicantExperianceTable.Instance.TableDefinition.ColumnList(4).UniqueName
         End Get
     End Property
     

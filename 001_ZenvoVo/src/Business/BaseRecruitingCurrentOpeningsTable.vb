@@ -96,7 +96,7 @@ Public Class BaseRecruitingCurrentOpeningsTable
     <CLSCompliant(False)> _
     Public Shared ReadOnly Property ID0Name() As String
         Get
-            Return CType(RecruitingCurrentOpeningsTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+            Return RecruitingCurrentOpeningsTable.Instance.TableDefinition.ColumnList(0).UniqueName
         End Get
     End Property
     
@@ -110,7 +110,7 @@ Public Class BaseRecruitingCurrentOpeningsTable
     <CLSCompliant(False)> _
     Public Shared ReadOnly Property Date0Name() As String
         Get
-            Return CType(RecruitingCurrentOpeningsTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+            Return RecruitingCurrentOpeningsTable.Instance.TableDefinition.ColumnList(1).UniqueName
         End Get
     End Property
     
@@ -124,7 +124,7 @@ Public Class BaseRecruitingCurrentOpeningsTable
     <CLSCompliant(False)> _
     Public Shared ReadOnly Property TitleName() As String
         Get
-            Return CType(RecruitingCurrentOpeningsTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+            Return RecruitingCurrentOpeningsTable.Instance.TableDefinition.ColumnList(2).UniqueName
         End Get
     End Property
     
@@ -138,7 +138,7 @@ Public Class BaseRecruitingCurrentOpeningsTable
     <CLSCompliant(False)> _
     Public Shared ReadOnly Property ExplantionsName() As String
         Get
-            Return CType(RecruitingCurrentOpeningsTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+            Return RecruitingCurrentOpeningsTable.Instance.TableDefinition.ColumnList(3).UniqueName
         End Get
     End Property
     

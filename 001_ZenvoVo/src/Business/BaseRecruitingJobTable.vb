@@ -84,7 +84,7 @@ Namespace Business
 		''' </summary>
 		Public Shared ReadOnly Property JobCodeName() As String
 			Get
-				Return CType(RecruitingJobTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+				Return RecruitingJobTable.Instance.TableDefinition.ColumnList(0).UniqueName
 			End Get
 		End Property
 	
@@ -96,7 +96,7 @@ Namespace Business
 				
 		Public Shared ReadOnly Property JobNameName() As String
 			Get
-				Return CType(RecruitingJobTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+				Return RecruitingJobTable.Instance.TableDefinition.ColumnList(1).UniqueName
 			End Get
 		End Property
 	
@@ -108,7 +108,7 @@ Namespace Business
 				
 		Public Shared ReadOnly Property JobTypeCodeName() As String
 			Get
-				Return CType(RecruitingJobTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+				Return RecruitingJobTable.Instance.TableDefinition.ColumnList(2).UniqueName
 			End Get
 		End Property
 	
@@ -124,7 +124,7 @@ Namespace Business
 				
 		Public Shared ReadOnly Property JobQualificationsName() As String
 			Get
-				Return CType(RecruitingJobTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+				Return RecruitingJobTable.Instance.TableDefinition.ColumnList(3).UniqueName
 			End Get
 		End Property
 	
@@ -139,7 +139,7 @@ Namespace Business
 				
 		Public Shared ReadOnly Property JobDescriptionName() As String
 			Get
-				Return CType(RecruitingJobTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+				Return RecruitingJobTable.Instance.TableDefinition.ColumnList(4).UniqueName
 			End Get
 		End Property
 	
@@ -151,7 +151,7 @@ Namespace Business
 				
 		Public Shared ReadOnly Property HoursName() As String
 			Get
-				Return CType(RecruitingJobTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+				Return RecruitingJobTable.Instance.TableDefinition.ColumnList(5).UniqueName
 			End Get
 		End Property
 	
@@ -163,7 +163,7 @@ Namespace Business
 				
 		Public Shared ReadOnly Property SalaryName() As String
 			Get
-				Return CType(RecruitingJobTable.Instance.TableDefinition.ColumnList(6), BaseColumn).UniqueName
+				Return RecruitingJobTable.Instance.TableDefinition.ColumnList(6).UniqueName
 			End Get
 		End Property
 	

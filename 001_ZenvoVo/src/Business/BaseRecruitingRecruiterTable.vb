@@ -84,7 +84,7 @@ Namespace Business
 		''' </summary>
 		Public Shared ReadOnly Property RecruiterCodeName() As String
 			Get
-				Return CType(RecruitingRecruiterTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+				Return RecruitingRecruiterTable.Instance.TableDefinition.ColumnList(0).UniqueName
 			End Get
 		End Property
 	
@@ -96,7 +96,7 @@ Namespace Business
 				
 		Public Shared ReadOnly Property RecruiterNameName() As String
 			Get
-				Return CType(RecruitingRecruiterTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+				Return RecruitingRecruiterTable.Instance.TableDefinition.ColumnList(1).UniqueName
 			End Get
 		End Property
 	
@@ -111,7 +111,7 @@ Namespace Business
 				
 		Public Shared ReadOnly Property NotesName() As String
 			Get
-				Return CType(RecruitingRecruiterTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+				Return RecruitingRecruiterTable.Instance.TableDefinition.ColumnList(2).UniqueName
 			End Get
 		End Property
 	

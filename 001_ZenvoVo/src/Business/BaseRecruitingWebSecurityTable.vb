@@ -91,7 +91,7 @@ Namespace Business
 			Get
 				' Shared, so it reads the singleton's table definition rather than that of any
 				' particular instance.
-				Return CType(RecruitingWebSecurityTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+				Return RecruitingWebSecurityTable.Instance.TableDefinition.ColumnList(0).UniqueName
 			End Get
 		End Property
 
@@ -109,7 +109,7 @@ Namespace Business
 		''' </summary>
 		Public Shared ReadOnly Property Alias0Name() As String
 			Get
-				Return CType(RecruitingWebSecurityTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+				Return RecruitingWebSecurityTable.Instance.TableDefinition.ColumnList(1).UniqueName
 			End Get
 		End Property
 
@@ -127,7 +127,7 @@ Namespace Business
 		''' </summary>
 		Public Shared ReadOnly Property PasswordName() As String
 			Get
-				Return CType(RecruitingWebSecurityTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+				Return RecruitingWebSecurityTable.Instance.TableDefinition.ColumnList(2).UniqueName
 			End Get
 		End Property
 
@@ -145,7 +145,7 @@ Namespace Business
 		''' </summary>
 		Public Shared ReadOnly Property EmailName() As String
 			Get
-				Return CType(RecruitingWebSecurityTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+				Return RecruitingWebSecurityTable.Instance.TableDefinition.ColumnList(3).UniqueName
 			End Get
 		End Property
 

@@ -93,7 +93,7 @@ Namespace Business
     Public Shared ReadOnly Property TypeCodeName() As String
         Get
             ' This property is Shared, so it reads through Instance rather than Me.
-            Return CType(MaintenanceTypeTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+            Return MaintenanceTypeTable.Instance.TableDefinition.ColumnList(0).UniqueName
         End Get
     End Property
 
@@ -109,7 +109,7 @@ Namespace Business
     ''' <value>Type: <see cref="System.String"></see></value>
     Public Shared ReadOnly Property TypeNameName() As String
         Get
-            Return CType(MaintenanceTypeTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+            Return MaintenanceTypeTable.Instance.TableDefinition.ColumnList(1).UniqueName
         End Get
     End Property
 
@@ -126,7 +126,7 @@ Namespace Business
     ''' <value>Type: <see cref="System.String"></see></value>
     Public Shared ReadOnly Property NotesName() As String
         Get
-            Return CType(MaintenanceTypeTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+            Return MaintenanceTypeTable.Instance.TableDefinition.ColumnList(2).UniqueName
         End Get
     End Property
 

@@ -105,7 +105,7 @@ Public Class BaseProductTable
     Get
       ' Shared members cannot use Me, so this goes through the singleton. The first access builds
       ' ProductTable.Instance.
-      Return CType(Business.ProductTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+      Return Business.ProductTable.Instance.TableDefinition.ColumnList(0).UniqueName
     End Get
   End Property
 
@@ -136,7 +136,7 @@ Public Class BaseProductTable
 
   Public Shared ReadOnly Property ProductNameName() As String
     Get
-      Return CType(Business.ProductTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+      Return Business.ProductTable.Instance.TableDefinition.ColumnList(1).UniqueName
     End Get
   End Property
 
@@ -168,7 +168,7 @@ Public Class BaseProductTable
 
   Public Shared ReadOnly Property CategoryIDName() As String
     Get
-      Return CType(Business.ProductTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+      Return Business.ProductTable.Instance.TableDefinition.ColumnList(2).UniqueName
     End Get
   End Property
 
@@ -199,7 +199,7 @@ Public Class BaseProductTable
 
   Public Shared ReadOnly Property StockCodeName() As String
     Get
-      Return CType(Business.ProductTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+      Return Business.ProductTable.Instance.TableDefinition.ColumnList(3).UniqueName
     End Get
   End Property
 
@@ -230,7 +230,7 @@ Public Class BaseProductTable
 
   Public Shared ReadOnly Property UnitCodeName() As String
     Get
-      Return CType(Business.ProductTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+      Return Business.ProductTable.Instance.TableDefinition.ColumnList(4).UniqueName
     End Get
   End Property
 
@@ -261,7 +261,7 @@ Public Class BaseProductTable
 
   Public Shared ReadOnly Property CustomersPartCodeName() As String
     Get
-      Return CType(Business.ProductTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+      Return Business.ProductTable.Instance.TableDefinition.ColumnList(5).UniqueName
     End Get
   End Property
 
@@ -292,7 +292,7 @@ Public Class BaseProductTable
 
   Public Shared ReadOnly Property ProductTypeName() As String
     Get
-      Return CType(Business.ProductTable.Instance.TableDefinition.ColumnList(6), BaseColumn).UniqueName
+      Return Business.ProductTable.Instance.TableDefinition.ColumnList(6).UniqueName
     End Get
   End Property
 
@@ -323,7 +323,7 @@ Public Class BaseProductTable
 
   Public Shared ReadOnly Property DepartmentNoName() As String
     Get
-      Return CType(Business.ProductTable.Instance.TableDefinition.ColumnList(7), BaseColumn).UniqueName
+      Return Business.ProductTable.Instance.TableDefinition.ColumnList(7).UniqueName
     End Get
   End Property
 
@@ -355,7 +355,7 @@ Public Class BaseProductTable
 
   Public Shared ReadOnly Property ActiveName() As String
     Get
-      Return CType(Business.ProductTable.Instance.TableDefinition.ColumnList(8), BaseColumn).UniqueName
+      Return Business.ProductTable.Instance.TableDefinition.ColumnList(8).UniqueName
     End Get
   End Property
 
@@ -387,7 +387,7 @@ Public Class BaseProductTable
 
   Public Shared ReadOnly Property ExplanationsName() As String
     Get
-      Return CType(Business.ProductTable.Instance.TableDefinition.ColumnList(9), BaseColumn).UniqueName
+      Return Business.ProductTable.Instance.TableDefinition.ColumnList(9).UniqueName
     End Get
   End Property
 

@@ -72,7 +72,7 @@ Namespace Business
         ''' </summary>
         Public Shared ReadOnly Property ID0Name() As String
             Get
-                Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+                Return ProductTreeTable.Instance.TableDefinition.ColumnList(0).UniqueName
             End Get
         End Property
 
@@ -84,7 +84,7 @@ Namespace Business
 
         Public Shared ReadOnly Property PARENT_IDName() As String
             Get
-                Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+                Return ProductTreeTable.Instance.TableDefinition.ColumnList(1).UniqueName
             End Get
         End Property
 
@@ -96,7 +96,7 @@ Namespace Business
 
         Public Shared ReadOnly Property CategoryName() As String
             Get
-                Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+                Return ProductTreeTable.Instance.TableDefinition.ColumnList(2).UniqueName
             End Get
         End Property
 
@@ -108,7 +108,7 @@ Namespace Business
 
         Public Shared ReadOnly Property OwnerName() As String
             Get
-                Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+                Return ProductTreeTable.Instance.TableDefinition.ColumnList(3).UniqueName
             End Get
         End Property
 
@@ -120,7 +120,7 @@ Namespace Business
 
         Public Shared ReadOnly Property CreatedName() As String
             Get
-                Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+                Return ProductTreeTable.Instance.TableDefinition.ColumnList(4).UniqueName
             End Get
         End Property
 
@@ -132,7 +132,7 @@ Namespace Business
 
         Public Shared ReadOnly Property NoteName() As String
             Get
-                Return CType(ProductTreeTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+                Return ProductTreeTable.Instance.TableDefinition.ColumnList(5).UniqueName
             End Get
         End Property
 

@@ -56,7 +56,7 @@ namespace Business
     Public Shared ReadOnly Property ID0Name() As String
       Get
         ' The shared Name properties read from CorrectiveActionTreeTable.Instance, not from Me.
-        Return CType(CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+        Return CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(0).UniqueName
       End Get
     End Property
         Public ReadOnly Property PARENT_IDColumn() As NumberColumn
@@ -67,7 +67,7 @@ namespace Business
 
     Public Shared ReadOnly Property PARENT_IDName() As String
       Get
-        Return CType(CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+        Return CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(1).UniqueName
       End Get
     End Property
         Public ReadOnly Property CategoryColumn() As StringColumn
@@ -78,7 +78,7 @@ namespace Business
 
     Public Shared ReadOnly Property CategoryName() As String
       Get
-        Return CType(CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+        Return CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(2).UniqueName
       End Get
     End Property
         Public ReadOnly Property OwnerColumn() As StringColumn
@@ -89,7 +89,7 @@ namespace Business
 
     Public Shared ReadOnly Property OwnerName() As String
       Get
-        Return CType(CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+        Return CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(3).UniqueName
       End Get
     End Property
         Public ReadOnly Property CreatedColumn() As DateColumn
@@ -100,7 +100,7 @@ namespace Business
 
     Public Shared ReadOnly Property CreatedName() As String
       Get
-        Return CType(CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+        Return CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(4).UniqueName
       End Get
     End Property
         Public ReadOnly Property NoteColumn() As ClobColumn
@@ -111,7 +111,7 @@ namespace Business
 
     Public Shared ReadOnly Property NoteName() As String
       Get
-        Return CType(CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+        Return CorrectiveActionTreeTable.Instance.TableDefinition.ColumnList(5).UniqueName
       End Get
     End Property
 

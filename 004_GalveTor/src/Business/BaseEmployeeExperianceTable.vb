@@ -93,7 +93,7 @@ Partial Public Class BaseEmployeeExperianceTable
 	Public Shared ReadOnly Property EmployeeNoName() As String
 		Get
 			' Shared, so it goes through EmployeeExperianceTable.Instance rather than Me.
-			Return(CType(EmployeeExperianceTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName)
+			Return(EmployeeExperianceTable.Instance.TableDefinition.ColumnList(0).UniqueName)
 		End Get
 	End Property
 	''' <summary>
@@ -113,7 +113,7 @@ Partial Public Class BaseEmployeeExperianceTable
 	''' </summary>
 	Public Shared ReadOnly Property Date1Name() As String
 		Get
-			Return(CType(EmployeeExperianceTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName)
+			Return(EmployeeExperianceTable.Instance.TableDefinition.ColumnList(1).UniqueName)
 		End Get
 	End Property
 	''' <summary>
@@ -133,7 +133,7 @@ Partial Public Class BaseEmployeeExperianceTable
 	''' </summary>
 	Public Shared ReadOnly Property Date2Name() As String
 		Get
-			Return(CType(EmployeeExperianceTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName)
+			Return(EmployeeExperianceTable.Instance.TableDefinition.ColumnList(2).UniqueName)
 		End Get
 	End Property
 	''' <summary>
@@ -153,7 +153,7 @@ Partial Public Class BaseEmployeeExperianceTable
 	''' </summary>
 	Public Shared ReadOnly Property ExperianceName() As String
 		Get
-			Return(CType(EmployeeExperianceTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName)
+			Return(EmployeeExperianceTable.Instance.TableDefinition.ColumnList(3).UniqueName)
 		End Get
 	End Property
 	''' <summary>
@@ -173,7 +173,7 @@ Partial Public Class BaseEmployeeExperianceTable
 	''' </summary>
 	Public Shared ReadOnly Property ExplanationName() As String
 		Get
-			Return(CType(EmployeeExperianceTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName)
+			Return(EmployeeExperianceTable.Instance.TableDefinition.ColumnList(4).UniqueName)
 		End Get
 	End Property
 End Class

@@ -86,7 +86,7 @@ Public Class BaseEmployeePositionTreeTable
 			Get
 				' The shared name properties go through the singleton Instance, so the first call
 				' builds the table if it does not exist yet.
-				Return CType(EmployeePositionTreeTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+				Return EmployeePositionTreeTable.Instance.TableDefinition.ColumnList(0).UniqueName
 			End Get
 		End Property
 
@@ -106,7 +106,7 @@ Public Class BaseEmployeePositionTreeTable
 
 		Public Shared ReadOnly Property UpperIDName() As String
 			Get
-				Return CType(EmployeePositionTreeTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+				Return EmployeePositionTreeTable.Instance.TableDefinition.ColumnList(1).UniqueName
 			End Get
 		End Property
 
@@ -126,7 +126,7 @@ Public Class BaseEmployeePositionTreeTable
 
 		Public Shared ReadOnly Property PositionCodeName() As String
 			Get
-				Return CType(EmployeePositionTreeTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+				Return EmployeePositionTreeTable.Instance.TableDefinition.ColumnList(2).UniqueName
 			End Get
 		End Property
 
@@ -146,7 +146,7 @@ Public Class BaseEmployeePositionTreeTable
 
 		Public Shared ReadOnly Property PositionNameName() As String
 			Get
-				Return CType(EmployeePositionTreeTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+				Return EmployeePositionTreeTable.Instance.TableDefinition.ColumnList(3).UniqueName
 			End Get
 		End Property
 
@@ -166,7 +166,7 @@ Public Class BaseEmployeePositionTreeTable
 
 		Public Shared ReadOnly Property NotesName() As String
 			Get
-				Return CType(EmployeePositionTreeTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+				Return EmployeePositionTreeTable.Instance.TableDefinition.ColumnList(4).UniqueName
 			End Get
 		End Property
 #End Region

@@ -94,7 +94,7 @@ Public Class BaseEquipmentCalibrationTable
 	''' </summary>
 	Public Shared ReadOnly Property EquipmentCodeName() As String
 		Get
-			Return(CType(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName)
+			Return(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(0).UniqueName)
 		End Get
 	End Property
 	''' <summary>
@@ -114,7 +114,7 @@ Public Class BaseEquipmentCalibrationTable
 	''' </summary>
 	Public Shared ReadOnly Property CalibrationDateName() As String
 		Get
-			Return(CType(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName)
+			Return(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(1).UniqueName)
 		End Get
 	End Property
 	''' <summary>
@@ -134,7 +134,7 @@ Public Class BaseEquipmentCalibrationTable
 	''' </summary>
 	Public Shared ReadOnly Property CalibrationTitleName() As String
 		Get
-			Return(CType(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName)
+			Return(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(2).UniqueName)
 		End Get
 	End Property
 	''' <summary>
@@ -154,7 +154,7 @@ Public Class BaseEquipmentCalibrationTable
 	''' </summary>
 	Public Shared ReadOnly Property CalibrationNoName() As String
 		Get
-			Return(CType(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName)
+			Return(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(3).UniqueName)
 		End Get
 	End Property
 	''' <summary>
@@ -174,7 +174,7 @@ Public Class BaseEquipmentCalibrationTable
 	''' </summary>
 	Public Shared ReadOnly Property CalibrationByName() As String
 		Get
-			Return(CType(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName)
+			Return(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(4).UniqueName)
 		End Get
 	End Property
 	''' <summary>
@@ -196,7 +196,7 @@ Public Class BaseEquipmentCalibrationTable
 	''' </summary>
 	Public Shared ReadOnly Property NotesName() As String
 		Get
-			Return(CType(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName)
+			Return(EquipmentCalibrationTable.Instance.TableDefinition.ColumnList(5).UniqueName)
 		End Get
 	End Property
 	

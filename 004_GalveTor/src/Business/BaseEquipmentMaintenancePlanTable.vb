@@ -100,7 +100,7 @@ Public class BaseEquipmentMaintenancePlanTable
     Public Shared ReadOnly Property EquipmentCodeName() As String
         Get
             ' Reads through the shared Instance, so the name is available without a table object.
-            Return CType(EquipmentMaintenancePlanTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+            Return EquipmentMaintenancePlanTable.Instance.TableDefinition.ColumnList(0).UniqueName
         End Get
     End Property
 
@@ -112,7 +112,7 @@ Public class BaseEquipmentMaintenancePlanTable
 
     Public Shared ReadOnly Property PlanCodeName() As String
         Get
-            Return CType(EquipmentMaintenancePlanTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+            Return EquipmentMaintenancePlanTable.Instance.TableDefinition.ColumnList(1).UniqueName
         End Get
     End Property
 
@@ -124,7 +124,7 @@ Public class BaseEquipmentMaintenancePlanTable
 
     Public Shared ReadOnly Property PeriodName() As String
         Get
-            Return CType(EquipmentMaintenancePlanTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+            Return EquipmentMaintenancePlanTable.Instance.TableDefinition.ColumnList(2).UniqueName
         End Get
     End Property
 
@@ -136,7 +136,7 @@ Public class BaseEquipmentMaintenancePlanTable
 
     Public Shared ReadOnly Property LastMaintenanceDateName() As String
         Get
-            Return CType(EquipmentMaintenancePlanTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+            Return EquipmentMaintenancePlanTable.Instance.TableDefinition.ColumnList(3).UniqueName
         End Get
     End Property
 
@@ -148,7 +148,7 @@ Public class BaseEquipmentMaintenancePlanTable
 
     Public Shared ReadOnly Property NextMaintenanceDateName() As String
         Get
-            Return CType(EquipmentMaintenancePlanTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+            Return EquipmentMaintenancePlanTable.Instance.TableDefinition.ColumnList(4).UniqueName
         End Get
     End Property
 

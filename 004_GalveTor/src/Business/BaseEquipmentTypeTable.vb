@@ -65,7 +65,7 @@ Public class BaseEquipmentTypeTable
 	''' </summary>
 	Public Shared ReadOnly Property TypeCodeName() As String
 		Get
-			Return CType(GalveTor.Business.EquipmentTypeTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+			Return GalveTor.Business.EquipmentTypeTable.Instance.TableDefinition.ColumnList(0).UniqueName
 		End Get
 	End Property
 	' Property to provide direct typed access to columns
@@ -77,7 +77,7 @@ Public class BaseEquipmentTypeTable
 	
 	Public Shared ReadOnly Property TypeNameName() As String
 		Get
-			Return CType(GalveTor.Business.EquipmentTypeTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+			Return GalveTor.Business.EquipmentTypeTable.Instance.TableDefinition.ColumnList(1).UniqueName
 		End Get
 	End Property
 	' Property to provide direct typed access to columns
@@ -89,7 +89,7 @@ Public class BaseEquipmentTypeTable
 	
 	Public Shared ReadOnly Property NotesName() As String
 		Get
-			Return CType(GalveTor.Business.EquipmentTypeTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+			Return GalveTor.Business.EquipmentTypeTable.Instance.TableDefinition.ColumnList(2).UniqueName
 		End Get
 	End Property
 	

@@ -96,7 +96,7 @@ Namespace Business
 			Get 
 				' Because this is Shared, it reads through the singleton, so the first use builds
 				' ProductPictureTable.Instance.
-				Return CType(ProductPictureTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+				Return ProductPictureTable.Instance.TableDefinition.ColumnList(0).UniqueName
 			End Get 
 		End Property 
  
@@ -111,7 +111,7 @@ Namespace Business
 		'Helper property to avoid the need for hard-coded column references...
 		Public Shared ReadOnly Property PictureName() As String
 			Get 
-				Return CType(ProductPictureTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+				Return ProductPictureTable.Instance.TableDefinition.ColumnList(1).UniqueName
 			End Get 
 		End Property 
  

@@ -78,7 +78,7 @@ Public Class BaseQualityInspectionsView
     ''' </summary>
     Public Shared ReadOnly Property TypeName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(0).UniqueName
         End Get
     End Property
 
@@ -90,7 +90,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property OrderNoName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(1).UniqueName
         End Get
     End Property
 
@@ -102,7 +102,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property ArrivingDateName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(2).UniqueName
         End Get
     End Property
 
@@ -114,7 +114,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property PartNoName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(3).UniqueName
         End Get
     End Property
 
@@ -126,7 +126,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property DocumentDateName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(4).UniqueName
         End Get
     End Property
 
@@ -138,7 +138,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property CustomerSupplierCodeName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(5).UniqueName
         End Get
     End Property
 
@@ -150,7 +150,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property LotNumberName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(6), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(6).UniqueName
         End Get
     End Property
 
@@ -162,7 +162,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property InspectionAreaName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(7), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(7).UniqueName
         End Get
     End Property
 
@@ -174,7 +174,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property AmountName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(8), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(8).UniqueName
         End Get
     End Property
 
@@ -186,7 +186,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property DepartmentNoName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(9), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(9).UniqueName
         End Get
     End Property
 
@@ -198,7 +198,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property RecordedByName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(10), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(10).UniqueName
         End Get
     End Property
 
@@ -210,7 +210,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property InspectionPlanName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(11), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(11).UniqueName
         End Get
     End Property
 
@@ -222,7 +222,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property K1Name() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(12), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(12).UniqueName
         End Get
     End Property
 
@@ -234,7 +234,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property K2Name() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(13), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(13).UniqueName
         End Get
     End Property
 
@@ -246,7 +246,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property K3Name() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(14), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(14).UniqueName
         End Get
     End Property
 
@@ -258,7 +258,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property PriorityName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(15), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(15).UniqueName
         End Get
     End Property
 
@@ -270,7 +270,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property InspectedName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(16), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(16).UniqueName
         End Get
     End Property
 
@@ -282,7 +282,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property EntryNoName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(17), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(17).UniqueName
         End Get
     End Property
 
@@ -294,7 +294,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property ReportNoName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(18), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(18).UniqueName
         End Get
     End Property
 
@@ -306,7 +306,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property StartingDateName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(19), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(19).UniqueName
         End Get
     End Property
 
@@ -318,7 +318,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property EndingDateName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(20), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(20).UniqueName
         End Get
     End Property
 
@@ -330,7 +330,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property RejectedAmountName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(21), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(21).UniqueName
         End Get
     End Property
 
@@ -342,7 +342,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property ResultName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(22), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(22).UniqueName
         End Get
     End Property
 
@@ -354,7 +354,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property InspectedByName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(23), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(23).UniqueName
         End Get
     End Property
 
@@ -366,7 +366,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property ResponsibilityName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(24), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(24).UniqueName
         End Get
     End Property
 
@@ -378,7 +378,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property CustomersPartCodeName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(25), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(25).UniqueName
         End Get
     End Property
 
@@ -390,7 +390,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property PartNameName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(26), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(26).UniqueName
         End Get
     End Property
 
@@ -402,7 +402,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property UnitName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(27), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(27).UniqueName
         End Get
     End Property
 
@@ -414,7 +414,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property BusinessTitleName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(28), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(28).UniqueName
         End Get
     End Property
 
@@ -426,7 +426,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property Expr1Name() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(29), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(29).UniqueName
         End Get
     End Property
 
@@ -438,7 +438,7 @@ Public Class BaseQualityInspectionsView
 
     Public Shared ReadOnly Property DepartmentNameName() As String
         Get
-            Return CType(QualityInspectionsView.Instance.TableDefinition.ColumnList(30), BaseColumn).UniqueName
+            Return QualityInspectionsView.Instance.TableDefinition.ColumnList(30).UniqueName
         End Get
     End Property
 

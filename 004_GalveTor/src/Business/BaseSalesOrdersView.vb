@@ -77,7 +77,7 @@ Namespace Business
 		Public Shared ReadOnly Property ID0Name() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(0).UniqueName
 			End Get
 		End Property
 
@@ -90,7 +90,7 @@ Namespace Business
 		Public Shared ReadOnly Property OrderNoName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(1).UniqueName
 			End Get
 		End Property
 
@@ -103,7 +103,7 @@ Namespace Business
 		Public Shared ReadOnly Property SalesOfferNoName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(2).UniqueName
 			End Get
 		End Property
 
@@ -116,7 +116,7 @@ Namespace Business
 		Public Shared ReadOnly Property CustomerTitleName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(3).UniqueName
 			End Get
 		End Property
 
@@ -129,7 +129,7 @@ Namespace Business
 		Public Shared ReadOnly Property CustomerCodeName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(4).UniqueName
 			End Get
 		End Property
 
@@ -142,7 +142,7 @@ Namespace Business
 		Public Shared ReadOnly Property SalesRepresentativeName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(5).UniqueName
 			End Get
 		End Property
 
@@ -155,7 +155,7 @@ Namespace Business
 		Public Shared ReadOnly Property CustomerContactName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(6), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(6).UniqueName
 			End Get
 		End Property
 
@@ -168,7 +168,7 @@ Namespace Business
 		Public Shared ReadOnly Property ShipDateName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(7), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(7).UniqueName
 			End Get
 		End Property
 
@@ -181,7 +181,7 @@ Namespace Business
 		Public Shared ReadOnly Property FOBName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(8), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(8).UniqueName
 			End Get
 		End Property
 
@@ -194,7 +194,7 @@ Namespace Business
 		Public Shared ReadOnly Property CurrencyName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(9), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(9).UniqueName
 			End Get
 		End Property
 
@@ -207,7 +207,7 @@ Namespace Business
 		Public Shared ReadOnly Property CurrencyDateName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(10), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(10).UniqueName
 			End Get
 		End Property
 
@@ -220,7 +220,7 @@ Namespace Business
 		Public Shared ReadOnly Property SubTotalName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(11), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(11).UniqueName
 			End Get
 		End Property
 
@@ -233,7 +233,7 @@ Namespace Business
 		Public Shared ReadOnly Property FreightTotalName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(12), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(12).UniqueName
 			End Get
 		End Property
 
@@ -246,7 +246,7 @@ Namespace Business
 		Public Shared ReadOnly Property OtherTotalName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(13), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(13).UniqueName
 			End Get
 		End Property
 
@@ -259,7 +259,7 @@ Namespace Business
 		Public Shared ReadOnly Property GrandTotalName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(14), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(14).UniqueName
 			End Get
 		End Property
 
@@ -272,7 +272,7 @@ Namespace Business
 		Public Shared ReadOnly Property StatusName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(15), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(15).UniqueName
 			End Get
 		End Property
 
@@ -285,7 +285,7 @@ Namespace Business
 		Public Shared ReadOnly Property DeliveryDateName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(16), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(16).UniqueName
 			End Get
 		End Property
 
@@ -298,7 +298,7 @@ Namespace Business
 		Public Shared ReadOnly Property ProductCodeName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(17), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(17).UniqueName
 			End Get
 		End Property
 
@@ -311,7 +311,7 @@ Namespace Business
 		Public Shared ReadOnly Property QuantityName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(18), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(18).UniqueName
 			End Get
 		End Property
 
@@ -324,7 +324,7 @@ Namespace Business
 		Public Shared ReadOnly Property UnitCodeName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(19), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(19).UniqueName
 			End Get
 		End Property
 
@@ -337,7 +337,7 @@ Namespace Business
 		Public Shared ReadOnly Property ItemCurrencyName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(20), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(20).UniqueName
 			End Get
 		End Property
 
@@ -350,7 +350,7 @@ Namespace Business
 		Public Shared ReadOnly Property UnitPriceName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(21), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(21).UniqueName
 			End Get
 		End Property
 
@@ -363,7 +363,7 @@ Namespace Business
 		Public Shared ReadOnly Property TotalName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(22), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(22).UniqueName
 			End Get
 		End Property
 
@@ -376,7 +376,7 @@ Namespace Business
 		Public Shared ReadOnly Property ProductNameName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(23), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(23).UniqueName
 			End Get
 		End Property
 
@@ -389,7 +389,7 @@ Namespace Business
 		Public Shared ReadOnly Property StockCodeName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(24), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(24).UniqueName
 			End Get
 		End Property
 
@@ -402,7 +402,7 @@ Namespace Business
 		Public Shared ReadOnly Property PackageNameName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(25), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(25).UniqueName
 			End Get
 		End Property
 
@@ -415,7 +415,7 @@ Namespace Business
 		Public Shared ReadOnly Property VariantNameName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(26), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(26).UniqueName
 			End Get
 		End Property
 
@@ -428,7 +428,7 @@ Namespace Business
 		Public Shared ReadOnly Property PaymentMethodName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(27), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(27).UniqueName
 			End Get
 		End Property
 
@@ -441,7 +441,7 @@ Namespace Business
 		Public Shared ReadOnly Property TermsDescriptionName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(28), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(28).UniqueName
 			End Get
 		End Property
 
@@ -454,7 +454,7 @@ Namespace Business
 		Public Shared ReadOnly Property OrderDateName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(29), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(29).UniqueName
 			End Get
 		End Property
 
@@ -467,7 +467,7 @@ Namespace Business
 		Public Shared ReadOnly Property DiscountRateName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(30), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(30).UniqueName
 			End Get
 		End Property
 
@@ -480,7 +480,7 @@ Namespace Business
 		Public Shared ReadOnly Property TaxRateName() As String
 			' Name of the unique column
 			Get
-				Return CType(Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(31), BaseColumn).UniqueName
+				Return Global.GalveTor.Business.SalesOrdersView.Instance.TableDefinition.ColumnList(31).UniqueName
 			End Get
 		End Property
 

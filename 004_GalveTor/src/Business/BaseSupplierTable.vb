@@ -94,7 +94,7 @@ Public class BaseSupplierTable
 	''' </summary>
 	Public Shared ReadOnly Property SupplierCodeName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(0).UniqueName
 		End Get
 	End Property
 
@@ -106,7 +106,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property SupplierTitleName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(1).UniqueName
 		End Get
 	End Property
 
@@ -118,7 +118,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property CategoryIDName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(2).UniqueName
 		End Get
 	End Property
 
@@ -130,7 +130,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property PurchaseRepresantativeName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(3).UniqueName
 		End Get
 	End Property
 
@@ -142,7 +142,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property SupportRepresantativeName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(4).UniqueName
 		End Get
 	End Property
 
@@ -154,7 +154,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property SupplierTypeName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(5).UniqueName
 		End Get
 	End Property
 
@@ -166,7 +166,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property ExplanationsName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(6), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(6).UniqueName
 		End Get
 	End Property
 
@@ -178,7 +178,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property CustomerSinceName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(7), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(7).UniqueName
 		End Get
 	End Property
 
@@ -190,7 +190,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property CurrencyName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(8), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(8).UniqueName
 		End Get
 	End Property
 
@@ -202,7 +202,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property PictureName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(9), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(9).UniqueName
 		End Get
 	End Property
 
@@ -214,7 +214,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property ABNName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(10), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(10).UniqueName
 		End Get
 	End Property
 
@@ -226,7 +226,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property ABNBranchName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(11), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(11).UniqueName
 		End Get
 	End Property
 
@@ -238,7 +238,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property GLExpenseAccountIDName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(12), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(12).UniqueName
 		End Get
 	End Property
 
@@ -250,7 +250,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property TermsIDName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(13), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(13).UniqueName
 		End Get
 	End Property
 
@@ -262,7 +262,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property BankAccountIDName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(14), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(14).UniqueName
 		End Get
 	End Property
 
@@ -274,7 +274,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property TaxCodeName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(15), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(15).UniqueName
 		End Get
 	End Property
 
@@ -286,7 +286,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property UseCustomerTaxCodeName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(16), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(16).UniqueName
 		End Get
 	End Property
 
@@ -298,7 +298,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property CreditLimitName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(17), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(17).UniqueName
 		End Get
 	End Property
 
@@ -310,7 +310,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property CurrentBalanceName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(18), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(18).UniqueName
 		End Get
 	End Property
 
@@ -322,7 +322,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property TotalDepositsName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(19), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(19).UniqueName
 		End Get
 	End Property
 
@@ -334,7 +334,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property LastSaleDateName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(20), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(20).UniqueName
 		End Get
 	End Property
 
@@ -346,7 +346,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property LastPaymentDateName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(21), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(21).UniqueName
 		End Get
 	End Property
 
@@ -358,7 +358,7 @@ Public class BaseSupplierTable
 
 	Public Shared ReadOnly Property HighestInvoiceAmountName() As String
 		Get
-			Return CType(SupplierTable.Instance.TableDefinition.ColumnList(22), BaseColumn).UniqueName
+			Return SupplierTable.Instance.TableDefinition.ColumnList(22).UniqueName
 		End Get
 	End Property
 

@@ -92,7 +92,7 @@ Namespace Business
     ''' </summary>
     Public Shared ReadOnly Property ID0Name() As String
       Get
-        Return CType(SupplierTreeTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+        Return SupplierTreeTable.Instance.TableDefinition.ColumnList(0).UniqueName
       End Get
     End Property
     
@@ -104,7 +104,7 @@ Namespace Business
         
     Public Shared ReadOnly Property PARENT_IDName() As String
       Get
-        Return CType(SupplierTreeTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+        Return SupplierTreeTable.Instance.TableDefinition.ColumnList(1).UniqueName
       End Get
     End Property
     
@@ -116,7 +116,7 @@ Namespace Business
         
     Public Shared ReadOnly Property CategoryName() As String
       Get
-        Return CType(SupplierTreeTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+        Return SupplierTreeTable.Instance.TableDefinition.ColumnList(2).UniqueName
       End Get
     End Property
     
@@ -128,7 +128,7 @@ Namespace Business
         
     Public Shared ReadOnly Property OwnerName() As String
       Get
-        Return CType(SupplierTreeTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+        Return SupplierTreeTable.Instance.TableDefinition.ColumnList(3).UniqueName
       End Get
     End Property
     
@@ -140,7 +140,7 @@ Namespace Business
         
     Public Shared ReadOnly Property CreatedName() As String
       Get
-        Return CType(SupplierTreeTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+        Return SupplierTreeTable.Instance.TableDefinition.ColumnList(4).UniqueName
       End Get
     End Property
     
@@ -152,7 +152,7 @@ Namespace Business
         
     Public Shared ReadOnly Property NoteName() As String
       Get
-        Return CType(SupplierTreeTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+        Return SupplierTreeTable.Instance.TableDefinition.ColumnList(5).UniqueName
       End Get
     End Property
     

@@ -78,7 +78,7 @@ Public Class BaseCustomerTaskTable
 	''' </summary>
 	Public Shared ReadOnly Property CustomerCodeName() As String
         Get
-            Return CType(CustomerTaskTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+            Return CustomerTaskTable.Instance.TableDefinition.ColumnList(0).UniqueName
         End Get
     End Property
 			
@@ -90,7 +90,7 @@ Public Class BaseCustomerTaskTable
 		
 	Public Shared ReadOnly Property TaskIDName() As String
         Get
-            Return CType(CustomerTaskTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+            Return CustomerTaskTable.Instance.TableDefinition.ColumnList(1).UniqueName
         End Get
     End Property
 			
@@ -102,7 +102,7 @@ Public Class BaseCustomerTaskTable
 		
 	Public Shared ReadOnly Property TaskDescriptionName() As String
         Get
-            Return CType(CustomerTaskTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+            Return CustomerTaskTable.Instance.TableDefinition.ColumnList(2).UniqueName
         End Get
     End Property
 			
@@ -114,7 +114,7 @@ Public Class BaseCustomerTaskTable
 		
 	Public Shared ReadOnly Property TaskDateName() As String
         Get
-            Return CType(CustomerTaskTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+            Return CustomerTaskTable.Instance.TableDefinition.ColumnList(3).UniqueName
         End Get
     End Property
 			
@@ -126,7 +126,7 @@ Public Class BaseCustomerTaskTable
 		
 	Public Shared ReadOnly Property CustomerContactName() As String
         Get
-            Return CType(CustomerTaskTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+            Return CustomerTaskTable.Instance.TableDefinition.ColumnList(4).UniqueName
         End Get
     End Property
 			
@@ -138,7 +138,7 @@ Public Class BaseCustomerTaskTable
 		
 	Public Shared ReadOnly Property SalesRepresentativeName() As String
         Get
-            Return CType(CustomerTaskTable.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+            Return CustomerTaskTable.Instance.TableDefinition.ColumnList(5).UniqueName
         End Get
     End Property
 			
@@ -150,7 +150,7 @@ Public Class BaseCustomerTaskTable
 		
 	Public Shared ReadOnly Property ExplanationsName() As String
         Get
-            Return CType(CustomerTaskTable.Instance.TableDefinition.ColumnList(6), BaseColumn).UniqueName
+            Return CustomerTaskTable.Instance.TableDefinition.ColumnList(6).UniqueName
         End Get
     End Property
 			

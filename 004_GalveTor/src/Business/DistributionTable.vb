@@ -103,7 +103,7 @@ Public Class BaseDistributionTable
         Get
             ' Going through Instance means the first call creates the singleton and loads its
             ' table definition.
-            Return CType(DistributionTable.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+            Return DistributionTable.Instance.TableDefinition.ColumnList(0).UniqueName
         End Get
     End Property
 
@@ -120,7 +120,7 @@ Public Class BaseDistributionTable
 
     Public Shared ReadOnly Property RevisionNoName() As String
         Get
-            Return CType(DistributionTable.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+            Return DistributionTable.Instance.TableDefinition.ColumnList(1).UniqueName
         End Get
     End Property
 
@@ -137,7 +137,7 @@ Public Class BaseDistributionTable
 
     Public Shared ReadOnly Property RecipientName() As String
         Get
-            Return CType(DistributionTable.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+            Return DistributionTable.Instance.TableDefinition.ColumnList(2).UniqueName
         End Get
     End Property
 
@@ -154,7 +154,7 @@ Public Class BaseDistributionTable
 
     Public Shared ReadOnly Property ReadDateName() As String
         Get
-            Return CType(DistributionTable.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+            Return DistributionTable.Instance.TableDefinition.ColumnList(3).UniqueName
         End Get
     End Property
 
@@ -171,7 +171,7 @@ Public Class BaseDistributionTable
 
     Public Shared ReadOnly Property NoteName() As String
         Get
-            Return CType(DistributionTable.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+            Return DistributionTable.Instance.TableDefinition.ColumnList(4).UniqueName
         End Get
     End Property
 

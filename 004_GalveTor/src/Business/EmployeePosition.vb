@@ -346,7 +346,7 @@ Public Class BaseEmployeeListView
 		Get
 		' Shared, so it reads the singleton's definition and works without an instance. It uses
 		' the same index as EmployeeNoColumn and must change with it.
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(0).UniqueName
 		End Get
 	End Property
 
@@ -358,7 +358,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property FullNameName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(1).UniqueName
 		End Get
 	End Property
 
@@ -370,7 +370,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property HireStartDateName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(2).UniqueName
 		End Get
 	End Property
 
@@ -382,7 +382,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property HireEndDateName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(3).UniqueName
 		End Get
 	End Property
 
@@ -394,7 +394,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property PictureName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(4).UniqueName
 		End Get
 	End Property
 
@@ -406,7 +406,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property SocialSecurityNoName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(5).UniqueName
 		End Get
 	End Property
 
@@ -418,7 +418,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property DriverLicenseNoName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(6), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(6).UniqueName
 		End Get
 	End Property
 
@@ -430,7 +430,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property HealthCareNoName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(7), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(7).UniqueName
 		End Get
 	End Property
 
@@ -442,7 +442,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property PositionNameName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(8), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(8).UniqueName
 		End Get
 	End Property
 
@@ -454,7 +454,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property DepartmentNameName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(9), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(9).UniqueName
 		End Get
 	End Property
 
@@ -466,7 +466,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property WageTypeName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(10), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(10).UniqueName
 		End Get
 	End Property
 
@@ -478,7 +478,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property NotesName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(11), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(11).UniqueName
 		End Get
 	End Property
 
@@ -490,7 +490,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property MaritalStatusName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(12), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(12).UniqueName
 		End Get
 	End Property
 
@@ -502,7 +502,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property GenderName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(13), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(13).UniqueName
 		End Get
 	End Property
 
@@ -514,7 +514,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property BloodTypeName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(14), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(14).UniqueName
 		End Get
 	End Property
 
@@ -526,7 +526,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property BirthDateName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(15), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(15).UniqueName
 		End Get
 	End Property
 
@@ -538,7 +538,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property StreetName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(16), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(16).UniqueName
 		End Get
 	End Property
 
@@ -550,7 +550,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property ApartmentName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(17), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(17).UniqueName
 		End Get
 	End Property
 
@@ -562,7 +562,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property CityName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(18), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(18).UniqueName
 		End Get
 	End Property
 
@@ -578,7 +578,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property StateName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(19), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(19).UniqueName
 		End Get
 	End Property
 
@@ -590,7 +590,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property ZipName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(20), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(20).UniqueName
 		End Get
 	End Property
 
@@ -602,7 +602,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property OfficePhoneName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(21), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(21).UniqueName
 		End Get
 	End Property
 
@@ -614,7 +614,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property PhoneExtName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(22), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(22).UniqueName
 		End Get
 	End Property
 
@@ -626,7 +626,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property HomePhoneName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(23), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(23).UniqueName
 		End Get
 	End Property
 
@@ -638,7 +638,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property CellPhoneName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(24), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(24).UniqueName
 		End Get
 	End Property
 
@@ -650,7 +650,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property EMailName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(25), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(25).UniqueName
 		End Get
 	End Property
 
@@ -662,7 +662,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property EmergencyContactNameName() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(26), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(26).UniqueName
 		End Get
 	End Property
 
@@ -674,7 +674,7 @@ Public Class BaseEmployeeListView
 
 	Public Shared ReadOnly Property EmergencyPhone1Name() As String
 		Get
-		Return CType(EmployeeListView.Instance.TableDefinition.ColumnList(27), BaseColumn).UniqueName
+		Return EmployeeListView.Instance.TableDefinition.ColumnList(27).UniqueName
 		End Get
 	End Property
 

@@ -106,7 +106,7 @@ Public Class BaseProductionOrdersView
         Get
             ' The shared name accessors go through Instance, so the first call creates the
             ' singleton and loads its table definition.
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(0), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(0).UniqueName
         End Get
     End Property
 
@@ -123,7 +123,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property WorkOrderNoName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(1), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(1).UniqueName
         End Get
     End Property
 
@@ -140,7 +140,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property StockCodeName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(2), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(2).UniqueName
         End Get
     End Property
 
@@ -157,7 +157,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property InventoryNameName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(3), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(3).UniqueName
         End Get
     End Property
 
@@ -174,7 +174,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property PartCodeName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(4), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(4).UniqueName
         End Get
     End Property
 
@@ -191,7 +191,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property UnitNameName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(5), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(5).UniqueName
         End Get
     End Property
 
@@ -208,7 +208,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property RoutingCodeName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(6), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(6).UniqueName
         End Get
     End Property
 
@@ -225,7 +225,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property RoutingDescriptionName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(7), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(7).UniqueName
         End Get
     End Property
 
@@ -242,7 +242,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property SalesOrderIDName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(8), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(8).UniqueName
         End Get
     End Property
 
@@ -259,7 +259,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property LotNoName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(9), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(9).UniqueName
         End Get
     End Property
 
@@ -276,7 +276,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property WorkOrderTypeIDName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(10), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(10).UniqueName
         End Get
     End Property
 
@@ -293,7 +293,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property QuantityName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(11), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(11).UniqueName
         End Get
     End Property
 
@@ -310,7 +310,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property BOMCodeName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(12), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(12).UniqueName
         End Get
     End Property
 
@@ -327,7 +327,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property PriorityName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(13), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(13).UniqueName
         End Get
     End Property
 
@@ -344,7 +344,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property StatusName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(14), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(14).UniqueName
         End Get
     End Property
 
@@ -361,7 +361,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property ScheduledDateName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(15), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(15).UniqueName
         End Get
     End Property
 
@@ -378,7 +378,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property DepartmentNoName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(16), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(16).UniqueName
         End Get
     End Property
 
@@ -395,7 +395,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property DepartmentNameName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(17), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(17).UniqueName
         End Get
     End Property
 
@@ -412,7 +412,7 @@ Public Class BaseProductionOrdersView
 
     Public Shared ReadOnly Property StartDateName() As String
         Get
-            Return CType(ProductionOrdersView.Instance.TableDefinition.ColumnList(18), BaseColumn).UniqueName
+            Return ProductionOrdersView.Instance.TableDefinition.ColumnList(18).UniqueName
         End Get
     End Property
 
