@@ -463,12 +463,10 @@ public class BaseCustomerAddressTable
 		) As DataTable
 
 		' This goes through GetRecords, so a blank where puts every row in the table.
-		Dim recordList As CustomerAddressRecord() = GetRecords(where)
-
-		' Converting the array to BaseRecord() relies on array covariance, which needs
+		' Passing the array as BaseRecord() relies on array covariance, which needs
 		' CustomerAddressRecord to derive from BaseRecord.
 		Return CustomerAddressTable.Instance.CreateDataTable(
-			CType(recordList, BaseRecord()),Nothing)
+			GetRecords(where),Nothing)
 
 	End Function
 
@@ -477,10 +475,8 @@ public class BaseCustomerAddressTable
 			ByVal orderBy As SqlBuilderSortOrder
 		) As DataTable
 
-		Dim recordList As CustomerAddressRecord() = GetRecords(where, orderBy)
-
 		Return CustomerAddressTable.Instance.CreateDataTable(
-			CType(recordList, BaseRecord()),Nothing)
+			GetRecords(where, orderBy),Nothing)
 
 	End Function
 
@@ -491,10 +487,8 @@ public class BaseCustomerAddressTable
 			ByVal pageSize As Integer
 		) As DataTable
 
-		Dim recordList As CustomerAddressRecord() = GetRecords(where, orderBy, pageIndex, pageSize)
-
 		Return CustomerAddressTable.Instance.CreateDataTable(
-			CType(recordList, BaseRecord()),Nothing)
+			GetRecords(where, orderBy, pageIndex, pageSize),Nothing)
 
 	End Function
     

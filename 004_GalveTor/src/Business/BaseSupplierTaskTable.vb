@@ -190,15 +190,15 @@ Public class BaseSupplierTaskTable
 	Public Function NewRecord(ByVal SupplierCodeValue As String, ByVal TaskDescriptionValue As String, ByVal TaskDateValue As String, ByVal SupplierContactValue As String, ByVal PurchasingRepresentativeValue As String, ByVal ExplanationsValue As String) As KeyValue
 		' TaskID is never set here. The key is read back with GetID after Create.
 		Dim rec As IPrimaryKeyRecord = Me.CreateRecord
-			CType(rec,IRecord).SetString( SupplierCodeValue, SupplierCodeColumn)
-			CType(rec,IRecord).SetString( TaskDescriptionValue, TaskDescriptionColumn)
+			rec.SetString( SupplierCodeValue, SupplierCodeColumn)
+			rec.SetString( TaskDescriptionValue, TaskDescriptionColumn)
 			' The date is passed as text and converted by SetString.
-			CType(rec,IRecord).SetString( TaskDateValue, TaskDateColumn)
-			CType(rec,IRecord).SetString( SupplierContactValue, SupplierContactColumn)
-			CType(rec,IRecord).SetString( PurchasingRepresentativeValue, PurchasingRepresentativeColumn)
-			CType(rec,IRecord).SetString( ExplanationsValue, ExplanationsColumn)
+			rec.SetString( TaskDateValue, TaskDateColumn)
+			rec.SetString( SupplierContactValue, SupplierContactColumn)
+			rec.SetString( PurchasingRepresentativeValue, PurchasingRepresentativeColumn)
+			rec.SetString( ExplanationsValue, ExplanationsColumn)
 
-		CType(rec,IRecord).Create()
+		rec.Create()
 		Return rec.GetID()
 
 	End Function
